@@ -1,0 +1,307 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FrmComponenteEditar
+    Inherits NorteNix.MDI.Forms.BaseDadosControle
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmComponenteEditar))
+        Me.txtTipoVeiculo = New NorteNix.Controls.Gerais.prMask()
+        Me.txtComponente = New NorteNix.Controls.Gerais.prMask()
+        Me.txtComponenteOrig = New NorteNix.Controls.Gerais.prMask()
+        Me.txtNroOrdenacao = New NorteNix.Controls.Gerais.prMask()
+        Me.prOk = New NorteNix.Controls.Gerais.prOkCancelarAjuda()
+        Me.gbxGeral = New System.Windows.Forms.GroupBox()
+        Me.pnlDesmonteObrigatorio = New System.Windows.Forms.Panel()
+        Me.rdoDesmonteObrigatorioNao = New System.Windows.Forms.RadioButton()
+        Me.rdoDesmonteObrigatorioSim = New System.Windows.Forms.RadioButton()
+        Me.lblDesmonteObrigatorio = New System.Windows.Forms.Label()
+        Me.ilTreeView = New System.Windows.Forms.ImageList(Me.components)
+        Me.pnlRodape.SuspendLayout()
+        Me.pnlForm.SuspendLayout()
+        Me.gbxGeral.SuspendLayout()
+        Me.pnlDesmonteObrigatorio.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'pnlRodape
+        '
+        Me.pnlRodape.Controls.Add(Me.prOk)
+        Me.pnlRodape.Location = New System.Drawing.Point(0, 223)
+        Me.pnlRodape.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
+        Me.pnlRodape.Size = New System.Drawing.Size(711, 29)
+        '
+        'pnlForm
+        '
+        Me.pnlForm.Controls.Add(Me.gbxGeral)
+        Me.pnlForm.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
+        Me.pnlForm.Size = New System.Drawing.Size(711, 162)
+        '
+        'txtTipoVeiculo
+        '
+        Me.txtTipoVeiculo.AcceptsReturn = False
+        Me.txtTipoVeiculo.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtTipoVeiculo.CaracteresAceitos = Nothing
+        Me.txtTipoVeiculo.CaracteresNaoAceitos = Nothing
+        Me.txtTipoVeiculo.InsertKeyMode = System.Windows.Forms.InsertKeyMode.[Default]
+        Me.txtTipoVeiculo.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtTipoVeiculo.LabelText = "Tipo Veículo:"
+        Me.txtTipoVeiculo.LeftControl = 150
+        Me.txtTipoVeiculo.Location = New System.Drawing.Point(6, 19)
+        Me.txtTipoVeiculo.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
+        Me.txtTipoVeiculo.Mask = Nothing
+        Me.txtTipoVeiculo.MaxLength = 0
+        Me.txtTipoVeiculo.MinimumSize = New System.Drawing.Size(5, 20)
+        Me.txtTipoVeiculo.Multiline = False
+        Me.txtTipoVeiculo.Name = "txtTipoVeiculo"
+        Me.txtTipoVeiculo.NoBorderReadOnly = True
+        Me.txtTipoVeiculo.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.txtTipoVeiculo.ReadOnly = True
+        Me.txtTipoVeiculo.ScrollBars = System.Windows.Forms.ScrollBars.None
+        Me.txtTipoVeiculo.SelTextNoFoco = False
+        Me.txtTipoVeiculo.Size = New System.Drawing.Size(541, 20)
+        Me.txtTipoVeiculo.SomenteMaiusculas = False
+        Me.txtTipoVeiculo.TabelaCaracteres = NorteNix.Controls.prBaseText.UsoTabelaCaracteres.padrao
+        Me.txtTipoVeiculo.TabIndex = 0
+        Me.txtTipoVeiculo.TabStop = False
+        Me.txtTipoVeiculo.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtTipoVeiculo.TextMask = Nothing
+        Me.txtTipoVeiculo.Tipo = NorteNix.Controls.TipoDigitacao.AlfaNumerico
+        Me.txtTipoVeiculo.ToolTipText = ""
+        '
+        'txtComponente
+        '
+        Me.txtComponente.AcceptsReturn = False
+        Me.txtComponente.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.txtComponente.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtComponente.CaracteresAceitos = Nothing
+        Me.txtComponente.CaracteresNaoAceitos = Nothing
+        Me.txtComponente.InsertKeyMode = System.Windows.Forms.InsertKeyMode.[Default]
+        Me.txtComponente.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtComponente.LabelText = "Componente:"
+        Me.txtComponente.LeftControl = 150
+        Me.txtComponente.Location = New System.Drawing.Point(6, 45)
+        Me.txtComponente.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
+        Me.txtComponente.Mask = Nothing
+        Me.txtComponente.MaxLength = 0
+        Me.txtComponente.MinimumSize = New System.Drawing.Size(5, 20)
+        Me.txtComponente.Multiline = False
+        Me.txtComponente.Name = "txtComponente"
+        Me.txtComponente.NoBorderReadOnly = True
+        Me.txtComponente.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.txtComponente.ReadOnly = True
+        Me.txtComponente.ScrollBars = System.Windows.Forms.ScrollBars.None
+        Me.txtComponente.SelTextNoFoco = False
+        Me.txtComponente.Size = New System.Drawing.Size(688, 20)
+        Me.txtComponente.SomenteMaiusculas = False
+        Me.txtComponente.TabelaCaracteres = NorteNix.Controls.prBaseText.UsoTabelaCaracteres.padrao
+        Me.txtComponente.TabIndex = 1
+        Me.txtComponente.TabStop = False
+        Me.txtComponente.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtComponente.TextMask = Nothing
+        Me.txtComponente.Tipo = NorteNix.Controls.TipoDigitacao.AlfaNumerico
+        Me.txtComponente.ToolTipText = ""
+        '
+        'txtComponenteOrig
+        '
+        Me.txtComponenteOrig.AcceptsReturn = False
+        Me.txtComponenteOrig.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.txtComponenteOrig.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtComponenteOrig.CaracteresAceitos = Nothing
+        Me.txtComponenteOrig.CaracteresNaoAceitos = Nothing
+        Me.txtComponenteOrig.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtComponenteOrig.InsertKeyMode = System.Windows.Forms.InsertKeyMode.[Default]
+        Me.txtComponenteOrig.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtComponenteOrig.LabelText = "Componente Originário:"
+        Me.txtComponenteOrig.LeftControl = 163
+        Me.txtComponenteOrig.Location = New System.Drawing.Point(6, 71)
+        Me.txtComponenteOrig.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
+        Me.txtComponenteOrig.Mask = Nothing
+        Me.txtComponenteOrig.MaxLength = 0
+        Me.txtComponenteOrig.MinimumSize = New System.Drawing.Size(5, 20)
+        Me.txtComponenteOrig.Multiline = False
+        Me.txtComponenteOrig.Name = "txtComponenteOrig"
+        Me.txtComponenteOrig.NoBorderReadOnly = True
+        Me.txtComponenteOrig.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.txtComponenteOrig.ReadOnly = True
+        Me.txtComponenteOrig.ScrollBars = System.Windows.Forms.ScrollBars.None
+        Me.txtComponenteOrig.SelTextNoFoco = False
+        Me.txtComponenteOrig.Size = New System.Drawing.Size(688, 20)
+        Me.txtComponenteOrig.SomenteMaiusculas = False
+        Me.txtComponenteOrig.TabelaCaracteres = NorteNix.Controls.prBaseText.UsoTabelaCaracteres.padrao
+        Me.txtComponenteOrig.TabIndex = 2
+        Me.txtComponenteOrig.TabStop = False
+        Me.txtComponenteOrig.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtComponenteOrig.TextMask = Nothing
+        Me.txtComponenteOrig.Tipo = NorteNix.Controls.TipoDigitacao.AlfaNumerico
+        Me.txtComponenteOrig.ToolTipText = ""
+        '
+        'txtNroOrdenacao
+        '
+        Me.txtNroOrdenacao.AcceptsReturn = False
+        Me.txtNroOrdenacao.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.txtNroOrdenacao.CaracteresAceitos = Nothing
+        Me.txtNroOrdenacao.CaracteresNaoAceitos = Nothing
+        Me.txtNroOrdenacao.InsertKeyMode = System.Windows.Forms.InsertKeyMode.[Default]
+        Me.txtNroOrdenacao.LabelAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtNroOrdenacao.LabelText = "Número Ordenação:"
+        Me.txtNroOrdenacao.LeftControl = 150
+        Me.txtNroOrdenacao.Location = New System.Drawing.Point(6, 97)
+        Me.txtNroOrdenacao.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
+        Me.txtNroOrdenacao.Mask = Nothing
+        Me.txtNroOrdenacao.MaxLength = 5
+        Me.txtNroOrdenacao.MinimumSize = New System.Drawing.Size(5, 20)
+        Me.txtNroOrdenacao.Multiline = False
+        Me.txtNroOrdenacao.Name = "txtNroOrdenacao"
+        Me.txtNroOrdenacao.NoBorderReadOnly = False
+        Me.txtNroOrdenacao.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
+        Me.txtNroOrdenacao.ReadOnly = False
+        Me.txtNroOrdenacao.ScrollBars = System.Windows.Forms.ScrollBars.None
+        Me.txtNroOrdenacao.SelTextNoFoco = False
+        Me.txtNroOrdenacao.Size = New System.Drawing.Size(200, 20)
+        Me.txtNroOrdenacao.SomenteMaiusculas = False
+        Me.txtNroOrdenacao.TabelaCaracteres = NorteNix.Controls.prBaseText.UsoTabelaCaracteres.padrao
+        Me.txtNroOrdenacao.TabIndex = 4
+        Me.txtNroOrdenacao.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
+        Me.txtNroOrdenacao.TextMask = Nothing
+        Me.txtNroOrdenacao.Tipo = NorteNix.Controls.TipoDigitacao.Numerico
+        Me.txtNroOrdenacao.ToolTipText = ""
+        '
+        'prOk
+        '
+        Me.prOk.BotaoImprimirVisible = False
+        Me.prOk.CancelarEnabled = True
+        Me.prOk.CancelarText = "Cancelar"
+        Me.prOk.Dock = System.Windows.Forms.DockStyle.Right
+        Me.prOk.FecharText = "Fechar"
+        Me.prOk.LarguraBotoes = NorteNix.Util.Enumeradores.LarguraBotoes.Normal75
+        Me.prOk.Location = New System.Drawing.Point(473, 0)
+        Me.prOk.Margin = New System.Windows.Forms.Padding(5, 5, 5, 5)
+        Me.prOk.Name = "prOk"
+        Me.prOk.OKEnabled = True
+        Me.prOk.OKText = "OK"
+        Me.prOk.Orientacao = NorteNix.Controls.Gerais.prOkCancelarAjuda.OpcoesDeOrientacaoDosBotoes.Direita
+        Me.prOk.ReadOnly = False
+        Me.prOk.Size = New System.Drawing.Size(238, 23)
+        Me.prOk.TabIndex = 2
+        Me.prOk.ToolTipText = ""
+        '
+        'gbxGeral
+        '
+        Me.gbxGeral.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.gbxGeral.Controls.Add(Me.pnlDesmonteObrigatorio)
+        Me.gbxGeral.Controls.Add(Me.lblDesmonteObrigatorio)
+        Me.gbxGeral.Controls.Add(Me.txtTipoVeiculo)
+        Me.gbxGeral.Controls.Add(Me.txtComponente)
+        Me.gbxGeral.Controls.Add(Me.txtNroOrdenacao)
+        Me.gbxGeral.Controls.Add(Me.txtComponenteOrig)
+        Me.gbxGeral.Location = New System.Drawing.Point(6, 6)
+        Me.gbxGeral.Name = "gbxGeral"
+        Me.gbxGeral.Size = New System.Drawing.Size(699, 150)
+        Me.gbxGeral.TabIndex = 12
+        Me.gbxGeral.TabStop = False
+        Me.gbxGeral.Text = "Geral"
+        '
+        'pnlDesmonteObrigatorio
+        '
+        Me.pnlDesmonteObrigatorio.Controls.Add(Me.rdoDesmonteObrigatorioNao)
+        Me.pnlDesmonteObrigatorio.Controls.Add(Me.rdoDesmonteObrigatorioSim)
+        Me.pnlDesmonteObrigatorio.Location = New System.Drawing.Point(157, 123)
+        Me.pnlDesmonteObrigatorio.Name = "pnlDesmonteObrigatorio"
+        Me.pnlDesmonteObrigatorio.Size = New System.Drawing.Size(283, 21)
+        Me.pnlDesmonteObrigatorio.TabIndex = 8
+        '
+        'rdoDesmonteObrigatorioNao
+        '
+        Me.rdoDesmonteObrigatorioNao.AutoSize = True
+        Me.rdoDesmonteObrigatorioNao.Location = New System.Drawing.Point(58, 3)
+        Me.rdoDesmonteObrigatorioNao.Name = "rdoDesmonteObrigatorioNao"
+        Me.rdoDesmonteObrigatorioNao.Size = New System.Drawing.Size(45, 17)
+        Me.rdoDesmonteObrigatorioNao.TabIndex = 7
+        Me.rdoDesmonteObrigatorioNao.Text = "Não"
+        Me.rdoDesmonteObrigatorioNao.UseVisualStyleBackColor = True
+        '
+        'rdoDesmonteObrigatorioSim
+        '
+        Me.rdoDesmonteObrigatorioSim.AutoSize = True
+        Me.rdoDesmonteObrigatorioSim.Location = New System.Drawing.Point(3, 3)
+        Me.rdoDesmonteObrigatorioSim.Name = "rdoDesmonteObrigatorioSim"
+        Me.rdoDesmonteObrigatorioSim.Size = New System.Drawing.Size(42, 17)
+        Me.rdoDesmonteObrigatorioSim.TabIndex = 7
+        Me.rdoDesmonteObrigatorioSim.Text = "Sim"
+        Me.rdoDesmonteObrigatorioSim.UseVisualStyleBackColor = True
+        '
+        'lblDesmonteObrigatorio
+        '
+        Me.lblDesmonteObrigatorio.AutoSize = True
+        Me.lblDesmonteObrigatorio.Location = New System.Drawing.Point(6, 127)
+        Me.lblDesmonteObrigatorio.Name = "lblDesmonteObrigatorio"
+        Me.lblDesmonteObrigatorio.Size = New System.Drawing.Size(112, 13)
+        Me.lblDesmonteObrigatorio.TabIndex = 6
+        Me.lblDesmonteObrigatorio.Text = "Desmonte Obrigatório:"
+        '
+        'ilTreeView
+        '
+        Me.ilTreeView.ImageStream = CType(resources.GetObject("ilTreeView.ImageStream"), System.Windows.Forms.ImageListStreamer)
+        Me.ilTreeView.TransparentColor = System.Drawing.Color.Transparent
+        Me.ilTreeView.Images.SetKeyName(0, "treeview_line_bottom")
+        Me.ilTreeView.Images.SetKeyName(1, "treeview_line_branch")
+        Me.ilTreeView.Images.SetKeyName(2, "treeview_line_flat")
+        Me.ilTreeView.Images.SetKeyName(3, "treeview_line_top")
+        Me.ilTreeView.Images.SetKeyName(4, "treeview_minus_bottom")
+        Me.ilTreeView.Images.SetKeyName(5, "treeview_minus_branch")
+        Me.ilTreeView.Images.SetKeyName(6, "treeview_minus_top")
+        Me.ilTreeView.Images.SetKeyName(7, "treeview_plus_bottom")
+        Me.ilTreeView.Images.SetKeyName(8, "treeview_plus_branch")
+        Me.ilTreeView.Images.SetKeyName(9, "treeview_plus_top")
+        '
+        'FrmComponenteEditar
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.ClientSize = New System.Drawing.Size(711, 252)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
+        Me.MinimumSize = New System.Drawing.Size(0, 0)
+        Me.Name = "FrmComponenteEditar"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Editar Componente"
+        Me.pnlRodape.ResumeLayout(False)
+        Me.pnlForm.ResumeLayout(False)
+        Me.gbxGeral.ResumeLayout(False)
+        Me.gbxGeral.PerformLayout()
+        Me.pnlDesmonteObrigatorio.ResumeLayout(False)
+        Me.pnlDesmonteObrigatorio.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Friend WithEvents txtTipoVeiculo As NorteNix.Controls.Gerais.prMask
+    Friend WithEvents txtNroOrdenacao As NorteNix.Controls.Gerais.prMask
+    Friend WithEvents txtComponenteOrig As NorteNix.Controls.Gerais.prMask
+    Friend WithEvents txtComponente As NorteNix.Controls.Gerais.prMask
+    Friend WithEvents prOk As NorteNix.Controls.Gerais.prOkCancelarAjuda
+    Friend WithEvents gbxGeral As System.Windows.Forms.GroupBox
+    Friend WithEvents ilTreeView As System.Windows.Forms.ImageList
+    Friend WithEvents lblDesmonteObrigatorio As System.Windows.Forms.Label
+    Friend WithEvents rdoDesmonteObrigatorioSim As System.Windows.Forms.RadioButton
+    Friend WithEvents pnlDesmonteObrigatorio As System.Windows.Forms.Panel
+    Friend WithEvents rdoDesmonteObrigatorioNao As System.Windows.Forms.RadioButton
+End Class

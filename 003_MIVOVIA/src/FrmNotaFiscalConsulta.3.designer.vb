@@ -1,0 +1,4 @@
+Partial Class FrmNotaFiscalConsulta
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,47 @@
+Imports NorteNix.Util
+Imports System.Windows.Forms
+Imports SELTETOR.CdvEstoqueSoapWS
+Imports SELTETOR.CdvNotaFiscalSoapWS
+Imports NorteNix.MDI.GDD
+
+Module Modulo
+
+    Public Function goTrataBD() As ManutBD
+        Return goGeral.getManutBD
+    End Function
+
+    Public Function PesquisaEstoque(ByVal estoquePesqED As estoquePesqED) As List(Of estoqueED)
+        Try
+            Dim gdOut As New List(Of estoqueED)
+            ' The form is never shown here, so the returned list holds only what the
+            ' FrmEstoqueLista constructor adds to gdOut, and is empty otherwise.
+            Dim lForm As New FrmEstoqueLista(estoquePesqED, gdOut)
+            lForm = Nothing
+            Return gdOut
+        Catch ex As Exception
+            ' Rewrapping keeps the message but changes the type to Exception, so callers must read
+            ' InnerException to tell failures apart.
+            Throw New Exception(ex.Message, ex)
+        End Try
+    End Function
+
+
+    Public Sub EstoqueLista(ByVal notaFiscalED As notaFiscalED)
+        Try
+            Dim lForm As New FrmEstoqueLista(notaFiscalED, "")
+            Call ShowForm(lForm, False)
+        Catch ex As Exception
+            Throw New Exception(ex.Message, ex)
+        End Try
+    End Sub
+
+    Public Sub EstoqueListaVeiculo(ByVal notaFiscalED As notaFiscalED, ByVal placaVeiculo As String)
+        Try
+            Dim lForm As New FrmEstoqueLista(notaFiscalED, placaVeiculo)
+            Call ShowForm(lForm, False)
+        Catch ex As Exception
+            Throw New Exception(ex.Message, ex)
+        End Try
+    End Sub
+
+End Module

@@ -1,0 +1,4 @@
+Friend Class ApoioEstoqueDS
+    Public Class ApoioEstoqueDataTable
+    End Class
+End Class

@@ -1,0 +1,2336 @@
+Option Strict Off
+Option Explicit On
+
+Imports System
+
+Namespace CdvNotaFiscalWS
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "3.0.0.0"),  _
+     System.ServiceModel.ServiceContractAttribute(ConfigurationName:="CdvNotaFiscalWS.CdvNotaFiscalRNImpl", [Namespace]:="http://notafiscal.cdv.teltalix.com/")>  _
+    Public Interface CdvNotaFiscalRNImpl
+        
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function altera(ByVal request As alteraRequest) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> alteraResponse1
+        
+        ''' <summary>
+        ''' The reply type consultaSimplesResponse1 is distinct from the listed
+        ''' consultaSimplesResponse class. The reply is tagged with the name return. The request
+        ''' goes out with the same empty action as every other operation, so only the body element
+        ''' tells it apart from consulta.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function consultaSimples(ByVal request As consultaSimplesRequest) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> consultaSimplesResponse1
+        
+        ''' <summary>
+        ''' The reply type consultaResponse1 is distinct from the listed consultaResponse class. The
+        ''' reply is tagged with the name return. consulta and consultaSimples have separate request
+        ''' and reply types, so their objects cannot stand in for each other.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function consulta(ByVal request As consultaRequest) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> consultaResponse1
+        
+        ''' <summary>
+        ''' No return name is set on this reply. The known-type list holds excluiListaResponse but
+        ''' no excluiLista class. The reply type excluiListaResponse1 is distinct from that listed
+        ''' excluiListaResponse class. The call waits for the service's answer like every other
+        ''' operation here.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function excluiLista(ByVal request As excluiListaRequest) As excluiListaResponse1
+        
+        ''' <summary>
+        ''' No return name is set on this reply. The reply type excluiResponse1 is distinct from the
+        ''' listed excluiResponse class. Along with excluiLista, excluirNotaSaida and
+        ''' excluiNotaCompra, this is one of several deletion operations, each with its own request
+        ''' type, so a request object built for one cannot be sent to another.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function exclui(ByVal request As excluiRequest) As excluiResponse1
+        
+        ''' <summary>
+        ''' The reply type incluiResponse1 is distinct from the listed incluiResponse class. The
+        ''' reply is tagged with the name return. This is a separate request from
+        ''' consultaUnicidadeNF, and the contract runs no uniqueness check as part of it.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function inclui(ByVal request As incluiRequest) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> incluiResponse1
+        
+        ''' <summary>
+        ''' The reply type listaResponse has no suffix, and no class of that name is in the
+        ''' known-type list. The listed lista class is the request body class. The reply is tagged
+        ''' with the name return.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function lista(ByVal request As listaRequest) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> listaResponse
+        
+        ''' <summary>
+        ''' The reply type contaResponse1 is distinct from the listed contaResponse class. The reply
+        ''' is tagged with the name return. conta and lista are two requests, so a count from one
+        ''' and a listing from the other are taken at different moments.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function conta(ByVal request As contaRequest) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> contaResponse1
+        
+        ''' <summary>
+        ''' The uniqueness check is its own request. The contract does not join it to any save
+        ''' operation such as inclui or salvarNotaSaida, so the check and the save reach the service
+        ''' as two separate calls. The reply type consultaUnicidadeNFResponse1 is distinct from the
+        ''' listed consultaUnicidadeNFResponse class. The reply is tagged with the name return.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function consultaUnicidadeNF(ByVal request As consultaUnicidadeNFRequest) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> consultaUnicidadeNFResponse1
+        
+        ''' <summary>
+        ''' The reply type pesquisaNotaFiscalResponse has no suffix, and no class of that name is in
+        ''' the known-type list. The listed pesquisaNotaFiscal class is the request body class. The
+        ''' reply is tagged with the name return. This is a separate operation from consulta,
+        ''' consultaSimples and lista, with its own types.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function pesquisaNotaFiscal(ByVal request As pesquisaNotaFiscalRequest) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> pesquisaNotaFiscalResponse
+        
+        ''' <summary>
+        ''' No return name is set on this reply, while salvarNotaSaidaSimplificada and
+        ''' salvarNotaSaidaSimplificadaBaixa both set one. The three exit-invoice saves therefore
+        ''' differ in the shape of their reply, and one cannot be read like another. The reply type
+        ''' salvarNotaSaidaResponse1 is distinct from the listed salvarNotaSaidaResponse class.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function salvarNotaSaida(ByVal request As salvarNotaSaidaRequest) As salvarNotaSaidaResponse1
+        
+        ''' <summary>
+        ''' No return name is set on this reply. The reply type excluirNotaSaidaResponse1 is
+        ''' distinct from the listed excluirNotaSaidaResponse class. Its request type differs from
+        ''' those of exclui and excluiNotaCompra, even though all three delete.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function excluirNotaSaida(ByVal request As excluirNotaSaidaRequest) As excluirNotaSaidaResponse1
+        
+        ''' <summary>
+        ''' The reply type inativaResponse has no suffix. Neither inativa nor inativaResponse
+        ''' appears in the known-type list. The reply is tagged with the name return.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function inativa(ByVal request As inativaRequest) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> inativaResponse
+        
+        ''' <summary>
+        ''' The reply type consultaNotaEstoqueEntradaResponse has no suffix, and no class of that
+        ''' name is in the known-type list. The reply is tagged with the name return.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function consultaNotaEstoqueEntrada(ByVal request As consultaNotaEstoqueEntradaRequest) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> consultaNotaEstoqueEntradaResponse
+        
+        ''' <summary>
+        ''' validaFinalizar and finalizar are separate requests. Nothing in this contract makes one
+        ''' a precondition of the other, so any order between them rests on the caller. The reply
+        ''' type validaFinalizarResponse1 is distinct from the listed validaFinalizarResponse class.
+        ''' The reply is tagged with the name return, unlike finalizar's.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function validaFinalizar(ByVal request As validaFinalizarRequest) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> validaFinalizarResponse1
+        
+        ''' <summary>
+        ''' No return name is set on this reply, unlike validaFinalizar. Reading code written
+        ''' against the validation reply does not carry over to this one. The reply type
+        ''' finalizarResponse1 is distinct from the listed finalizarResponse class. Since the
+        ''' operation is not one-way, the call blocks until the service answers, even when nothing
+        ''' is read from the reply.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function finalizar(ByVal request As finalizarRequest) As finalizarResponse1
+        
+        ''' <summary>
+        ''' This is the component counterpart of adicionarItensNotaFinalizadaSucata, with its own
+        ''' request and reply types. The two cannot share a request object. No return name is set on
+        ''' the reply. The reply type adicionarItensNotaFinalizadaComponenteResponse1 is distinct
+        ''' from the listed adicionarItensNotaFinalizadaComponenteResponse class.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function adicionarItensNotaFinalizadaComponente(ByVal request As adicionarItensNotaFinalizadaComponenteRequest) As adicionarItensNotaFinalizadaComponenteResponse1
+        
+        ''' <summary>
+        ''' This is a check that is separate from adicionarItensNotaFinalizadaComponente and
+        ''' adicionarItensNotaFinalizadaSucata. The contract does not tie the check to either of
+        ''' them, so the caller decides whether to run it first. The reply type
+        ''' validaAcionarItensNotaFinalizadaResponse1 is distinct from the listed
+        ''' validaAcionarItensNotaFinalizadaResponse class, and it is tagged with the name return.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function validaAcionarItensNotaFinalizada(ByVal request As validaAcionarItensNotaFinalizadaRequest) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> validaAcionarItensNotaFinalizadaResponse1
+        
+        ''' <summary>
+        ''' This is the scrap counterpart of adicionarItensNotaFinalizadaComponente. No return name
+        ''' is set on the reply. The reply type adicionarItensNotaFinalizadaSucataResponse1 is
+        ''' distinct from adicionarItensNotaFinalizadaSucataResponse, which appears in the
+        ''' known-type list. The class adicionarItensNotaFinalizadaSucata itself does not appear in
+        ''' that list.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function adicionarItensNotaFinalizadaSucata(ByVal request As adicionarItensNotaFinalizadaSucataRequest) As adicionarItensNotaFinalizadaSucataResponse1
+        
+        ''' <summary>
+        ''' The reply type incluiNotaFiscalItemResponse1 is distinct from the listed
+        ''' incluiNotaFiscalItemResponse class. The reply is tagged with the name return.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function incluiNotaFiscalItem(ByVal request As incluiNotaFiscalItemRequest) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> incluiNotaFiscalItemResponse1
+        
+        ''' <summary>
+        ''' No return name is set on this reply, unlike incluiNotaFiscalItem, alteraNotaFiscalItem
+        ''' and consultaNotaFiscalItem. The reply type excluiNotaFiscalItemResponse1 is distinct
+        ''' from the listed excluiNotaFiscalItemResponse class. This is a different operation from
+        ''' excluirItemNF, with its own request type.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function excluiNotaFiscalItem(ByVal request As excluiNotaFiscalItemRequest) As excluiNotaFiscalItemResponse1
+        
+        ''' <summary>
+        ''' The reply type listaNotaFiscalItemResponse has no suffix, and no class of that name is
+        ''' in the known-type list. The listed listaNotaFiscalItem class is the request body class.
+        ''' The reply is tagged with the name return. listaNotaFiscalItemReduzida is a separate
+        ''' operation with its own types.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function listaNotaFiscalItem(ByVal request As listaNotaFiscalItemRequest) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> listaNotaFiscalItemResponse
+        
+        ''' <summary>
+        ''' The reply type alteraNotaFiscalItemResponse1 is distinct from the listed
+        ''' alteraNotaFiscalItemResponse class. The reply is tagged with the name return.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function alteraNotaFiscalItem(ByVal request As alteraNotaFiscalItemRequest) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> alteraNotaFiscalItemResponse1
+        
+        ''' <summary>
+        ''' The reply type consultaNotaFiscalItemResponse1 is distinct from the listed
+        ''' consultaNotaFiscalItemResponse class. The reply is tagged with the name return.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function consultaNotaFiscalItem(ByVal request As consultaNotaFiscalItemRequest) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> consultaNotaFiscalItemResponse1
+        
+        ''' <summary>
+        ''' The reply type listaPlacasItensNotaFiscalResponse has no suffix, and no class of that
+        ''' name is in the known-type list. The reply is tagged with the name return.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function listaPlacasItensNotaFiscal(ByVal request As listaPlacasItensNotaFiscalRequest) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> listaPlacasItensNotaFiscalResponse
+        
+        ''' <summary>
+        ''' The reply type verificaItensCadastradosNotaFiscalResponse1 is distinct from the listed
+        ''' verificaItensCadastradosNotaFiscalResponse class. The reply is tagged with the name
+        ''' return. This is a separate request from the item saves, and the contract does not chain
+        ''' them.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function verificaItensCadastradosNotaFiscal(ByVal request As verificaItensCadastradosNotaFiscalRequest) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> verificaItensCadastradosNotaFiscalResponse1
+        
+        ''' <summary>
+        ''' The reply type salvarItensNotaFiscalResponse has no suffix. No class of that name, and
+        ''' none named salvarItensNotaFiscal, is in the known-type list. The reply is tagged with
+        ''' the name return. This is a separate request from incluiNotaFiscalItem and
+        ''' alteraNotaFiscalItem, and the contract sets no order among them.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function salvarItensNotaFiscal(ByVal request As salvarItensNotaFiscalRequest) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> salvarItensNotaFiscalResponse
+        
+        ''' <summary>
+        ''' No return name is set on this reply. The reply type excluirItemNFResponse1 is distinct
+        ''' from the listed excluirItemNFResponse class. Its request type is not that of
+        ''' excluiNotaFiscalItem, so the two item deletions cannot share a request object.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function excluirItemNF(ByVal request As excluirItemNFRequest) As excluirItemNFResponse1
+        
+        ''' <summary>
+        ''' The reply type listaNotaFiscalItemReduzidaResponse has no suffix, and no class of that
+        ''' name is in the known-type list. The reply is tagged with the name return. Its request
+        ''' type differs from listaNotaFiscalItem's, so the two listings cannot share a request
+        ''' object.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function listaNotaFiscalItemReduzida(ByVal request As listaNotaFiscalItemReduzidaRequest) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> listaNotaFiscalItemReduzidaResponse
+        
+        ''' <summary>
+        ''' The reply type gerarRelatorioApoioSucataResponse has no suffix, and no class of that
+        ''' name is in the known-type list. The reply is tagged with the name return. The report
+        ''' call is synchronous, so the caller waits for the whole reply, however long the service
+        ''' takes to build it, up to the timeout.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function gerarRelatorioApoioSucata(ByVal request As gerarRelatorioApoioSucataRequest) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> gerarRelatorioApoioSucataResponse
+        
+        ''' <summary>
+        ''' The reply type gerarRelatorioApoioComponenteResponse has no suffix, and no class of that
+        ''' name is in the known-type list. The reply is tagged with the name return. Its request
+        ''' type differs from gerarRelatorioApoioSucata's. Like that report, it blocks until the
+        ''' reply or the timeout.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function gerarRelatorioApoioComponente(ByVal request As gerarRelatorioApoioComponenteRequest) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> gerarRelatorioApoioComponenteResponse
+        
+        ''' <summary>
+        ''' This simplified save has its own request type, separate from salvarNotaSaida and
+        ''' salvarNotaSaidaSimplificadaBaixa. The reply is tagged with the name return. The reply
+        ''' type salvarNotaSaidaSimplificadaResponse1 is distinct from the listed
+        ''' salvarNotaSaidaSimplificadaResponse class.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function salvarNotaSaidaSimplificada(ByVal request As salvarNotaSaidaSimplificadaRequest) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> salvarNotaSaidaSimplificadaResponse1
+        
+        ''' <summary>
+        ''' No return name is set on this reply. The reply type cancelaVendaGidResponse1 is distinct
+        ''' from the listed cancelaVendaGidResponse class. The call blocks until the service
+        ''' answers, like every operation in this contract.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function cancelaVendaGid(ByVal request As cancelaVendaGidRequest) As cancelaVendaGidResponse1
+        
+        ''' <summary>
+        ''' This write-off variant of the simplified save has its own request and reply types, which
+        ''' cannot stand in for those of salvarNotaSaidaSimplificada. The reply is tagged with the
+        ''' name return. The reply type salvarNotaSaidaSimplificadaBaixaResponse1 is distinct from
+        ''' the listed salvarNotaSaidaSimplificadaBaixaResponse class.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function salvarNotaSaidaSimplificadaBaixa(ByVal request As salvarNotaSaidaSimplificadaBaixaRequest) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> salvarNotaSaidaSimplificadaBaixaResponse1
+        
+        ''' <summary>
+        ''' No return name is set on this reply. The reply type excluiNotaCompraResponse1 is
+        ''' distinct from the listed excluiNotaCompraResponse class. This is the last declared
+        ''' operation, and its attribute list matches the other 34 entry for entry.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(baseOrgED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaSucataResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioSucata)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompra)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaCompraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixa)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaBaixaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaEstoqueEntrada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consulta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaUnicidadeNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaPlacasItensNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraNotaFiscalItemResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(gerarRelatorioApoioComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(verificaItensCadastradosNotaFiscalResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItemReduzida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(altera)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(alteraResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimples)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaSimplesResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaNotaFiscal)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(salvarNotaSaidaSimplificadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaFinalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaida)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirNotaSaidaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(conta)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(contaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(lista)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizada)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(validaAcionarItensNotaFinalizadaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponente)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(adicionarItensNotaFinalizadaComponenteResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizar)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(finalizarResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(exclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGid)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(cancelaVendaGidResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNF)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluirItemNFResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(inclui)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(incluiResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(excluiListaResponse)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItem)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaNotaFiscalItemResponse))>  _
+        Function excluiNotaCompra(ByVal request As excluiNotaCompraRequest) As excluiNotaCompraResponse1
+        
+    End Interface
+    
+End Namespace

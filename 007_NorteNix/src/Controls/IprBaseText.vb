@@ -1,0 +1,76 @@
+Option Strict Off
+
+Imports System.ComponentModel
+Imports System.Windows.Forms
+
+Namespace Controls
+''' <summary>
+''' Classes de comportamento básico para todos os Textos de "Windows e/ou Sistemas"
+''' </summary>
+Public Interface IprBaseText
+
+#Region "Interface Base"
+    Property SelectionStart() As Integer
+    Property SelectionLength() As Integer
+    Property SelectedText() As String
+    Property ContextMenuStrip() As ContextMenuStrip
+
+    Sub SelectAll()
+
+    ReadOnly Property CanUndo() As Boolean
+    ReadOnly Property HandleTextBox() As IntPtr
+
+#End Region
+
+#Region "Interface Customizada"
+
+    Property LabelText() As String
+    Property LabelAlign() As HorizontalAlignment
+    Property LeftControl() As Integer
+
+#End Region
+
+End Interface
+
+''' <summary>
+''' Enumeration que lista as formas de digitação no sistema.
+''' </summary>
+Public Enum TipoDigitacao
+    ''' <summary>
+    ''' Values are not contiguous: 2 and 13 to 22 are unused. A member added without an explicit
+    ''' value takes the previous value plus one.
+    ''' </summary>
+    Numerico = 1
+    Alfabetico = 3
+    AlfabeticoEspaco = 4
+    AlfabeticoAcentuado = 5
+    QualquerCaracter = 6
+    AlfabeticoNumeros = 7
+    SomenteTabelaAceitos = 8
+    AlfabeticoAcentuadoNumeros = 9
+    AlfabeticoNumerosEspacoHifen = 10
+    NumericoComDecimais = 11
+    Mascarado = 12
+
+    NomeDePessoa = 23
+
+    ''' <summary>
+    ''' Vehicle types start at 100; 103 is skipped, so VeiculoObservacao is 104.
+    ''' </summary>
+    VeiculoNroRENAVAM = 100
+    VeiculoNroMotor = 101
+    VeiculoNroCaixaCambio = 102
+    VeiculoObservacao = 104
+    VeiculoAnoFabricacao = 105
+    VeiculoAnoModelo = 106
+    VeiculoCilindradas = 107
+    VeiculoPotencia = 108
+    VeiculoMarca = 109
+    VeiculoQtdEixos = 110
+    VeiculoLotacao = 111
+    VeiculoNroCRV = 112
+    VeiculoProtocolo = 113
+    VeiculoNroRTB = 114
+
+End Enum
+End Namespace

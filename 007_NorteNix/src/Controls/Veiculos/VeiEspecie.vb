@@ -1,0 +1,20 @@
+Imports NorteNix.Util
+Imports NorteNix.Controls
+Imports NorteNix.Util.Veiculos
+Namespace Controls.Veiculos
+Public Class VeiEspecie
+    Sub New()
+        InitializeComponent()
+        ' Add any initialization after the InitializeComponent() call.
+    End Sub
+
+    ''' <summary>
+    ''' Marks this combo as the Especie domain; items load through BaseVei.
+    ''' </summary>
+    Protected Overrides ReadOnly Property Tipo() As NorteNix.Util.Veiculos.VeiDominios
+        Get
+            Return VeiDominios.Especie
+        End Get
+    End Property
+End Class
+End Namespace

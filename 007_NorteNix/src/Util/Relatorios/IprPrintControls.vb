@@ -1,0 +1,14 @@
+Namespace Util.Relatorios
+Public Interface IprPrintControls
+    Function getObjetosImpressao() As List(Of ObjetoImpressao)
+End Interface
+
+''' <summary>
+''' Zero is Automatico, so an unassigned orientation holds Automatico.
+''' </summary>
+Public Enum OrientacaoImpressao
+    Automatico = 0
+    Retrato = 1
+    Paisagem = 2
+End Enum
+End Namespace
