@@ -167,7 +167,7 @@ Partial Public Class CCdvGen
                                 drEtiquetaEstoque(8) = objItem.ano
                                 drEtiquetaEstoque(10) = objItem.nroNumeroInformadoCdvEntrada
                                 drEtiquetaEstoque(11) = objItem.observacao
-                                If getMTM.Ambiente <> Ambiente.Producao Then
+                                If getMTM.Ambiente <> AmbienteLogado.Producao Then
                                     '"00"  para Separar de produção
                                     '"59" Codigo do Cliente
                                     '11 Número que vem do estoque
@@ -423,7 +423,7 @@ Partial Public Class CCdvGen
         End Try
     End Sub
 
-    Public Shared Sub Aviso(ByVal sMensagem As String, ByVal sTitulo As String, ByVal btnTipo As MsgBoxStyle)
+    Public Shared Sub Aviso(ByVal sMensagem As String, ByVal sTitulo As String, Optional ByVal btnTipo As MsgBoxStyle = MsgBoxStyle.OkOnly)
 
         Try
             MsgBox(sMensagem, btnTipo, sTitulo)

@@ -358,7 +358,7 @@ Partial Public Class CCdvGen
                                 listaExcludentes.Remove(chaveExcludente)
                             Else
                                 If listaExcludentes(chaveExcludente).Contains(ctrLinha.ComponenteED.nroIntComponente) Then
-                                    listaExcludentes(chaveExcludente).Remove(ctrLinha.ComponenteED.nroIntComponente)
+                                    listaExcludentes(chaveExcludente).Remove(CStr(ctrLinha.ComponenteED.nroIntComponente))
                                 Else
                                     ' Collection indexes start at 1, so this drops the entry added
                                     ' first when this component's own key is not in the group.

@@ -194,6 +194,7 @@ Partial Public Class CCdvGen
                         endereco = "https://gateway.example:443/"
                     End If
             End Select
+            If NorteNix.Util.Paths.EnderecoServicosWeb <> "" Then endereco = NorteNix.Util.Paths.EnderecoServicosWeb
             Return endereco & nomeWS
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
@@ -490,7 +491,8 @@ Partial Public Class CCdvGen
 
     Public Shared Sub montaComboSituacaoPeca(ByRef objCombo As prCombo, ByVal bAdicionaBranco As Boolean)
         Try
-            Dim values As Array = [Enum].GetValues(GetType(SELTETOR.tpCodSitPecaEstoque))
+            ' Distinct: the alias members repeat values.
+            Dim values As Array = [Enum].GetValues(GetType(SELTETOR.tpCodSitPecaEstoque)).Cast(Of SELTETOR.tpCodSitPecaEstoque).Distinct().ToArray()
 
             objCombo.Clear()
             ' Items below are "text;value" strings with ValueCol = 1. The blank row ";" has empty
@@ -519,7 +521,8 @@ Partial Public Class CCdvGen
 
     Public Shared Sub montaComboSituacaoEtiqueta(ByRef objCombo As prCombo)
         Try
-            Dim values As Array = [Enum].GetValues(GetType(SELTETOR.tpCodSitEtiqueta))
+            ' Distinct: the alias members repeat values.
+            Dim values As Array = [Enum].GetValues(GetType(SELTETOR.tpCodSitEtiqueta)).Cast(Of SELTETOR.tpCodSitEtiqueta).Distinct().ToArray()
 
             objCombo.Clear()
             objCombo.ValueCol = 1

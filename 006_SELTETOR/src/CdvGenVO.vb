@@ -43,6 +43,7 @@ Public Enum tpNotaFiscal
     <Description("S")> _
     Saida = 2
 
+    <Description("S")> Simples = Saida
 End Enum
 
 ''' <summary>
@@ -71,6 +72,25 @@ Public Enum tpNotaFiscalOperacao_text
     <Description("Retorno Conserto")> _
     RetornoConserto = 7
 
+    <Description("Envio Conserto")> Envio_Conserto = EnvioConserto
+    <Description("Transferência")> Transferência = Transferencia
+    <Description("Remessa Depósito")> Remessa_Deposito = 8
+    <Description("Uso Produto")> UsoProduto = 11
+    <Description("Refaturamento")> Refaturamento = 12
+    <Description("Retorno Estoque")> RetornoEstoque = 13
+    <Description("Componente Retornado Reforma Carroceria")> ComponeteRetornadoReformaCarroceira = 14
+    <Description("Componente Utilizado na Reforma Carroceria")> ComponenteulizadoNaReformaCarroceria = 15
+    <Description("Venda à Ordem")> VendaOrdem = 16
+    <Description("Componente Venda Diversos")> ComponentVendaDiversos = 17
+    <Description("Componente Enviado Reforma Carroceria")> ComponenteEnviadoReformaCarroceria = 18
+    ' Labels of FrmDocOrigemLista and FrmItensNotaFiscalVinculada.
+    <Description("Entrada")> Entrada = 19
+    <Description("Saída")> Saida = 20
+    <Description("Retorno")> Retorno = 21
+    <Description("Estrangeira")> Estrangeira = 22
+    <Description("CDV")> CDV = 23
+    <Description("Urbem")> Urbem = 24
+    <Description("Disponibilizada")> Disponibilizada = 25
 End Enum
 
 Public Enum tpNotaFiscalOperacao
@@ -102,6 +122,24 @@ Public Enum tpNotaFiscalOperacao
     <Description("R")> _
     RetornoConserto = 7
 
+    <Description("C")> Entrada = Compra
+    <Description("C")> EntradaVeiculo = Compra
+    <Description("V")> Saida = Venda
+    <Description("E")> Envio_Conserto = EnvioConserto
+    <Description("R")> Retorno = RetornoConserto
+    <Description("R")> NotaFiscalRetornoDeConserto = RetornoConserto
+    ' Operations the screens name that this enum has no code for: they match no stored code.
+    Remessa_Deposito = 8
+    NotaFiscalRetornoDeConsignado = 9
+    NotaFiscalRetornoDeGarantia = 10
+    UsoProduto = 11
+    Refaturamento = 12
+    RetornoEstoque = 13
+    ComponeteRetornadoReformaCarroceira = 14
+    ComponenteulizadoNaReformaCarroceria = 15
+    VendaOrdem = 16
+    ComponentVendaDiversos = 17
+    ComponenteEnviadoReformaCarroceria = 18
 End Enum
 Public Enum tpAlteracaoCredenciado
 
@@ -114,6 +152,9 @@ Public Enum tpAlteracaoCredenciado
     <Description("Exige Certidão")> _
     ExigeCertidao = 3
 
+    <Description("Data Bloqueio")> AlteraDataBloqueio = DtBloqueio
+    <Description("Exige Placa")> AlteraDataPlaca = ExigePlaca
+    <Description("Exige Certidão")> AlteraDataCertidao = ExigeCertidao
 End Enum
 
 Public Enum tpDataBloqueio
@@ -145,6 +186,7 @@ Public Enum tpIndSimNao
     <Description("T")> _
     Todos = 2
 
+    <Description("N")> Não = Nao
 End Enum
 
 ''' <summary>
@@ -162,6 +204,8 @@ Public Enum tpIntegrado
     <Description("S")> _
     Sim = 2
 
+    <Description("N")> Manual = Nao
+    <Description("N")> Nao_Integrado = Nao
 End Enum
 
 Public Enum tpAcaoTela
@@ -175,6 +219,37 @@ Public Enum tpAcaoTela
     <Description("Detalhes")> _
     Detalhes = 3
 
+    ' Names the screens of 001-005 use for the same three modes.
+    <Description("Inclusao")> Inclui = Inclusao
+    <Description("Inclusao")> Incluir = Inclusao
+    <Description("Inclusao")> Novo = Inclusao
+    <Description("Inclusao")> Adicionar = Inclusao
+    <Description("Inclusao")> tpInclusao = Inclusao
+    <Description("Inclusao")> modInclusao = Inclusao
+    <Description("Edicao")> Altera = Edicao
+    <Description("Edicao")> Alterar = Edicao
+    <Description("Edicao")> Alteracao = Edicao
+    <Description("Edicao")> Alteração = Edicao
+    <Description("Edicao")> Edita = Edicao
+    <Description("Edicao")> Editar = Edicao
+    <Description("Edicao")> cdvEditar = Edicao
+    <Description("Edicao")> Atualizar = Edicao
+    <Description("Edicao")> tpEdicao = Edicao
+    <Description("Edicao")> tpAlterar = Edicao
+    <Description("Edicao")> modEdicao = Edicao
+    <Description("Detalhes")> Consulta = Detalhes
+    <Description("Detalhes")> Consultar = Detalhes
+    <Description("Detalhes")> tpConsultar = Detalhes
+    <Description("Detalhes")> modConsulta = Detalhes
+    <Description("Detalhes")> Detalhar = Detalhes
+    <Description("Detalhes")> Detalhe = Detalhes
+    <Description("Detalhes")> Exibir = Detalhes
+    <Description("Detalhes")> Visualizar = Detalhes
+    <Description("Detalhes")> Pesquisa = Detalhes
+    ' 002 FrmPeca opens read-only under Excluir when its list passes Detalhes.
+    <Description("Detalhes")> Excluir = Detalhes
+    ' FrmNotaFiscalSaida tells Replica apart from Inclui and Altera.
+    Replica = 4
 End Enum
 
 Public Enum tpEntradaNotaFiscal
@@ -185,6 +260,8 @@ Public Enum tpEntradaNotaFiscal
     <Description("R")> _
     Retorno = 2
 
+    <Description("C")> NOTAFISCALCOMPRA = Compra
+    <Description("R")> Recebimento = Retorno
 End Enum
 
 Public Enum tpLiberacaoManual

@@ -2503,6 +2503,24 @@ Public Class CdvTVGComponente
 
                 Private controleInterno As Control
 
+                Public Sub New(ByVal Parent As PlacaCell)
+                    Try
+                        MyBase.Parent = Parent
+                        MyBase.Top = 0
+                        MyBase.Left = 0
+                        MyBase.Height = Parent.Height
+                        MyBase.Width = Parent.Width
+                        MyBase.AutoSize = False
+                        MyBase.Dock = DockStyle.Fill
+                        AddHandler MyBase.TextChanged, AddressOf Me.PlacaChanged
+
+                        controleInterno = Me
+                        AddHandler controleInterno.MouseWheel, AddressOf CdvTVGComponente.comboMouseWheelHandler
+                    Catch ex As Exception
+                        Throw New Exception(ex.Message(), ex)
+                    End Try
+                End Sub
+
                 Private Sub PlacaChanged(ByVal sender As Object, ByVal e As EventArgs)
                     Try
                         If sender.Parent.Parent IsNot Nothing Then
@@ -2767,6 +2785,38 @@ Public Class CdvTVGComponente
                 Inherits NorteNix.Controls.Gerais.prCombo
 
                 Private controleInterno As Control
+
+                ''' <summary>
+                ''' Fills the cell and forwards brand, model and year changes to the row through the
+                ''' ComboCell handlers.
+                ''' </summary>
+                Public Sub New(ByVal Parent As ComboCell, ByVal iCol As Integer)
+                    Try
+                        MyBase.Top = 0
+                        MyBase.Left = 0
+                        MyBase.Height = Parent.Height
+                        MyBase.Width = Parent.Width
+                        MyBase.Dock = DockStyle.Fill
+
+                        Select Case iCol
+                            Case tpColuna.Marca
+                                AddHandler Me.SelectedValueChanged, AddressOf MarcaChanged
+                            Case tpColuna.Modelo
+                                AddHandler Me.SelectedValueChanged, AddressOf ModeloChanged
+                            Case tpColuna.Ano
+                                AddHandler Me.SelectedValueChanged, AddressOf ModeloAnoChanged
+                                AddHandler Me.Leave, AddressOf handlerComboAnoLeave
+                        End Select
+                        AddHandler Me.KeyDown, AddressOf handlerComboKeyDown
+
+                        controleInterno = Me
+                        AddHandler controleInterno.MouseWheel, AddressOf CdvTVGComponente.comboMouseWheelHandler
+
+                        MyBase.Parent = Parent
+                    Catch ex As Exception
+                        Throw New Exception(ex.Message(), ex)
+                    End Try
+                End Sub
 
                 Public Sub Limpa(ByVal bStatus As Boolean)
                     MyBase.Clear()

@@ -338,7 +338,7 @@ Partial Public Class CdvTVGComponentePassivo
 		End Try
 	End Sub
 
-	Public Sub AddRow(ByVal copyRow As Boolean)
+	Public Sub AddRow(Optional ByVal copyRow As Boolean = False)
 		Try
 			' addMyRow incrementa a lista, portanto se estiver vazia inicializa.
 			Dim row As ICdvTVGRow = addMyRow(copyRow)

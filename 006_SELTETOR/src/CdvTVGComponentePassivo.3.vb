@@ -62,6 +62,12 @@ Partial Public Class CdvTVGComponentePassivo
             End Get
         End Property
 
+        Public ReadOnly Property codSitPeca() As tpCodSitPecaEstoque
+            Get
+                Return m_codSitPecaEstoque
+            End Get
+        End Property
+
         Public ReadOnly Property IndAcoplada() As tpIndAcoplada
             Get
                 Return m_indAcoplada
@@ -291,7 +297,7 @@ Partial Public Class CdvTVGComponentePassivo
         End Try
     End Sub
 
-    Private Sub add(ByVal newRow As TVGRow, ByVal Parent As TVGRow)
+    Private Sub add(ByVal newRow As TVGRow, Optional ByVal Parent As TVGRow = Nothing)
         Try
             If Parent Is Nothing Then
                 g_Rows.Add(newRow)
@@ -408,7 +414,7 @@ Partial Public Class CdvTVGComponentePassivo
         End Try
     End Function
 
-    Private Function validaDadosInformados(ByVal Rows As List(Of ICdvTVGRow), ByVal validarValores As Boolean) As Boolean
+    Private Function validaDadosInformados(ByVal Rows As List(Of ICdvTVGRow), Optional ByVal validarValores As Boolean = False) As Boolean
         Try
             If Not Rows Is Nothing AndAlso Rows.Count > 0 Then
                 For Each oRow As TVGRow In Rows
@@ -522,12 +528,12 @@ Partial Public Class CdvTVGComponentePassivo
         End If
     End Sub
 
-    Private Function salvaLinhas(ByVal Rows As List(Of ICdvTVGRow), ByVal Parent As estoqueEntradaED) As Boolean
+    Private Function salvaLinhas(ByVal Rows As List(Of ICdvTVGRow), Optional ByVal Parent As CdvEstoqueSoapWS.estoqueEntradaED = Nothing) As Boolean
         Try
             If Not Rows Is Nothing AndAlso Rows.Count > 0 Then
                 For Each oRw As TVGRow In Rows
                     If Not oRw.LinhaSalva Then
-                        Dim estoqueEntradaED As estoqueEntradaED = Nothing
+                        Dim estoqueEntradaED As CdvEstoqueSoapWS.estoqueEntradaED = Nothing
                         If oRw.ValorTotalSelecionado > 0 Then
                             If oRw.Valores IsNot Nothing AndAlso oRw.Valores.Count > 0 Then
                                 For Each oValue As ValorCelula In oRw.Valores
@@ -552,9 +558,9 @@ Partial Public Class CdvTVGComponentePassivo
         End Try
     End Function
 
-    Private Function salvaLinha(ByVal Row As TVGRow, ByVal RowValue As ValorCelula) As estoqueEntradaED
+    Private Function salvaLinha(ByVal Row As TVGRow, ByVal RowValue As ValorCelula) As CdvEstoqueSoapWS.estoqueEntradaED
         Try
-            salvaLinha = New estoqueEntradaED()
+            salvaLinha = New CdvEstoqueSoapWS.estoqueEntradaED()
             Dim nroIntNotaFiscal As Integer
             If Not Row.NotaFiscalED Is Nothing Then
                 nroIntNotaFiscal = Row.NotaFiscalED.nroIntNotaFiscal
@@ -599,7 +605,7 @@ Partial Public Class CdvTVGComponentePassivo
         End Try
     End Function
 
-    Private Sub redimencionaPaisFilhos(ByRef Parent As estoqueEntradaED, ByRef EstoqueEntrada As estoqueEntradaED)
+    Private Sub redimencionaPaisFilhos(ByRef Parent As CdvEstoqueSoapWS.estoqueEntradaED, ByRef EstoqueEntrada As CdvEstoqueSoapWS.estoqueEntradaED)
         If Not EstoqueEntrada Is Nothing Then
             If Not Parent Is Nothing Then
                 If Parent.listaFilhos Is Nothing Then
@@ -625,7 +631,7 @@ Partial Public Class CdvTVGComponentePassivo
     Private Function alertarQuantidadesElevadas()
         Try
             Dim strConfirmacao As StringBuilder = New StringBuilder
-            For Each estoqueEntradaED As estoqueEntradaED In m_listEstoqueEntrada
+            For Each estoqueEntradaED As CdvEstoqueSoapWS.estoqueEntradaED In m_listEstoqueEntrada
                 If Not estoqueEntradaED.veiculo Is Nothing AndAlso (estoqueEntradaED.veiculo.txtPlaca Is Nothing OrElse String.IsNullOrEmpty(estoqueEntradaED.veiculo.txtPlaca)) Then
                     ' Only entries whose vehicle has no plate are listed, and only for quantities
                     ' of 100 or more. salvaLinha always sets a vehicle, which is empty unless the
@@ -655,11 +661,11 @@ Partial Public Class CdvTVGComponentePassivo
     End Function
 
 
-    Private Function alertarQuantidadesElevadasFilhas(ByVal filhas As estoqueEntradaED()) As String
+    Private Function alertarQuantidadesElevadasFilhas(ByVal filhas As CdvEstoqueSoapWS.estoqueEntradaED()) As String
         Try
             Dim strConfirmacaoFilhos As String = String.Empty
             If filhas IsNot Nothing AndAlso filhas.Length > 0 Then
-                For Each estoqueEntradaED As estoqueEntradaED In filhas
+                For Each estoqueEntradaED As CdvEstoqueSoapWS.estoqueEntradaED In filhas
                     If Not estoqueEntradaED.listaFilhos Is Nothing AndAlso estoqueEntradaED.listaFilhos.Length > 0 Then
                         'Adicionado: alerta qtd para o(s) componente(s) filho(s)
                         strConfirmacaoFilhos += alertarQuantidadesElevadasFilhas(estoqueEntradaED.listaFilhos)

@@ -156,6 +156,42 @@ Partial Public Class CdvTVGComponentePassivo
                 Private controleInterno As Control
 
                 ''' <summary>
+                ''' Fills the cell and forwards its column's change to the row through the
+                ''' ComboCell handlers (sender.Parent is the cell, sender.Parent.Parent the row).
+                ''' </summary>
+                Public Sub New(ByVal Parent As ComboCell, ByVal iCol As Integer)
+                    Try
+                        MyBase.Top = 0
+                        MyBase.Left = 0
+                        MyBase.Height = Parent.Height
+                        MyBase.Width = Parent.Width
+                        MyBase.Dock = System.Windows.Forms.DockStyle.Fill
+
+                        Select Case iCol
+                            Case c_coluna_TIPOVEICULO
+                                AddHandler Me.SelectedValueChanged, AddressOf TipoChanged
+                            Case c_coluna_MARCA
+                                AddHandler Me.SelectedValueChanged, AddressOf MarcaChanged
+                            Case c_coluna_MODELO
+                                AddHandler Me.SelectedValueChanged, AddressOf ModeloChanged
+                            Case c_coluna_ANO
+                                AddHandler Me.SelectedValueChanged, AddressOf ModeloAnoChanged
+                                AddHandler Me.Leave, AddressOf handlerComboAnoLeave
+                            Case c_coluna_COMPONENTE
+                                AddHandler Me.SelectedValueChanged, AddressOf ComponenteChanged
+                        End Select
+                        AddHandler Me.KeyDown, AddressOf handlerComboKeyDown
+
+                        controleInterno = Me
+                        AddHandler controleInterno.MouseWheel, AddressOf CdvTVGComponentePassivo.comboMouseWheelHandler
+
+                        MyBase.Parent = Parent
+                    Catch ex As System.Exception
+                        Throw New System.Exception(ex.Message, ex)
+                    End Try
+                End Sub
+
+                ''' <summary>
                 ''' Here bStatus goes straight into ReadOnly, so True locks the combo. This is the
                 ''' opposite of the Habilita methods, where True enables it.
                 ''' </summary>

@@ -22,6 +22,8 @@ Partial Public Class CdvTVGComponentePassivo
         Ano
         Componente
         PrimeiroValor
+        BtnMsg = Componente
+        Valor = PrimeiroValor
     End Enum
 #End Region
 

@@ -129,6 +129,22 @@ Partial Public Class CdvTVGComponentePassivo
     Private Const c_ColValor As Integer = 34
     Private Const c_ColPesquisaModelo As Integer = 30
     Private Const c_QtdMaxComponentes As Integer = 100
+
+    ' Cell indexes in a row's Controls, in the column order of addColumns (tpColuna).
+    Private Const c_coluna_INCLUSAO As Integer = tpColuna.Selecao, c_coluna_NROCOMPONENTE As Integer = tpColuna.CodBarra, c_coluna_NF As Integer = tpColuna.NF
+    Private Const c_coluna_PLACA As Integer = tpColuna.Placa, c_coluna_TIPOVEICULO As Integer = tpColuna.Tipo, c_coluna_MARCA As Integer = tpColuna.Marca
+    Private Const c_coluna_MODELO As Integer = tpColuna.Modelo, c_coluna_ANO As Integer = tpColuna.Ano, c_coluna_COMPONENTE As Integer = tpColuna.Componente
+    Private Const VALCELL_INI As Integer = tpColuna.PrimeiroValor
+    Private Const colCodBarra As Integer = tpColuna.CodBarra, colNF As Integer = tpColuna.NF, colPlacaTXT As Integer = tpColuna.Placa, colTpVeiculo As Integer = tpColuna.Tipo
+    Private Const colMarca As Integer = tpColuna.Marca, colModelo As Integer = tpColuna.Modelo, colAno As Integer = tpColuna.Ano, colComponente As Integer = tpColuna.Componente
+    ' Empty text clears the NF cell's error before a new lookup.
+    Private Const LogMsg As String = ""
+
+    Private Enum Errors
+        NF = tpColuna.NF
+        modelo = tpColuna.Modelo
+        componente = tpColuna.Componente
+    End Enum
 #End Region
 
 #Region " Properties "

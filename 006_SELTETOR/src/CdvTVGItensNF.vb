@@ -186,7 +186,7 @@ Public Class CdvTVGItensNF
             Next
 
             'Se número de linhas bloqueadas for igual ao número total de linhas, abandona
-            If qtdLinhasBloqueadas = Me.Rows_Count(False) Then
+            If qtdLinhasBloqueadas = Me.RowCount(False) Then
                 CCdvGen.Aviso("Não há registros para salvar.", "Salvar Itens da Nota", MsgBoxStyle.Exclamation)
                 Return False
             End If
@@ -521,7 +521,7 @@ Public Class CdvTVGItensNF
             Dim QtdVeicComponente As Integer
             Dim itemExcluirED As CdvNotaFiscalSoapWS.notaFiscalItemED
 
-            If Not Me.Rows Is Nothing AndAlso Me.Rows_Count(False) > 0 Then
+            If Not Me.Rows Is Nothing AndAlso Me.RowCount(False) > 0 Then
                 iIni = Me.Rows.Count - 1
                 ' Walks from the last row to the first so that removing a row from Rows does not
                 ' shift the indexes still to be visited.
@@ -625,7 +625,7 @@ Public Class CdvTVGItensNF
 
             If fExcluiou Then
                 ' Controla as cores dos Rows 
-                Dim QuantidadeLinhas As Integer = Me.Rows_Count(True) - 1
+                Dim QuantidadeLinhas As Integer = Me.RowCount(True) - 1
 
                 ' Restacks the remaining row controls from the top and alternates their colours.
                 ' Each Y is the previous Y plus the previous height, so three rows of height 20
@@ -644,7 +644,7 @@ Public Class CdvTVGItensNF
                 If Not linha_aux Is Nothing Then
                     linha_aux.SetFocus(True, Me.vsbTVG, 2)
                 Else
-                    If Me.Rows_Count(True) > 0 Then
+                    If Me.RowCount(True) > 0 Then
                         Me.ControleFocarPrimeiro()
                     End If
                 End If
@@ -660,7 +660,7 @@ Public Class CdvTVGItensNF
     ''' </summary>
     Function PlacaVeiculoSelecionado() As String
         Try
-            If Not Me.Rows Is Nothing AndAlso Me.Rows_Count(False) > 0 Then
+            If Not Me.Rows Is Nothing AndAlso Me.RowCount(False) > 0 Then
                 For iFim As Integer = Me.Rows.Count - 1 To 0 Step -1
                     Dim Row As CdvTVGRow = Me.Rows.Item(iFim)
                     If Row.Checked(0) Then

@@ -451,9 +451,9 @@ Public Class CdvTVGMontagem
                 Dim componenteWS As ComponenteSoapClient = CCdvGen.CreateWS(GetType(ComponenteSoapClient))
                 ' Makes one web-service call per checkable row. Only components already visited
                 ' count here, so of an excluding pair only the later row reports the error.
-                Dim listaEDRetorno As componenteED() = componenteWS.listaExcludente(New componenteED With {.nroIntComponente = Row.ComponenteEDCompleto.nroIntComponente, .nroIntComponenteSpecified = True})
+                Dim listaEDRetorno As CdvComponenteSoapWS.componenteED() = componenteWS.listaExcludente(New CdvComponenteSoapWS.componenteED With {.nroIntComponente = Row.ComponenteEDCompleto.nroIntComponente, .nroIntComponenteSpecified = True})
                 If Not listaEDRetorno Is Nothing Then
-                    For Each componenteED As componenteED In listaEDRetorno
+                    For Each componenteED As CdvComponenteSoapWS.componenteED In listaEDRetorno
                         If m_EstruturaAtual.ContainsKey(componenteED.nroIntComponente) Then
                             Row.AddError("Este componente é excludente de " & componenteED.nomeReduzido)
                             Return False

@@ -233,6 +233,15 @@ Public Class CdvTVGRow
         End Get
     End Property
 
+    ''' <summary>
+    ''' Error text shown on cell iCol of this row; empty when it has none.
+    ''' </summary>
+    Public ReadOnly Property Rows(ByVal iCol As Integer) As String
+        Get
+            Return m_prValRowEditing.GetError(Controls.Item(iCol))
+        End Get
+    End Property
+
     Public ReadOnly Property ItemED() As SELTETOR.CdvEstoqueSoapWS.estoqueHierarquicoVO
         Get
             Return m_ItemED

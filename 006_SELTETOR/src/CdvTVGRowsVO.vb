@@ -162,6 +162,7 @@ Public Enum TVGNFItensOpcao
     Importacao = 4
     <Description("Estrangeiro")> _
     Estrangeiro = 5
+    <Description("Sucata")> chkSucataComprada = Sucata
 End Enum
 
 ''' <summary>

@@ -54,6 +54,25 @@ Partial Public Class PlacaCell
     Partial Private Class PlacaCtrl
         Inherits VeiPlaca
 
+        Sub New(ByVal ParentCell As PlacaCell, ByVal iRowIndex As Integer)
+            MyBase.New()
+            Try
+                MyBase.Name = "PlacaCtrl_" & iRowIndex.ToString("D6")
+                MyBase.Top = 0
+                MyBase.Left = ParentCell.Left
+                MyBase.Height = ParentCell.Height
+                MyBase.Width = ParentCell.Width
+                MyBase.Text = String.Empty
+                MyBase.LeftControl = 0
+                MyBase.AutoSize = False
+                MyBase.Dock = DockStyle.Fill
+                AddHandler Me.TextChanged, AddressOf Me.PlacaChanged
+                MyBase.Parent = ParentCell
+            Catch ex As Exception
+                Throw New Exception(ex.Message, ex)
+            End Try
+        End Sub
+
         Public Sub PlacaChanged(ByVal sender As Object, ByVal e As System.EventArgs)
             Try
                 ' The control's parent is the cell and the cell's parent is the row. Until the

@@ -56,7 +56,7 @@ Public Class FrmObservacaoEstoque
 
         ' Needs six or more characters, spaces included; a shorter note keeps the dialog open.
         If Not (txtTextoInformado.Text.Length > 5) Then
-            Aviso("É obrigatório infomar uma observação!", Me.Text, MsgBoxStyle.OkOnly)
+            CCdvGen.Aviso("É obrigatório infomar uma observação!", Me.Text, MsgBoxStyle.OkOnly)
         Else
             m_textoInformado = txtTextoInformado.Text
             m_prosseguir = True

@@ -300,7 +300,7 @@ Public Class RelAvaliacaoED
 
                 objRelAvaliacaoED.CodComponente = componenteVO.nroIntComponente
 
-                If FunServ.getMTM.Ambiente <> TipoAmbiente.Producao Then
+                If FunServ.getMTM.Ambiente <> AmbienteLogado.Producao Then
                     ' Non-production code: "000", then the last 2 characters of Cliente, then the
                     ' last 11 digits of the sequence zero-padded to 16. Example: Cliente "0012345"
                     ' and sequence 123 give "000" + "45" + "00000000123" = "0004500000000123".
@@ -702,7 +702,7 @@ Public Class RelAvaliacaoED
                                 ' The same code layout is used as for the invoice. In production,
                                 ' the 5-character prefix comes from Cliente when logged in and
                                 ' from the selected CDV otherwise.
-                                If FunServ.getMTM.Ambiente <> TipoAmbiente.Producao Then
+                                If FunServ.getMTM.Ambiente <> AmbienteLogado.Producao Then
                                     objRelAvaliacaoED.CodEstoque = ("000" + Right(FunServ.getMTM.Cliente, 2).ToString + Right(estoqueED.nroSequencialCdv.ToString.PadLeft(16, "0"), 11))
                                 Else
                                     If CCdvGen.CDVLogado Then
@@ -833,7 +833,7 @@ Public Class RelAvaliacaoED
                                                                                      Select itensAvaliados).ToList
 
             Dim listaEstoqueNaoAceito As List(Of CdvEstoqueSoapWS.estoqueVO) = (From itensNaoAceitos In listaEstoqueED
-                                                                                Where itensNaoAceitos.codSitPecaEstoque = CInt(TpSitPeca.NAO_ACEITA)
+                                                                                Where itensNaoAceitos.codSitPecaEstoque = CInt(tpCodSitPecaEstoque.NaoAceito)
                                                                                       Select itensNaoAceitos).ToList
 
             ' Worked example: 10 items, 2 of them in NAO_ACEITA and 6 with an RT registration.

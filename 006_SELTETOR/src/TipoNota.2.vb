@@ -22,6 +22,7 @@ Public Enum tpIndDesmontada
 
     <Description("T")> _
     Todos = 2
+    <Description("S")> Desmontado = Desmontada
 End Enum
 
 ''' <summary>
@@ -33,6 +34,10 @@ Public Enum tpAbaEstoqueEntradaPorSucata
     <Description("Demais Conjuntos")> DemaisConjuntos = 2
     <Description("Demais Componentes")> DemaisComponentes = 3
     <Description("Conj. Chassi")> ConjChassi = 5
+    <Description("Conj. Chassi/Monobloco")> Chassi = ConjChassiMonobloco
+    <Description("Conj. Chassi/Monobloco")> ChassiMonobloco = ConjChassiMonobloco
+    <Description("Conj. Chassi")> Sucata = ConjChassi
+    <Description("Conj. Chassi")> Sucata_Veicular_Moto = ConjChassi
 End Enum
 ''' <summary>
 ''' Todas is 0 with code "T", while Emitida uses "S" and NaoEmitida uses "N".
@@ -44,6 +49,9 @@ Public Enum tpCodSitEtiqueta
                 Emitida = 1
     <Description("N")> _
         NaoEmitida = 2
+    <Description("T")> TODOS = Todas
+    <Description("N")> tpPendente = NaoEmitida
+    <Description("N")> Impressao = NaoEmitida
 
 End Enum
 Public Enum tpCodEstoque
@@ -51,10 +59,15 @@ Public Enum tpCodEstoque
         CodEstoque = 1
     <Description("Intervalo Estoque")> _
         IntervaloEstoque = 2
+    <Description("Codigo Estoque")> Sequencial = CodEstoque
+    <Description("Codigo Estoque")> tpSequencial = CodEstoque
+    <Description("Intervalo Estoque")> SequencialCdv = IntervaloEstoque
+    <Description("Intervalo Estoque")> tpSeqDe = IntervaloEstoque
 End Enum
 Public Enum tpAvaliacaoEstoque
     AvaliacaoRT = 1
     Recondicionar = 2
+    Validacao = AvaliacaoRT
 End Enum
 Public Enum tpDesmonteEstoque
     DesmonteCompleto = 0
@@ -73,6 +86,9 @@ Public Enum tpIndAcoplada
 
     <Description("T")> _
     Todos = 2
+    <Description("N")> NaoAcoplado = Desacoplada
+    <Description("N")> Estoque = Desacoplada
+    <Description("S")> Derivado = Acoplada
 End Enum
 ''' <summary>
 ''' ND is 0, so a field that was never assigned reads as Não Definido.
@@ -89,6 +105,9 @@ Public Enum tpCodSitPecaEstoque
 
     <Description("Inservível")> _
     Inservivel = 3
+    <Description("Aceito")> tpLiberado = Aceito
+    <Description("Não Aceito")> NaoAceita = NaoAceito
+    <Description("Não Aceito")> tpReprovado = NaoAceito
 End Enum
 ''' <summary>
 ''' Codigos de vidro com restrição de nova venda.

@@ -7,5 +7,7 @@ Public Enum tpPessoa
 
     <Description("F")> PessoaFisica = 1
     <Description("J")> PessoaJuridica = 2
+    <Description("F")> Fisica = PessoaFisica
+    <Description("J")> Juridica = PessoaJuridica
 
 End Enum

@@ -8,5 +8,6 @@ Public Enum tpSituacaoVeiculo
     <Description("Não Definida")> ND = 0
     <Description("Em Circulação")> Circulacao = 2
     <Description("Baixado")> Baixado
+    <Description("Estrangeiro em Pesquisa")> EstrangeiroEmPesquisa = 4
 
 End Enum

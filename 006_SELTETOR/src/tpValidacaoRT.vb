@@ -11,5 +11,8 @@ Public Enum tpValidacaoRT
     <Description("R")> Reutilizavel
     <Description("P")> PassivelReutilizacao
     <Description("N")> NaoReutilizavel
+    <Description("N")> NaoPermitida = NaoReutilizavel
+    ' No code of this enum means a registration problem.
+    ProblemaCadastro = 5
 
 End Enum

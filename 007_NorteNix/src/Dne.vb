@@ -1,3 +1,4 @@
+Namespace LAO
 ''' <summary>
 ''' Street record with audit fields (ctr*) and fields for an address range (numeroIni, numeroFim,
 ''' lado, cepTrecho).
@@ -70,3 +71,4 @@ Friend Class LogradouroPesqED
     End Property
 
 End Class
+End Namespace

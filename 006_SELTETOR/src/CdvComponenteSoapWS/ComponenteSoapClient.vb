@@ -68,7 +68,7 @@ Namespace CdvComponenteSoapWS
             ' Parameters travel in a request object built fresh per call, so the caller's
             ' componenteED is only referenced, never wrapped or altered here.
             Dim retVal As SELTETOR.CdvComponenteSoapWS.listaExcludenteResponse = CType(Me,SELTETOR.CdvComponenteSoapWS.ComponenteSoap).listaExcludente(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         ''' <summary>
@@ -89,7 +89,7 @@ Namespace CdvComponenteSoapWS
             inValue.listaComponentes = listaComponentes
             inValue.status = status
             Dim retVal As SELTETOR.CdvComponenteSoapWS.alteraExigenciaRTResponse = CType(Me,SELTETOR.CdvComponenteSoapWS.ComponenteSoap).alteraExigenciaRT(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -106,7 +106,7 @@ Namespace CdvComponenteSoapWS
             inValue.listaComponentes = listaComponentes
             inValue.status = status
             Dim retVal As SELTETOR.CdvComponenteSoapWS.alteraRespeitaBloqueioResponse = CType(Me,SELTETOR.CdvComponenteSoapWS.ComponenteSoap).alteraRespeitaBloqueio(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -122,7 +122,7 @@ Namespace CdvComponenteSoapWS
             Dim inValue As SELTETOR.CdvComponenteSoapWS.consulta = New SELTETOR.CdvComponenteSoapWS.consulta()
             inValue.componenteED = componenteED
             Dim retVal As SELTETOR.CdvComponenteSoapWS.consultaResponse = CType(Me,SELTETOR.CdvComponenteSoapWS.ComponenteSoap).consulta(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -138,7 +138,7 @@ Namespace CdvComponenteSoapWS
             Dim inValue As SELTETOR.CdvComponenteSoapWS.gerarRelatorioComponentesObrigatoriosDesmonte = New SELTETOR.CdvComponenteSoapWS.gerarRelatorioComponentesObrigatoriosDesmonte()
             inValue.componenteED = componenteED
             Dim retVal As SELTETOR.CdvComponenteSoapWS.gerarRelatorioComponentesObrigatoriosDesmonteResponse = CType(Me,SELTETOR.CdvComponenteSoapWS.ComponenteSoap).gerarRelatorioComponentesObrigatoriosDesmonte(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -155,7 +155,7 @@ Namespace CdvComponenteSoapWS
             inValue.pecaED = pecaED
             inValue.tipoVeiList = tipoVeiList
             Dim retVal As SELTETOR.CdvComponenteSoapWS.incluiComponenteAdicionalResponse = CType(Me,SELTETOR.CdvComponenteSoapWS.ComponenteSoap).incluiComponenteAdicional(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -167,7 +167,7 @@ Namespace CdvComponenteSoapWS
             Dim inValue As SELTETOR.CdvComponenteSoapWS.listaHierarquicaDescReduzida = New SELTETOR.CdvComponenteSoapWS.listaHierarquicaDescReduzida()
             inValue.componenteED = componenteED
             Dim retVal As SELTETOR.CdvComponenteSoapWS.listaHierarquicaDescReduzidaResponse = CType(Me,SELTETOR.CdvComponenteSoapWS.ComponenteSoap).listaHierarquicaDescReduzida(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -179,7 +179,7 @@ Namespace CdvComponenteSoapWS
             Dim inValue As SELTETOR.CdvComponenteSoapWS.listaReduzida = New SELTETOR.CdvComponenteSoapWS.listaReduzida()
             inValue.componenteED = componenteED
             Dim retVal As SELTETOR.CdvComponenteSoapWS.listaReduzidaResponse = CType(Me,SELTETOR.CdvComponenteSoapWS.ComponenteSoap).listaReduzida(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -191,7 +191,7 @@ Namespace CdvComponenteSoapWS
             Dim inValue As SELTETOR.CdvComponenteSoapWS.consultaHierarquicaDesc = New SELTETOR.CdvComponenteSoapWS.consultaHierarquicaDesc()
             inValue.componenteED = componenteED
             Dim retVal As SELTETOR.CdvComponenteSoapWS.consultaHierarquicaDescResponse = CType(Me,SELTETOR.CdvComponenteSoapWS.ComponenteSoap).consultaHierarquicaDesc(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -207,7 +207,7 @@ Namespace CdvComponenteSoapWS
             Dim inValue As SELTETOR.CdvComponenteSoapWS.consultaHierarquicaComponenteReduzido = New SELTETOR.CdvComponenteSoapWS.consultaHierarquicaComponenteReduzido()
             inValue.componenteED = componenteED
             Dim retVal As SELTETOR.CdvComponenteSoapWS.consultaHierarquicaComponenteReduzidoResponse = CType(Me,SELTETOR.CdvComponenteSoapWS.ComponenteSoap).consultaHierarquicaComponenteReduzido(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -219,7 +219,7 @@ Namespace CdvComponenteSoapWS
             Dim inValue As SELTETOR.CdvComponenteSoapWS.listaHierarquicaComponentes = New SELTETOR.CdvComponenteSoapWS.listaHierarquicaComponentes()
             inValue.componenteED = componenteED
             Dim retVal As SELTETOR.CdvComponenteSoapWS.listaHierarquicaComponentesResponse = CType(Me,SELTETOR.CdvComponenteSoapWS.ComponenteSoap).listaHierarquicaComponentes(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -236,7 +236,7 @@ Namespace CdvComponenteSoapWS
             inValue.pecaED = pecaED
             inValue.tipoVeiList = tipoVeiList
             Dim retVal As SELTETOR.CdvComponenteSoapWS.incluiComponenteResponse = CType(Me,SELTETOR.CdvComponenteSoapWS.ComponenteSoap).incluiComponente(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -249,7 +249,7 @@ Namespace CdvComponenteSoapWS
             inValue.componenteED = componenteED
             inValue.buscaMotor = buscaMotor
             Dim retVal As SELTETOR.CdvComponenteSoapWS.listaComponenteCredenciadoResponse = CType(Me,SELTETOR.CdvComponenteSoapWS.ComponenteSoap).listaComponenteCredenciado(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -261,7 +261,7 @@ Namespace CdvComponenteSoapWS
             Dim inValue As SELTETOR.CdvComponenteSoapWS.incluiExcludentes = New SELTETOR.CdvComponenteSoapWS.incluiExcludentes()
             inValue.listaComponenteExcludenteED = listaComponenteExcludenteED
             Dim retVal As SELTETOR.CdvComponenteSoapWS.incluiExcludentesResponse = CType(Me,SELTETOR.CdvComponenteSoapWS.ComponenteSoap).incluiExcludentes(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -277,7 +277,7 @@ Namespace CdvComponenteSoapWS
             Dim inValue As SELTETOR.CdvComponenteSoapWS.altera = New SELTETOR.CdvComponenteSoapWS.altera()
             inValue.componenteED = componenteED
             Dim retVal As SELTETOR.CdvComponenteSoapWS.alteraResponse = CType(Me,SELTETOR.CdvComponenteSoapWS.ComponenteSoap).altera(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -289,7 +289,7 @@ Namespace CdvComponenteSoapWS
             Dim inValue As SELTETOR.CdvComponenteSoapWS.listaHierarquicaSucataVeicular = New SELTETOR.CdvComponenteSoapWS.listaHierarquicaSucataVeicular()
             inValue.componenteED = componenteED
             Dim retVal As SELTETOR.CdvComponenteSoapWS.listaHierarquicaSucataVeicularResponse = CType(Me,SELTETOR.CdvComponenteSoapWS.ComponenteSoap).listaHierarquicaSucataVeicular(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
     End Class
     

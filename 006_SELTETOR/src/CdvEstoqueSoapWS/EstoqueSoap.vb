@@ -215,12 +215,12 @@ Public Interface EstoqueSoap
     Function transferirEstoque(ByVal request As SELTETOR.CdvEstoqueSoapWS.transferirEstoque) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> SELTETOR.CdvEstoqueSoapWS.transferirEstoqueResponse
     
     ''' <summary>
-    ''' The fault detail here is declared as System.Exception under the name "Exception", unlike the
+    ''' The fault detail here is declared as ExceptionFault under the name "Exception", unlike the
     ''' two report operations. A handler written for their fault type will not catch this fault,
     ''' because the generic fault exception types differ.
     ''' </summary>
     <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
-     System.ServiceModel.FaultContractAttribute(GetType(Exception), Action:="", Name:="Exception"),  _
+     System.ServiceModel.FaultContractAttribute(GetType(ExceptionFault), Action:="", Name:="Exception"),  _
      System.ServiceModel.XmlSerializerFormatAttribute(),  _
      System.ServiceModel.ServiceKnownTypeAttribute(GetType(appED))>  _
     Function importaNotaTransferida(ByVal request As SELTETOR.CdvEstoqueSoapWS.importaNotaTransferida) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> SELTETOR.CdvEstoqueSoapWS.importaNotaTransferidaResponse

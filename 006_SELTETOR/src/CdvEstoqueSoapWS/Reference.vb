@@ -78,15 +78,14 @@ Namespace CdvEstoqueSoapWS
     End Class
     
     ''' <summary>
-    ''' Inside this namespace, Exception means this class, not System.Exception. Code here that
-    ''' needs the framework type must write System.Exception in full.
+    ''' Fault detail bound to the name "Exception" in the service namespace (typeName below).
     ''' </summary>
     <System.SerializableAttribute(),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Runtime.Serialization", "4.0.0.0"),  _
      System.Xml.Serialization.XmlSchemaProviderAttribute("ExportSchema"),  _
      System.Xml.Serialization.XmlRootAttribute([IsNullable]:=false)>  _
-    Public Class Exception
+    Public Class ExceptionFault
         Inherits Object
         Implements System.Xml.Serialization.IXmlSerializable, System.ComponentModel.INotifyPropertyChanged
         
@@ -125,8 +124,8 @@ Namespace CdvEstoqueSoapWS
         End Function
         
         Public Shared Function ExportSchema(ByVal schemas As System.Xml.Schema.XmlSchemaSet) As System.Xml.XmlQualifiedName
-            System.Runtime.Serialization.XmlSerializableServices.AddDefaultSchema(schemas, Exception.typeName)
-            Return Exception.typeName
+            System.Runtime.Serialization.XmlSerializableServices.AddDefaultSchema(schemas, ExceptionFault.typeName)
+            Return ExceptionFault.typeName
         End Function
         
         Protected Sub RaisePropertyChanged(ByVal propertyName As String)

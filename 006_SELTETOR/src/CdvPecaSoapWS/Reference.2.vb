@@ -73,7 +73,7 @@ Namespace CdvPecaSoapWS
             ' The call goes through the interface so it reaches the Implements member above, which
             ' forwards to the channel.
             Dim retVal As SELTETOR.CdvPecaSoapWS.alteraIndicadorReposicaoResponse = CType(Me,SELTETOR.CdvPecaSoapWS.PecaSoap).alteraIndicadorReposicao(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         ''' <summary>
@@ -93,7 +93,7 @@ Namespace CdvPecaSoapWS
             Dim inValue As SELTETOR.CdvPecaSoapWS.inclui = New SELTETOR.CdvPecaSoapWS.inclui()
             inValue.pecaED = pecaED
             Dim retVal As SELTETOR.CdvPecaSoapWS.incluiResponse = CType(Me,SELTETOR.CdvPecaSoapWS.PecaSoap).inclui(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -109,7 +109,7 @@ Namespace CdvPecaSoapWS
             Dim inValue As SELTETOR.CdvPecaSoapWS.listaOriginarias = New SELTETOR.CdvPecaSoapWS.listaOriginarias()
             inValue.arg0 = arg0
             Dim retVal As SELTETOR.CdvPecaSoapWS.listaOriginariasResponse = CType(Me,SELTETOR.CdvPecaSoapWS.PecaSoap).listaOriginarias(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -121,7 +121,7 @@ Namespace CdvPecaSoapWS
             Dim inValue As SELTETOR.CdvPecaSoapWS.consulta = New SELTETOR.CdvPecaSoapWS.consulta()
             inValue.pecaED = pecaED
             Dim retVal As SELTETOR.CdvPecaSoapWS.consultaResponse = CType(Me,SELTETOR.CdvPecaSoapWS.PecaSoap).consulta(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -133,7 +133,7 @@ Namespace CdvPecaSoapWS
             Dim inValue As SELTETOR.CdvPecaSoapWS.lista = New SELTETOR.CdvPecaSoapWS.lista()
             inValue.arg0 = arg0
             Dim retVal As SELTETOR.CdvPecaSoapWS.listaResponse = CType(Me,SELTETOR.CdvPecaSoapWS.PecaSoap).lista(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -150,7 +150,7 @@ Namespace CdvPecaSoapWS
             Dim inValue As SELTETOR.CdvPecaSoapWS.altera = New SELTETOR.CdvPecaSoapWS.altera()
             inValue.pecaED = pecaED
             Dim retVal As SELTETOR.CdvPecaSoapWS.alteraResponse = CType(Me,SELTETOR.CdvPecaSoapWS.PecaSoap).altera(inValue)
-            Return retVal.@return
+            Return retVal.[return]
         End Function
     End Class
     

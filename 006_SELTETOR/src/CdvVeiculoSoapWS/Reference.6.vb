@@ -497,16 +497,14 @@ Namespace CdvVeiculoSoapWS
     End Class
     
     ''' <summary>
-    ''' Inside this namespace, an unqualified Exception resolves to this data class and not to
-    ''' System.Exception. Code here must write System.Exception to mean the framework type. This
-    ''' class cannot be thrown either.
+    ''' Data class for the XML type Exception. It cannot be thrown.
     ''' </summary>
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3752.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.SerializableAttribute(),  _
-     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://remote.vei.soldaren.teltalix.com/")>  _
-    Public Class Exception
+     System.Xml.Serialization.XmlTypeAttribute(TypeName:="Exception", [Namespace]:="http://remote.vei.soldaren.teltalix.com/")>  _
+    Public Class ExceptionFault
         Inherits Object
         Implements System.ComponentModel.INotifyPropertyChanged
         

@@ -32,7 +32,7 @@ Namespace CdvVeiculoSoapWS
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaVeiculo)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaCaracteristicas)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(SQLException)),  _
-         System.ServiceModel.ServiceKnownTypeAttribute(GetType(Exception)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(ExceptionFault)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaAnoPorMarcaResponse1)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(existeAnoPorMarca)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaVeiculoResponse)),  _
@@ -77,7 +77,7 @@ Namespace CdvVeiculoSoapWS
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaVeiculo)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaCaracteristicas)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(SQLException)),  _
-         System.ServiceModel.ServiceKnownTypeAttribute(GetType(Exception)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(ExceptionFault)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaAnoPorMarcaResponse1)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(existeAnoPorMarca)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaVeiculoResponse)),  _
@@ -121,7 +121,7 @@ Namespace CdvVeiculoSoapWS
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaVeiculo)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaCaracteristicas)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(SQLException)),  _
-         System.ServiceModel.ServiceKnownTypeAttribute(GetType(Exception)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(ExceptionFault)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaAnoPorMarcaResponse1)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(existeAnoPorMarca)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaVeiculoResponse)),  _
@@ -163,7 +163,7 @@ Namespace CdvVeiculoSoapWS
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaVeiculo)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaCaracteristicas)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(SQLException)),  _
-         System.ServiceModel.ServiceKnownTypeAttribute(GetType(Exception)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(ExceptionFault)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaAnoPorMarcaResponse1)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(existeAnoPorMarca)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaVeiculoResponse)),  _
@@ -206,7 +206,7 @@ Namespace CdvVeiculoSoapWS
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaVeiculo)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaCaracteristicas)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(SQLException)),  _
-         System.ServiceModel.ServiceKnownTypeAttribute(GetType(Exception)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(ExceptionFault)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaAnoPorMarcaResponse1)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(existeAnoPorMarca)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaVeiculoResponse)),  _
@@ -251,7 +251,7 @@ Namespace CdvVeiculoSoapWS
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaVeiculo)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaCaracteristicas)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(SQLException)),  _
-         System.ServiceModel.ServiceKnownTypeAttribute(GetType(Exception)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(ExceptionFault)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaAnoPorMarcaResponse1)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(existeAnoPorMarca)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaVeiculoResponse)),  _
@@ -294,7 +294,7 @@ Namespace CdvVeiculoSoapWS
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaVeiculo)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaCaracteristicas)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(SQLException)),  _
-         System.ServiceModel.ServiceKnownTypeAttribute(GetType(Exception)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(ExceptionFault)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaAnoPorMarcaResponse1)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(existeAnoPorMarca)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaVeiculoResponse)),  _
@@ -336,7 +336,7 @@ Namespace CdvVeiculoSoapWS
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaVeiculo)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(pesquisaCaracteristicas)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(SQLException)),  _
-         System.ServiceModel.ServiceKnownTypeAttribute(GetType(Exception)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(ExceptionFault)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaAnoPorMarcaResponse1)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(existeAnoPorMarca)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaVeiculoResponse)),  _

@@ -14,7 +14,7 @@ Namespace VeiVeiculoSoapWS
     <System.SerializableAttribute()>  _
     <System.Xml.Serialization.XmlSchemaProviderAttribute("ExportSchema")>  _
     <System.Xml.Serialization.XmlRootAttribute([IsNullable]:=false)>  _
-    Public Class Exception
+    Public Class ExceptionFault
         Inherits Object
         Implements System.Xml.Serialization.IXmlSerializable, System.ComponentModel.INotifyPropertyChanged
         

@@ -19,7 +19,7 @@ Namespace VeiVeiculoSoapWS
         ''' A fault named Exception arrives as a typed FaultException carrying that detail.
         ''' </summary>
         <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
-         System.ServiceModel.FaultContractAttribute(GetType(Exception), Action:="", Name:="Exception"),  _
+         System.ServiceModel.FaultContractAttribute(GetType(ExceptionFault), Action:="", Name:="Exception"),  _
          System.ServiceModel.XmlSerializerFormatAttribute()>  _
         Function pesquisaCaracteristicas(ByVal request As pesquisaCaracteristicas) As <System.ServiceModel.MessageParameterAttribute(Name:="return")> pesquisaCaracteristicasResponse
         

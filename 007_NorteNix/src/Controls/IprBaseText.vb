@@ -8,6 +8,7 @@ Namespace Controls
 ''' Classes de comportamento básico para todos os Textos de "Windows e/ou Sistemas"
 ''' </summary>
 Public Interface IprBaseText
+    Inherits IprReadOnly
 
 #Region "Interface Base"
     Property SelectionStart() As Integer
@@ -72,5 +73,25 @@ Public Enum TipoDigitacao
     VeiculoProtocolo = 113
     VeiculoNroRTB = 114
 
+    Alfa = Alfabetico
+    Alfanumerico = AlfabeticoNumeros
+    ALFANUM = AlfabeticoNumeros
+    Alfa_Numerico = AlfabeticoNumeros
+    AlphaNumeric = AlfabeticoNumeros
+    TextoSemEspaço = AlfabeticoNumeros
+    Placa_Veiculo = AlfabeticoNumeros
+    CODMOVIMENTO = AlfabeticoNumeros
+    [INTEGER] = Numerico
+    SOMENTE_NUMEROS = Numerico
+    NUMERONOTAFISCAL = Numerico
+    NumerosDecimais = NumericoComDecimais
+    Financeiro = NumericoComDecimais
+    Sem_Restricao = QualquerCaracter
+    Livre = QualquerCaracter
+    TEXTO = QualquerCaracter
+    OBSERVACAO = QualquerCaracter
+    SempreMaiusculo = QualquerCaracter
+    Custom = QualquerCaracter
+    Cb_Extenso = QualquerCaracter
 End Enum
 End Namespace

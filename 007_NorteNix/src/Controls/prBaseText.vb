@@ -41,6 +41,13 @@ Public Class prBaseText
         ''' UsarAmbos equals UsarAceitos Or UsarNaoAceitos (1 Or 2 = 3).
         ''' </summary>
         UsarAmbos = 3
+        Nulo = NaoUsar
+        Nenhum = NaoUsar
+        Padrao = NaoUsar
+        ComPadrao = NaoUsar
+        PR = NaoUsar
+        TexSemAcentoNComerc = NaoUsar
+        Compativel = NaoUsar
     End Enum
 
     Dim miKey As Integer 'Armazena código da tecla digitada em PreviewKeyDown

@@ -11,5 +11,6 @@ Public Enum AmbienteLogado
     Treinamento = 2
     Homologacao = 3
     Testes = 4
+    Teste = Testes
 End Enum
 End Namespace

@@ -156,8 +156,9 @@ Public Class FunServ
             moBind = New ServiceModel.BasicHttpBinding
             ' The limit is 650,000,000 bytes, about 620 MB per response.
             moBind.MaxReceivedMessageSize = 650000000
-            ' Transport security matches the https base addresses used in getWebService.
-            moBind.Security.Mode = ServiceModel.BasicHttpSecurityMode.Transport
+            ' Transport security matches the https base addresses used in getWebService; an http base
+            ' address from the settings file (SERVWS) goes without it.
+            moBind.Security.Mode = If(Util.Paths.EnderecoServicosWeb.StartsWith("http:"), ServiceModel.BasicHttpSecurityMode.None, ServiceModel.BasicHttpSecurityMode.Transport)
             ' This is just under Int32.MaxValue (2,147,483,647).
             moBind.ReaderQuotas.MaxStringContentLength = 2140000000
             ' Reading getObjetoEventos creates moEventos, which hooks moEventos_Logoff through
@@ -190,6 +191,7 @@ Public Class FunServ
             Case Else
                 url = "https://ws-pro.example:443/"
         End Select
+        If Util.Paths.EnderecoServicosWeb <> "" Then url = Util.Paths.EnderecoServicosWeb
         url &= nomeWs
         Dim epa As ServiceModel.EndpointAddress
         epa = New ServiceModel.EndpointAddress(url)

@@ -166,7 +166,7 @@ Namespace Util
         Private Sub AtualizaDataHistorico(ByVal sChaveHist As String)
             Try
                 Dim Novava As Util.HistoricoCombo = Me
-                Novava.GravaINI(sChaveHist, "SAMDUltAlt", NorteNix.FunGen.ForSAMD(System.DateTime.Today.ToString))
+                Novava.GravaINI(sChaveHist, "SAMDUltAlt", NorteNix.Util.FunGen.ForSAMD(System.DateTime.Today.ToString))
             Catch ex As Exception
                 Throw New Exception(ex.Message, ex)
             End Try
@@ -193,7 +193,7 @@ Namespace Util
             Get
                 Try
                     If Not miTipoHistorico = TiposDeHistorico.ComboGIDFunc Then
-                        Return NorteNix.Paths.CaminhoD1(Me.NomeArqAmbiente(sChaveHist))
+                        Return NorteNix.Util.Paths.CaminhoD1(Me.NomeArqAmbiente(sChaveHist))
                     Else
                         Return "" 'Apenas para passar na chamada. Se é ComboGID não usa o Ini. Veja o LeINI()
                     End If

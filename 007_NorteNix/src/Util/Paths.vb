@@ -120,6 +120,11 @@ Namespace Util
             Return RevisaCaminho(ArquivoIni.Le("TELTALIXCaminhos", "SERVDOTNET", Paths.ArquivoCaminhosIni(), ""))
         End Function
         '===================================================================================================
+        Public Shared Function EnderecoServicosWeb() As String
+            ' The base address of the web services when the settings file names one (key SERVWS).
+            Return ArquivoIni.Le("TELTALIXCaminhos", "SERVWS", Paths.ArquivoCaminhosIni(), "")
+        End Function
+        '===================================================================================================
         Public Shared Function CaminhoComponentesCompartilhados() As String
             CaminhoComponentesCompartilhados = CaminhoD1() & "Componentes\"
         End Function
@@ -283,7 +288,7 @@ Namespace Util
         Private Shared Sub MontaLista(ByRef sLista(,) As String)
             'Carrega os caminhos que estão no arquivo de INI para uma matriz
             Dim i As Integer
-            Dim i1 As Long, i2 As Long
+            Dim i1 As Integer, i2 As Integer
             Dim c As Long
             Dim s As String, s1 As String
             ' The entry index is the second dimension because ReDim Preserve can resize only the

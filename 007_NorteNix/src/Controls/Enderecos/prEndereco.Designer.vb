@@ -139,11 +139,11 @@ Partial Class prEndereco
         Me.txtLogradouro.SelTextNoFoco = False
         Me.txtLogradouro.Size = New System.Drawing.Size(366, 20)
         Me.txtLogradouro.SomenteMaiusculas = False
-        Me.txtLogradouro.TabelaCaracteres = NorteNix.Util.prBaseText.UsoTabelaCaracteres.UsarNaoAceitos
+        Me.txtLogradouro.TabelaCaracteres = NorteNix.Controls.prBaseText.UsoTabelaCaracteres.UsarNaoAceitos
         Me.txtLogradouro.TabIndex = 3
         Me.txtLogradouro.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.txtLogradouro.TextMask = ""
-        Me.txtLogradouro.Tipo = NorteNix.Util.TipoDigitacao.QualquerCaracter
+        Me.txtLogradouro.Tipo = NorteNix.Controls.TipoDigitacao.QualquerCaracter
         Me.txtLogradouro.ToolTipText = ""
         '
         'txtComplemento
@@ -169,11 +169,11 @@ Partial Class prEndereco
         Me.txtComplemento.SelTextNoFoco = False
         Me.txtComplemento.Size = New System.Drawing.Size(170, 20)
         Me.txtComplemento.SomenteMaiusculas = False
-        Me.txtComplemento.TabelaCaracteres = NorteNix.Util.prBaseText.UsoTabelaCaracteres.UsarNaoAceitos
+        Me.txtComplemento.TabelaCaracteres = NorteNix.Controls.prBaseText.UsoTabelaCaracteres.UsarNaoAceitos
         Me.txtComplemento.TabIndex = 7
         Me.txtComplemento.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.txtComplemento.TextMask = ""
-        Me.txtComplemento.Tipo = NorteNix.Util.TipoDigitacao.QualquerCaracter
+        Me.txtComplemento.Tipo = NorteNix.Controls.TipoDigitacao.QualquerCaracter
         Me.txtComplemento.ToolTipText = ""
         '
         'txtNro
@@ -199,11 +199,11 @@ Partial Class prEndereco
         Me.txtNro.SelTextNoFoco = False
         Me.txtNro.Size = New System.Drawing.Size(74, 20)
         Me.txtNro.SomenteMaiusculas = False
-        Me.txtNro.TabelaCaracteres = NorteNix.Util.prBaseText.UsoTabelaCaracteres.NaoUsar
+        Me.txtNro.TabelaCaracteres = NorteNix.Controls.prBaseText.UsoTabelaCaracteres.NaoUsar
         Me.txtNro.TabIndex = 5
         Me.txtNro.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.txtNro.TextMask = ""
-        Me.txtNro.Tipo = NorteNix.Util.TipoDigitacao.Numerico
+        Me.txtNro.Tipo = NorteNix.Controls.TipoDigitacao.Numerico
         Me.txtNro.ToolTipText = ""
         '
         'cboMunicipio
@@ -227,7 +227,7 @@ Partial Class prEndereco
         Me.cboMunicipio.SomenteMaiusculas = False
         Me.cboMunicipio.Sorted = False
         Me.cboMunicipio.TabIndex = 2
-        Me.cboMunicipio.Tipo = NorteNix.Util.TipoDigitacao.QualquerCaracter
+        Me.cboMunicipio.Tipo = NorteNix.Controls.TipoDigitacao.QualquerCaracter
         Me.cboMunicipio.ToolTipText = ""
         Me.cboMunicipio.UsarHistorico = False
         Me.cboMunicipio.ValueCol = 1
@@ -256,11 +256,11 @@ Partial Class prEndereco
         Me.txtCEP.SelTextNoFoco = False
         Me.txtCEP.Size = New System.Drawing.Size(96, 20)
         Me.txtCEP.SomenteMaiusculas = True
-        Me.txtCEP.TabelaCaracteres = NorteNix.Util.prBaseText.UsoTabelaCaracteres.NaoUsar
+        Me.txtCEP.TabelaCaracteres = NorteNix.Controls.prBaseText.UsoTabelaCaracteres.NaoUsar
         Me.txtCEP.TabIndex = 1
         Me.txtCEP.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.txtCEP.TextMask = "     -"
-        Me.txtCEP.Tipo = NorteNix.Util.TipoDigitacao.Mascarado
+        Me.txtCEP.Tipo = NorteNix.Controls.TipoDigitacao.Mascarado
         Me.txtCEP.ToolTipText = ""
         '
         'txtBairro
@@ -288,11 +288,11 @@ Partial Class prEndereco
         Me.txtBairro.SelTextNoFoco = False
         Me.txtBairro.Size = New System.Drawing.Size(130, 20)
         Me.txtBairro.SomenteMaiusculas = False
-        Me.txtBairro.TabelaCaracteres = NorteNix.Util.prBaseText.UsoTabelaCaracteres.UsarNaoAceitos
+        Me.txtBairro.TabelaCaracteres = NorteNix.Controls.prBaseText.UsoTabelaCaracteres.UsarNaoAceitos
         Me.txtBairro.TabIndex = 8
         Me.txtBairro.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.txtBairro.TextMask = ""
-        Me.txtBairro.Tipo = NorteNix.Util.TipoDigitacao.QualquerCaracter
+        Me.txtBairro.Tipo = NorteNix.Controls.TipoDigitacao.QualquerCaracter
         Me.txtBairro.ToolTipText = ""
         '
         'cmdEndereco

@@ -9,8 +9,8 @@ Namespace Controls.Gerais
 <System.ComponentModel.DefaultEvent("Click")> Public Class prButton
   Inherits NorteNix.Controls.prBaseControl
   Implements System.Windows.Forms.IButtonControl
-  Implements NorteNix.Controls.Gerais.IprControleComPermissao
-  Implements NorteNix.Controls.Gerais.IprButton
+  Implements NorteNix.Controls.IprControleComPermissao
+  Implements NorteNix.Controls.IprButton
 
   ''' <summary>
   ''' Set while a click is being handled, so repeated clicks arriving meanwhile are ignored.
@@ -98,7 +98,7 @@ Namespace Controls.Gerais
             Me.cmd.ImageAlign = Value
         End Set
     End Property
-    Public Property LockFormOnClick() As Boolean Implements Gerais.IprButton.LockFormOnClick
+    Public Property LockFormOnClick() As Boolean Implements IprButton.LockFormOnClick
         Get
             LockFormOnClick = m_bLockFormOnClick
         End Get
@@ -181,7 +181,7 @@ Namespace Controls.Gerais
             End If
         End If
     End Sub
-    Public Shadows Sub PerformClick() Implements System.Windows.Forms.IButtonControl.PerformClick, Gerais.IprButton.PerformClick
+    Public Shadows Sub PerformClick() Implements System.Windows.Forms.IButtonControl.PerformClick, IprButton.PerformClick
         ' Goes through cmd, so cmd_Click runs with its lock and permission checks.
         Me.cmd.PerformClick()
     End Sub
@@ -203,7 +203,7 @@ Namespace Controls.Gerais
             Me.cmd.TextAlign = Value
         End Set
     End Property
-    Public Sub SetDefault(ByVal [default] As Boolean) Implements Gerais.IprButton.SetDefault
+    Public Sub SetDefault(ByVal [default] As Boolean) Implements IprButton.SetDefault
         Microsoft.VisualBasic.Compatibility.VB6.Support.SetDefault(Me.cmd, [default])
     End Sub
     Protected Overrides Sub OnFontChanged(ByVal e As EventArgs)

@@ -8,6 +8,8 @@ Public Class prCPFCNPJ
 	Public Enum TipoDocumento
 		CPF = 1
 		CNPJ = 2
+	    Fisica = CPF
+	    Juridica = CNPJ
 	End Enum
 
     ''' <summary>

@@ -1,7 +1,7 @@
 Namespace Controls.Gerais
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class prDataHora
-    Inherits NorteNix.Controls.Gerais.prBaseText
+    Inherits NorteNix.Controls.prBaseText
 
     'UserControl overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _

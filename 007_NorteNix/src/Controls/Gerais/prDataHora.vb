@@ -43,6 +43,9 @@ Public Class prDataHora
         EstiloHoraMinSeg
         EstiloHoraMin
         EstiloAno
+        Data = EstiloDiaMesAno
+        Padrao = EstiloDiaMesAno
+        Data_DDMMAAAA = EstiloDiaMesAno
     End Enum
 
 
@@ -392,7 +395,7 @@ Public Class prDataHora
     <System.ComponentModel.Browsable(False)> _
     <System.ComponentModel.EditorBrowsable(ComponentModel.EditorBrowsableState.Always)> _
     <System.ComponentModel.Bindable(False)> _
-    Public Property SAMD() As String Implements IprTextMask.SAMD
+    Public Property SAMD() As String
         Get
             ' Required is forced on for this check so that an empty optional field counts as
             ' invalid and returns zeros. Otherwise IsValid passes it and CDate("") below throws.

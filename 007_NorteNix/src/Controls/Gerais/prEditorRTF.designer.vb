@@ -1,7 +1,7 @@
 Namespace Controls.Gerais
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class prEditorRTF
-    Inherits NorteNix.prBaseControl
+    Inherits NorteNix.Controls.prBaseControl
 
     'UserControl overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _

@@ -7,7 +7,7 @@ Namespace Controls.Gerais
 ''' read-only mode is set through the shared interface.
 ''' </summary>
 Public Class prEditorRTF
-    Inherits NorteNix.prBaseControl
+    Inherits NorteNix.Controls.prBaseControl
     Implements NorteNix.Controls.IprReadOnly
 
 

@@ -521,6 +521,15 @@ Partial Public Class prImagem
         DesenhaImagem()
     End Sub
 
+    ''' <summary>
+    ''' Starts a drag. The start point includes the current scroll, so MouseMove's start minus
+    ''' position keeps the point under the mouse in place.
+    ''' </summary>
+    Private Sub picArea_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        mbMoving = True
+        moPIni = New Point(e.X + hslImgFoto.Value, e.Y + vslImgFoto.Value)
+    End Sub
+
     Private Sub picArea_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picArea.MouseMove
 
         Dim iLeft As Integer

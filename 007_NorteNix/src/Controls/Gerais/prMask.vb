@@ -6,8 +6,8 @@ Namespace Controls.Gerais
 ''' Controle de dados herdando de TextBox e implementando Infra.
 ''' </summary>
 Public Class prMask
-Inherits NorteNix.Controls.Gerais.prBaseText
-    Implements NorteNix.IprTextMask
+Inherits NorteNix.Controls.prBaseText
+    Implements NorteNix.Controls.IprTextMask
 
 
     ''' <summary>
@@ -178,7 +178,7 @@ Inherits NorteNix.Controls.Gerais.prBaseText
     ''' always writes Text whichever mode is active, so getter and setter do not go through the same
     ''' member.
     ''' </summary>
-    Public Overloads Property TextMask() As String Implements NorteNix.IprTextMask.TextMask
+    Public Overloads Property TextMask() As String Implements NorteNix.Controls.IprTextMask.TextMask
         Get
             If Me.ComMascara Then
                 Return MyBase.TextMask

@@ -1,7 +1,7 @@
 Namespace Controls.Gerais
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class prOkCancelarAjuda
-    Inherits NorteNix.Controls.Gerais.prBaseControl
+    Inherits NorteNix.Controls.prBaseControl
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _

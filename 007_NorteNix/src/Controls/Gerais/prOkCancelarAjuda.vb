@@ -7,8 +7,8 @@ Namespace Controls.Gerais
 ''' </summary>
 <System.ComponentModel.DefaultEvent("OKClick")> _
 Public Class prOkCancelarAjuda
-    Inherits NorteNix.Controls.Gerais.prBaseControl
-    Implements NorteNix.IprReadOnly, NorteNix.IprControleComPermissao
+    Inherits NorteNix.Controls.prBaseControl
+    Implements NorteNix.Controls.IprReadOnly, NorteNix.Controls.IprControleComPermissao
 
     Enum OpcoesDeOrientacaoDosBotoes
         [Vertical]
@@ -111,7 +111,7 @@ Public Class prOkCancelarAjuda
 
 
     Private mbReadOnly As Boolean = False
-    Public Overloads Property [ReadOnly]() As Boolean Implements NorteNix.IprReadOnly.ReadOnly
+    Public Overloads Property [ReadOnly]() As Boolean Implements NorteNix.Controls.IprReadOnly.ReadOnly
         Get
             Return mbReadOnly
         End Get
@@ -290,7 +290,7 @@ Public Class prOkCancelarAjuda
 
 
     Private moPermissao As Servidor.Permissoes.Permissao = Nothing
-    Public Sub SetaPermissao(ByVal permissoes As NorteNix.Servidor.Permissoes.Permissao) Implements NorteNix.IprControleComPermissao.SetaPermissao
+    Public Sub SetaPermissao(ByVal permissoes As NorteNix.Servidor.Permissoes.Permissao) Implements NorteNix.Controls.IprControleComPermissao.SetaPermissao
         moPermissao = permissoes
         ' permissoes must not be Nothing, because Autorizado is read without a check. An
         ' authorized permission leaves ReadOnly unchanged.

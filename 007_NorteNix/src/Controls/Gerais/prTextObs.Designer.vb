@@ -22,13 +22,13 @@ Partial Class prTextObs
     'Do not modify it using the code editor.
     Public ToolTip1 As System.Windows.Forms.ToolTip
     Friend WithEvents cmdHelp As System.Windows.Forms.Button
-    Friend WithEvents txtObservacao As NorteNix.Controls.prMask
+    Friend WithEvents txtObservacao As NorteNix.Controls.Gerais.prMask
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.cmdHelp = New System.Windows.Forms.Button()
-        Me.txtObservacao = New NorteNix.Controls.prMask()
+        Me.txtObservacao = New NorteNix.Controls.Gerais.prMask()
         Me.lblContador = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '

@@ -7,7 +7,7 @@ Namespace Controls.Habilitacao
 ''' Adds no members of its own to prBaseControl.
 ''' </summary>
 Public Class BaseHab
-    Inherits NorteNix.Controls.Gerais.prBaseControl
+    Inherits NorteNix.Controls.prBaseControl
 
 End Class
 End Namespace

@@ -58,7 +58,7 @@ Namespace Controls.Infracoes
         Me.cboOrgao.SomenteMaiusculas = False
         Me.cboOrgao.Sorted = False
         Me.cboOrgao.TabIndex = 0
-        Me.cboOrgao.Tipo = NorteNix.Util.TipoDigitacao.Numerico
+        Me.cboOrgao.Tipo = NorteNix.Controls.TipoDigitacao.Numerico
         Me.cboOrgao.ToolTipText = ""
         Me.cboOrgao.UsarHistorico = True
         Me.cboOrgao.ValueCol = 0

@@ -78,6 +78,24 @@ Namespace Controls.Listas
             Currency_V99
             Numero
 
+            ' Names used by designers of other parts for the plain text tag.
+            CriterioBusca = Texto
+            NONE = Texto
+            NaoTem = Texto
+            Nenhum = Texto
+            Normal = Texto
+            Self = Texto
+            Sequencial = Texto
+            [String] = Texto
+            TText = Texto
+            Text = Texto
+            Tipo3 = Texto
+            Vazio = Texto
+            enTPTBNulo = Texto
+            prString = Texto
+            tString = Texto
+            DataHora = data_hms
+
         End Enum
 
         ''' <summary>
@@ -89,6 +107,20 @@ Namespace Controls.Listas
             ComboBox
             CheckBox
             ColunaPaiAuxiliar
+            ' Names used by designers of other parts for the text box column.
+            BasicoED = TextBox
+            Cel = TextBox
+            ColTextBox = TextBox
+            ED = TextBox
+            LabelTexto = TextBox
+            Linha = TextBox
+            Lista_Criterio = TextBox
+            NaoDefinido = TextBox
+            Text = TextBox
+            Texto = TextBox
+            ctVinculada = TextBox
+            enTP_STRING = TextBox
+            prColunaED = TextBox
         End Enum
 
 #End Region

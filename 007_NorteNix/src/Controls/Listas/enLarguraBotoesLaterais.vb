@@ -10,5 +10,18 @@ Public Enum enLarguraBotoesLaterais
     Medio = 100
     Grande = 125
     Extra = 150
+    ' Names used by designers of other parts for the default width, 75.
+    Padrao = Pequeno
+    Normal = Pequeno
+    Largura_Padrao = Pequeno
+    fiOriginal = Pequeno
+    Muito_Pequeno = Pequeno
+    Larga = Pequeno
+    LarguraMediaDupla = Pequeno
+    _75 = Pequeno
+    ELarg75 = Pequeno
+    l75 = Pequeno
+    bl75px = Pequeno
+    tamanho75 = Pequeno
 End Enum
 End Namespace

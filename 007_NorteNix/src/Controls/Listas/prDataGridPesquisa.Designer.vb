@@ -61,10 +61,10 @@ Partial Class prDataGridPesquisa
         Me.txtTexto.SelTextNoFoco = False
         Me.txtTexto.Size = New System.Drawing.Size(277, 20)
         Me.txtTexto.SomenteMaiusculas = False
-        Me.txtTexto.TabelaCaracteres = NorteNix.Controls.Gerais.prBaseText.UsoTabelaCaracteres.NaoUsar
+        Me.txtTexto.TabelaCaracteres = NorteNix.Controls.prBaseText.UsoTabelaCaracteres.NaoUsar
         Me.txtTexto.TabIndex = 0
         Me.txtTexto.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
-        Me.txtTexto.Tipo = NorteNix.Controls.Gerais.prBaseText.TipoDigitacao.QualquerCaracter
+        Me.txtTexto.Tipo = NorteNix.Controls.TipoDigitacao.QualquerCaracter
         '
         'cboColunas
         '
@@ -85,7 +85,7 @@ Partial Class prDataGridPesquisa
         Me.cboColunas.SomenteMaiusculas = False
         Me.cboColunas.Sorted = False
         Me.cboColunas.TabIndex = 1
-        Me.cboColunas.Tipo = NorteNix.Controls.Gerais.prBaseText.TipoDigitacao.QualquerCaracter
+        Me.cboColunas.Tipo = NorteNix.Controls.TipoDigitacao.QualquerCaracter
         Me.cboColunas.ToolTipText = ""
         Me.cboColunas.UsarHistorico = False
         Me.cboColunas.ValueCol = CType(0, Short)

@@ -25,7 +25,7 @@ Public Class VeiCarroceria
 
                 Dim oBanco = FunVei.getTrataBD().AbrePRBanco()
 
-                Dim oRs = oBanco.OpenPRRecordSet(sSql, 4)
+                Dim oRs = oBanco.OpenRecordSet(sSql, 4)
 
                 ' An empty table triggers one refresh of VEICarrocerias, then a single re-read.
                 If oRs.RecordCount = 0 Then
@@ -34,7 +34,7 @@ Public Class VeiCarroceria
                         ' Refresh failed: no list, and the next call tries again.
                         Return Nothing
                     End If
-                    oRs = oBanco.OpenPRRecordSet(sSql, 4)
+                    oRs = oBanco.OpenRecordSet(sSql, 4)
 
                 End If
 

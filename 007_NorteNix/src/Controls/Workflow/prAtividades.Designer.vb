@@ -1,7 +1,7 @@
 Namespace Controls.Workflow
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class prAtividades
-    Inherits NorteNix.Controls.Workflow.prBaseControl
+    Inherits NorteNix.Controls.prBaseControl
 
     'Descartar substituições de formulário para limpar a lista de componentes.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -64,7 +64,7 @@ Partial Class prAtividades
         Me.cboProximasAtividades.SomenteMaiusculas = False
         Me.cboProximasAtividades.Sorted = False
         Me.cboProximasAtividades.TabIndex = 2
-        Me.cboProximasAtividades.Tipo = NorteNix.Controls.Gerais.TipoDigitacao.QualquerCaracter
+        Me.cboProximasAtividades.Tipo = NorteNix.Controls.TipoDigitacao.QualquerCaracter
         Me.cboProximasAtividades.ToolTipText = ""
         Me.cboProximasAtividades.UsarHistorico = False
         Me.cboProximasAtividades.ValueCol = 0

@@ -64,7 +64,7 @@ Namespace Controls.Workflow
     ''' </summary>
     Public Sub CarregaAtividade(ByVal idAtividade As String)
         Try
-            Dim mo As GfcDocumentumRNImplClient = CType(FunServ.CreateObjWebService(GetType(GfcDocumentumRNImplClient)), GfcDocumentumRNImplClient)
+            Dim mo As GfcDocumentumRNImplClient = CType(Servidor.FunServ.CreateObjWebService(GetType(GfcDocumentumRNImplClient)), GfcDocumentumRNImplClient)
             Dim moAtivResult As atividadeED
             Dim moParamWS As New atividadeED
             moParamWS.idAtividade = idAtividade

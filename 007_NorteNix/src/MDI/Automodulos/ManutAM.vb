@@ -123,7 +123,7 @@ Namespace MDI.Automodulos
                         ' A type that is not GeralPRA returns Nothing without trying later paths.
                         ' CarregaAutomoduloVB6 takes that as the cue to try COM.
                         If TypeOf objAutomodulo Is GeralPRA Then
-                            oInstance = CType(objAutomodulo, NorteNix.GeralPRA)
+                            oInstance = CType(objAutomodulo, NorteNix.MDI.Automodulos.GeralPRA)
                             Console.Out.WriteLine("  VB.NET ok")
                             Return oInstance
                         Else

@@ -13,6 +13,10 @@ Namespace MDI.Configuracoes
         ''' field with a new instance, so the caller's variable does not see loaded values. Read
         ''' them through getConfig.
         ''' </summary>
+        Sub New(ByVal sNomeSistema As String)
+            Me.New(sNomeSistema, New PreferenciasED)
+        End Sub
+
         Sub New(ByVal sNomeSistema As String, ByRef oConfigEDPersonalizada As PreferenciasED)
             msSistema = sNomeSistema
             moConfigED = oConfigEDPersonalizada

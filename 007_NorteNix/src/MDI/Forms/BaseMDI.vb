@@ -52,6 +52,10 @@ Namespace MDI.Forms
         ''' existing VB6 MDI, and InitializeComponent is never called, so designer controls stay
         ''' Nothing and only members that forward to moMDIvb6 can be used.
         ''' </summary>
+        Public Sub New()
+            Me.New(Nothing)
+        End Sub
+
         Friend Sub New(ByRef frmMDIvb6 As Object)
 
             MyBase.New()

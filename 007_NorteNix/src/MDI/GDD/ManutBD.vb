@@ -81,7 +81,7 @@ Namespace MDI.GDD
         ''' <summary>
         ''' Retorna a Descrição de um Item do Domínio,
         ''' </summary>
-        Public Function DescrDominio(ByVal sCodTabela As String, ByVal vDominio) As String
+        Public Function DescrDominio(ByVal sCodTabela As String, ByVal vDominio As Object) As String
             Return moTrataBD.DescrDominio(sCodTabela, vDominio)
         End Function
 
@@ -89,7 +89,7 @@ Namespace MDI.GDD
         ''' Retorna a Abreviatura de um Item do Domínio, com a possibilidade
         ''' de acontecer um erro e não existir o banco de dados ou a tabela
         ''' </summary>
-        Public Function AbrevDominio(ByVal sCodTabela As String, ByVal vDominio) As String
+        Public Function AbrevDominio(ByVal sCodTabela As String, ByVal vDominio As Object) As String
             ' The version is narrowed to Short, so a value above 32767 throws OverflowException.
             Return moTrataBD.pGDD.GetAbrevDominio(msModuloID, CShort(miVersaoModulo), sCodTabela, vDominio, "")
         End Function

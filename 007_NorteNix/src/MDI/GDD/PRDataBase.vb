@@ -10,6 +10,13 @@ Public Class PRDataBase
     ''' </summary>
     Private moDataBaseVB6 As Object
 
+    ''' <summary>
+    ''' The DAO option values most used with OpenRecordSet, as Short for Option Strict callers.
+    ''' </summary>
+    Public Const dbOpenSnapshot As Short = PRRecordSet.TiposDeAcesso.dbOpenSnapshot
+    Public Const dbFailOnError As Short = PRRecordSet.OpcoesDeLeitura.dbFailOnError
+    Public Const dbOptimistic As Short = PRRecordSet.TiposDeBloqueioDeRegistro.dbOptimistic
+
     Public Sub New(ByVal objDataBaseVB6 As Object)
         moDataBaseVB6 = objDataBaseVB6
     End Sub

@@ -189,6 +189,15 @@ Public Class PRRecordSet
         End Get
     End Property
 
+    ''' <summary>
+    ''' Same as Fields, under the name some callers use.
+    ''' </summary>
+    Public ReadOnly Property Item(ByVal vCampo As Object) As PRField
+        Get
+            Return Fields(vCampo)
+        End Get
+    End Property
+
     Public ReadOnly Property RecordCount() As Integer
         Get
             Return moRecordSetVB6.RecordCount

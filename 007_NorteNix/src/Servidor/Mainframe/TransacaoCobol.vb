@@ -93,7 +93,7 @@ Public MustInherit Class TransacaoCobol
     ''' <remarks>
     ''' Método obsoleto.
     ''' </remarks>
-    Protected Sub DefineHeader90(ByVal sMsgKey As String, ByVal Cin, ByVal Cout)
+    Protected Sub DefineHeader90(ByVal sMsgKey As String, ByVal Cin As Object, ByVal Cout As Object)
         ' The Cin and Cout parameters hide the fields of the same name, so the library gets the
         ' collections the caller passes, not necessarily the fields.
         moTr.DefineHeader90(sMsgKey, Cin, Cout)
@@ -116,7 +116,7 @@ Public MustInherit Class TransacaoCobol
     ''' <remarks>
     ''' Método obsoleto.
     ''' </remarks>
-    Protected Sub DefineTransacao(ByVal sMsgKey As String, ByVal Cp_in, ByVal Cp_out, Optional ByVal bDefineHeader As Boolean = True, Optional ByVal bEntradaBinaria As Boolean = False, Optional ByVal bSaidaBinaria As Boolean = False)
+    Protected Sub DefineTransacao(ByVal sMsgKey As String, ByVal Cp_in As Object, ByVal Cp_out As Object, Optional ByVal bDefineHeader As Boolean = True, Optional ByVal bEntradaBinaria As Boolean = False, Optional ByVal bSaidaBinaria As Boolean = False)
         moTr.DefineTransacao(sMsgKey, Cp_in, Cp_out, bDefineHeader, bEntradaBinaria, bSaidaBinaria)
     End Sub
     ''' <summary>
@@ -147,9 +147,9 @@ Public MustInherit Class TransacaoCobol
     ''' <param name="iGrupo">
     ''' Número do grupo do qual o campo faz parte.
     ''' </param>
-    Protected Sub DefineCampos2(ByRef sClasse, ByVal sCampo As String, ByVal lTam As Integer, _
+    Protected Sub DefineCampos2(ByRef sClasse As Object, ByVal sCampo As String, ByVal lTam As Integer, _
                                 ByVal eTipo As TiposDeCampoMainframe, ByRef lposreg As Integer, _
-                                Optional ByVal bGrupo As Boolean = False, Optional ByRef iGrupo = 0, _
+                                Optional ByVal bGrupo As Boolean = False, Optional ByRef iGrupo As Object = 0, _
                                 Optional ByVal sDescricao As String = "", Optional ByVal bUpperCase As Boolean = True, Optional ByVal bSemAcentuacao As Boolean = True, Optional ByVal bSemBrancos As Boolean = False)
         ' lposreg and iGrupo are ByRef, so any value the library writes back is seen by the
         ' caller's next definition.
@@ -186,9 +186,9 @@ Public MustInherit Class TransacaoCobol
     ''' <remarks>
     ''' Método obsoleto.
     ''' </remarks>
-    Protected Sub DefineCampos(ByRef sClasse, ByVal sCampo As String, ByVal lTam As Integer, _
+    Protected Sub DefineCampos(ByRef sClasse As Object, ByVal sCampo As String, ByVal lTam As Integer, _
                                 ByVal eTipo As TiposDeCampoMainframe, ByRef lposreg As Integer, _
-                                Optional ByVal bGrupo As Boolean = False, Optional ByRef iGrupo = 0, _
+                                Optional ByVal bGrupo As Boolean = False, Optional ByRef iGrupo As Object = 0, _
                                 Optional ByVal sDescricao As String = "", Optional ByVal bUpperCase As Boolean = True, Optional ByVal bSemAcentuacao As Boolean = True, Optional ByVal bSemBrancos As Boolean = False)
         ' Goes to the same library call as DefineCampos2, so both methods behave the same.
         moTr.DefineCampos2(sClasse, sCampo, lTam, eTipo, lposreg, bGrupo, iGrupo, sDescricao, bUpperCase, bSemAcentuacao, bSemBrancos)
@@ -214,9 +214,9 @@ Public MustInherit Class TransacaoCobol
     ''' <remarks>
     ''' Função utilizada para definir uma matriz de campos em uma classe
     ''' </remarks>
-    Protected Sub DefineGrupo(ByRef oClasse, ByVal sCampo As String, _
+    Protected Sub DefineGrupo(ByRef oClasse As Object, ByVal sCampo As String, _
                             ByRef lposreg As Integer, ByRef iGrupo As Integer, _
-                            ByVal iQtdOcorr As Short)
+                            Optional ByVal iQtdOcorr As Short = 1)
         ' iQtdOcorr is a Short, so at most 32767 occurrences can be passed.
         moTr.DefineGrupo(oClasse, sCampo, lposreg, iGrupo, iQtdOcorr)
     End Sub
@@ -232,7 +232,7 @@ Public MustInherit Class TransacaoCobol
     ''' <param name="lposreg">
     ''' Posição do registro em relação ao sistema.
     ''' </param>
-    Protected Sub EncerraGrupo(ByRef oClasse, ByRef iGrupo As Integer, ByRef lposreg As Integer)
+    Protected Sub EncerraGrupo(ByRef oClasse As Object, ByRef iGrupo As Integer, ByRef lposreg As Integer)
         moTr.EncerraGrupo(oClasse, iGrupo, lposreg)
     End Sub
     ''' <summary>
@@ -266,9 +266,9 @@ Public MustInherit Class TransacaoCobol
     ''' <remarks>
     ''' Método obsoleto.
     ''' </remarks>
-    Protected Sub ReDefineCampos(ByRef sClasse, ByVal sCampo As String, ByVal lTam As Integer, _
+    Protected Sub ReDefineCampos(ByRef sClasse As Object, ByVal sCampo As String, ByVal lTam As Integer, _
                             ByVal eTipo As TiposDeCampoMainframe, ByRef lposreg As Integer, _
-                            Optional ByVal bGrupo As Boolean = False, Optional ByRef iGrupo = 0, _
+                            Optional ByVal bGrupo As Boolean = False, Optional ByRef iGrupo As Object = 0, _
                             Optional ByVal sDescricao As String = "", Optional ByVal bUpperCase As Boolean = True, Optional ByVal bSemAcentuacao As Boolean = True, Optional ByVal bSemBrancos As Boolean = False)
         moTr.ReDefineCampos(sClasse, sCampo, lTam, eTipo, lposreg, bGrupo, iGrupo, sDescricao, bUpperCase, bSemAcentuacao, bSemBrancos)
 
@@ -291,8 +291,8 @@ Public MustInherit Class TransacaoCobol
     ''' <param name="iQtdOcor">
     ''' Quantidade de ocorrência da matriz.
     ''' </param>
-    Protected Sub ReDefineGrupo(ByRef sClasse, ByVal sCampo As String, _
-                            ByRef lposreg As Integer, ByRef iGrupo, ByVal iQtdOcor As Short)
+    Protected Sub ReDefineGrupo(ByRef sClasse As Object, ByVal sCampo As String, _
+                            ByRef lposreg As Integer, ByRef iGrupo As Object, ByVal iQtdOcor As Short)
         moTr.ReDefineGrupo(sClasse, sCampo, lposreg, iGrupo, iQtdOcor)
     End Sub
     #Region "Conversões"
@@ -305,7 +305,7 @@ Public MustInherit Class TransacaoCobol
     ''' <param name="sEntrada">
     ''' Área de dados contendo a estrutura de dados com dimensão (SIZE_NOVA_HDR_IN + Tamanho de todos os campos).
     ''' </param>
-    Public Shared Sub StringToCampo(ByRef oTrans, ByVal sEntrada As String)
+    Public Shared Sub StringToCampo(ByRef oTrans As Object, ByVal sEntrada As String)
         Dim v As VBant.TransacaoCobolVB6
         Dim oTr
         ' Shared method, so it uses a new library instance per call instead of moTr and can be
@@ -365,6 +365,14 @@ Public MustInherit Class TransacaoCobol
         ''' Texto
         ''' </summary>
         PIC_ALFA = 1
+        Num = PIC_NUM
+        Numerico = PIC_NUM
+        CampoNum = PIC_NUM
+        picZ = PIC_NUM
+        Alfa = PIC_ALFA
+        Alfanumerico = PIC_ALFA
+        CampoAlfaNum = PIC_ALFA
+        picX = PIC_ALFA
     End Enum
 End Class
 End Namespace

@@ -287,17 +287,17 @@ Namespace Servidor.Permissoes
     ''' </summary>
     Public Class NotAmbienteLogado
         Inherits Permissao
-        Dim msAmbiente As AmbienteLogado
+        Dim msAmbiente As Servidor.AmbienteLogado
 
         'Responsabilidade--programador
-        Public Sub New(ByVal iTpOper As TipoOperacaoLogica, ByVal ambiente As AmbienteLogado)
+        Public Sub New(ByVal iTpOper As TipoOperacaoLogica, ByVal ambiente As Servidor.AmbienteLogado)
             MyBase.New()
             msAmbiente = ambiente
             miOperacao = iTpOper
         End Sub
 
         'Responsabilidade--programador
-        Public Sub New(ByVal ambiente As AmbienteLogado)
+        Public Sub New(ByVal ambiente As Servidor.AmbienteLogado)
             Me.New(TipoOperacaoLogica.operacaoNaoInformada, ambiente)
         End Sub
 

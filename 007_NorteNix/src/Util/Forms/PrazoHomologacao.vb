@@ -40,10 +40,10 @@ Partial Friend Class PrazoHomologacao
             ' Reads parameter slots 1 to 20 and stops at the first blank document, so at most 20
             ' rows appear and entries after a gap are never shown.
             Do
-                If Trim(getParametros.Doc(intCntr)) = "" Then
+                If Trim(getParametros.DocIdentidade(intCntr)) = "" Then
                     Exit Do
                 End If
-                objDetalhe = lvwVinculo.Items.Add(Trim(getParametros.Doc(intCntr)))
+                objDetalhe = lvwVinculo.Items.Add(Trim(getParametros.DocIdentidade(intCntr)))
                 If objDetalhe.SubItems.Count > 1 Then
                     objDetalhe.SubItems(1).Text = Trim(getParametros.UFDocIdent(intCntr))
                 Else

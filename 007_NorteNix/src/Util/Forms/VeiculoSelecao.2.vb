@@ -10,6 +10,18 @@ Partial Friend Class VeiculoSelecao
     Inherits System.Windows.Forms.Form
     Private mbComponentesInicializados As Boolean = False
 
+    ''' <summary>
+    ''' Indexes of the cmdNav buttons, as set in the designer.
+    ''' </summary>
+    Private Enum Botoes
+        Ajuda = 0
+        Cancelar = 1
+        Voltar = 2
+        Avancar = 3
+        Reinicia = 4
+        OK = 5
+    End Enum
+
 #Region "Código gerado pelo Windows Form Designer "
 #End Region
 
@@ -327,8 +339,8 @@ TrataErro:
             ' The list columns follow the order filled in MontaTela: 1 UF, 2 plate, 3 chassis, 4
             ' year, 5 brand, 6 RENAVAM.
             If prlVeiculos.LinhaSelecionada > 0 Then
-                If Not Localizar(prlVeiculos.get_SelectedItem(1), prlVeiculos.get_SelectedItem(2), prlVeiculos.get_SelectedItem(3), _
-                        Val(prlVeiculos.get_SelectedItem(4)), prlVeiculos.get_SelectedItem(5), prlVeiculos.get_SelectedItem(6)) Then Exit Function
+                If Not Localizar(prlVeiculos.SelectedItem(1), prlVeiculos.SelectedItem(2), prlVeiculos.SelectedItem(3), _
+                        Val(prlVeiculos.SelectedItem(4)), prlVeiculos.SelectedItem(5), prlVeiculos.SelectedItem(6)) Then Exit Function
                 MontaTela()
 
                 LocalizaSelecao = True
@@ -406,14 +418,14 @@ TrataErro:
 
                 For i = 0 To moVeiculos.Count - 1
                     veic = moVeiculos.Item(i)
-                    prlVeiculos.set_ItemValue(i, 1, veic.UFplaca)
-                    prlVeiculos.set_ItemValue(i, 2, veic.Placa)
-                    prlVeiculos.set_ItemValue(i, 3, veic.Chassi)
-                    prlVeiculos.set_ItemValue(i, 4, veic.AnoFabricacao)
-                    prlVeiculos.set_ItemValue(i, 5, veic.CodMarca & "-" & veic.DescrMarca)
-                    prlVeiculos.set_ItemValue(i, 6, veic.RENAVAM)
+                    prlVeiculos.ItemValue(i, 1) = veic.UFplaca
+                    prlVeiculos.ItemValue(i, 2) = veic.Placa
+                    prlVeiculos.ItemValue(i, 3) = veic.Chassi
+                    prlVeiculos.ItemValue(i, 4) = veic.AnoFabricacao
+                    prlVeiculos.ItemValue(i, 5) = veic.CodMarca & "-" & veic.DescrMarca
+                    prlVeiculos.ItemValue(i, 6) = veic.RENAVAM
                     ' Column 7 keeps the row's position in moVeiculos.
-                    prlVeiculos.set_ItemValue(i, 7, i.ToString)
+                    prlVeiculos.ItemValue(i, 7) = i.ToString
                 Next
                 ' The list footer button is enabled only when the list is partial.
                 prlVeiculos.BotaoRodapeEnabled = moVeiculos.ListaParcial

@@ -127,7 +127,7 @@ Namespace Util.Infracoes
         ''' A cache hit returns the cached object itself, so changes made by the caller show up in
         ''' later lookups.
         ''' </summary>
-        Public Shared Function BuscaDadosOrgao(ByVal iTpOrgao As NorteNix.TiposDeOrgao, ByVal lCodOrgao As Integer) As Util.Infracoes.ED.OrgaoED
+        Public Shared Function BuscaDadosOrgao(ByVal iTpOrgao As NorteNix.Util.Infracoes.TiposDeOrgao, ByVal lCodOrgao As Integer) As Util.Infracoes.ED.OrgaoED
             Dim oRs As PRRecordSet = Nothing
             Dim retCache As ED.OrgaoED = Nothing
             Try
@@ -213,7 +213,7 @@ Namespace Util.Infracoes
         ''' Returns the number of rows found and fills sElem from index 1. Column 0 and row 0 are
         ''' left empty.
         ''' </summary>
-        Public Shared Function LocalizarOrgaoPorCodigo(ByVal iTpOrgao As NorteNix.TiposDeOrgao, ByRef sElem As String(,), ByVal lCodOrgao As Integer) As Integer
+        Public Shared Function LocalizarOrgaoPorCodigo(ByVal iTpOrgao As NorteNix.Util.Infracoes.TiposDeOrgao, ByRef sElem As String(,), ByVal lCodOrgao As Integer) As Integer
             Dim oRs As PRRecordSet = Nothing
             Dim nIndex As Integer = 0
             Dim sSQL As String
@@ -280,7 +280,7 @@ Namespace Util.Infracoes
         ''' <param name="sUF"></param>
         ''' <returns></returns>
         ''' <remarks></remarks>
-        Public Shared Function LocalizarOrgaoPorNomeUF(ByVal iTpOrgao As NorteNix.TiposDeOrgao, ByRef sElem As String(,), ByVal sNomeOrgao As String, Optional ByVal sUF As String = "") As Integer
+        Public Shared Function LocalizarOrgaoPorNomeUF(ByVal iTpOrgao As NorteNix.Util.Infracoes.TiposDeOrgao, ByRef sElem As String(,), ByVal sNomeOrgao As String, Optional ByVal sUF As String = "") As Integer
             Dim oRs As PRRecordSet = Nothing
             Dim nIndex As Integer = 0
             Dim sSQL As String

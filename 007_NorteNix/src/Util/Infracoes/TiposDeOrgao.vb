@@ -5,5 +5,6 @@ Namespace Util.Infracoes
 Public Enum TiposDeOrgao
     OAT = 0
     OTR = 1
+    NaoDefinido = -1
 End Enum
 End Namespace

@@ -759,7 +759,7 @@ Namespace Servidor.Webservices.SoldarenCredenciadoWS
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://credenciado.soldaren.example/")>  _
     Public Class tipoCredenciadoED
-        Inherits procergsED
+        Inherits teltalixED
 
         Private abreviaturaField As String
 

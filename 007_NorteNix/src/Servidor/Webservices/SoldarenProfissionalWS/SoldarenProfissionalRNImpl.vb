@@ -16,7 +16,7 @@ Namespace Servidor.Webservices.SoldarenProfissionalWS
     Public Interface SoldarenProfissionalRNImpl
         
         ''' <summary>
-        ''' All eight operations list the same fifteen known types. teltalixED and tipoProfissionalED
+        ''' All eight operations list the same fifteen known types. procergsED and tipoProfissionalED
         ''' are not the element of any operation here; they are listed so XmlSerializer can handle
         ''' them inside messages. lista returns listaResponse, with no 1 suffix, and no type of that
         ''' name appears among the known types.
@@ -29,7 +29,7 @@ Namespace Servidor.Webservices.SoldarenProfissionalWS
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaProfis3)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaProfisVinc)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaProfisVincResponse)),  _
-         System.ServiceModel.ServiceKnownTypeAttribute(GetType(teltalixED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(procergsED)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(tipoProfissionalED)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaProfis)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaProfisResponse)),  _
@@ -52,7 +52,7 @@ Namespace Servidor.Webservices.SoldarenProfissionalWS
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaProfis3)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaProfisVinc)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaProfisVincResponse)),  _
-         System.ServiceModel.ServiceKnownTypeAttribute(GetType(teltalixED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(procergsED)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(tipoProfissionalED)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaProfis)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaProfisResponse)),  _
@@ -75,7 +75,7 @@ Namespace Servidor.Webservices.SoldarenProfissionalWS
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaProfis3)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaProfisVinc)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaProfisVincResponse)),  _
-         System.ServiceModel.ServiceKnownTypeAttribute(GetType(teltalixED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(procergsED)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(tipoProfissionalED)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaProfis)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaProfisResponse)),  _
@@ -98,7 +98,7 @@ Namespace Servidor.Webservices.SoldarenProfissionalWS
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaProfis3)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaProfisVinc)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaProfisVincResponse)),  _
-         System.ServiceModel.ServiceKnownTypeAttribute(GetType(teltalixED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(procergsED)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(tipoProfissionalED)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaProfis)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaProfisResponse)),  _
@@ -121,7 +121,7 @@ Namespace Servidor.Webservices.SoldarenProfissionalWS
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaProfis3)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaProfisVinc)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaProfisVincResponse)),  _
-         System.ServiceModel.ServiceKnownTypeAttribute(GetType(teltalixED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(procergsED)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(tipoProfissionalED)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaProfis)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaProfisResponse)),  _
@@ -144,7 +144,7 @@ Namespace Servidor.Webservices.SoldarenProfissionalWS
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaProfis3)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaProfisVinc)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaProfisVincResponse)),  _
-         System.ServiceModel.ServiceKnownTypeAttribute(GetType(teltalixED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(procergsED)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(tipoProfissionalED)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaProfis)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaProfisResponse)),  _
@@ -167,7 +167,7 @@ Namespace Servidor.Webservices.SoldarenProfissionalWS
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaProfis3)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaProfisVinc)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaProfisVincResponse)),  _
-         System.ServiceModel.ServiceKnownTypeAttribute(GetType(teltalixED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(procergsED)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(tipoProfissionalED)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaProfis)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaProfisResponse)),  _
@@ -190,7 +190,7 @@ Namespace Servidor.Webservices.SoldarenProfissionalWS
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaProfis3)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaProfisVinc)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(listaProfisVincResponse)),  _
-         System.ServiceModel.ServiceKnownTypeAttribute(GetType(teltalixED)),  _
+         System.ServiceModel.ServiceKnownTypeAttribute(GetType(procergsED)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(tipoProfissionalED)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaProfis)),  _
          System.ServiceModel.ServiceKnownTypeAttribute(GetType(consultaProfisResponse)),  _

@@ -78,11 +78,11 @@ Namespace Util.Enderecos.ED
         End Sub
 
         ''' <summary>
-        ''' Copies a NorteNix.LogradouroED field by field after Me.New() runs. The first Municipio
+        ''' Copies a NorteNix.LAO.LogradouroED field by field after Me.New() runs. The first Municipio
         ''' line goes through the getter, which creates the MunicipioED. NroFim is not copied and
         ''' stays 0.
         ''' </summary>
-        Friend Sub New(ByVal edLogradVB6 As NorteNix.LogradouroED)
+        Friend Sub New(ByVal edLogradVB6 As NorteNix.LAO.LogradouroED)
             Me.New()
             TipoLogradouro = edLogradVB6.tipoRua
             NomeLogradouro = edLogradVB6.nomeRua

@@ -42,9 +42,9 @@ Public Class FrmLocalizarEquipto
                 Me.txtCliente.Text = Servidor.FunServ.getMTM.Cliente
                 'Obtem o ticket/sessão
                 Servidor.FunServ.getMTM.getTicketSessao()
-                ' The client field stays editable only when ProcergsLogado is true. Otherwise
+                ' The client field stays editable only when TeltalixLogado is true. Otherwise
                 ' searches are locked to the session's client.
-                If Not Servidor.FunServ.getMTM.ProcergsLogado Then
+                If Not Servidor.FunServ.getMTM.TeltalixLogado Then
                     Me.txtCliente.ReadOnly = True
                 End If
             End If
