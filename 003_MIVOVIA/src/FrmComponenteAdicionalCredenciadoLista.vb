@@ -49,7 +49,7 @@ Public Class FrmComponenteAdicionalCredenciadoLista
 #Region "Tratamento de Erros"
         Try
             verificaLogado()
-            cboPeca.montaComboPeca(True)
+            SELTETOR.CCdvGen.montaComboPeca(cboPeca, True, SELTETOR.tpIndSimNao.Sim, SELTETOR.tpSituacao.Ativos)
             ' Stays off until a change is made.
             btnSalvar.Enabled = False
 
@@ -107,7 +107,7 @@ Public Class FrmComponenteAdicionalCredenciadoLista
                 btnRemover.Enabled = False
                 btnRemoverTodos.Enabled = False
 
-                cbCredenciado.montaComboCredenciado(False, SELTETOR.tpSituacao.Ativo)
+                SELTETOR.CCdvGen.montaComboCredenciado(cbCredenciado, False, SELTETOR.tpSituacao.Ativo)
 
             End If
 

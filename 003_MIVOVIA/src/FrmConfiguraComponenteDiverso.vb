@@ -35,7 +35,7 @@ Public Class FrmConfiguraComponenteDiverso
             InitializeComponent()
 
             verificaLogado()
-            montaComboPeca(cboPeca)
+            montaComboPeca(cboPeca, True, tpIndSimNao.Sim, tpSituacao.Ativos)
 
             ' The Save button stays disabled until the first add or remove.
             btnSalvar.Enabled = False

@@ -118,7 +118,7 @@ Public Class FrmCredenciadoLista
                 dtgCredenciados.BotaoRodapeEnabled = (mPropLista.tamanho = oEDs.Length)
             Else
                 If Not bMais Then
-                    Aviso("Nenhum credenciado encontrado.", "Pesquisar Credenciado", MsgBoxStyle.OkOnly)
+                    SELTETOR.CCdvGen.Aviso("Nenhum credenciado encontrado.", "Pesquisar Credenciado", MsgBoxStyle.OkOnly)
                 End If
                 dtgCredenciados.BotaoRodapeEnabled = False
             End If

@@ -156,7 +156,7 @@ Public Class FrmDocOrigemLista
 
         If Not e.Error Is Nothing Then
 
-            Aviso("Falha ao listar documentos. Tente novamente.", "Aviso", MsgBoxStyle.OkOnly)
+            SELTETOR.CCdvGen.Aviso("Falha ao listar documentos. Tente novamente.", "Aviso", MsgBoxStyle.OkOnly)
             ' If the listing fails, the window closes because there is nothing to show.
             Me.Close()
 
@@ -259,7 +259,7 @@ Public Class FrmDocOrigemLista
         Dim caminhoCompleto As String = System.IO.Path.GetFullPath(System.IO.Path.Combine(pastaCompleta, arquivoSelecionado))
         If String.IsNullOrEmpty(arquivoSelecionado) OrElse
             Not String.Equals(System.IO.Path.GetDirectoryName(caminhoCompleto), pastaCompleta, StringComparison.OrdinalIgnoreCase) Then
-            Aviso("Nome de arquivo inválido.", "Aviso", MsgBoxStyle.OkOnly)
+            SELTETOR.CCdvGen.Aviso("Nome de arquivo inválido.", "Aviso", MsgBoxStyle.OkOnly)
             Exit Sub
         End If
 
@@ -300,12 +300,12 @@ Public Class FrmDocOrigemLista
         Try
 
             If Not e.Error Is Nothing Then
-                Aviso("Falha ao transferir o arquivo.", "Aviso", MsgBoxStyle.OkOnly)
+                SELTETOR.CCdvGen.Aviso("Falha ao transferir o arquivo.", "Aviso", MsgBoxStyle.OkOnly)
                 Exit Sub
             End If
 
             If Not System.IO.File.Exists(nomeArquivo) Then
-                Aviso("Falha ao obter o arquivo. O arquivo não pôde ser transferido.", "Aviso", MsgBoxStyle.OkOnly)
+                SELTETOR.CCdvGen.Aviso("Falha ao obter o arquivo. O arquivo não pôde ser transferido.", "Aviso", MsgBoxStyle.OkOnly)
                 Exit Sub
             End If
 
@@ -323,7 +323,7 @@ Public Class FrmDocOrigemLista
         Try
             System.Diagnostics.Process.Start(nomeArquivo)
         Catch ex As Exception
-            Aviso("Falha ao abrir o arquivo: " + ex.Message, "Aviso", MsgBoxStyle.OkOnly)
+            SELTETOR.CCdvGen.Aviso("Falha ao abrir o arquivo: " + ex.Message, "Aviso", MsgBoxStyle.OkOnly)
         End Try
     End Sub
 
@@ -423,7 +423,7 @@ Public Class FrmDocOrigemLista
                 End If
             End If
         Catch ex As Exception
-            Aviso("Falha ao excluir o documento: " + ex.Message, "Aviso", MsgBoxStyle.OkOnly)
+            SELTETOR.CCdvGen.Aviso("Falha ao excluir o documento: " + ex.Message, "Aviso", MsgBoxStyle.OkOnly)
         End Try
     End Sub
 

@@ -4,7 +4,7 @@ Imports SELTETOR.CdvEstoqueSoapWS
 
 Public Class FrmEstoqueDesmonte
 
-    Public Sub New(ByVal estoqueED As estoqueED)
+    Public Sub New(ByVal estoqueED As CdvEstoqueSoapWS.estoqueED)
 
         ' This call is required by the designer.
         InitializeComponent()

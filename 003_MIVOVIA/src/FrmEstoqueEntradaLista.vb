@@ -129,15 +129,15 @@ Public Class FrmEstoqueEntradaLista
                 ' entry is an acoplada principal component. Both flags are compared
                 ' case-insensitively.
                 If Not estoqueEntradaED.notaFiscalEntrada Is Nothing AndAlso String.Equals(estoqueEntradaED.notaFiscalEntrada.indDigitacaoFinalizada, "S", StringComparison.OrdinalIgnoreCase) Then
-                    Aviso("Não é possível excluir este item pois sua Nota Fiscal de Compra já foi finalizada.", "Excluir Estoque", MsgBoxStyle.OkOnly)
+                    SELTETOR.CCdvGen.Aviso("Não é possível excluir este item pois sua Nota Fiscal de Compra já foi finalizada.", "Excluir Estoque", MsgBoxStyle.OkOnly)
                 ElseIf String.Equals(estoqueEntradaED.indAcoplada, "S", StringComparison.OrdinalIgnoreCase) AndAlso _
                     (Not estoqueEntradaED.componente Is Nothing AndAlso String.Equals(estoqueEntradaED.componente.indComponentePrincipal, "S", StringComparison.OrdinalIgnoreCase)) Then
-                    Aviso("Não é possível excluir o componente principal acoplado.", "Excluir Estoque", MsgBoxStyle.OkOnly)
+                    SELTETOR.CCdvGen.Aviso("Não é possível excluir o componente principal acoplado.", "Excluir Estoque", MsgBoxStyle.OkOnly)
                 Else
                     ' DefaultButton2 makes "No" the default answer to the delete prompt.
                     If MsgBox("Deseja realmente excluir o item selecionado?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "Confirma Exclusão") = MsgBoxResult.Yes Then
                         mEstoqueRN.excluiEstoqueEntrada(estoqueEntradaED)
-                        Aviso("Exclusão realizada com sucesso.", "Confirmação de exclusão", MsgBoxStyle.OkOnly)
+                        SELTETOR.CCdvGen.Aviso("Exclusão realizada com sucesso.", "Confirmação de exclusão", MsgBoxStyle.OkOnly)
                         ' After a deletion the list is reloaded from the first page.
                         Localizar(False)
                     End If
@@ -154,7 +154,7 @@ Public Class FrmEstoqueEntradaLista
                 ' Entries with situation "I" are inactive and cannot be edited, though they can
                 ' still be viewed.
                 If String.Equals(estoqueEntradaED.tpSituacao, "I", StringComparison.OrdinalIgnoreCase) Then
-                    Aviso("Não é possível alterar este item pois ele está inativo.", "Editar Estoque", MsgBoxStyle.OkOnly)
+                    SELTETOR.CCdvGen.Aviso("Não é possível alterar este item pois ele está inativo.", "Editar Estoque", MsgBoxStyle.OkOnly)
                 Else
                     ' Kept in the WithEvents field so that estoqueEntradaAtualizado from the edit
                     ' screen reloads this list. Detalhes uses a local variable, so viewing never
@@ -368,13 +368,13 @@ Public Class FrmEstoqueEntradaLista
                     dtgEstoqueEntrada.BotaoRodapeEnabled = (mPropLista.tamanho = vetEstoque.Length)
                 Else
                     If Not bMais Then
-                        Aviso("Nenhum item de estoque encontrado.", "Pesquisar Estoque", MsgBoxStyle.OkOnly)
+                        SELTETOR.CCdvGen.Aviso("Nenhum item de estoque encontrado.", "Pesquisar Estoque", MsgBoxStyle.OkOnly)
                     End If
                     dtgEstoqueEntrada.BotaoRodapeEnabled = False
                 End If
             Else
                 If Not bMais Then
-                    Aviso("Nenhum item de estoque encontrado.", "Pesquisar Estoque", MsgBoxStyle.OkOnly)
+                    SELTETOR.CCdvGen.Aviso("Nenhum item de estoque encontrado.", "Pesquisar Estoque", MsgBoxStyle.OkOnly)
                 End If
                 dtgEstoqueEntrada.BotaoRodapeEnabled = False
             End If

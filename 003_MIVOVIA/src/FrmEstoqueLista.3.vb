@@ -562,6 +562,307 @@ Partial Public Class FrmEstoqueLista
  
 #End Region
 
+#Region "Pesquisa"
+
+    ''' <summary>
+    ''' bMais False starts a new search from the first row; True appends the next page from the
+    ''' offset the previous call left in mPropLista.inicio.
+    ''' </summary>
+    Private Sub Localizar(ByVal bMais As Boolean)
+        Try
+            dtgEstoque.ContadorPlural = "itens listados"
+            If Not bMais Then
+                If dtgEstoque.ContaItens > 0 Then
+                    dtgEstoque.ListClear()
+                End If
+                mPropLista.inicio = 0
+                cbMarcarTodos.Checked = False
+            End If
+            dtgEstoque.BotaoRodapeEnabled = False
+            dtgEstoque.InfoStatus = ""
+
+            Dim objEstoqueED As New CdvEstoqueSoapWS.estoquePesqED
+            Dim objEstoqueList() As CdvEstoqueSoapWS.estoqueVO
+            Dim strCriterios As New System.Text.StringBuilder
+
+            'Credenciado / Pátio
+            If CCdvGen.CDVLogado Then
+                objEstoqueED.codCredenciado = NorteNix.Servidor.FunServ.getMTM.Cliente
+            ElseIf Not String.IsNullOrEmpty(cbCredenciado.Text) Then
+                objEstoqueED.codCredenciado = cbCredenciado.Text
+                strCriterios.Append("Credenciado: ").Append(cbCredenciado.Text).AppendLine()
+            End If
+            If cbPatio.SelectedIndex > 0 Then
+                objEstoqueED.nroIntCredenciadoPatio = CLng(cbPatio.Value)
+                objEstoqueED.nroIntCredenciadoPatioSpecified = True
+                strCriterios.Append("Pátio: ").Append(cbPatio.Text).AppendLine()
+            End If
+
+            'Situação
+            If rbAtivos.Checked Then
+                objEstoqueED.tpSituacao = CCdvGen.EnumDescription(tpSituacao.Ativos)
+                strCriterios.Append("Situação: Ativos").AppendLine()
+            ElseIf rbInativos.Checked Then
+                objEstoqueED.tpSituacao = CCdvGen.EnumDescription(tpSituacao.Inativos)
+                strCriterios.Append("Situação: Inativos").AppendLine()
+            ElseIf rbExcluidos.Checked Then
+                objEstoqueED.tpSituacao = CCdvGen.EnumDescription(tpSituacao.Excluidos)
+                strCriterios.Append("Situação: Excluídos").AppendLine()
+            Else
+                strCriterios.Append("Situação: Todos").AppendLine()
+            End If
+
+            'Código de estoque: um código ou um intervalo
+            If Not String.IsNullOrEmpty(cbEstoqueSequencial.Text.Trim()) Then
+                objEstoqueED.nroSequencialCdv = cbEstoqueSequencial.Text.Trim()
+                objEstoqueED.nroSequencialCdvSpecified = True
+                strCriterios.Append("Código Estoque: ").Append(cbEstoqueSequencial.Text.Trim()).AppendLine()
+            End If
+            If Not String.IsNullOrEmpty(txtEstoqueSeqDe.Text.Trim()) Then
+                objEstoqueED.nroSequencialCdvIni = txtEstoqueSeqDe.Text.Trim()
+                objEstoqueED.nroSequencialCdvIniSpecified = True
+                objEstoqueED.nroSequencialCdvFim = IIf(String.IsNullOrEmpty(txtEstoqueSeqAte.Text.Trim()), txtEstoqueSeqDe.Text.Trim(), txtEstoqueSeqAte.Text.Trim())
+                objEstoqueED.nroSequencialCdvFimSpecified = True
+                strCriterios.Append("Código Estoque: ").Append(objEstoqueED.nroSequencialCdvIni).Append(" Até ").Append(objEstoqueED.nroSequencialCdvFim).AppendLine()
+            End If
+
+            If Not String.IsNullOrEmpty(cbOriginarioSequencial.Text.Trim()) Then
+                objEstoqueED.estoqueOrigem = New CdvEstoqueSoapWS.estoqueED
+                objEstoqueED.estoqueOrigem.nroSequencialCdv = cbOriginarioSequencial.Text.Trim()
+                objEstoqueED.estoqueOrigem.nroSequencialCdvSpecified = True
+                strCriterios.Append("Código Originário: ").Append(cbOriginarioSequencial.Text.Trim()).AppendLine()
+            End If
+
+            If Not String.IsNullOrEmpty(dhEstoquePeriodoEntrada.Text) And Not String.IsNullOrEmpty(dhEstoqueAte.Text) Then
+                objEstoqueED.dtEntradaIni = dhEstoquePeriodoEntrada.TextMask
+                objEstoqueED.dtEntradaIniSpecified = True
+                objEstoqueED.dtEntradaFim = dhEstoqueAte.TextMask
+                objEstoqueED.dtEntradaFimSpecified = True
+                strCriterios.Append("Período de Entrada: ").Append(dhEstoquePeriodoEntrada.TextMask).Append(" Até ").Append(dhEstoqueAte.TextMask).AppendLine()
+            End If
+
+            If Not String.IsNullOrEmpty(cbEstoqueSituacao.Text) Then
+                objEstoqueED.codSitPecaEstoque = cbEstoqueSituacao.Value
+                objEstoqueED.codSitPecaEstoqueSpecified = True
+                strCriterios.Append("Situação do Estoque: ").Append(cbEstoqueSituacao.Text.Trim()).AppendLine()
+            End If
+
+            If Not String.IsNullOrEmpty(cbAcoplado.Text) Then
+                objEstoqueED.indAcoplado = cbAcoplado.Value.ToString()
+                strCriterios.Append("Acoplado: ").Append(cbAcoplado.Text.Trim()).AppendLine()
+            Else
+                objEstoqueED.indAcoplado = CCdvGen.EnumDescription(tpIndAcoplada.Todos)
+                strCriterios.Append("Acoplado: Todos").AppendLine()
+            End If
+
+            If chkDesmontado.Checked Then
+                objEstoqueED.indDesmontado = "S"
+                strCriterios.Append("Desmontados").AppendLine()
+            End If
+
+            If Not String.IsNullOrEmpty(cbValidadoRT.Text) Then
+                objEstoqueED.indResponsavelTecnico = cbValidadoRT.Value.ToString()
+                strCriterios.Append("Validado RT: ").Append(cbValidadoRT.Text.Trim()).AppendLine()
+            End If
+
+            If Not String.IsNullOrEmpty(txtObsEstoque.Text.Trim()) Then
+                objEstoqueED.txtObs = txtObsEstoque.Text.Trim()
+                strCriterios.Append("Observação: ").Append(txtObsEstoque.Text.Trim()).AppendLine()
+            End If
+
+            'Componente
+            objEstoqueED.componenteED = New CdvEstoqueSoapWS.componenteED
+            If txtEstoqueComponente.Visible AndAlso Not String.IsNullOrEmpty(txtEstoqueComponente.Text.Trim()) Then
+                objEstoqueED.componenteED.pecaED = New CdvEstoqueSoapWS.pecaED With {.nomeReduzido = txtEstoqueComponente.Text.Trim()}
+                strCriterios.Append("Nome Componente: ").Append(txtEstoqueComponente.Text.Trim()).AppendLine()
+            End If
+            If Not String.IsNullOrEmpty(CdvVeiculo.Nome_TipoVeiculo) Then
+                If cbEstoqueComponente.Visible AndAlso cbEstoqueComponente.SelectedIndex > 0 AndAlso cbEstoqueComponente.Value > 0 Then
+                    objEstoqueED.componenteED.nroIntComponente = cbEstoqueComponente.Value
+                    objEstoqueED.componenteED.nroIntComponenteSpecified = True
+                    strCriterios.Append("Nome Componente: ").Append(cbEstoqueComponente.Text).AppendLine()
+                End If
+                objEstoqueED.componenteED.tipoVeiculoED = New CdvEstoqueSoapWS.tipoVeiculoED With {.codTipoVeiculoSpecified = True, .codTipoVeiculo = CdvVeiculo.Cod_TipoVeiculo}
+                strCriterios.Append("Tipo Veículo: ").Append(CdvVeiculo.Nome_TipoVeiculo).AppendLine()
+            End If
+            If chkControlado.Checked Then
+                objEstoqueED.componenteED.indMonitoria = "S"
+                strCriterios.Append("Apenas Controlados").AppendLine()
+            End If
+            If Not String.IsNullOrEmpty(cbInaptas.Text) Then
+                If objEstoqueED.componenteED.pecaED Is Nothing Then objEstoqueED.componenteED.pecaED = New CdvEstoqueSoapWS.pecaED
+                objEstoqueED.componenteED.pecaED.indAptaReposicao = IIf(cbInaptas.Text.Equals("Sim"), "N", "S")
+                strCriterios.Append("Inaptas: ").Append(cbInaptas.Text.Trim).AppendLine()
+            End If
+            If Not String.IsNullOrEmpty(cbRecond.Text) Then
+                objEstoqueED.indRecond = cbRecond.Value.ToString()
+                strCriterios.Append("Recondicionada: ").Append(cbRecond.Text.Trim).AppendLine()
+            End If
+
+            'Veículo: placa, chassi ou marca/modelo/ano
+            If Not String.IsNullOrEmpty(CdvVeiculo.Txt_Placa.Trim) Then
+                objEstoqueED.veiculoED = New CdvEstoqueSoapWS.veiculoED With {.txtPlaca = CdvVeiculo.Txt_Placa.Trim()}
+                strCriterios.Append("Placa: ").Append(CdvVeiculo.Txt_Placa.Trim()).AppendLine()
+            ElseIf Not String.IsNullOrEmpty(CdvVeiculo.Txt_Chassi.Trim) Then
+                objEstoqueED.veiculoED = New CdvEstoqueSoapWS.veiculoED With {.txtChassi = CdvVeiculo.Txt_Chassi.Trim()}
+                strCriterios.Append("Chassi: ").Append(CdvVeiculo.Txt_Chassi.Trim()).AppendLine()
+            Else
+                If Not String.IsNullOrEmpty(CdvVeiculo.Nome_Marca) Then
+                    objEstoqueED.modeloED = New CdvEstoqueSoapWS.modeloED With {.marcaED = New CdvEstoqueSoapWS.marcaED}
+                    If CdvVeiculo.Cod_Marca > 0 Then
+                        objEstoqueED.modeloED.marcaED.nroIntMarca = CdvVeiculo.Cod_Marca
+                        objEstoqueED.modeloED.marcaED.nroIntMarcaSpecified = True
+                    Else
+                        objEstoqueED.modeloED.marcaED.nomeMarca = CdvVeiculo.Nome_Marca.Trim
+                    End If
+                    strCriterios.Append("Marca: ").Append(CdvVeiculo.Nome_Marca).AppendLine()
+                End If
+                If Not String.IsNullOrEmpty(CdvVeiculo.Nome_Modelo) Then
+                    If objEstoqueED.modeloED Is Nothing Then objEstoqueED.modeloED = New CdvEstoqueSoapWS.modeloED
+                    If CdvVeiculo.Nro_Int_Modelo > 0 Then
+                        objEstoqueED.modeloED.nroIntModelo = CdvVeiculo.Nro_Int_Modelo
+                        objEstoqueED.modeloED.nroIntModeloSpecified = True
+                    Else
+                        objEstoqueED.modeloED.nomeModelo = CdvVeiculo.Nome_Modelo
+                    End If
+                    strCriterios.Append("Modelo: ").Append(CdvVeiculo.Nome_Modelo).AppendLine()
+                End If
+                If Not String.IsNullOrEmpty(CdvVeiculo.Ano_Modelo) Then
+                    objEstoqueED.modeloAno = New CdvEstoqueSoapWS.modeloAnoED With {.ano = CdvVeiculo.Ano_Modelo, .anoSpecified = True}
+                    strCriterios.Append("Ano: ").Append(CdvVeiculo.Ano_Modelo).AppendLine()
+                End If
+            End If
+
+            'Nota fiscal de entrada (compra ou retorno)
+            Dim nfEntrada As New CdvEstoqueSoapWS.notaFiscalED
+            If CdvNotaFiscalCompra.TipoEntrada = CCdvGen.EnumDescription(tpEntradaNotaFiscal.NOTAFISCALCOMPRA) Then
+                objEstoqueED.notaFiscalEntradaED = nfEntrada
+            Else
+                objEstoqueED.notaFiscalRetornoED = nfEntrada
+            End If
+            If Not String.IsNullOrEmpty(CdvNotaFiscalCompra.Codigo) Then
+                nfEntrada.nroNumeroInformadoCdv = CdvNotaFiscalCompra.Codigo.Trim
+                strCriterios.Append("Código Nota Fiscal: ").Append(CdvNotaFiscalCompra.Codigo.Trim).AppendLine()
+            End If
+            If Not String.IsNullOrEmpty(CdvNotaFiscalCompra.Serie) Then
+                nfEntrada.nroSerie = CdvNotaFiscalCompra.Serie.Trim
+                strCriterios.Append("Série Nota Fiscal: ").Append(CdvNotaFiscalCompra.Serie.Trim).AppendLine()
+            End If
+            If Not String.IsNullOrEmpty(CdvNotaFiscalCompra.Numero) Then
+                nfEntrada.nroNumero = CdvNotaFiscalCompra.Numero.Trim
+                nfEntrada.nroNumeroSpecified = True
+                strCriterios.Append("N° Nota Fiscal: ").Append(CdvNotaFiscalCompra.Numero.Trim).AppendLine()
+            End If
+            If Not String.IsNullOrEmpty(CdvNotaFiscalCompra.Nome_Tipo) Then
+                nfEntrada.tpNotaFiscal = CdvNotaFiscalCompra.Ind_Tipo
+                strCriterios.Append("Tipo Nota Fiscal: ").Append(CdvNotaFiscalCompra.Nome_Tipo).AppendLine()
+            End If
+            If Not String.IsNullOrEmpty(CdvNotaFiscalCompra.Nome_TipoOperacao) Then
+                nfEntrada.tpOperacao = CdvNotaFiscalCompra.Ind_TipoOperacao
+                strCriterios.Append("Tipo Operação Nota Fiscal: ").Append(CdvNotaFiscalCompra.Nome_TipoOperacao).AppendLine()
+            End If
+            If Not String.IsNullOrEmpty(CdvFornecedor.Numero_Documento.Trim) Then
+                nfEntrada.nroCnpjcpf = CdvFornecedor.Numero_Documento.Trim
+                strCriterios.Append("CNPJ/CPF: ").Append(CdvFornecedor.Numero_Documento.Trim).AppendLine()
+            End If
+            If Not String.IsNullOrEmpty(CdvFornecedor.Nome_Fornecedor.Trim) Then
+                nfEntrada.nomePessoa = CdvFornecedor.Nome_Fornecedor.Trim
+                strCriterios.Append("Nome / Razão Social: ").Append(CdvFornecedor.Nome_Fornecedor.Trim).AppendLine()
+            End If
+            If IsDate(CdvNotaFiscalCompra.DataEmissao) And IsDate(CdvNotaFiscalCompra.DataEmissaoAte) Then
+                objEstoqueED.dtNotaEmissaoIni = CdvNotaFiscalCompra.DataEmissao
+                objEstoqueED.dtNotaEmissaoIniSpecified = True
+                objEstoqueED.dtNotaEmissaoFim = CdvNotaFiscalCompra.DataEmissaoAte
+                objEstoqueED.dtNotaEmissaoFimSpecified = True
+                strCriterios.Append("Nota Fiscal 'Período de Emissão': ").Append(CdvNotaFiscalCompra.DataEmissao).Append(" Até ").Append(CdvNotaFiscalCompra.DataEmissaoAte).AppendLine()
+            End If
+            If IsDate(CdvNotaFiscalCompra.DataDigitacao) And IsDate(CdvNotaFiscalCompra.DataDigitacaoAte) Then
+                objEstoqueED.dtDigitacaoIni = CdvNotaFiscalCompra.DataDigitacao
+                objEstoqueED.dtDigitacaoIniSpecified = True
+                objEstoqueED.dtDigitacaoFim = CdvNotaFiscalCompra.DataDigitacaoAte
+                objEstoqueED.dtDigitacaoFimSpecified = True
+                strCriterios.Append("Nota Fiscal 'Período de Digitação': ").Append(CdvNotaFiscalCompra.DataDigitacao).Append(" Até ").Append(CdvNotaFiscalCompra.DataDigitacaoAte).AppendLine()
+            End If
+
+            'Etiquetas
+            If cbSituacaoEtiqueta.Value = tpCodSitEtiqueta.Emitida Then
+                objEstoqueED.indImpressaoEtiqueta = CCdvGen.EnumDescription(tpIndSimNao.Sim)
+                strCriterios.Append("Situação de Etiquetas: Emitidas").AppendLine()
+            ElseIf cbSituacaoEtiqueta.Value = tpCodSitEtiqueta.NaoEmitida Then
+                objEstoqueED.indImpressaoEtiqueta = CCdvGen.EnumDescription(tpIndSimNao.Nao)
+                strCriterios.Append("Situação de Etiquetas: Não emitidas").AppendLine()
+            Else
+                objEstoqueED.indImpressaoEtiqueta = CCdvGen.EnumDescription(tpIndSimNao.Todos)
+                strCriterios.Append("Situação de Etiquetas: Todos").AppendLine()
+            End If
+
+            'Nota fiscal de saída
+            If Not String.IsNullOrEmpty(cbNFVBaixado.Text) Then
+                objEstoqueED.indBuscaBaixados = cbNFVBaixado.Value.ToString()
+                strCriterios.Append("Baixado: ").Append(cbNFVBaixado.Text).AppendLine()
+            Else
+                objEstoqueED.indBuscaBaixados = ""
+            End If
+            If Not String.IsNullOrEmpty(txtNumeroNfeVenda.Text.Trim) Or Not String.IsNullOrEmpty(txtSerieNfeVenda.Text.Trim) Or Not String.IsNullOrEmpty(txtChaveNfeVenda.Text.Trim) Then
+                objEstoqueED.notaFiscalSaidaED = New CdvEstoqueSoapWS.notaFiscalED
+                If Not String.IsNullOrEmpty(txtNumeroNfeVenda.Text.Trim) Then
+                    objEstoqueED.notaFiscalSaidaED.nroNumero = txtNumeroNfeVenda.Text.Trim
+                    objEstoqueED.notaFiscalSaidaED.nroNumeroSpecified = True
+                    strCriterios.Append("Número Nota Fiscal Venda: ").Append(txtNumeroNfeVenda.Text.Trim).AppendLine()
+                End If
+                If Not String.IsNullOrEmpty(txtSerieNfeVenda.Text.Trim) Then
+                    objEstoqueED.notaFiscalSaidaED.nroSerie = txtSerieNfeVenda.Text.Trim
+                    strCriterios.Append("Série Nota Fiscal Venda: ").Append(txtSerieNfeVenda.Text.Trim).AppendLine()
+                End If
+                If Not String.IsNullOrEmpty(txtChaveNfeVenda.Text.Trim) Then
+                    objEstoqueED.notaFiscalSaidaED.nroChaveAcessoNFe = txtChaveNfeVenda.Text.Trim
+                    strCriterios.Append("Chave Nota Fiscal Venda: ").Append(txtChaveNfeVenda.Text.Trim).AppendLine()
+                End If
+            End If
+            If Not String.IsNullOrEmpty(dthPeriodoSaidaDe.Text) And Not String.IsNullOrEmpty(dthPeriodoSaidaAte.Text) Then
+                objEstoqueED.dtSaidaIni = dthPeriodoSaidaDe.TextMask
+                objEstoqueED.dtSaidaIniSpecified = True
+                objEstoqueED.dtSaidaFim = dthPeriodoSaidaAte.TextMask
+                objEstoqueED.dtSaidaFimSpecified = True
+                strCriterios.Append("Período de Saída: ").Append(dthPeriodoSaidaDe.TextMask).Append(" Até ").Append(dthPeriodoSaidaAte.TextMask).AppendLine()
+            End If
+            If Not String.IsNullOrEmpty(cbNFVReservado.Text) Then
+                objEstoqueED.indReservado = cbNFVReservado.Value.ToString()
+                strCriterios.Append("Reservado: ").Append(cbNFVReservado.Text).AppendLine()
+            End If
+
+            strCriterios.AppendLine()
+            dtgEstoque.BarraCriteriosInfoMsg = strCriterios.ToString()
+
+            'Resgate para desmonte / montagem
+            If m_nroIntEstoqueDesmonte > 0 Then
+                objEstoqueED.estoqueOrigem = New CdvEstoqueSoapWS.estoqueED With {.nroIntEstoque = m_nroIntEstoqueDesmonte, .nroIntEstoqueSpecified = True}
+            End If
+            If m_nroIntEstoqueMontagem > 0 Then
+                objEstoqueED.componenteED.componenteED1 = New CdvEstoqueSoapWS.componenteED With {.nroIntComponenteSpecified = True, .nroIntComponente = m_nroIntEstoqueMontagem}
+                objEstoqueED.componenteED.tipoVeiculoED = New CdvEstoqueSoapWS.tipoVeiculoED With {.codTipoVeiculoSpecified = True, .codTipoVeiculo = m_codVeiculo}
+            End If
+
+            objEstoqueED.propLista = mPropLista
+            objEstoqueList = mEstoqueRN.listaEstoqueNovo(objEstoqueED)
+
+            If Not objEstoqueList Is Nothing AndAlso objEstoqueList.Length > 0 Then
+                dtgEstoque.AddElemento(objEstoqueList)
+                dtgEstoque.ContadorPlural = "de" & mEstoqueRN.contaEstoque(objEstoqueED)
+                dtgEstoque.AjustaTamanhoColunas()
+                mPropLista.inicio += mPropLista.tamanho
+                dtgEstoque.BotaoRodapeEnabled = (mPropLista.tamanho = objEstoqueList.Length)
+            ElseIf Not bMais Then
+                dtgEstoque.InfoStatus = "Nenhum item de estoque encontrado."
+                CCdvGen.Aviso("Nenhum item de estoque encontrado.", "Pesquisar Estoque", MsgBoxStyle.OkOnly)
+            End If
+        Catch ex As Exception
+            FunGen.TrataErro(ex)
+        End Try
+    End Sub
+
+#End Region
+
 #Region "Botões do Data Grid"
 
     Private Sub dtgEstoque_BotaoLimparClick(ByVal sender As Object, ByVal e As NorteNix.Controls.Listas.prDataGrid.BotaoLimparClickEventArgs) Handles dtgEstoque.BotaoLimparClick

@@ -3,7 +3,7 @@ Imports SELTETOR
 Partial Public Class FrmEstoqueLista
 	Inherits System.Windows.Forms.Form
 
-	Private Delegate Sub clickMaisFiltrosEventHandler(ByVal sender As Object, ByVal e As System.EventArgs)
+	Public Delegate Sub clickMaisFiltrosEventHandler(ByVal sender As Object, ByVal e As System.EventArgs)
 
 	Private Sub cbEstoqueSequencial_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cbEstoqueSequencial.KeyUp
 		Try

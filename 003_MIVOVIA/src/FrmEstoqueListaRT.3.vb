@@ -1,8 +1,5 @@
 Imports SELTETOR.CdvEstoqueSoapWS
-Imports SELTETOR.CdvServicoSoapWS
-Imports SELTETOR.CdvComponenteSoapWS
 Imports SELTETOR
-Imports SELTETOR.CdvNotaFiscalSoapWS
 Imports NorteNix.Util.FunGen
 Imports System.Text
 Imports NorteNix.Servidor.FunServ
@@ -172,11 +169,11 @@ Partial Public Class FrmEstoqueListaRT
                 If cbEstoqueComponente.SelectedIndex > 0 Then
 
                     If Not cbEstoqueComponente.SelectedItem Is Nothing Then
-                        objEstoqueED.componenteED.nroIntComponente = TryCast(cbEstoqueComponente.SelectedItem, componenteVO).nroIntComponente
+                        objEstoqueED.componenteED.nroIntComponente = TryCast(cbEstoqueComponente.SelectedItem, CdvComponenteSoapWS.componenteVO).nroIntComponente
                         objEstoqueED.componenteED.nroIntComponenteSpecified = True
                         objEstoqueED.componenteED.pecaED = New pecaED
                         strCriterios.Append("Nome Componente: ")
-                        strCriterios.Append(TryCast(cbEstoqueComponente.SelectedItem, componenteVO).nomeReduzido)
+                        strCriterios.Append(TryCast(cbEstoqueComponente.SelectedItem, CdvComponenteSoapWS.componenteVO).nomeReduzido)
                         strCriterios.AppendLine()
                     End If
                 End If

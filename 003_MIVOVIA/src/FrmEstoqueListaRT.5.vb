@@ -3,7 +3,7 @@ Imports SELTETOR.CCdvGen
 Partial Public Class FrmEstoqueListaRT
     Inherits System.Windows.Forms.Form
 
-    Private Delegate Sub clickMaisFiltrosEventHandler(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Delegate Sub clickMaisFiltrosEventHandler(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     Private Sub dtgEstoque_CellAddValue(sender As Object, e As NorteNix.Controls.Listas.prDataGrid.CellAddValueEventArgs) Handles dtgEstoque.CellAddValue
         Try
@@ -172,7 +172,7 @@ Partial Public Class FrmEstoqueListaRT
             tipo.codTipoVeiculo = CdvVeiculo.Cod_TipoVeiculo
             tipo.codTipoVeiculoSpecified = True
 
-            montaComboComponente(cbEstoqueComponente, tipo)
+            montaComboComponente(cbEstoqueComponente, tipo, True, SELTETOR.tpSituacao.Ativos, True)
             cbEstoqueComponente.Visible = True
             cbEstoqueComponente.DropDownStyle = ComboBoxStyle.DropDownList
             txtEstoqueComponente.Visible = False

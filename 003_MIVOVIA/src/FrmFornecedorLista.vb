@@ -140,7 +140,7 @@ Public Class FrmFornecedorLista
                 ' The warning is shown only for a new search; an empty More page just disables the
                 ' button.
                 If Not bMais Then
-                    Aviso("Nenhum Fornecedor Localizado.", "Pesquisar Fornecedor", MsgBoxStyle.OkOnly)
+                    SELTETOR.CCdvGen.Aviso("Nenhum Fornecedor Localizado.", "Pesquisar Fornecedor", MsgBoxStyle.OkOnly)
                 End If
                 dtgFornecedor.BotaoRodapeEnabled = False
             End If
@@ -235,7 +235,7 @@ Public Class FrmFornecedorLista
                             ReDim Preserve oED(UBound(oED) + 1)
                         End If
                         oED(UBound(oED)) = New pessoaED
-                        oED(UBound(oED)) = dtgFornecedor.get_ItemED(iIndex)
+                        oED(UBound(oED)) = dtgFornecedor.ItemED(iIndex)
                     Next
 
                     Dim sMsg As String
@@ -247,7 +247,7 @@ Public Class FrmFornecedorLista
                         sMsg = "Registro(s) inativado(s) com sucesso!"
                     End If
 
-                    Aviso(sMsg, Me.Text, MsgBoxStyle.Information)
+                    SELTETOR.CCdvGen.Aviso(sMsg, Me.Text, MsgBoxStyle.Information)
 
                     ' Reloads from the first page so that the list shows the new situations.
                     Localizar(False)

@@ -214,7 +214,7 @@ Public Class FrmGrupoLista
             If Not SelectedIndex Is Nothing AndAlso SelectedIndex.Length > 0 Then
                 For i As Integer = 0 To SelectedIndex.Length - 1
 
-                    Grupo = TryCast(dtgGrupos.get_ItemED(SelectedIndex(i)),  _
+                    Grupo = TryCast(dtgGrupos.ItemED(SelectedIndex(i)),  _
                     SELTETOR.CdvGrupoSoapWS.grupoED)
                     Grupo.tpSituacao = "A"
                     ' Groups are changed one service call at a time. An exception stops the loop,
@@ -249,7 +249,7 @@ Public Class FrmGrupoLista
             dtgGrupos.RetornaIndicesSelecionados(SelectedIndex)
             If Not SelectedIndex Is Nothing AndAlso SelectedIndex.Length > 0 Then
                 For i As Integer = 0 To SelectedIndex.Length - 1
-                    Grupo = TryCast(dtgGrupos.get_ItemED(SelectedIndex(i)),  _
+                    Grupo = TryCast(dtgGrupos.ItemED(SelectedIndex(i)),  _
                     SELTETOR.CdvGrupoSoapWS.grupoED)
                     'verifica se possui componente associado ao grupo
                     Dim cdvComponente() As SELTETOR.CdvGrupoSoapWS.componenteED = _

@@ -304,7 +304,7 @@ Public Class FrmItensNotaFiscalCompra
             Else
                 If MsgBox("Deseja excluir o item selecionado?", _
                                   MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2, Me.Text) = MsgBoxResult.Yes Then
-                    Me.CdvTVGNFItens.RemoveCheckedRows()
+                    Me.CdvTVGNFItens.RemoveCheckedRows(String.Empty)
                 Else
                     Exit Sub
                 End If

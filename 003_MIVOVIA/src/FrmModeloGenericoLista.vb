@@ -138,7 +138,7 @@ Public Class FrmModeloGenericoLista
          Else
             ' An empty result only warns on a new search. On "Mais" it just disables the button.
             If Not bMais Then
-               Aviso("Nenhuma Modelo encontrado.", "Pesquisar Modelo Genérico")
+               SELTETOR.CCdvGen.Aviso("Nenhuma Modelo encontrado.", "Pesquisar Modelo Genérico")
             End If
 
             dtgModeloGenerico.BotaoRodapeEnabled = False

@@ -665,7 +665,7 @@ Public Class FrmNotaFiscalSaidaLista
             Dim tipoVeiculo As SELTETOR.CdvComponenteSoapWS.tipoVeiculoED = New SELTETOR.CdvComponenteSoapWS.tipoVeiculoED()
             tipoVeiculo.codTipoVeiculo = CdvVeiculo.Cod_TipoVeiculo
             tipoVeiculo.codTipoVeiculoSpecified = True
-            SELTETOR.CCdvGen.montaComboComponente(cbComponente, tipoVeiculo)
+            SELTETOR.CCdvGen.montaComboComponente(cbComponente, tipoVeiculo, True, SELTETOR.tpSituacao.Ativos, True)
             cbComponente.ReadOnly = False
         Else
             ' Locking happens before clearing, so the combo cannot be edited while it is empty.

@@ -182,11 +182,11 @@ Public Class FrmPecaLista
                 Else
                     ' The "not found" message appears only for a new search. An empty "Mais" page
                     ' just disables the button.
-                    If Not bMais Then Aviso("Nenhuma peça encontrada.", "Pesquisar Peça", MsgBoxStyle.OkOnly)
+                    If Not bMais Then SELTETOR.CCdvGen.Aviso("Nenhuma peça encontrada.", "Pesquisar Peça", MsgBoxStyle.OkOnly)
                     Me.dtgPecas.BotaoRodapeEnabled = False
                 End If
             Else
-                If Not bMais Then Aviso("Nenhuma peça encontrada.", "Pesquisar Peça", MsgBoxStyle.OkOnly)
+                If Not bMais Then SELTETOR.CCdvGen.Aviso("Nenhuma peça encontrada.", "Pesquisar Peça", MsgBoxStyle.OkOnly)
                 Me.dtgPecas.BotaoRodapeEnabled = False
             End If
         Catch ex As Exception
@@ -241,15 +241,15 @@ Public Class FrmPecaLista
                     If MsgBox("As peças selecionadas estarão " & sReposicao & " à reposição. Deseja Confirmar?", MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2 + MsgBoxStyle.YesNo, "Altera indicador de reposição") = MsgBoxResult.Yes Then
                         Dim bSucesso As Boolean = Me.mPecaRN.alteraIndicadorReposicao(colobjED.ToArray, indAptaReposicao)
                         If bSucesso Then
-                            Aviso("Operação realizada com sucesso!", "Altera indicador de reposição", MsgBoxStyle.OkOnly)
+                            SELTETOR.CCdvGen.Aviso("Operação realizada com sucesso!", "Altera indicador de reposição", MsgBoxStyle.OkOnly)
                             'atualiza peças relacionadas
                             pecaAtualiazada()
                         Else
-                            Aviso("Não foi possível realizar a operação!", "Altera indicador de reposição", MsgBoxStyle.Information)
+                            SELTETOR.CCdvGen.Aviso("Não foi possível realizar a operação!", "Altera indicador de reposição", MsgBoxStyle.Information)
                         End If
                     End If
                 Else
-                    Aviso("Nenhuma peça selecionada.", Me.Text, MsgBoxStyle.OkOnly)
+                    SELTETOR.CCdvGen.Aviso("Nenhuma peça selecionada.", Me.Text, MsgBoxStyle.OkOnly)
                 End If
             End If
 

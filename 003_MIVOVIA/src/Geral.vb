@@ -311,7 +311,7 @@ Public Class Geral
     ''' -----------------------------------------------------------------------------
     Public Sub EstoqueLista(ByVal notaFiscalED As notaFiscalED)
         Try
-            Modulo.EstoqueLista(notaFiscalED)
+            MIVOVIA.Modulo.EstoqueLista(notaFiscalED)
         Catch ex As Exception
              Throw New Exception(ex.Message, ex)
         End Try
@@ -324,8 +324,8 @@ Public Class Geral
     ''' <remarks>
     ''' </remarks>
     ''' -----------------------------------------------------------------------------
-    Dim mBuscaModeloED As modeloED
-    Public ReadOnly Property BuscaModeloED() As modeloED
+    Dim mBuscaModeloED As CdvModeloSoapWS.modeloED
+    Public ReadOnly Property BuscaModeloED() As CdvModeloSoapWS.modeloED
         Get
             Return mBuscaModeloED
         End Get
@@ -334,7 +334,7 @@ Public Class Geral
     ''' The form is built with ModeloED and dropped at once. ModeloED, as left by the constructor,
     ''' is then kept in mBuscaModeloED for BuscaModeloED.
     ''' </summary>
-    Public Sub PesquisaMarcaModelo(ByRef ModeloED As modeloED)
+    Public Sub PesquisaMarcaModelo(ByRef ModeloED As CdvModeloSoapWS.modeloED)
         Try
             Dim lView As FrmPesquisaMarcaModelo = New FrmPesquisaMarcaModelo(ModeloED)
             lView = Nothing

@@ -7,12 +7,12 @@ Imports NorteNix.MDI.GDD
 Module Modulo
 
     Public Function goTrataBD() As ManutBD
-        Return goGeral.getManutBD
+        Return Geral.goGeral.getManutBD
     End Function
 
-    Public Function PesquisaEstoque(ByVal estoquePesqED As estoquePesqED) As List(Of estoqueED)
+    Public Function PesquisaEstoque(ByVal estoquePesqED As estoquePesqED) As List(Of SELTETOR.CdvEstoqueSoapWS.estoqueED)
         Try
-            Dim gdOut As New List(Of estoqueED)
+            Dim gdOut As New List(Of SELTETOR.CdvEstoqueSoapWS.estoqueED)
             ' The form is never shown here, so the returned list holds only what the
             ' FrmEstoqueLista constructor adds to gdOut, and is empty otherwise.
             Dim lForm As New FrmEstoqueLista(estoquePesqED, gdOut)
@@ -26,7 +26,7 @@ Module Modulo
     End Function
 
 
-    Public Sub EstoqueLista(ByVal notaFiscalED As notaFiscalED)
+    Public Sub EstoqueLista(ByVal notaFiscalED As SELTETOR.CdvNotaFiscalSoapWS.notaFiscalED)
         Try
             Dim lForm As New FrmEstoqueLista(notaFiscalED, "")
             Call ShowForm(lForm, False)
@@ -35,7 +35,7 @@ Module Modulo
         End Try
     End Sub
 
-    Public Sub EstoqueListaVeiculo(ByVal notaFiscalED As notaFiscalED, ByVal placaVeiculo As String)
+    Public Sub EstoqueListaVeiculo(ByVal notaFiscalED As SELTETOR.CdvNotaFiscalSoapWS.notaFiscalED, ByVal placaVeiculo As String)
         Try
             Dim lForm As New FrmEstoqueLista(notaFiscalED, placaVeiculo)
             Call ShowForm(lForm, False)

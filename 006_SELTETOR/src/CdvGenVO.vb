@@ -317,3 +317,10 @@ Public Enum tpColunasEstoqueInicial
     Extendida = 2
 
 End Enum
+
+''' <summary>
+''' GEP activities of a credenciado, as the codes CdvPropriedades.AtividadesGep holds.
+''' </summary>
+Public Enum enAtividadeGep
+    BaixaADelegarRFV = 1
+End Enum

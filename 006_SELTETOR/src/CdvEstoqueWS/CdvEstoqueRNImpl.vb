@@ -8,5 +8,17 @@ Namespace CdvEstoqueWS
         <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
          System.ServiceModel.XmlSerializerFormatAttribute()>  _
         Function excluiEstoqueEntrada(ByVal request As excluiEstoqueEntradaRequest) As excluiEstoqueEntradaResponse1
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute()>  _
+        Function consultaSimplesEstoqueEntrada(ByVal request As consultaSimplesEstoqueEntradaRequest) As consultaSimplesEstoqueEntradaResponse1
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute()>  _
+        Function listaEstoqueEntradaReduzida(ByVal request As listaEstoqueEntradaReduzidaRequest) As listaEstoqueEntradaReduzidaResponse
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute()>  _
+        Function listaPadraoEstoqueEntradaReduzida(ByVal request As listaPadraoEstoqueEntradaReduzidaRequest) As listaPadraoEstoqueEntradaReduzidaResponse
+        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute()>  _
+        Function salvar(ByVal request As salvarRequest) As salvarResponse1
     End Interface
 End Namespace

@@ -19,5 +19,47 @@ Namespace CdvEstoqueWS
             inValue.arg0 = arg0
             Dim retVal As SELTETOR.CdvEstoqueWS.excluiEstoqueEntradaResponse1 = CType(Me,SELTETOR.CdvEstoqueWS.CdvEstoqueRNImpl).excluiEstoqueEntrada(inValue)
         End Sub
+        <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+        Public Function CdvEstoqueWS_CdvEstoqueRNImpl_consultaSimplesEstoqueEntrada(ByVal request As SELTETOR.CdvEstoqueWS.consultaSimplesEstoqueEntradaRequest) As SELTETOR.CdvEstoqueWS.consultaSimplesEstoqueEntradaResponse1 Implements SELTETOR.CdvEstoqueWS.CdvEstoqueRNImpl.consultaSimplesEstoqueEntrada
+            Return MyBase.Channel.consultaSimplesEstoqueEntrada(request)
+        End Function
+        Public Function consultaSimplesEstoqueEntrada(ByVal arg0 As SELTETOR.CdvEstoqueWS.estoqueEntradaED) As SELTETOR.CdvEstoqueWS.estoqueEntradaED
+            Dim inValue As SELTETOR.CdvEstoqueWS.consultaSimplesEstoqueEntradaRequest = New SELTETOR.CdvEstoqueWS.consultaSimplesEstoqueEntradaRequest()
+            inValue.arg0 = arg0
+            Dim retVal As SELTETOR.CdvEstoqueWS.consultaSimplesEstoqueEntradaResponse1 = CType(Me,SELTETOR.CdvEstoqueWS.CdvEstoqueRNImpl).consultaSimplesEstoqueEntrada(inValue)
+            Return retVal.[return]
+        End Function
+        <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+        Public Function CdvEstoqueWS_CdvEstoqueRNImpl_listaEstoqueEntradaReduzida(ByVal request As SELTETOR.CdvEstoqueWS.listaEstoqueEntradaReduzidaRequest) As SELTETOR.CdvEstoqueWS.listaEstoqueEntradaReduzidaResponse Implements SELTETOR.CdvEstoqueWS.CdvEstoqueRNImpl.listaEstoqueEntradaReduzida
+            Return MyBase.Channel.listaEstoqueEntradaReduzida(request)
+        End Function
+        Public Function listaEstoqueEntradaReduzida(ByVal arg0 As SELTETOR.CdvEstoqueWS.estoqueEntradaED, ByVal arg1 As SELTETOR.CdvEstoqueWS.propriedadesLista) As SELTETOR.CdvEstoqueWS.estoqueEntradaReduzED()
+            Dim inValue As SELTETOR.CdvEstoqueWS.listaEstoqueEntradaReduzidaRequest = New SELTETOR.CdvEstoqueWS.listaEstoqueEntradaReduzidaRequest()
+            inValue.arg0 = arg0
+            inValue.arg1 = arg1
+            Dim retVal As SELTETOR.CdvEstoqueWS.listaEstoqueEntradaReduzidaResponse = CType(Me,SELTETOR.CdvEstoqueWS.CdvEstoqueRNImpl).listaEstoqueEntradaReduzida(inValue)
+            Return retVal.[return]
+        End Function
+        <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+        Public Function CdvEstoqueWS_CdvEstoqueRNImpl_listaPadraoEstoqueEntradaReduzida(ByVal request As SELTETOR.CdvEstoqueWS.listaPadraoEstoqueEntradaReduzidaRequest) As SELTETOR.CdvEstoqueWS.listaPadraoEstoqueEntradaReduzidaResponse Implements SELTETOR.CdvEstoqueWS.CdvEstoqueRNImpl.listaPadraoEstoqueEntradaReduzida
+            Return MyBase.Channel.listaPadraoEstoqueEntradaReduzida(request)
+        End Function
+        Public Function listaPadraoEstoqueEntradaReduzida(ByVal arg0 As SELTETOR.CdvEstoqueWS.estoqueEntradaED, ByVal arg1 As SELTETOR.CdvEstoqueWS.propriedadesLista) As SELTETOR.CdvEstoqueWS.estoqueEntradaReduzED()
+            Dim inValue As SELTETOR.CdvEstoqueWS.listaPadraoEstoqueEntradaReduzidaRequest = New SELTETOR.CdvEstoqueWS.listaPadraoEstoqueEntradaReduzidaRequest()
+            inValue.arg0 = arg0
+            inValue.arg1 = arg1
+            Dim retVal As SELTETOR.CdvEstoqueWS.listaPadraoEstoqueEntradaReduzidaResponse = CType(Me,SELTETOR.CdvEstoqueWS.CdvEstoqueRNImpl).listaPadraoEstoqueEntradaReduzida(inValue)
+            Return retVal.[return]
+        End Function
+        <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+        Public Function CdvEstoqueWS_CdvEstoqueRNImpl_salvar(ByVal request As SELTETOR.CdvEstoqueWS.salvarRequest) As SELTETOR.CdvEstoqueWS.salvarResponse1 Implements SELTETOR.CdvEstoqueWS.CdvEstoqueRNImpl.salvar
+            Return MyBase.Channel.salvar(request)
+        End Function
+        Public Function salvar(ByVal arg0() As SELTETOR.CdvEstoqueWS.estoqueEntradaED) As Integer
+            Dim inValue As SELTETOR.CdvEstoqueWS.salvarRequest = New SELTETOR.CdvEstoqueWS.salvarRequest()
+            inValue.arg0 = arg0
+            Dim retVal As SELTETOR.CdvEstoqueWS.salvarResponse1 = CType(Me,SELTETOR.CdvEstoqueWS.CdvEstoqueRNImpl).salvar(inValue)
+            Return retVal.[return]
+        End Function
     End Class
 End Namespace

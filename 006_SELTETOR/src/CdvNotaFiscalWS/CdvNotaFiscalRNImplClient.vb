@@ -105,6 +105,11 @@ Namespace CdvNotaFiscalWS
         Public Function CdvNotaFiscalWS_CdvNotaFiscalRNImpl_finalizar(ByVal request As SELTETOR.CdvNotaFiscalWS.finalizarRequest) As SELTETOR.CdvNotaFiscalWS.finalizarResponse1 Implements SELTETOR.CdvNotaFiscalWS.CdvNotaFiscalRNImpl.finalizar
             Return MyBase.Channel.finalizar(request)
         End Function
+        Public Sub finalizar(ByVal arg0 As SELTETOR.CdvNotaFiscalWS.notaFiscalED)
+            Dim inValue As SELTETOR.CdvNotaFiscalWS.finalizarRequest = New SELTETOR.CdvNotaFiscalWS.finalizarRequest()
+            inValue.arg0 = arg0
+            Dim retVal As SELTETOR.CdvNotaFiscalWS.finalizarResponse1 = CType(Me,SELTETOR.CdvNotaFiscalWS.CdvNotaFiscalRNImpl).finalizar(inValue)
+        End Sub
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
         Public Function CdvNotaFiscalWS_CdvNotaFiscalRNImpl_adicionarItensNotaFinalizadaComponente(ByVal request As SELTETOR.CdvNotaFiscalWS.adicionarItensNotaFinalizadaComponenteRequest) As SELTETOR.CdvNotaFiscalWS.adicionarItensNotaFinalizadaComponenteResponse1 Implements SELTETOR.CdvNotaFiscalWS.CdvNotaFiscalRNImpl.adicionarItensNotaFinalizadaComponente
             Return MyBase.Channel.adicionarItensNotaFinalizadaComponente(request)
@@ -181,5 +186,10 @@ Namespace CdvNotaFiscalWS
         Public Function CdvNotaFiscalWS_CdvNotaFiscalRNImpl_excluiNotaCompra(ByVal request As SELTETOR.CdvNotaFiscalWS.excluiNotaCompraRequest) As SELTETOR.CdvNotaFiscalWS.excluiNotaCompraResponse1 Implements SELTETOR.CdvNotaFiscalWS.CdvNotaFiscalRNImpl.excluiNotaCompra
             Return MyBase.Channel.excluiNotaCompra(request)
         End Function
+        Public Sub excluiNotaCompra(ByVal arg0 As SELTETOR.CdvNotaFiscalWS.notaFiscalED)
+            Dim inValue As SELTETOR.CdvNotaFiscalWS.excluiNotaCompraRequest = New SELTETOR.CdvNotaFiscalWS.excluiNotaCompraRequest()
+            inValue.arg0 = arg0
+            Dim retVal As SELTETOR.CdvNotaFiscalWS.excluiNotaCompraResponse1 = CType(Me,SELTETOR.CdvNotaFiscalWS.CdvNotaFiscalRNImpl).excluiNotaCompra(inValue)
+        End Sub
     End Class
 End Namespace

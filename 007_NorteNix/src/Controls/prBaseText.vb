@@ -48,6 +48,34 @@ Public Class prBaseText
         PR = NaoUsar
         TexSemAcentoNComerc = NaoUsar
         Compativel = NaoUsar
+        Sistema = NaoUsar
+        NaoDefine = NaoUsar
+        ' Names 003_MIVOVIA's designers use for the same members.
+        Alfabetica = NaoUsar
+        ApenasNumerosInteiros = NaoUsar
+        CaracteresAceitos = NaoUsar
+        Completa = NaoUsar
+        ComTabelaCaracteres = NaoUsar
+        Desabilitado = NaoUsar
+        Genérica = NaoUsar
+        Inativa = NaoUsar
+        Latin_1 = NaoUsar
+        NaoTrata = NaoUsar
+        Nao_Usar = NaoUsar
+        Nenhma = NaoUsar
+        Nenhuma = NaoUsar
+        None = NaoUsar
+        Normal = NaoUsar
+        Permitidos = NaoUsar
+        Permitir = NaoUsar
+        PermitirTodos = NaoUsar
+        prNenhum = NaoUsar
+        SemTabela = NaoUsar
+        TabCaracGeral = NaoUsar
+        tbNenhum = NaoUsar
+        tcComumValidacao = NaoUsar
+        Todos = NaoUsar
+        Tudo = NaoUsar
     End Enum
 
     Dim miKey As Integer 'Armazena código da tecla digitada em PreviewKeyDown

@@ -46,6 +46,14 @@ Public Class prDataHora
         Data = EstiloDiaMesAno
         Padrao = EstiloDiaMesAno
         Data_DDMMAAAA = EstiloDiaMesAno
+        ' Names 003_MIVOVIA's designers use for the same members.
+        completo = EstiloDiaMesAno
+        dataCompleta = EstiloDiaMesAno
+        prData = EstiloDiaMesAno
+        Data_Barra_Extenso = EstiloDiaMesAno
+        Normal = EstiloDiaMesAno
+        DataHora = EstiloDiaMesAno
+        Mes = EstiloMesAno
     End Enum
 
 

@@ -13,6 +13,15 @@ Public Class prOkCancelarAjuda
     Enum OpcoesDeOrientacaoDosBotoes
         [Vertical]
         [Horizontal]
+        Right1 = Horizontal
+        Direita = Horizontal
+        ' Names 003_MIVOVIA's designers use for the same members.
+        BotoesDaDireita = [Horizontal]
+        CancelarOk = [Horizontal]
+        DireitaEsquerda = [Horizontal]
+        EspacamentoEsquerda = [Horizontal]
+        Right = [Horizontal]
+        ds = [Horizontal]
     End Enum
 
 #Region " Eventos "

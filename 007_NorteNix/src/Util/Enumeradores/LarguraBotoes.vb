@@ -9,5 +9,27 @@ Public Enum LarguraBotoes
     Medio = 100
     Grande = 125
     Extra = 150
+    Normal75 = Pequeno
+    Normal = Pequeno
+    Padrao = Pequeno
+    P = Pequeno
+    ' Names 003_MIVOVIA's designers use for the same members.
+    Botao75 = Pequeno
+    Largura75 = Pequeno
+    l75 = Pequeno
+    p75 = Pequeno
+    Up75 = Pequeno
+    _75 = Pequeno
+    PequenoTamanho = Pequeno
+    [Default] = Pequeno
+    PadraoVisual = Pequeno
+    BotoesNormais = Pequeno
+    cbwP100 = Medio
+    Cent = Medio
+    Media = Medio
+    rgMedio = Medio
+    Maior = Grande
+    Largo = Grande
+    Expandido = Extra
 End Enum
 End Namespace

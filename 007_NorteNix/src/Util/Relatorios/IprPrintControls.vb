@@ -10,5 +10,8 @@ Public Enum OrientacaoImpressao
     Automatico = 0
     Retrato = 1
     Paisagem = 2
+    ' Names 003_MIVOVIA's designers use for the same members.
+    NaoDefinida_ReportBuilder = Automatico
+    PRPage = Automatico
 End Enum
 End Namespace

@@ -8,8 +8,8 @@ Public Class FrmVeiculo
 
 #Region "VARIÁVEIS"
 
-    Dim mVeiculoRN As CdvVeiculoWS.CdvVeiculoRNImplClient = Servidor.FunServ.CreateObjWebService(GetType(CdvVeiculoWS.CdvVeiculoRNImplClient))
-    Dim m_VeiculoED As New CdvVeiculoWS.veiculoED
+    Dim mVeiculoRN As CdvVeiculoSoapWS.VeiculoSoapClient = CCdvGen.CreateWS(GetType(CdvVeiculoSoapWS.VeiculoSoapClient))
+    Dim m_VeiculoED As New CdvVeiculoSoapWS.veiculoED
     Dim m_tpTela As SELTETOR.tpAcaoTela
     Dim m_bMsgErro As Boolean = False
     Dim m_SituacaoVeiculo As Integer
@@ -24,7 +24,7 @@ Public Class FrmVeiculo
     ''' For Pesquisa and Alteracao, veiculoED must not be Nothing and must carry modelo.marcaED,
     ''' because CarregarTela reads them. Inclusao uses the empty record built in the field.
     ''' </summary>
-    Public Sub New(ByVal tpTela As SELTETOR.tpAcaoTela, Optional ByVal veiculoED As CdvVeiculoWS.veiculoED = Nothing)
+    Public Sub New(ByVal tpTela As SELTETOR.tpAcaoTela, Optional ByVal veiculoED As CdvVeiculoSoapWS.veiculoED = Nothing)
 
         Me.InitializeComponent()
         Me.m_tpTela = tpTela
@@ -144,7 +144,7 @@ Public Class FrmVeiculo
             ' typed is still refused.
             If Me.cbPlaca.Text.Trim.Length = 7 AndAlso Me.cbPlaca.IsValid Then
                 'verificando se o veiculo já existe na base de dados
-                Dim veiSearch As CdvVeiculoWS.veiculoED = SELTETOR.CCdvGen.pesquisaVeiculo(Me.cbPlaca.Text.Trim)
+                Dim veiSearch As CdvVeiculoSoapWS.veiculoED = SELTETOR.CCdvGen.pesquisaVeiculo(New CdvVeiculoSoapWS.veiculoED With {.txtPlaca = Me.cbPlaca.Text.Trim})
                 If Not IsNothing(veiSearch) Then
                     FunGen.Aviso("Veículo já consta na base.")
                     Return False
@@ -183,7 +183,7 @@ Public Class FrmVeiculo
             If Me.cbModelo.Value > 0 Then
                 ' The record carries only the model number. The brand check above just gates the
                 ' save and stores nothing.
-                Me.m_VeiculoED.modelo = New CdvVeiculoWS.modeloED With {.nroIntModeloSpecified = True, .nroIntModelo = Me.cbModelo.Value}
+                Me.m_VeiculoED.modelo = New CdvVeiculoSoapWS.modeloED With {.nroIntModeloSpecified = True, .nroIntModelo = Me.cbModelo.Value}
                 validaCampo = True
             Else
                 FunGen.Aviso("O MODELO informado não é válido.")
@@ -287,7 +287,7 @@ Public Class FrmVeiculo
 
     Private Sub CarregarDadosPlaca()
 
-        Dim veiSearch As CdvVeiculoWS.veiculoED = SELTETOR.CCdvGen.pesquisaVeiculo(Me.cbPlaca.Text.Trim)
+        Dim veiSearch As CdvVeiculoSoapWS.veiculoED = SELTETOR.CCdvGen.pesquisaVeiculo(New CdvVeiculoSoapWS.veiculoED With {.txtPlaca = Me.cbPlaca.Text.Trim})
 
         If Not IsNothing(veiSearch) Then
 
@@ -300,8 +300,8 @@ Public Class FrmVeiculo
 
         Else
 
-            Dim mCdvMarcaModeloRenavamRn As CdvMarcaModeloRenavamWS.CdvMarcaModeloRenavamRNImplClient = Servidor.FunServ.CreateObjWebService(GetType(CdvMarcaModeloRenavamWS.CdvMarcaModeloRenavamRNImplClient))
-            Dim mCdvMarcaModeloRenavamED As New CdvMarcaModeloRenavamWS.marcaModeloRenavamED
+            Dim mCdvMarcaModeloRenavamRn As CdvMarcaModeloRenavamSoapWS.MarcaModeloRenavamSoapClient = CCdvGen.CreateWS(GetType(CdvMarcaModeloRenavamSoapWS.MarcaModeloRenavamSoapClient))
+            Dim mCdvMarcaModeloRenavamED As New CdvMarcaModeloRenavamSoapWS.marcaModeloRenavamED
             Dim mVeiculoResposta As VeiVeiculoSoapWS.veiculoResposta = Nothing
 
             ' If the service call fails, mVeiculoResposta stays Nothing and nothing below is
@@ -386,7 +386,7 @@ Public Class FrmVeiculo
 
     Private Sub atualizaModelos(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbMarca.SelectedIndexChanged
 
-        Dim veiMarcaED As CdvMarcaWS.marcaED
+        Dim veiMarcaED As CdvMarcaSoapWS.marcaED
 
         Try
 
@@ -395,7 +395,7 @@ Public Class FrmVeiculo
             End If
 
             If Me.cbMarca.Value > 0 Then
-                veiMarcaED = New CdvMarcaWS.marcaED
+                veiMarcaED = New CdvMarcaSoapWS.marcaED
                 veiMarcaED.nroIntMarcaSpecified = True
                 veiMarcaED.nroIntMarca = IIf(Me.cbMarca.Value > 0, Me.cbMarca.Value, 0)
                 SELTETOR.CCdvGen.montaComboModelo(Me.cbModelo, veiMarcaED, True, SELTETOR.tpSituacao.Todos)
@@ -423,7 +423,7 @@ Public Class FrmVeiculo
                 ' attempt overwrites those fields.
                 If validaDados() AndAlso Not (Me.m_VeiculoED Is Nothing) Then
                     If MsgBox("Confirma a inclusão do Veículo?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                        Me.mVeiculoRN.salvar(Me.m_VeiculoED)
+                        Me.mVeiculoRN.inclui(Me.m_VeiculoED)
 
                         MsgBox("Veículo salvo com sucesso!", MsgBoxStyle.OkOnly, "Confirmação de operação")
                         RaiseEvent AtualizarLista()

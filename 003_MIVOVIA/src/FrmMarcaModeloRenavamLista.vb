@@ -4,14 +4,14 @@ Imports NorteNix
 Imports NorteNix.Util
 Imports NorteNix.Servidor
 Imports NorteNix.Servidor.Permissoes
-Imports SELTETOR.CdvMarcaModeloRenavamWS
+Imports SELTETOR.CdvMarcaModeloRenavamSoapWS
 
 Public Class FrmMarcaModeloRenavamLista
 
 #Region "Inicialização do formulário"
 
-    Private mMarcaModeloRenavamRN As SELTETOR.CdvMarcaModeloRenavamWS.CdvMarcaModeloRenavamRNImplClient
-    Private mPropLista As SELTETOR.CdvMarcaModeloRenavamWS.propriedadesLista
+    Private mMarcaModeloRenavamRN As SELTETOR.CdvMarcaModeloRenavamSoapWS.MarcaModeloRenavamSoapClient
+    Private mPropLista As SELTETOR.CdvMarcaModeloRenavamSoapWS.propLista
     Private mPermEditar As Permissao
 
     Public Sub New()
@@ -22,17 +22,17 @@ Public Class FrmMarcaModeloRenavamLista
         Try
             Call SELTETOR.CCdvGen.montaComboTipoVeiculo(cboTipoVeiculo, True, CType(2, SELTETOR.tpSituacao))
             dtgMarcaModeloRenavam.SetTrataBD(goTrataBD())
-            mMarcaModeloRenavamRN = FunServ.CreateObjWebService(GetType(SELTETOR.CdvMarcaModeloRenavamWS.CdvMarcaModeloRenavamRNImplClient))
-            mPropLista = New SELTETOR.CdvMarcaModeloRenavamWS.propriedadesLista
+            mMarcaModeloRenavamRN = CCdvGen.CreateWS(GetType(SELTETOR.CdvMarcaModeloRenavamSoapWS.MarcaModeloRenavamSoapClient))
+            mPropLista = New SELTETOR.CdvMarcaModeloRenavamSoapWS.propLista
             ' Pages of 50 rows starting at offset 0, sorted ascending by nomeMarcaRenavam.
-            mPropLista.quantidade = 50
-            mPropLista.primeiro = 0
+            mPropLista.tamanho = 50
+            mPropLista.inicio = 0
 
-            Dim oOrdem As New SELTETOR.CdvMarcaModeloRenavamWS.ordem
+            Dim oOrdem As New SELTETOR.CdvMarcaModeloRenavamSoapWS.ordem
             oOrdem.propriedade = "nomeMarcaRenavam"
-            oOrdem.crescente = True
+            oOrdem.asc = True
 
-            mPropLista.ordenacao = New SELTETOR.CdvMarcaModeloRenavamWS.ordem() {oOrdem}
+            mPropLista.ordem = New SELTETOR.CdvMarcaModeloRenavamSoapWS.ordem() {oOrdem}
 
             ' The permission gates both the edit menu item and the double-click.
             mPermEditar = CCdvGen.goPermObjAcao("CDV").getPermissao("MARCAMODELO", "ALTERAR")
@@ -52,9 +52,9 @@ Public Class FrmMarcaModeloRenavamLista
     ''' the rows already listed.
     ''' </summary>
     Private Sub Localizar(ByVal bMais As Boolean)
-        Dim arrMarcaModeloRenavam() As SELTETOR.CdvMarcaModeloRenavamWS.marcaModeloRenavamED
+        Dim arrMarcaModeloRenavam() As SELTETOR.CdvMarcaModeloRenavamSoapWS.marcaModeloRenavamED
         Try
-            Dim oMarcaModeloRenavamED As New SELTETOR.CdvMarcaModeloRenavamWS.marcaModeloRenavamED
+            Dim oMarcaModeloRenavamED As New SELTETOR.CdvMarcaModeloRenavamSoapWS.marcaModeloRenavamED
 
             If Not bMais Then
                 'Limpa resultados anteriores
@@ -63,7 +63,7 @@ Public Class FrmMarcaModeloRenavamLista
                 End If
                 ' A new search must restart at the first row, or it would continue from the
                 ' previous search's offset.
-                mPropLista.primeiro = 0
+                mPropLista.inicio = 0
             End If
 
             Dim oCriterios As New Text.StringBuilder
@@ -115,7 +115,8 @@ Public Class FrmMarcaModeloRenavamLista
             ' The criteria text is set before the call, so it shows even when the call fails or
             ' returns nothing.
             dtgMarcaModeloRenavam.BarraCriteriosInfoMsg = oCriterios.ToString
-            arrMarcaModeloRenavam = mMarcaModeloRenavamRN.lista(oMarcaModeloRenavamED, mPropLista)
+            oMarcaModeloRenavamED.propLista = mPropLista
+            arrMarcaModeloRenavam = mMarcaModeloRenavamRN.lista(oMarcaModeloRenavamED)
 
             If Not arrMarcaModeloRenavam Is Nothing AndAlso arrMarcaModeloRenavam.Length > 0 Then
                 dtgMarcaModeloRenavam.AddElemento(arrMarcaModeloRenavam)
@@ -124,8 +125,8 @@ Public Class FrmMarcaModeloRenavamLista
                 ' 100 and so on. The button stays enabled only when a full page came back; if the
                 ' last page holds exactly 50 rows, the next click returns nothing and simply
                 ' disables it.
-                mPropLista.primeiro += mPropLista.quantidade
-                dtgMarcaModeloRenavam.BotaoRodapeEnabled = (mPropLista.quantidade = arrMarcaModeloRenavam.Length)
+                mPropLista.inicio += mPropLista.tamanho
+                dtgMarcaModeloRenavam.BotaoRodapeEnabled = (mPropLista.tamanho = arrMarcaModeloRenavam.Length)
             Else
                 If Not bMais Then
                     ' The warning appears only for a new search. When paging, an empty page just
@@ -152,7 +153,7 @@ Public Class FrmMarcaModeloRenavamLista
         Try
             If Not dtgMarcaModeloRenavam.ItemEDSelecionado Is Nothing Then
 
-                Dim oMarcaModeloRenavamED As SELTETOR.CdvMarcaModeloRenavamWS.marcaModeloRenavamED = dtgMarcaModeloRenavam.ItemEDSelecionado
+                Dim oMarcaModeloRenavamED As SELTETOR.CdvMarcaModeloRenavamSoapWS.marcaModeloRenavamED = dtgMarcaModeloRenavam.ItemEDSelecionado
 
                 oFormEditar = New FrmMarcaModeloRenavam(oMarcaModeloRenavamED.codMarcaRenavam)
                 ShowForm(oFormEditar, True)
@@ -204,7 +205,7 @@ Public Class FrmMarcaModeloRenavamLista
 
     Private Sub dtgMarcaModeloRenavam_CellAddValue(ByVal sender As System.Object, ByVal e As NorteNix.Controls.Listas.prDataGrid.CellAddValueEventArgs) Handles dtgMarcaModeloRenavam.CellAddValue
         Try
-            Dim oMarcaModeloRenavamED As SELTETOR.CdvMarcaModeloRenavamWS.marcaModeloRenavamED = e.ObjetoED
+            Dim oMarcaModeloRenavamED As SELTETOR.CdvMarcaModeloRenavamSoapWS.marcaModeloRenavamED = e.ObjetoED
             Select Case e.ColunaED.Name
                 Case "codTipoVeiculo"
                     ' This column has no DataPropertyName and is built by event, so its text comes
@@ -252,7 +253,7 @@ Public Class FrmMarcaModeloRenavamLista
     Private Sub oFormEditar_MarcaModeloChanged(ByVal obj As Object) Handles oFormEditar.MarcaModeloChanged
         Try
             If Not obj Is Nothing Then
-                Dim oMarcaModeloED As SELTETOR.CdvMarcaModeloRenavamWS.modeloED = obj.modeloED
+                Dim oMarcaModeloED As SELTETOR.CdvMarcaModeloRenavamSoapWS.modeloED = obj.modeloED
                 dtgMarcaModeloRenavam.SelectedItem("nomeModelo") = oMarcaModeloED.nomeModelo
                 dtgMarcaModeloRenavam.SelectedItem("nomeMarca") = oMarcaModeloED.marcaED.nomeMarca
                 dtgMarcaModeloRenavam.SelectedItem("codTipoVeiculo") = oMarcaModeloED.tipoVeiculoED.txtDescricao

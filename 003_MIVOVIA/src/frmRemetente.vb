@@ -9,9 +9,9 @@ Public Class frmRemetente
 
 #Region "Declarações"
 
-    Private mPessoaRN As CdvPessoaWS.CdvPessoaRNImplClient
-    Private mRemetenteED As CdvPessoaWS.pessoaED
-    Private mPessoaED As New CdvPessoaWS.pessoaED
+    Private mPessoaRN As CdvPessoaSoapWS.PessoaSoapClient
+    Private mRemetenteED As CdvPessoaSoapWS.pessoaED
+    Private mPessoaED As New CdvPessoaSoapWS.pessoaED
 
     Private mTipoTela As tpAcaoTela
 
@@ -23,7 +23,7 @@ Public Class frmRemetente
     ''' Incluir fills the form from the caller's object. Alterar reloads the record by nroIntPessoa.
     ''' Any other action raises an error.
     ''' </summary>
-    Sub New(ByVal tpTela As tpAcaoTela, ByRef objRemetenteED As CdvPessoaWS.pessoaED)
+    Sub New(ByVal tpTela As tpAcaoTela, ByRef objRemetenteED As CdvPessoaSoapWS.pessoaED)
         ' Chamada necessária para o Windows Form Designer.
 
         InitializeComponent()
@@ -31,7 +31,7 @@ Public Class frmRemetente
         ' Adicione qualquer inicialização após a chamada InitializeComponent().
         Try
             'Vincula Web-Service
-            mPessoaRN = CreateObjWebService(GetType(CdvPessoaWS.CdvPessoaRNImplClient))
+            mPessoaRN = CreateWS(GetType(CdvPessoaSoapWS.PessoaSoapClient))
             'Pega a ED passada por Referencia
             mRemetenteED = objRemetenteED
             'Copia para a ED de pessoa, para manter as informações do chamador.
@@ -55,7 +55,7 @@ Public Class frmRemetente
                     ' Marks the key as set so the service sends it and looks the supplier up by
                     ' nroIntPessoa.
                     mPessoaED.nroIntPessoaSpecified = True
-                    mPessoaED = mPessoaRN.consultaSimples(mPessoaED)
+                    mPessoaED = mPessoaRN.consulta(mPessoaED)
 
                     ' A supplier that is also an accredited partner (codCredenciado filled) cannot
                     ' be edited here.
@@ -133,15 +133,15 @@ Public Class frmRemetente
     ''' </summary>
     Private Function MontaPessoaED() As Boolean
         Try
-            Dim mPessoaTemp As CdvPessoaWS.pessoaED
+            Dim mPessoaTemp As CdvPessoaSoapWS.pessoaED
             'Nova pessoa para buscar não alterar a RefED
-            mPessoaTemp = New CdvPessoaWS.pessoaED
+            mPessoaTemp = New CdvPessoaSoapWS.pessoaED
             'Passa os filtros de busca
             mPessoaTemp.codCredenciadoCadastro = getMTM.Cliente
             mPessoaTemp.nroCnpjcpf = txtCPFCNPJ.Text.Trim
             mPessoaTemp.tpSituacao = EnumDescription(tpSituacao.Ativo)
-            Dim mPessoaTempArr() As CdvPessoaWS.pessoaED = _
-                mPessoaRN.lista(mPessoaTemp, New CdvPessoaWS.propriedadesLista)
+            Dim mPessoaTempArr() As CdvPessoaSoapWS.pessoaED = _
+                mPessoaRN.lista(mPessoaTemp)
             'Se existir, copia para pega a Pessoa e Sobrepor os valores.
             If mPessoaTempArr IsNot Nothing Then
                 ' Only the first match is used. If it fills nroIntPessoa, btOk updates that record
@@ -177,14 +177,13 @@ Public Class frmRemetente
 
     Private Function ValidaCNPJCPF(ByRef mensagem As String) As Boolean
         Try
-            Dim mPessoaFiltro As CdvPessoaWS.pessoaED = New CdvPessoaWS.pessoaED
+            Dim mPessoaFiltro As CdvPessoaSoapWS.pessoaED = New CdvPessoaSoapWS.pessoaED
             mPessoaFiltro.tpSituacao = EnumDescription(tpSituacao.Ativo)
             mPessoaFiltro.codCredenciadoCadastro = getMTM.Cliente
             mPessoaFiltro.nroCnpjcpf = txtCPFCNPJ.Text
 
             'Pesquisa nos fornecedores cadastrados - Valida Duplicidade
-            Dim mListaForn() As CdvPessoaWS.pessoaED = mPessoaRN.listaFornecedorNaoCredenciado(mPessoaFiltro, _
-                                                                                               New CdvPessoaWS.propriedadesLista)
+            Dim mListaForn() As CdvPessoaSoapWS.pessoaED = mPessoaRN.listaFornecedoresNaoCredenciados(mPessoaFiltro)
             'Verifica se existe algum registro.
             If mListaForn IsNot Nothing Then
                 ' On edit, a match that is the record being edited is not a duplicate. Only the
@@ -200,8 +199,7 @@ Public Class frmRemetente
             'Limpando para montagem de novo filtro de busca
             mPessoaFiltro.codCredenciadoCadastro = String.Empty
             'Filtrando pelo nro de CNPJ/CPF Ativo e Credenciado próprio
-            Dim mListaCdv() As CdvPessoaWS.pessoaED = mPessoaRN.pesquisaCredenciado(mPessoaFiltro, _
-                                                                                    New CdvPessoaWS.propriedadesLista)
+            Dim mListaCdv() As CdvPessoaSoapWS.pessoaED = mPessoaRN.pesquisaCredenciado(mPessoaFiltro)
             'Verifica se foi encontrada algum CDV cadastrado
             If mListaCdv IsNot Nothing Then
                 If mTipoTela = tpAcaoTela.Alterar AndAlso _

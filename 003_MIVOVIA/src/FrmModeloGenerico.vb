@@ -1,13 +1,13 @@
 Imports SELTETOR
-Imports SELTETOR.CdvModeloWS
+Imports SELTETOR.CdvModeloSoapWS
 Imports NorteNix.Controls
 Imports NorteNix.Util
 Imports NorteNix.Servidor
 
 Public Class FrmModeloGenerico
 
-    Private modeloRN As CdvModeloRNImplClient = FunServ.CreateObjWebService(GetType(CdvModeloRNImplClient))
-    Private mModeloGeneridoED As CdvModeloWS.modeloGenericoED
+    Private modeloRN As ModeloSoapClient = CCdvGen.CreateWS(GetType(ModeloSoapClient))
+    Private mModeloGeneridoED As modeloGenericoED
     Private mTpTela As SELTETOR.tpAcaoTela
 
     Public Event ModeloGenericoAlterado(ByVal iNroIntModeloGenerico As Integer)

@@ -1,5 +1,5 @@
 Imports SELTETOR
-Imports SELTETOR.CdvPessoaWS
+Imports SELTETOR.CdvPessoaSoapWS
 Imports SELTETOR.CCdvGen
 Imports NorteNix.Servidor
 Imports NorteNix.Util
@@ -7,12 +7,12 @@ Imports NorteNix.Controls.Gerais
 
 Public Class frmNotaFiscalEntrada
 
-    Private mNotaFiscalRN As CdvNotaFiscalWS.CdvNotaFiscalRNImplClient
-    Private mNotaFiscalED As CdvNotaFiscalWS.notaFiscalED
+    Private mNotaFiscalRN As CdvNotaFiscalSoapWS.NotaFiscalSoapClient
+    Private mNotaFiscalED As CdvNotaFiscalSoapWS.notaFiscalED
     Private mTipoTela As tpAcaoTela
     Private mCliente As String = ""
     Private bComboRemetenteSelecionado As Boolean = False
-    Public Event notaFicalAtualizada(ByVal tpTela As [SELTETOR].tpAcaoTela, ByVal objNota As [SELTETOR].CdvNotaFiscalWS.notaFiscalED)
+    Public Event notaFicalAtualizada(ByVal tpTela As [SELTETOR].tpAcaoTela, ByVal objNota As [SELTETOR].CdvNotaFiscalSoapWS.notaFiscalED)
 
     ''' <summary>
     ''' Only Consulta and Edicao are accepted. Any other mode throws and is handled by TrataErro.
@@ -23,9 +23,9 @@ Public Class frmNotaFiscalEntrada
             ' This call is required by the Windows Form Designer.
             InitializeComponent()
 
-            mNotaFiscalRN = CreateObjWebService(GetType(CdvNotaFiscalWS.CdvNotaFiscalRNImplClient))
-            mNotaFiscalED = New CdvNotaFiscalWS.notaFiscalED
-            mNotaFiscalED.pessoa = New SELTETOR.CdvNotaFiscalWS.pessoaED
+            mNotaFiscalRN = CreateWS(GetType(CdvNotaFiscalSoapWS.NotaFiscalSoapClient))
+            mNotaFiscalED = New CdvNotaFiscalSoapWS.notaFiscalED
+            mNotaFiscalED.pessoa = New SELTETOR.CdvNotaFiscalSoapWS.pessoaED
             mNotaFiscalED.nroIntNotaFiscal = nroIntNotaFiscal
             mNotaFiscalED.nroIntNotaFiscalSpecified = True
             mTipoTela = tpTela
@@ -37,7 +37,7 @@ Public Class frmNotaFiscalEntrada
                 If mTipoTela = tpAcaoTela.Consulta Or mTipoTela = tpAcaoTela.Edicao Then
                     ' The loaded record replaces the placeholder built above. A Nothing result is
                     ' treated as an invoice that was not found.
-                    mNotaFiscalED = mNotaFiscalRN.consultaSimples(mNotaFiscalED)
+                    mNotaFiscalED = mNotaFiscalRN.consulta(mNotaFiscalED)
                     If mNotaFiscalED Is Nothing Then
                         Throw New Exception("Nota Fiscal Compra não foi encontrada.")
                     End If
@@ -79,9 +79,9 @@ Public Class frmNotaFiscalEntrada
                 HabilitaCamposInclusaoEdicao()
                 Me.Text = "Nova Nota Fiscal Compra"
 
-                mNotaFiscalRN = CreateObjWebService(GetType(CdvNotaFiscalWS.CdvNotaFiscalRNImplClient))
-                mNotaFiscalED = New CdvNotaFiscalWS.notaFiscalED
-                mNotaFiscalED.pessoa = New SELTETOR.CdvNotaFiscalWS.pessoaED
+                mNotaFiscalRN = CreateWS(GetType(CdvNotaFiscalSoapWS.NotaFiscalSoapClient))
+                mNotaFiscalED = New CdvNotaFiscalSoapWS.notaFiscalED
+                mNotaFiscalED.pessoa = New SELTETOR.CdvNotaFiscalSoapWS.pessoaED
                 ' MontaTela maps stored invoice types to indices 1 and 2, so a new invoice starts
                 ' at index 0.
                 cbTipoNota.SelectedIndex = 0
@@ -114,13 +114,13 @@ Public Class frmNotaFiscalEntrada
             ' An id of zero or less, a person not found, or a person that is not inactive just
             ' rebuilds the plain list.
             If nroIntPessoa > 0 Then
-                Dim pessoaRN As CdvPessoaRNImplClient = CreateObjWebService(GetType(CdvPessoaRNImplClient))
-                Dim pessoaED As New CdvPessoaWS.pessoaED
+                Dim pessoaRN As PessoaSoapClient = CreateWS(GetType(PessoaSoapClient))
+                Dim pessoaED As New CdvPessoaSoapWS.pessoaED
                 pessoaED.nroIntPessoa = nroIntPessoa
                 pessoaED.nroIntPessoaSpecified = True
-                pessoaED = pessoaRN.consultaSimples(pessoaED)
+                pessoaED = pessoaRN.consulta(pessoaED)
                 If Not pessoaED Is Nothing AndAlso pessoaED.tpSituacao = "I" Then
-                    montaComboFornecedor(New CdvNotaFiscalWS.pessoaED With {.nroIntPessoa = pessoaED.nroIntPessoa, .nomePessoa = pessoaED.nomePessoa, .tpSituacao = pessoaED.tpSituacao})
+                    montaComboFornecedor(New CdvNotaFiscalSoapWS.pessoaED With {.nroIntPessoa = pessoaED.nroIntPessoa, .nomePessoa = pessoaED.nomePessoa, .tpSituacao = pessoaED.tpSituacao})
                 Else
                     montaComboFornecedor(Nothing)
                 End If
@@ -132,7 +132,7 @@ Public Class frmNotaFiscalEntrada
         End Try
     End Sub
 
-    Private Sub montaComboFornecedor(ByVal notaPessoaED As CdvNotaFiscalWS.pessoaED)
+    Private Sub montaComboFornecedor(ByVal notaPessoaED As CdvNotaFiscalSoapWS.pessoaED)
         Try
             CCdvGen.montaComboFornecedor(txtRemetenteNomeRazaoSocial, getMTM.Cliente, True, tpSituacao.Todos, "T"c)
 
@@ -162,12 +162,12 @@ Public Class frmNotaFiscalEntrada
                 pnCredenciado.Visible = False
                 pnFiltros.Top = pnCredenciado.Top
             Else
-                Dim pesCredenciadoED() As CdvPessoaWS.pessoaED
-                Dim pesCredenciadoRN As CdvPessoaRNImplClient = Nothing
-                Dim pesCredenciadoED2 As New CdvPessoaWS.pessoaED
-                pesCredenciadoRN = CreateObjWebService(GetType(CdvPessoaRNImplClient))
+                Dim pesCredenciadoED() As CdvPessoaSoapWS.pessoaED
+                Dim pesCredenciadoRN As PessoaSoapClient = Nothing
+                Dim pesCredenciadoED2 As New CdvPessoaSoapWS.pessoaED
+                pesCredenciadoRN = CreateWS(GetType(PessoaSoapClient))
                 pesCredenciadoED2.codCredenciado = getMTM.Cliente
-                pesCredenciadoED = pesCredenciadoRN.lista(pesCredenciadoED2, New CdvPessoaWS.propriedadesLista)
+                pesCredenciadoED = pesCredenciadoRN.lista(pesCredenciadoED2)
                 ' Only the first entry returned is used.
                 If Not pesCredenciadoED Is Nothing AndAlso Not pesCredenciadoED(0) Is Nothing Then
                     If pesCredenciadoED(0).tpPessoa = "F" Then
@@ -201,8 +201,6 @@ Public Class frmNotaFiscalEntrada
             End If
 
             If mTipoTela = tpAcaoTela.Consulta Or mTipoTela = tpAcaoTela.Edicao Then
-                DadosControle = mNotaFiscalED.controlePropriedades
-
                 If Not mNotaFiscalED.pessoa Is Nothing Then
                     If mNotaFiscalED.pessoa.tpPessoa = "F" Then
                         ' The radio button is set before the document text for the same reason:
@@ -274,16 +272,16 @@ Public Class frmNotaFiscalEntrada
         ' The supplier lookup runs only after the checksum check passes and the length matches the
         ' selected type: 14 characters for CNPJ, 11 for CPF.
         If validaCNPJCPFNotaFiscal(True) AndAlso ((rbTpDocumento_CNPJ.Checked And txtRemetenteCPFCNPJ.Text.Length = 14) Or (rbTpDocumento_CPF.Checked And txtRemetenteCPFCNPJ.Text.Length = 11)) Then
-            Dim pesCredenciadoED() As CdvPessoaWS.pessoaED
-            Dim pesCredenciadoRN As CdvPessoaRNImplClient = CreateObjWebService(GetType(CdvPessoaRNImplClient))
-            Dim pesCredenciadoED2 As New CdvPessoaWS.pessoaED
+            Dim pesCredenciadoED() As CdvPessoaSoapWS.pessoaED
+            Dim pesCredenciadoRN As PessoaSoapClient = CreateWS(GetType(PessoaSoapClient))
+            Dim pesCredenciadoED2 As New CdvPessoaSoapWS.pessoaED
             pesCredenciadoED2.codCredenciadoCadastro = getMTM.Cliente
             pesCredenciadoED2.nroCnpjcpf = txtRemetenteCPFCNPJ.Text.Trim
             pesCredenciadoED2.tpSituacao = EnumDescription(tpSituacao.Ativo)
             ' This first searches, by document, active suppliers registered by the current
             ' credenciado. If none are found, 998 clears codCredenciadoCadastro and searches
             ' credenciados instead.
-            pesCredenciadoED = pesCredenciadoRN.listaFornecedorNaoCredenciado(pesCredenciadoED2, New CdvPessoaWS.propriedadesLista)
+            pesCredenciadoED = pesCredenciadoRN.listaFornecedoresNaoCredenciados(pesCredenciadoED2)
             If Not pesCredenciadoED Is Nothing Then
                 ' In Consulta, an inactive result is added to the combo before being selected.
                 ' Otherwise only the value is set, so the person must already be in the list.
@@ -295,7 +293,7 @@ Public Class frmNotaFiscalEntrada
                 End If
             Else
                 pesCredenciadoED2.codCredenciadoCadastro = String.Empty
-                pesCredenciadoED = pesCredenciadoRN.pesquisaCredenciado(pesCredenciadoED2, New CdvPessoaWS.propriedadesLista)
+                pesCredenciadoED = pesCredenciadoRN.pesquisaCredenciado(pesCredenciadoED2)
                 If Not pesCredenciadoED Is Nothing Then
                     txtRemetenteNomeRazaoSocial.AddItem(pesCredenciadoED)
                     txtRemetenteNomeRazaoSocial.Value = pesCredenciadoED(0).nroIntPessoa
@@ -346,11 +344,11 @@ Public Class frmNotaFiscalEntrada
 
     Private Function ValidaUnicidadeCodigo() As Boolean
         Try
-            Dim notaED As CdvNotaFiscalWS.notaFiscalED() = Nothing
-            Dim notaPesED As New CdvNotaFiscalWS.notaFiscalPesqED
+            Dim notaED As CdvNotaFiscalSoapWS.notaFiscalED() = Nothing
+            Dim notaPesED As New CdvNotaFiscalSoapWS.notaFiscalPesqED
             notaPesED.codCredenciado = getMTM.Cliente
             notaPesED.nroNumeroInformadoCdv = txtNotaCodigo.Text.Trim
-            notaED = mNotaFiscalRN.lista(notaPesED, New CdvNotaFiscalWS.propriedadesLista)
+            notaED = mNotaFiscalRN.lista(notaPesED)
             If Not notaED Is Nothing Then
                 ' Only the first match is compared. A match with the same nroIntNotaFiscal is the
                 ' invoice being edited, so it counts as unique. If an exception is caught, the
@@ -371,17 +369,16 @@ Public Class frmNotaFiscalEntrada
 
     Private Function validaNotaFiscal() As Boolean
         Try
-            Dim pessoaRN As CdvPessoaWS.CdvPessoaRNImplClient = CreateObjWebService(GetType(CdvPessoaWS.CdvPessoaRNImplClient))
-            Dim propLista As New CdvPessoaWS.propriedadesLista
-            Dim pessoaED() As CdvPessoaWS.pessoaED
-            Dim pessoaED2 As New CdvPessoaWS.pessoaED
+            Dim pessoaRN As CdvPessoaSoapWS.PessoaSoapClient = CreateWS(GetType(CdvPessoaSoapWS.PessoaSoapClient))
+            Dim pessoaED() As CdvPessoaSoapWS.pessoaED
+            Dim pessoaED2 As New CdvPessoaSoapWS.pessoaED
             ' Only Edicao sets tpSituacao to "T" on the supplier lookup filter.
             If Me.mTipoTela = tpAcaoTela.Edicao Then
                 pessoaED2.tpSituacao = "T"
             End If
             pessoaED2.nroIntPessoa = txtRemetenteNomeRazaoSocial.Value
             pessoaED2.nroIntPessoaSpecified = True
-            pessoaED = pessoaRN.lista(pessoaED2, propLista)
+            pessoaED = pessoaRN.lista(pessoaED2)
 
             ' Errors set earlier by the Leave handlers are discarded here and every check below
             ' rebuilds them. The result depends only on prValidacao.Count at 1142, so each check
@@ -547,13 +544,12 @@ Public Class frmNotaFiscalEntrada
 
     Private Sub txtRemetenteNomeRazaoSocial_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtRemetenteNomeRazaoSocial.SelectedValueChanged
         Try
-            Dim pessoaRN As CdvPessoaWS.CdvPessoaRNImplClient = CreateObjWebService(GetType(CdvPessoaWS.CdvPessoaRNImplClient))
-            Dim propLista As New CdvPessoaWS.propriedadesLista
-            Dim pessoaED As CdvPessoaWS.pessoaED
-            Dim pessoaED2 As New CdvPessoaWS.pessoaED
+            Dim pessoaRN As CdvPessoaSoapWS.PessoaSoapClient = CreateWS(GetType(CdvPessoaSoapWS.PessoaSoapClient))
+            Dim pessoaED As CdvPessoaSoapWS.pessoaED
+            Dim pessoaED2 As New CdvPessoaSoapWS.pessoaED
             pessoaED2.nroIntPessoa = txtRemetenteNomeRazaoSocial.Value
             pessoaED2.nroIntPessoaSpecified = True
-            pessoaED = pessoaRN.consultaSimples(pessoaED2)
+            pessoaED = pessoaRN.consulta(pessoaED2)
 
             If Not pessoaED Is Nothing Then
                 ' While this flag is True, limpaRemetente leaves the combo text alone. Setting the
@@ -660,7 +656,7 @@ Public Class frmNotaFiscalEntrada
 
     Private Sub exibeFormRemetente(ByVal tpTela As tpAcaoTela)
         Try
-            Dim pessoaED As New CdvPessoaWS.pessoaED
+            Dim pessoaED As New CdvPessoaSoapWS.pessoaED
             If tpTela = tpAcaoTela.Edicao Then
                 pessoaED.nroIntPessoa = txtRemetenteNomeRazaoSocial.Value
                 pessoaED.nroIntPessoaSpecified = True
@@ -763,7 +759,7 @@ Public Class frmNotaFiscalEntrada
 
                     ' The returned record replaces the local one, so the items form and the event
                     ' receive what inclui stored.
-                    mNotaFiscalED = mNotaFiscalRN.inclui(mNotaFiscalED)
+                    mNotaFiscalED = mNotaFiscalRN.inclui(mNotaFiscalED, 0)
 
                     MsgBox("Nota Fiscal incluída com sucesso.", MsgBoxStyle.Information)
                     ' The default button is the second one, No.

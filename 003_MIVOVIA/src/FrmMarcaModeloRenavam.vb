@@ -14,13 +14,13 @@ Public Class FrmMarcaModeloRenavam
 #End Region
 
 #Region " VARIAVEIS "
-    Private mMarcaRN As CdvMarcaWS.CdvMarcaRNImplClient
-    Private mModeloRN As CdvModeloWS.CdvModeloRNImplClient
-    Private mMarcaModeloRenavamRN As CdvMarcaModeloRenavamWS.CdvMarcaModeloRenavamRNImplClient
+    Private mMarcaRN As CdvMarcaSoapWS.MarcaSoapClient
+    Private mModeloRN As CdvModeloSoapWS.ModeloSoapClient
+    Private mMarcaModeloRenavamRN As CdvMarcaModeloRenavamSoapWS.MarcaModeloRenavamSoapClient
     Private m_iTipoVeiculo As Integer
     Private m_Editing As Boolean = False
-    Private m_itemModelo As CdvModeloWS.modeloED
-    Private m_marcaModeloRenavamED As CdvMarcaModeloRenavamWS.marcaModeloRenavamED
+    Private m_itemModelo As CdvModeloSoapWS.modeloED
+    Private m_marcaModeloRenavamED As CdvMarcaModeloRenavamSoapWS.marcaModeloRenavamED
 #End Region
 
 #Region " CONSTRUTOR "
@@ -29,9 +29,9 @@ Public Class FrmMarcaModeloRenavam
         ' This call is required by the Windows Form Designer.
         InitializeComponent()
         Try
-            mMarcaRN = NorteNix.Servidor.FunServ.CreateObjWebService(GetType(CdvMarcaWS.CdvMarcaRNImplClient))
-            mModeloRN = NorteNix.Servidor.FunServ.CreateObjWebService(GetType(CdvModeloWS.CdvModeloRNImplClient))
-            mMarcaModeloRenavamRN = NorteNix.Servidor.FunServ.CreateObjWebService(GetType(CdvMarcaModeloRenavamWS.CdvMarcaModeloRenavamRNImplClient))
+            mMarcaRN = CCdvGen.CreateWS(GetType(CdvMarcaSoapWS.MarcaSoapClient))
+            mModeloRN = CCdvGen.CreateWS(GetType(CdvModeloSoapWS.ModeloSoapClient))
+            mMarcaModeloRenavamRN = CCdvGen.CreateWS(GetType(CdvMarcaModeloRenavamSoapWS.MarcaModeloRenavamSoapClient))
 
             ' The clients must exist before the combos load, because ConsultaRegistro calls the
             ' link service.
@@ -63,7 +63,7 @@ Public Class FrmMarcaModeloRenavam
             ' value.
             cboTipoVeiculo.Value = m_iTipoVeiculo
             If cboMarca.Value > 0 Then
-                CCdvGen.montaComboModelo(cboModelo, New CdvMarcaWS.marcaED() With {.nroIntMarcaSpecified = True, .nroIntMarca = cboMarca.Value}, True, tpSituacao.ATIVO)
+                CCdvGen.montaComboModelo(cboModelo, New CdvMarcaSoapWS.marcaED() With {.nroIntMarcaSpecified = True, .nroIntMarca = cboMarca.Value}, True, tpSituacao.ATIVO)
             End If
 
             Me.AjustaCampos()
@@ -80,7 +80,7 @@ Public Class FrmMarcaModeloRenavam
             If cboModelo.Value > 0 Then
                 ' The combo item is a reduced model record; the full model is fetched for its
                 ' vehicle type.
-                m_itemModelo = mModeloRN.consulta(New CdvModeloWS.modeloED() With {.nroIntModelo = CType(cboModelo.SelectedItem, CdvModeloWS.modeloReduzED).nroIntModelo, .nroIntModeloSpecified = True})
+                m_itemModelo = mModeloRN.consulta(New CdvModeloSoapWS.modeloED() With {.nroIntModelo = CType(cboModelo.SelectedItem, CdvModeloSoapWS.modeloVO).nroIntModelo, .nroIntModeloSpecified = True})
                 cboTipoVeiculo.Value = m_itemModelo.tipoVeiculoED.codTipoVeiculo
             End If
             Me.AjustaCampos()
@@ -108,13 +108,13 @@ Public Class FrmMarcaModeloRenavam
                 m_itemModelo = mModeloRN.altera(m_itemModelo)
 
                 If m_marcaModeloRenavamED.modeloED Is Nothing Then
-                    m_marcaModeloRenavamED.modeloED = New CdvMarcaModeloRenavamWS.modeloED
+                    m_marcaModeloRenavamED.modeloED = New CdvMarcaModeloRenavamSoapWS.modeloED
                 End If
 
                 ' The link uses its own service's types, so the nested vehicle type and brand are
                 ' rebuilt from the combos instead of copied from m_itemModelo.
-                m_marcaModeloRenavamED.modeloED.tipoVeiculoED = New CdvMarcaModeloRenavamWS.tipoVeiculoED
-                m_marcaModeloRenavamED.modeloED.marcaED = New CdvMarcaModeloRenavamWS.marcaED
+                m_marcaModeloRenavamED.modeloED.tipoVeiculoED = New CdvMarcaModeloRenavamSoapWS.tipoVeiculoED
+                m_marcaModeloRenavamED.modeloED.marcaED = New CdvMarcaModeloRenavamSoapWS.marcaED
 
 
                 m_marcaModeloRenavamED.modeloED.nroIntModeloSpecified = True
@@ -148,7 +148,7 @@ Public Class FrmMarcaModeloRenavam
 #Region " EVENTOS BOTÕES "
     Private Sub btnNovaMarca_Click(ByVal Sender As Object, ByVal e As System.EventArgs) Handles btnNovaMarca.Click
         Try
-            oFormNovoEditar = New FrmMarcaModeloRenavamEditar(New CdvMarcaWS.marcaReduzED)
+            oFormNovoEditar = New FrmMarcaModeloRenavamEditar(New CdvMarcaSoapWS.marcaVO)
             NorteNix.Util.FunGen.ShowForm(oFormNovoEditar, True)
         Catch ex As Exception
             NorteNix.Util.FunGen.TrataErro(ex)
@@ -156,7 +156,7 @@ Public Class FrmMarcaModeloRenavam
     End Sub
     Private Sub btnEditarMarca_Click(ByVal Sender As Object, ByVal e As System.EventArgs) Handles btnEditarMarca.Click
         Try
-            oFormNovoEditar = New FrmMarcaModeloRenavamEditar(CType(cboMarca.SelectedItem, CdvMarcaWS.marcaReduzED))
+            oFormNovoEditar = New FrmMarcaModeloRenavamEditar(CType(cboMarca.SelectedItem, CdvMarcaSoapWS.marcaVO))
             NorteNix.Util.FunGen.ShowForm(oFormNovoEditar, True)
         Catch ex As Exception
             NorteNix.Util.FunGen.TrataErro(ex)
@@ -169,7 +169,7 @@ Public Class FrmMarcaModeloRenavam
             If cboTipoVeiculo.SelectedIndex <= 0 Then
                 NorteNix.Util.FunGen.Aviso("Informe o Tipo de Veiculo.", cboTipoVeiculo)
             Else
-                oFormNovoEditar = New FrmMarcaModeloRenavamEditar(New CdvModeloWS.modeloReduzED)
+                oFormNovoEditar = New FrmMarcaModeloRenavamEditar(New CdvModeloSoapWS.modeloVO)
                 NorteNix.Util.FunGen.ShowForm(oFormNovoEditar, True)
             End If
         Catch ex As Exception
@@ -178,7 +178,7 @@ Public Class FrmMarcaModeloRenavam
     End Sub
     Private Sub btnEditarModelo_Click(ByVal Sender As Object, ByVal e As System.EventArgs) Handles btnEditarModelo.Click
         Try
-            oFormNovoEditar = New FrmMarcaModeloRenavamEditar(CType(cboModelo.SelectedItem, CdvModeloWS.modeloReduzED))
+            oFormNovoEditar = New FrmMarcaModeloRenavamEditar(CType(cboModelo.SelectedItem, CdvModeloSoapWS.modeloVO))
             NorteNix.Util.FunGen.ShowForm(oFormNovoEditar, True)
         Catch ex As Exception
             NorteNix.Util.FunGen.TrataErro(ex)
@@ -203,7 +203,7 @@ Public Class FrmMarcaModeloRenavam
 #End Region
 
 #Region " EVENTOS DO FORMULARIO DE NOVO / EDITAR "
-    Private Sub oFormNovoEditar_marcaIncluida(ByVal objMarca As CdvMarcaWS.marcaED) Handles oFormNovoEditar.marcaIncluida
+    Private Sub oFormNovoEditar_marcaIncluida(ByVal objMarca As CdvMarcaSoapWS.marcaED) Handles oFormNovoEditar.marcaIncluida
         Try
             ' Suppresses the combo change handlers while the combos are reloaded and reselected.
             m_Editing = True
@@ -219,7 +219,7 @@ Public Class FrmMarcaModeloRenavam
             m_Editing = False
         End Try
     End Sub
-    Private Sub oFormNovoEditar_marcaAtualizada(ByVal objMarca As CdvMarcaWS.marcaED) Handles oFormNovoEditar.marcaAtualizada
+    Private Sub oFormNovoEditar_marcaAtualizada(ByVal objMarca As CdvMarcaSoapWS.marcaED) Handles oFormNovoEditar.marcaAtualizada
         Try
             m_Editing = True
             objMarca = mMarcaRN.altera(objMarca)
@@ -231,17 +231,17 @@ Public Class FrmMarcaModeloRenavam
             m_Editing = False
         End Try
     End Sub
-    Private Sub oFormNovoEditar_modeloIncluido(ByVal objModelo As CdvModeloWS.modeloED) Handles oFormNovoEditar.modeloIncluido
+    Private Sub oFormNovoEditar_modeloIncluido(ByVal objModelo As CdvModeloSoapWS.modeloED) Handles oFormNovoEditar.modeloIncluido
         Try
             m_Editing = True
             ' The editor form is opened with an empty record, so brand and vehicle type are taken
             ' from the current combos.
-            objModelo.marcaED = New CdvModeloWS.marcaED With {.nroIntMarcaSpecified = True, .nroIntMarca = cboMarca.Value}
-            objModelo.tipoVeiculoED = New CdvModeloWS.tipoVeiculoED With {.codTipoVeiculoSpecified = True, .codTipoVeiculo = cboTipoVeiculo.Value}
+            objModelo.marcaED = New CdvModeloSoapWS.marcaED With {.nroIntMarcaSpecified = True, .nroIntMarca = cboMarca.Value}
+            objModelo.tipoVeiculoED = New CdvModeloSoapWS.tipoVeiculoED With {.codTipoVeiculoSpecified = True, .codTipoVeiculo = cboTipoVeiculo.Value}
             objModelo = mModeloRN.inclui(objModelo)
             ' Set directly because the suppressed model change handler would not fetch it.
             m_itemModelo = objModelo
-            CCdvGen.montaComboModelo(cboModelo, New CdvMarcaWS.marcaED() With {.nroIntMarcaSpecified = True, .nroIntMarca = cboMarca.Value}, True, tpSituacao.ATIVO)
+            CCdvGen.montaComboModelo(cboModelo, New CdvMarcaSoapWS.marcaED() With {.nroIntMarcaSpecified = True, .nroIntMarca = cboMarca.Value}, True, tpSituacao.ATIVO)
             cboModelo.Value = objModelo.nroIntModelo
         Catch ex As Exception
             NorteNix.Util.FunGen.TrataErro(ex)
@@ -249,13 +249,13 @@ Public Class FrmMarcaModeloRenavam
             m_Editing = False
         End Try
     End Sub
-    Private Sub oFormNovoEditar_modeloAtualizado(ByVal objModelo As CdvModeloWS.modeloED) Handles oFormNovoEditar.modeloAtualizado
+    Private Sub oFormNovoEditar_modeloAtualizado(ByVal objModelo As CdvModeloSoapWS.modeloED) Handles oFormNovoEditar.modeloAtualizado
         Try
             m_Editing = True
             objModelo = mModeloRN.altera(objModelo)
             m_itemModelo = objModelo
             ' Unlike after an insert, this reload also passes the record's vehicle type.
-            CCdvGen.montaComboModelo(cboModelo, New CdvMarcaWS.marcaED() With {.nroIntMarcaSpecified = True, .nroIntMarca = cboMarca.Value, .tipoVeiculoED = New CdvMarcaWS.tipoVeiculoED With {.codTipoVeiculoSpecified = True, .codTipoVeiculo = m_iTipoVeiculo}}, True, tpSituacao.ATIVO)
+            CCdvGen.montaComboModelo(cboModelo, New CdvMarcaSoapWS.marcaED() With {.nroIntMarcaSpecified = True, .nroIntMarca = cboMarca.Value, .tipoVeiculoED = New CdvMarcaSoapWS.tipoVeiculoED With {.codTipoVeiculoSpecified = True, .codTipoVeiculo = m_iTipoVeiculo}}, True, tpSituacao.ATIVO)
             cboModelo.Value = objModelo.nroIntModelo
         Catch ex As Exception
             NorteNix.Util.FunGen.TrataErro(ex)
@@ -266,13 +266,13 @@ Public Class FrmMarcaModeloRenavam
 #End Region
 
 #Region " METODOS "
-    Private Sub verificaMarcaInativa(ByVal editaMarca As CdvMarcaModeloRenavamWS.marcaED)
+    Private Sub verificaMarcaInativa(ByVal editaMarca As CdvMarcaModeloRenavamSoapWS.marcaED)
         Try
             Dim marcaAtivo = (From marca In cboMarca.Items Where marca.nroIntMarca = editaMarca.nroIntMarca Select marca).ToList()
             If marcaAtivo.Count = 0 Then
                 ' The brand combo holds only active brands, so a linked inactive brand is
                 ' appended; otherwise setting cboMarca.Value could not select it.
-                cboMarca.AddItem(New CdvMarcaWS.marcaReduzED With { _
+                cboMarca.AddItem(New CdvMarcaSoapWS.marcaVO With { _
                     .nroIntMarca = editaMarca.nroIntMarca, _
                     .nomeMarca = editaMarca.nomeMarca}, -1)
             End If
@@ -280,13 +280,13 @@ Public Class FrmMarcaModeloRenavam
             NorteNix.Util.FunGen.TrataErro(ex)
         End Try
     End Sub
-    Private Sub verificaModeloInativo(ByVal editaModelo As CdvMarcaModeloRenavamWS.modeloED)
+    Private Sub verificaModeloInativo(ByVal editaModelo As CdvMarcaModeloRenavamSoapWS.modeloED)
         Try
             Dim modeloAtivo = (From modelo In cboModelo.Items Where modelo.nroIntModelo = editaModelo.nroIntModelo Select modelo).ToList()
             If modeloAtivo.Count = 0 Then
                 ' Same as for brands: an inactive linked model is appended so cboModelo.Value can
                 ' select it.
-                cboModelo.AddItem(New CdvModeloWS.modeloReduzED With { _
+                cboModelo.AddItem(New CdvModeloSoapWS.modeloVO With { _
                     .nroIntModelo = editaModelo.nroIntModelo, _
                     .nomeModelo = editaModelo.nomeModelo}, -1)
             End If
@@ -348,7 +348,7 @@ Public Class FrmMarcaModeloRenavam
     ''' </summary>
     Private Sub ConsultaRegistro(ByVal nroIntCodMarcaRenavam As Long)
         Try
-            m_marcaModeloRenavamED = New CdvMarcaModeloRenavamWS.marcaModeloRenavamED()
+            m_marcaModeloRenavamED = New CdvMarcaModeloRenavamSoapWS.marcaModeloRenavamED()
             m_marcaModeloRenavamED.codMarcaRenavam = nroIntCodMarcaRenavam
             m_marcaModeloRenavamED.codMarcaRenavamSpecified = True
             m_marcaModeloRenavamED = mMarcaModeloRenavamRN.consulta(m_marcaModeloRenavamED)
@@ -382,7 +382,6 @@ Public Class FrmMarcaModeloRenavam
                     cboTipoVeiculo.Value = m_iTipoVeiculo
                 End If
 
-                DadosControle = m_marcaModeloRenavamED.controlePropriedades
             End If
 
         Catch ex As Exception

@@ -1,16 +1,16 @@
 Public Class FrmMarcaModeloRenavamEditar
 
-    Public Event marcaAtualizada(ByVal objMarca As SELTETOR.CdvMarcaWS.marcaED)
-    Public Event marcaIncluida(ByVal objMarca As SELTETOR.CdvMarcaWS.marcaED)
-    Public Event modeloAtualizado(ByVal objModelo As SELTETOR.CdvModeloWS.modeloED)
-    Public Event modeloIncluido(ByVal objModelo As SELTETOR.CdvModeloWS.modeloED)
+    Public Event marcaAtualizada(ByVal objMarca As SELTETOR.CdvMarcaSoapWS.marcaED)
+    Public Event marcaIncluida(ByVal objMarca As SELTETOR.CdvMarcaSoapWS.marcaED)
+    Public Event modeloAtualizado(ByVal objModelo As SELTETOR.CdvModeloSoapWS.modeloED)
+    Public Event modeloIncluido(ByVal objModelo As SELTETOR.CdvModeloSoapWS.modeloED)
 
     ''' <summary>
     ''' Stays Nothing when the dialog is opened for a make, so "m_itemModelo Is Nothing" is the test
     ''' for make mode in ValidarDados and Salvar.
     ''' </summary>
-    Private m_itemModelo As SELTETOR.CdvModeloWS.modeloED
-    Private m_itemMarca As SELTETOR.CdvMarcaWS.marcaED
+    Private m_itemModelo As SELTETOR.CdvModeloSoapWS.modeloED
+    Private m_itemMarca As SELTETOR.CdvMarcaSoapWS.marcaED
     Private m_novo As Boolean = False
     ''' <summary>
     ''' Declared WithEvents so the handler follows whichever generic-model form was opened last;
@@ -18,22 +18,21 @@ Public Class FrmMarcaModeloRenavamEditar
     ''' </summary>
     Private WithEvents oFormModeloGenerico As FrmModeloGenerico
 
-    Public Sub New(ByVal itemMarca As SELTETOR.CdvMarcaWS.marcaReduzED)
+    Public Sub New(ByVal itemMarca As SELTETOR.CdvMarcaSoapWS.marcaVO)
         Try
             InitializeComponent()
-            m_itemMarca = New SELTETOR.CdvMarcaWS.marcaED
+            m_itemMarca = New SELTETOR.CdvMarcaSoapWS.marcaED
             prMarcaModelo.LabelText = "Nome Marca:"
 
             ' Only a positive number is an existing record; zero or less opens the dialog in
             ' insert mode.
             If itemMarca.nroIntMarca > 0 Then
-                Dim rnObjCliente = CType(NorteNix.Servidor.FunServ.CreateObjWebService(GetType(SELTETOR.CdvMarcaWS.CdvMarcaRNImplClient)), SELTETOR.CdvMarcaWS.CdvMarcaRNImplClient)
+                Dim rnObjCliente = CType(SELTETOR.CCdvGen.CreateWS(GetType(SELTETOR.CdvMarcaSoapWS.MarcaSoapClient)), SELTETOR.CdvMarcaSoapWS.MarcaSoapClient)
 
                 ' Loads the full record so that editing keeps the fields this dialog does not
                 ' show.
-                m_itemMarca = rnObjCliente.consultaSimples(New SELTETOR.CdvMarcaWS.marcaED() With {.nroIntMarcaSpecified = True, .nroIntMarca = itemMarca.nroIntMarca})
+                m_itemMarca = rnObjCliente.consulta(New SELTETOR.CdvMarcaSoapWS.marcaED() With {.nroIntMarcaSpecified = True, .nroIntMarca = itemMarca.nroIntMarca})
                 prMarcaModelo.Text = itemMarca.nomeMarca
-                Me.DadosControle = m_itemMarca.controlePropriedades
                 Me.Text = String.Format("Editar Marca [{0}]", itemMarca.nroIntMarca)
             Else
                 Me.Text = String.Format("Nova Marca")
@@ -46,19 +45,18 @@ Public Class FrmMarcaModeloRenavamEditar
         End Try
     End Sub
 
-    Public Sub New(ByVal itemModelo As SELTETOR.CdvModeloWS.modeloReduzED)
+    Public Sub New(ByVal itemModelo As SELTETOR.CdvModeloSoapWS.modeloVO)
         Try
             InitializeComponent()
             ' Set even for a new model, so a model dialog is never taken for a make dialog.
-            m_itemModelo = New SELTETOR.CdvModeloWS.modeloED
+            m_itemModelo = New SELTETOR.CdvModeloSoapWS.modeloED
             prMarcaModelo.LabelText = "Nome Modelo:"
 
             If itemModelo.nroIntModelo > 0 Then
-                Dim rnObjCliente = CType(NorteNix.Servidor.FunServ.CreateObjWebService(GetType(SELTETOR.CdvModeloWS.CdvModeloRNImplClient)), SELTETOR.CdvModeloWS.CdvModeloRNImplClient)
+                Dim rnObjCliente = CType(SELTETOR.CCdvGen.CreateWS(GetType(SELTETOR.CdvModeloSoapWS.ModeloSoapClient)), SELTETOR.CdvModeloSoapWS.ModeloSoapClient)
 
-                m_itemModelo = rnObjCliente.consultaSimples(New SELTETOR.CdvModeloWS.modeloED() With {.nroIntModeloSpecified = True, .nroIntModelo = itemModelo.nroIntModelo})
+                m_itemModelo = rnObjCliente.consulta(New SELTETOR.CdvModeloSoapWS.modeloED() With {.nroIntModeloSpecified = True, .nroIntModelo = itemModelo.nroIntModelo})
                 prMarcaModelo.Text = itemModelo.nomeModelo
-                Me.DadosControle = m_itemModelo.controlePropriedades
                 Me.Text = String.Format("Editar Modelo [{0}]", itemModelo.nroIntModelo)
             Else
                 Me.Text = String.Format("Novo Modelo")
@@ -159,7 +157,7 @@ Public Class FrmMarcaModeloRenavamEditar
 
                 If m_itemModelo Is Nothing Then
                     If m_novo Then
-                        RaiseEvent marcaIncluida(New SELTETOR.CdvMarcaWS.marcaED With {.nomeMarca = prMarcaModelo.Text.Trim})
+                        RaiseEvent marcaIncluida(New SELTETOR.CdvMarcaSoapWS.marcaED With {.nomeMarca = prMarcaModelo.Text.Trim})
                     Else
                         ' The loaded record is changed in place, so its other fields reach the
                         ' handler unchanged.
@@ -168,7 +166,7 @@ Public Class FrmMarcaModeloRenavamEditar
                     End If
                 Else
                     If m_novo Then
-                        RaiseEvent modeloIncluido(New SELTETOR.CdvModeloWS.modeloED With {.nomeModelo = prMarcaModelo.Text.Trim, .modeloGenericoED = cbModeloGenerico.SelectedItem})
+                        RaiseEvent modeloIncluido(New SELTETOR.CdvModeloSoapWS.modeloED With {.nomeModelo = prMarcaModelo.Text.Trim, .modeloGenericoED = cbModeloGenerico.SelectedItem})
                     Else
                         m_itemModelo.nomeModelo = prMarcaModelo.Text.Trim
                         m_itemModelo.modeloGenericoED = cbModeloGenerico.SelectedItem
