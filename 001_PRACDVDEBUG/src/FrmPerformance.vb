@@ -60,10 +60,10 @@ Public Class FrmPerformance
                             elapsed.Minutes.ToString("00") & ":" & elapsed.Seconds.ToString("00")
                     End If
                 Else
-                    Aviso("Placa Inválida", Nothing)
+                    NorteNix.Util.FunGen.Aviso("Placa Inválida", Nothing)
                 End If
             Else
-                Aviso("Informe a Placa", Nothing)
+                NorteNix.Util.FunGen.Aviso("Informe a Placa", Nothing)
             End If
         Catch ex As Exception
             ' Service faults land here too, and any progress lines already written stay in

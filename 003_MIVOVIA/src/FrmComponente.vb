@@ -238,7 +238,7 @@ Public Class FrmComponente
         End Try
     End Function
     '------------------------------------------------------------------------------------------------------------------------
-    Private Sub lsvDerivadas_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lsvDerivadas_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lsvDerivadas.DoubleClick
         Try
             If Not lsvDerivadas.SelectedItems(0).SubItems Is Nothing AndAlso lsvDerivadas.SelectedItems(0).SubItems.Count = 5 Then
                 Dim intComponente = CLng(lsvDerivadas.SelectedItems(0).SubItems(4).Text)

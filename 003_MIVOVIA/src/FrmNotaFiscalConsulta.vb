@@ -119,7 +119,7 @@ Partial Public Class FrmNotaFiscalConsulta
     ''' Clears the box first so that deselecting, or picking a row without additional info, never
     ''' leaves the previous row's text visible.
     ''' </summary>
-    Private Sub lvItens_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub lvItens_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvItens.SelectedIndexChanged
         txtInfAdicProd.Text = ""
         If lvItens.SelectedItems.Count > 0 Then
             If lvItens.SelectedItems(0).Tag IsNot Nothing Then
@@ -147,6 +147,42 @@ Partial Public Class FrmNotaFiscalConsulta
                 If Char.IsDigit(caractere) Then chave &= caractere
             Next
             txtChavePesquisa.Text = chave
+        End If
+    End Sub
+
+    'Consulta o XML da NFe/NFCe pela chave de acesso (44 dígitos) em segundo plano
+    Private Sub btnPesquisar_Click(sender As Object, e As EventArgs) Handles btnPesquisar.Click
+        txtChavePesquisa_Leave(sender, e)
+        If txtChavePesquisa.Text.Length <> 44 Then
+            MessageBox.Show("Informe a chave de acesso da NFe/NFCe com 44 dígitos.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
+        End If
+        lvItens.Items.Clear()
+        btnPesquisar.Enabled = False
+        bwConsultaNfe.RunWorkerAsync(txtChavePesquisa.Text)
+    End Sub
+
+    ''' <summary>
+    ''' The model is in digits 21-22 of the key: 65 is an NFCe, any other (55) an NFe.
+    ''' </summary>
+    Private Sub bwConsultaNfe_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bwConsultaNfe.DoWork
+        Dim chave As String = e.Argument
+        Dim notaFiscalWS As CdvNotaFiscalSoapWS.NotaFiscalSoapClient = CCdvGen.CreateWS(GetType(CdvNotaFiscalSoapWS.NotaFiscalSoapClient))
+        If chave.Substring(20, 2) = "65" Then
+            e.Result = notaFiscalWS.consultaXmlNFCe(chave)
+        Else
+            e.Result = notaFiscalWS.consultaXmlNFe(chave)
+        End If
+    End Sub
+
+    Private Sub bwConsultaNfe_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bwConsultaNfe.RunWorkerCompleted
+        btnPesquisar.Enabled = True
+        If e.Error IsNot Nothing Then
+            TrataErro(e.Error)
+        Else
+            Dim xml As String = If(CStr(e.Result), "")
+            txtXml.Text = xml
+            CarregarDadosNota(xml)
         End If
     End Sub
 

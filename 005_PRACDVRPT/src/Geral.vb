@@ -255,6 +255,21 @@ Public Class Geral
     End Sub
 
     ''' <summary>
+    ''' The same labels laid out for continuous form, for every format other than "A".
+    ''' </summary>
+    Public Sub PreviewEtiquetasContinuas(ByVal Etiquetas As SELTETOR.EtiquetaEstoqueDS)
+        Try
+
+            Dim moRpt As New EstoqueEtiquetaContinua
+            moRpt.SetDataSource(Etiquetas)
+            PreviewRPT(moRpt, "Relatório Etiquetas")
+
+        Catch ex As Exception
+            Throw New Exception(ex.Message, ex)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Code outside this assembly cannot reach PreviewRPT because it lives in a Friend module, so
     ''' this public wrapper exposes it.
     ''' </summary>

@@ -163,7 +163,7 @@ Public Class CdvTVGItensNF
     ''' Returns True only after the user confirms and every item is sent. The other exits return
     ''' False after a warning, or with the errors marked on the rows.
     ''' </summary>
-    Function Salvar(ByVal documentosAnexados As Dictionary(Of String, List(Of Int64))) As Boolean
+    Function Salvar(Optional ByVal documentosAnexados As Dictionary(Of String, List(Of Int64)) = Nothing) As Boolean
         Dim qtdLinhasBloqueadas As Integer = 0
         Dim notaFiscalITD() As CdvNotaFiscalSoapWS.notaFiscalItemED
 
@@ -215,8 +215,9 @@ Public Class CdvTVGItensNF
                                     Dim idVeiculo As String = Utils.ObterPlacaChassi(item.veiculo.txtPlaca, item.veiculo.txtChassi)
                                     ' documentosAnexados must hold a key from ObterPlacaChassi for
                                     ' every type 1 item. A missing key throws
-                                    ' KeyNotFoundException, and the catch rethrows it.
-                                    arquivos = documentosAnexados.Item(idVeiculo)
+                                    ' KeyNotFoundException, and the catch rethrows it. Without
+                                    ' the dictionary (004 saves without attachments) the list stays empty.
+                                    If documentosAnexados IsNot Nothing Then arquivos = documentosAnexados.Item(idVeiculo)
                                 Else
                                     'LISTA VAZIA PARA PEÇAS E VEÍCULO ESTRANGEIRO
                                     arquivos = New List(Of Long)

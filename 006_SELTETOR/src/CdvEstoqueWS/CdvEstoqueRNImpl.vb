@@ -13,12 +13,9 @@ Namespace CdvEstoqueWS
         Function consultaSimplesEstoqueEntrada(ByVal request As consultaSimplesEstoqueEntradaRequest) As consultaSimplesEstoqueEntradaResponse1
         <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
          System.ServiceModel.XmlSerializerFormatAttribute()>  _
-        Function listaEstoqueEntradaReduzida(ByVal request As listaEstoqueEntradaReduzidaRequest) As listaEstoqueEntradaReduzidaResponse
-        <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
-         System.ServiceModel.XmlSerializerFormatAttribute()>  _
         Function listaPadraoEstoqueEntradaReduzida(ByVal request As listaPadraoEstoqueEntradaReduzidaRequest) As listaPadraoEstoqueEntradaReduzidaResponse
         <System.ServiceModel.OperationContractAttribute(Action:="", ReplyAction:="*"),  _
          System.ServiceModel.XmlSerializerFormatAttribute()>  _
-        Function salvar(ByVal request As salvarRequest) As salvarResponse1
+        Function salvarInservivel(ByVal request As salvarInservivelRequest) As salvarInservivelResponse1
     End Interface
 End Namespace

@@ -30,17 +30,6 @@ Namespace CdvEstoqueWS
             Return retVal.[return]
         End Function
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function CdvEstoqueWS_CdvEstoqueRNImpl_listaEstoqueEntradaReduzida(ByVal request As SELTETOR.CdvEstoqueWS.listaEstoqueEntradaReduzidaRequest) As SELTETOR.CdvEstoqueWS.listaEstoqueEntradaReduzidaResponse Implements SELTETOR.CdvEstoqueWS.CdvEstoqueRNImpl.listaEstoqueEntradaReduzida
-            Return MyBase.Channel.listaEstoqueEntradaReduzida(request)
-        End Function
-        Public Function listaEstoqueEntradaReduzida(ByVal arg0 As SELTETOR.CdvEstoqueWS.estoqueEntradaED, ByVal arg1 As SELTETOR.CdvEstoqueWS.propriedadesLista) As SELTETOR.CdvEstoqueWS.estoqueEntradaReduzED()
-            Dim inValue As SELTETOR.CdvEstoqueWS.listaEstoqueEntradaReduzidaRequest = New SELTETOR.CdvEstoqueWS.listaEstoqueEntradaReduzidaRequest()
-            inValue.arg0 = arg0
-            inValue.arg1 = arg1
-            Dim retVal As SELTETOR.CdvEstoqueWS.listaEstoqueEntradaReduzidaResponse = CType(Me,SELTETOR.CdvEstoqueWS.CdvEstoqueRNImpl).listaEstoqueEntradaReduzida(inValue)
-            Return retVal.[return]
-        End Function
-        <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
         Public Function CdvEstoqueWS_CdvEstoqueRNImpl_listaPadraoEstoqueEntradaReduzida(ByVal request As SELTETOR.CdvEstoqueWS.listaPadraoEstoqueEntradaReduzidaRequest) As SELTETOR.CdvEstoqueWS.listaPadraoEstoqueEntradaReduzidaResponse Implements SELTETOR.CdvEstoqueWS.CdvEstoqueRNImpl.listaPadraoEstoqueEntradaReduzida
             Return MyBase.Channel.listaPadraoEstoqueEntradaReduzida(request)
         End Function
@@ -52,13 +41,13 @@ Namespace CdvEstoqueWS
             Return retVal.[return]
         End Function
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function CdvEstoqueWS_CdvEstoqueRNImpl_salvar(ByVal request As SELTETOR.CdvEstoqueWS.salvarRequest) As SELTETOR.CdvEstoqueWS.salvarResponse1 Implements SELTETOR.CdvEstoqueWS.CdvEstoqueRNImpl.salvar
-            Return MyBase.Channel.salvar(request)
+        Public Function CdvEstoqueWS_CdvEstoqueRNImpl_salvarInservivel(ByVal request As SELTETOR.CdvEstoqueWS.salvarInservivelRequest) As SELTETOR.CdvEstoqueWS.salvarInservivelResponse1 Implements SELTETOR.CdvEstoqueWS.CdvEstoqueRNImpl.salvarInservivel
+            Return MyBase.Channel.salvarInservivel(request)
         End Function
-        Public Function salvar(ByVal arg0() As SELTETOR.CdvEstoqueWS.estoqueEntradaED) As Integer
-            Dim inValue As SELTETOR.CdvEstoqueWS.salvarRequest = New SELTETOR.CdvEstoqueWS.salvarRequest()
+        Public Function salvarInservivel(ByVal arg0 As SELTETOR.CdvEstoqueWS.estoqueEntradaED) As Boolean
+            Dim inValue As SELTETOR.CdvEstoqueWS.salvarInservivelRequest = New SELTETOR.CdvEstoqueWS.salvarInservivelRequest()
             inValue.arg0 = arg0
-            Dim retVal As SELTETOR.CdvEstoqueWS.salvarResponse1 = CType(Me,SELTETOR.CdvEstoqueWS.CdvEstoqueRNImpl).salvar(inValue)
+            Dim retVal As SELTETOR.CdvEstoqueWS.salvarInservivelResponse1 = CType(Me,SELTETOR.CdvEstoqueWS.CdvEstoqueRNImpl).salvarInservivel(inValue)
             Return retVal.[return]
         End Function
     End Class

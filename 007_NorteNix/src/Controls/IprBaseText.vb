@@ -152,5 +152,15 @@ Public Enum TipoDigitacao
     Todas = QualquerCaracter
     Todos = QualquerCaracter
     VARCHAR = QualquerCaracter
+    QualquerCaractere = QualquerCaracter
+    String30 = QualquerCaracter
+    feminino = QualquerCaracter
+    CaracterAlfanumerico = AlfabeticoNumeros
+    ' Names 005_PRACDVRPT's designers use.
+    NumerosInteiros = Numerico
+    Maximo3 = AlfabeticoNumeros
+    ' Names 001_PRACDVDEBUG's designers use.
+    Placa = AlfabeticoNumeros
+    ComboList = QualquerCaracter
 End Enum
 End Namespace

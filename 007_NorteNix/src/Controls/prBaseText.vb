@@ -76,6 +76,9 @@ Public Class prBaseText
         tcComumValidacao = NaoUsar
         Todos = NaoUsar
         Tudo = NaoUsar
+        NaoDefinida = NaoUsar
+        ' Names 005_PRACDVRPT's designers use.
+        Nunca = NaoUsar
     End Enum
 
     Dim miKey As Integer 'Armazena código da tecla digitada em PreviewKeyDown

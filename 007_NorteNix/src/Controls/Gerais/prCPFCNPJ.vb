@@ -10,6 +10,7 @@ Public Class prCPFCNPJ
 		CNPJ = 2
 	    Fisica = CPF
 	    Juridica = CNPJ
+	    CNPJSocial = CNPJ
 	End Enum
 
     ''' <summary>

@@ -22,6 +22,9 @@ Public Class prOkCancelarAjuda
         EspacamentoEsquerda = [Horizontal]
         Right = [Horizontal]
         ds = [Horizontal]
+        ' Names 005_PRACDVRPT's designers use.
+        DIREITA_ESQUERDA = [Horizontal]
+        HorizontalInferiorDireito = [Horizontal]
     End Enum
 
 #Region " Eventos "

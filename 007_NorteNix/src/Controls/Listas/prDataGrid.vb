@@ -1710,13 +1710,21 @@ Namespace Controls.Listas
 #End Region
 
 #Region " Ciclo de vida "
+        ''' <summary>
+        ''' The list takes the size it is given, so a screen that sizes itself to its contents
+        ''' (AutoSize) keeps the size it was designed with.
+        ''' </summary>
+        Public Overrides Function GetPreferredSize(ByVal proposedSize As Size) As Size
+            Return Size
+        End Function
+
         Protected Overrides Sub OnLoad(ByVal e As EventArgs)
             MyBase.OnLoad(e)
             Try
                 If FunGen.DesignMode() OrElse ParentForm Is Nothing Then Exit Sub
                 If mbLocalizarDefault AndAlso btnLocalizar.Visible Then ParentForm.AcceptButton = btnLocalizar
-                moTrataMenu.InicializarMenus()
                 ArrumaBotoes()
+                moTrataMenu.InicializarMenus()
             Catch ex As Exception
                 FunGen.TrataErro(ex)
             End Try

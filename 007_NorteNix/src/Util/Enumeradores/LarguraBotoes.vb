@@ -31,5 +31,10 @@ Public Enum LarguraBotoes
     Maior = Grande
     Largo = Grande
     Expandido = Extra
+    peq = Pequeno
+    Cinco = Pequeno
+    Largura01 = Pequeno
+    ' Names 005_PRACDVRPT's designers use.
+    Padrao2 = Pequeno
 End Enum
 End Namespace

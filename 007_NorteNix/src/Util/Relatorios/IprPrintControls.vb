@@ -13,5 +13,6 @@ Public Enum OrientacaoImpressao
     ' Names 003_MIVOVIA's designers use for the same members.
     NaoDefinida_ReportBuilder = Automatico
     PRPage = Automatico
+    NaoDefinida = Automatico
 End Enum
 End Namespace
