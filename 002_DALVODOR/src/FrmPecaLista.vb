@@ -147,13 +147,13 @@ Public Class FrmPecaLista
                     ' When paging, an empty page is expected, so the warning is shown only for a
                     ' new search.
                     If Not bMais Then
-                        Aviso("Nenhuma peça encontrada.", Nothing)
+                        CCdvGen.Aviso("Nenhuma peça encontrada.", Nothing)
                     End If
                     dtgPecas.BotaoRodapeEnabled = False
                 End If
             Else
                 If Not bMais Then
-                    Aviso("Nenhuma peça encontrada.", Nothing)
+                    CCdvGen.Aviso("Nenhuma peça encontrada.", Nothing)
                 End If
                 dtgPecas.BotaoRodapeEnabled = False
             End If

@@ -100,11 +100,11 @@ Public Class FrmEstoqueEntradaPorComponente
                                MsgBoxStyle.Information)
                         Return True
                     Else
-                        Aviso("Nenhum Componente foi informado.")
+                        FunGen.Aviso("Nenhum Componente foi informado.")
                     End If
                 End If
             Else
-                Aviso("Há erros na seleção de componentes que devem ser corrigidos antes de salvar.")
+                FunGen.Aviso("Há erros na seleção de componentes que devem ser corrigidos antes de salvar.")
             End If
             Return False
         Catch ex As Exception
@@ -155,7 +155,7 @@ Public Class FrmEstoqueEntradaPorComponente
 
                 prValidacoes.RemoveError(prCboTpVeiculo)
 
-                Dim tipoVeiculoED As New CdvComponenteWS.tipoVeiculoED
+                Dim tipoVeiculoED As New CdvComponenteSoapWS.tipoVeiculoED
 
                 ClonarObjeto(tipoVeiculoED, prCboTpVeiculo.SelectedItem)
 
@@ -166,7 +166,7 @@ Public Class FrmEstoqueEntradaPorComponente
                                      tpSituacao.Ativo, True, False)
 
                 'Remove dos combos o componente de tipo Conj. Chassi/Monobloco
-                Dim listaComponenteED As CdvComponenteWS.componenteReduzED
+                Dim listaComponenteED As CdvComponenteSoapWS.componenteVO
 
                 ' Only the first matching item is removed, and the loop stops right after the
                 ' removal instead of going on over the changed Items collection.
@@ -323,11 +323,11 @@ Public Class FrmEstoqueEntradaPorComponente
     ''' <summary>
     ''' Builds the model stock entry handed to the grid, taken from the validated invoice.
     ''' </summary>
-    Private Function PreencheEDModelo() As CdvEstoqueWS.estoqueEntradaED
+    Private Function PreencheEDModelo() As CdvEstoqueSoapWS.estoqueEntradaED
         Try
-            Dim estoqueEntradaED As New CdvEstoqueWS.estoqueEntradaED
+            Dim estoqueEntradaED As New CdvEstoqueSoapWS.estoqueEntradaED
             With estoqueEntradaED
-                .notaFiscalEntrada = New CdvEstoqueWS.notaFiscalED
+                .notaFiscalEntrada = New CdvEstoqueSoapWS.notaFiscalED
                 With .notaFiscalEntrada
                     .codCredenciado = m_notaFiscalED.codCredenciado
                     ' Each value-type field needs its Specified flag set, or it is left out of the
@@ -336,7 +336,7 @@ Public Class FrmEstoqueEntradaPorComponente
                     .nroIntNotaFiscal = m_notaFiscalED.nroIntNotaFiscal
                     .dthEmissaoSpecified = True
                     .dthEmissao = m_notaFiscalED.dthEmissao
-                    .pessoa = New CdvEstoqueWS.pessoaED
+                    .pessoa = New CdvEstoqueSoapWS.pessoaED
                     .pessoa.nroIntPessoaSpecified = True
                     ' This needs the invoice's pessoa, so m_notaFiscalED must come from a
                     ' successful validaNota.
@@ -506,7 +506,7 @@ Public Class FrmEstoqueEntradaPorComponente
                 End If
 
             Else
-                Aviso("Erro carregando automódulo RaldaLin")
+                FunGen.Aviso("Erro carregando automódulo RaldaLin")
             End If
         Catch ex As Exception
             TrataErro(ex)
@@ -535,20 +535,20 @@ Public Class FrmEstoqueEntradaPorComponente
     ''' Fetches the selected component with its hierarchy, so a component must be selected in the
     ''' combo. Returns Nothing after an error.
     ''' </summary>
-    Private Function buscaComponenteComHierarquia() As CdvComponenteWS.componenteHierarquicoReduzED
+    Private Function buscaComponenteComHierarquia() As CdvComponenteSoapWS.componenteHierarquicoVO
         Try
 
             'Busca o componente e sua hierarquia abaixo
-            Dim listCompRedHier(0) As CdvComponenteWS.componenteHierarquicoReduzED
-            Dim componenteED As New CdvComponenteWS.componenteED
-            Dim objComponenteWS As CdvComponenteWS.CdvComponenteRNImplClient
+            Dim listCompRedHier(0) As CdvComponenteSoapWS.componenteHierarquicoVO
+            Dim componenteED As New CdvComponenteSoapWS.componenteED
+            Dim objComponenteWS As CdvComponenteSoapWS.ComponenteSoapClient
             With componenteED
                 .nroIntComponenteSpecified = True
                 .nroIntComponente = CType(Me.prCboComponente.SelectedItem, _
-                                          CdvComponenteWS.componenteReduzED).nroIntComponente
+                                          CdvComponenteSoapWS.componenteVO).nroIntComponente
             End With
 
-            objComponenteWS = CreateObjWebService(GetType(CdvComponenteWS.CdvComponenteRNImplClient))
+            objComponenteWS = CreateWS(GetType(CdvComponenteSoapWS.ComponenteSoapClient))
             listCompRedHier(0) = objComponenteWS.consultaHierarquicaComponenteReduzido(componenteED)
             'Limpa Campos Controles
             limpaCamposControles(listCompRedHier(0))

@@ -14,11 +14,11 @@ Imports NorteNix.Controls.Wizards
 Public Class FrmEstoqueEntradaPorSucata
 
     'Variáveis Referentes a parte funcional do formulário
-    Private m_veiVeiculoED As SELTETOR.CdvVeiculoWS.veiculoED
+    Private m_veiVeiculoED As SELTETOR.CdvVeiculoSoapWS.veiculoED
     Private m_notaFiscalED As SELTETOR.CdvNotaFiscalWS.notaFiscalED
     Private m_marcaModeloRenavamED As SELTETOR.CdvMarcaModeloRenavamWS.marcaModeloRenavamED
-    Private m_listEstoqueEntrada() As SELTETOR.CdvEstoqueWS.estoqueEntradaED
-    Private m_estoqueRN As SELTETOR.CdvEstoqueWS.CdvEstoqueRNImplClient
+    Private m_listEstoqueEntrada() As SELTETOR.CdvEstoqueSoapWS.estoqueEntradaED
+    Private m_estoqueRN As SELTETOR.CdvEstoqueSoapWS.EstoqueSoapClient
     Private m_iQtdRegSalvos As Integer = 0
     Private m_bErroExiste As Boolean = False
     Private m_TipoSucataMoto As Boolean = False
@@ -144,7 +144,7 @@ Public Class FrmEstoqueEntradaPorSucata
                 Call prValidacoes.SetError(Me.cboPlacas, "Obrigatório Informar a Placa do Veículo.")
             Else
                 ' Nothing means the plate lookup found no vehicle.
-                Me.m_veiVeiculoED = registraVeiculo(cboPlacas.Text.Trim)
+                Me.m_veiVeiculoED = registraVeiculo(New CdvVeiculoSoapWS.veiculoED With {.txtPlaca = cboPlacas.Text.Trim})
                 If (Me.m_veiVeiculoED Is Nothing) Then
                     Call prValidacoes.SetError(Me.cboPlacas, "Veículo Não Localizado.")
                 End If
@@ -215,7 +215,7 @@ Public Class FrmEstoqueEntradaPorSucata
             If Not (Me.m_veiVeiculoED Is Nothing) Then
                 Dim componenteED As New SELTETOR.CdvComponenteWS.componenteED
                 Dim propriedadeLista As New SELTETOR.CdvEstoqueWS.propriedadesLista
-                Dim estoqueEntradaED As New SELTETOR.CdvEstoqueWS.estoqueEntradaED
+                Dim estoqueEntradaED As New SELTETOR.CdvEstoqueSoapWS.estoqueEntradaED
 
                 sMensagemRetorno = String.Empty
                 ' No credenciado filter here, so entries of any credenciado come back. The loop
@@ -248,7 +248,7 @@ Public Class FrmEstoqueEntradaPorSucata
                 Dim componenteHierarquicoEd(0) As SELTETOR.CdvComponenteWS.componenteHierarquicoReduzED
 
                 componenteHierarquicoEd(0) = dadosRN.listaHierarquicaSucataVeicular(componenteED)
-                estoqueEntradaED.componente = New SELTETOR.CdvEstoqueWS.componenteED
+                estoqueEntradaED.componente = New SELTETOR.CdvEstoqueSoapWS.componenteED
                 ' With no component root for this vehicle type, the scrap cannot be registered at
                 ' all.
                 If Not (componenteHierarquicoEd(0) Is Nothing) Then
@@ -256,17 +256,17 @@ Public Class FrmEstoqueEntradaPorSucata
                     estoqueEntradaED.componente.nroIntComponenteSpecified = True
                 Else
                     sMensagemRetorno = "Sucata não pode ser cadastrada para o tipo de veículo informado."
-                    Call Aviso(sMensagemRetorno)
+                    Call FunGen.Aviso(sMensagemRetorno)
                     Me.txtTPVeiculo.Focus()
                     Return False
                 End If
 
-                Me.m_estoqueRN = CType(CreateObjWebService(GetType(SELTETOR.CdvEstoqueWS.CdvEstoqueRNImplClient)), SELTETOR.CdvEstoqueWS.CdvEstoqueRNImplClient)
-                Dim listaEstoqueReduzED() As SELTETOR.CdvEstoqueWS.estoqueEntradaReduzED
-                listaEstoqueReduzED = Me.m_estoqueRN.listaEstoqueEntradaReduzida(estoqueEntradaED, propriedadeLista)
+                Me.m_estoqueRN = CType(CreateWS(GetType(SELTETOR.CdvEstoqueSoapWS.EstoqueSoapClient)), SELTETOR.CdvEstoqueSoapWS.EstoqueSoapClient)
+                Dim listaEstoqueReduzED() As SELTETOR.CdvEstoqueSoapWS.estoqueEntradaVO
+                listaEstoqueReduzED = Me.m_estoqueRN.listaEstoqueEntradaReduzida(estoqueEntradaED)
 
                 If Not listaEstoqueReduzED Is Nothing Then
-                    For Each item As SELTETOR.CdvEstoqueWS.estoqueEntradaReduzED In listaEstoqueReduzED
+                    For Each item As SELTETOR.CdvEstoqueSoapWS.estoqueEntradaVO In listaEstoqueReduzED
                         ' Only entries with nothing taken out are checked. If both rules fail, the
                         ' second message replaces the first.
                         If item.qtdSaida = 0 Then
@@ -281,7 +281,7 @@ Public Class FrmEstoqueEntradaPorSucata
                             End If
 
                             If sMensagemRetorno <> String.Empty Then
-                                Call Aviso(sMensagemRetorno)
+                                Call FunGen.Aviso(sMensagemRetorno)
                                 Me.cboPlacas.Focus()
                                 Return False
                             End If
@@ -304,7 +304,7 @@ Public Class FrmEstoqueEntradaPorSucata
     Private Function consultaPlacaBaseNacionalEstadual() As Boolean
         Try
 
-            Me.m_veiVeiculoED = SELTETOR.CCdvGen.registraVeiculo(Me.cboPlacas.Text)
+            Me.m_veiVeiculoED = SELTETOR.CCdvGen.registraVeiculo(New CdvVeiculoSoapWS.veiculoED With {.txtPlaca = Me.cboPlacas.Text})
             If Not (Me.m_veiVeiculoED Is Nothing) Then
                 ' Only situation code 3 is accepted; any other code warns and returns False.
                 If (Me.m_veiVeiculoED.codSituacao = 3) Then
@@ -367,13 +367,13 @@ Public Class FrmEstoqueEntradaPorSucata
             Call reinicializarComponentes()
 
             'Cria a Versão Modelo (ED) para Enviar para Cada Tab Realizar o Processamento 
-            Dim estoqueEntradaEDModelo As SELTETOR.CdvEstoqueWS.estoqueEntradaED = Me.PreencheEDModelo()
+            Dim estoqueEntradaEDModelo As SELTETOR.CdvEstoqueSoapWS.estoqueEntradaED = Me.PreencheEDModelo()
 
             'Manda os ED para todas as Abas Controlar a Montagem das Arvores 
             Call ControlaAbas(tpAcaoAbas.Inicializar, estoqueEntradaEDModelo)
 
             'Retorna uma Coleção de Itens Salvos que Serão Carregados nas Abas de Estoque
-            Dim estoqueEntradaReduzED() As SELTETOR.CdvEstoqueWS.estoqueEntradaReduzED = Me.PreencheEDSalvo(estoqueEntradaEDModelo)
+            Dim estoqueEntradaReduzED() As SELTETOR.CdvEstoqueSoapWS.estoqueEntradaVO = Me.PreencheEDSalvo(estoqueEntradaEDModelo)
 
             ' Saved entries are shown again; a vehicle with none starts with the chassis marked.
             If Not estoqueEntradaReduzED Is Nothing AndAlso estoqueEntradaReduzED.Length > 0 Then
@@ -388,8 +388,8 @@ Public Class FrmEstoqueEntradaPorSucata
         End Try
     End Sub
 
-    Private Function ControlaAbas(ByVal tpAcao As tpAcaoAbas, Optional ByVal MainED As SELTETOR.CdvEstoqueWS.estoqueEntradaED = Nothing,
-                                    Optional ByVal estoqueSalvo() As SELTETOR.CdvEstoqueWS.estoqueEntradaReduzED = Nothing,
+    Private Function ControlaAbas(ByVal tpAcao As tpAcaoAbas, Optional ByVal MainED As SELTETOR.CdvEstoqueSoapWS.estoqueEntradaED = Nothing,
+                                    Optional ByVal estoqueSalvo() As SELTETOR.CdvEstoqueSoapWS.estoqueEntradaVO = Nothing,
                                     Optional ByVal sMsgErroMarcar As String = "") As Boolean
         Try
             Dim lIDEstoque As Long = 0
@@ -456,7 +456,7 @@ Public Class FrmEstoqueEntradaPorSucata
                             End If
 
                         ElseIf tpAcao = tpAcaoAbas.ColetarEstoqueInformado Then
-                            Dim array() As SELTETOR.CdvEstoqueWS.estoqueEntradaED = CdvTVG.LerEstoqueSelecionado
+                            Dim array() As SELTETOR.CdvEstoqueSoapWS.estoqueEntradaED = CdvTVG.LerEstoqueSelecionado
                             ' The count builds up even when the tab returns no rows. Salvar calls
                             ' the service based on this count, not on the list length.
                             m_iQtdRegSalvos += CdvTVG.QtdRegSalvos
@@ -497,7 +497,7 @@ Public Class FrmEstoqueEntradaPorSucata
         End Try
     End Function
 
-    Private Sub AddListaEstoque(ByVal aux_listEstoqueEntrada() As SELTETOR.CdvEstoqueWS.estoqueEntradaED)
+    Private Sub AddListaEstoque(ByVal aux_listEstoqueEntrada() As SELTETOR.CdvEstoqueSoapWS.estoqueEntradaED)
 
 
         ' Slot 0 still Nothing means the list is empty, so writing starts at 0. Otherwise it
@@ -509,7 +509,7 @@ Public Class FrmEstoqueEntradaPorSucata
         ' Nothing slots at the end of the list.
         ReDim Preserve m_listEstoqueEntrada(lUltPosicao + aux_listEstoqueEntrada.Length - 1)
 
-        For Each itemLista As SELTETOR.CdvEstoqueWS.estoqueEntradaED In aux_listEstoqueEntrada
+        For Each itemLista As SELTETOR.CdvEstoqueSoapWS.estoqueEntradaED In aux_listEstoqueEntrada
             If Not itemLista Is Nothing Then
                 m_listEstoqueEntrada(lUltPosicao) = itemLista
                 lUltPosicao += 1
@@ -522,12 +522,12 @@ Public Class FrmEstoqueEntradaPorSucata
     ''' Appends to the child list of the first entry, using the same position rule as
     ''' AddListaEstoque. It needs m_listEstoqueEntrada(0) to exist.
     ''' </summary>
-    Private Sub AddFilhoListaEstoque(ByVal aux_listEstoqueEntrada() As SELTETOR.CdvEstoqueWS.estoqueEntradaED)
+    Private Sub AddFilhoListaEstoque(ByVal aux_listEstoqueEntrada() As SELTETOR.CdvEstoqueSoapWS.estoqueEntradaED)
         Dim lUltPosicao As Long = m_listEstoqueEntrada(0).listaFilhos.GetUpperBound(0)
         lUltPosicao = If(Not m_listEstoqueEntrada(0).listaFilhos Is Nothing, lUltPosicao + 1, 0)
         ReDim Preserve m_listEstoqueEntrada(0).listaFilhos(lUltPosicao + aux_listEstoqueEntrada.Length - 1)
 
-        For Each itemLista As SELTETOR.CdvEstoqueWS.estoqueEntradaED In aux_listEstoqueEntrada
+        For Each itemLista As SELTETOR.CdvEstoqueSoapWS.estoqueEntradaED In aux_listEstoqueEntrada
             If Not itemLista Is Nothing Then
                 m_listEstoqueEntrada(0).listaFilhos(lUltPosicao) = itemLista
                 lUltPosicao += 1
@@ -535,10 +535,10 @@ Public Class FrmEstoqueEntradaPorSucata
         Next
     End Sub
 
-    Private Function PreencheEDSalvo(ByVal MainED As SELTETOR.CdvEstoqueWS.estoqueEntradaED) As SELTETOR.CdvEstoqueWS.estoqueEntradaReduzED()
+    Private Function PreencheEDSalvo(ByVal MainED As SELTETOR.CdvEstoqueSoapWS.estoqueEntradaED) As SELTETOR.CdvEstoqueSoapWS.estoqueEntradaVO()
         Try
-            Me.m_estoqueRN = CType(CreateObjWebService(GetType(SELTETOR.CdvEstoqueWS.CdvEstoqueRNImplClient)), SELTETOR.CdvEstoqueWS.CdvEstoqueRNImplClient)
-            Dim estoqueEntradaED As New SELTETOR.CdvEstoqueWS.estoqueEntradaED
+            Me.m_estoqueRN = CType(CreateWS(GetType(SELTETOR.CdvEstoqueSoapWS.EstoqueSoapClient)), SELTETOR.CdvEstoqueSoapWS.EstoqueSoapClient)
+            Dim estoqueEntradaED As New SELTETOR.CdvEstoqueSoapWS.estoqueEntradaED
             Dim propriedeLista As New SELTETOR.CdvEstoqueWS.propriedadesLista
 
             ' Unlike the stock check, this search is limited to the current client, so only its
@@ -546,8 +546,8 @@ Public Class FrmEstoqueEntradaPorSucata
             NorteNix.Util.FunGen.ClonarObjeto(estoqueEntradaED.veiculo, MainED.veiculo)
             estoqueEntradaED.codCredenciado = NorteNix.Servidor.FunServ.getMTM.Cliente
 
-            Dim dadosRN() As SELTETOR.CdvEstoqueWS.estoqueEntradaReduzED
-            dadosRN = Me.m_estoqueRN.listaEstoqueEntradaReduzida(estoqueEntradaED, propriedeLista)
+            Dim dadosRN() As SELTETOR.CdvEstoqueSoapWS.estoqueEntradaVO
+            dadosRN = Me.m_estoqueRN.listaEstoqueEntradaReduzida(estoqueEntradaED)
 
             Return dadosRN
         Catch ex As Exception
@@ -556,11 +556,11 @@ Public Class FrmEstoqueEntradaPorSucata
         End Try
     End Function
 
-    Private Function PreencheEDModelo() As SELTETOR.CdvEstoqueWS.estoqueEntradaED
+    Private Function PreencheEDModelo() As SELTETOR.CdvEstoqueSoapWS.estoqueEntradaED
         Try
-            Dim estoqueEntradaED As New SELTETOR.CdvEstoqueWS.estoqueEntradaED
+            Dim estoqueEntradaED As New SELTETOR.CdvEstoqueSoapWS.estoqueEntradaED
             With estoqueEntradaED
-                .notaFiscalEntrada = New SELTETOR.CdvEstoqueWS.notaFiscalED
+                .notaFiscalEntrada = New SELTETOR.CdvEstoqueSoapWS.notaFiscalED
                 With .notaFiscalEntrada
                     ' Needs m_notaFiscalED.pessoa and the vehicle model, its type and its brand.
                     ' If any is missing, the Catch returns Nothing.
@@ -570,29 +570,29 @@ Public Class FrmEstoqueEntradaPorSucata
                     .dthEmissaoSpecified = True
                     .dthEmissao = Me.m_notaFiscalED.dthEmissao
 
-                    .pessoa = New SELTETOR.CdvEstoqueWS.pessoaED
+                    .pessoa = New SELTETOR.CdvEstoqueSoapWS.pessoaED
                     With .pessoa
                         .nroIntPessoaSpecified = True
                         .nroIntPessoa = Me.m_notaFiscalED.pessoa.nroIntPessoa
                     End With
                 End With
 
-                .veiculo = New SELTETOR.CdvEstoqueWS.veiculoED
-                .modeloAno = New SELTETOR.CdvEstoqueWS.modeloAnoED
+                .veiculo = New SELTETOR.CdvEstoqueSoapWS.veiculoED
+                .modeloAno = New SELTETOR.CdvEstoqueSoapWS.modeloAnoED
                 With .modeloAno
                     .anoSpecified = True
                     .ano = Me.m_veiVeiculoED.anoModelo
 
-                    .modelo = New SELTETOR.CdvEstoqueWS.modeloED
+                    .modelo = New SELTETOR.CdvEstoqueSoapWS.modeloED
                     With .modelo
                         .nroIntModeloSpecified = True
                         .nroIntModelo = Me.m_veiVeiculoED.modelo.nroIntModelo
 
-                        .tipoVeiculoED = New SELTETOR.CdvEstoqueWS.tipoVeiculoED
+                        .tipoVeiculoED = New SELTETOR.CdvEstoqueSoapWS.tipoVeiculoED
                         .tipoVeiculoED.codTipoVeiculoSpecified = True
                         .tipoVeiculoED.codTipoVeiculo = Me.m_veiVeiculoED.modelo.tipoVeiculoED.codTipoVeiculo
 
-                        .marcaED = New SELTETOR.CdvEstoqueWS.marcaED
+                        .marcaED = New SELTETOR.CdvEstoqueSoapWS.marcaED
                         With .marcaED
                             .nroIntMarcaSpecified = True
                             .nroIntMarca = Me.m_veiVeiculoED.modelo.marcaED.nroIntMarca
@@ -602,7 +602,7 @@ Public Class FrmEstoqueEntradaPorSucata
 
                 End With
 
-                .modelo = New SELTETOR.CdvEstoqueWS.modeloED
+                .modelo = New SELTETOR.CdvEstoqueSoapWS.modeloED
                 With .modelo
                     .nroIntModeloSpecified = True
                     .nroIntModelo = Me.m_veiVeiculoED.modelo.nroIntModelo
@@ -614,7 +614,7 @@ Public Class FrmEstoqueEntradaPorSucata
                 .tpSituacao = "A"
             End With
 
-            CopiaVeiculoED(Me.m_veiVeiculoED, estoqueEntradaED.veiculo)
+            PreencheVeiculoED(Me.m_veiVeiculoED, estoqueEntradaED.veiculo)
             Return estoqueEntradaED
         Catch ex As Exception
             Call FunGen.TrataErro(ex)
@@ -739,11 +739,11 @@ Public Class FrmEstoqueEntradaPorSucata
                 End If
 
                 If Me.m_iQtdRegSalvos > 0 Then
-                    Me.m_estoqueRN = CType(CreateObjWebService(GetType(SELTETOR.CdvEstoqueWS.CdvEstoqueRNImplClient)), SELTETOR.CdvEstoqueWS.CdvEstoqueRNImplClient)
+                    Me.m_estoqueRN = CType(CreateWS(GetType(SELTETOR.CdvEstoqueSoapWS.EstoqueSoapClient)), SELTETOR.CdvEstoqueSoapWS.EstoqueSoapClient)
 
                     ' The service result replaces the local count. Nothing after this line reads
                     ' it.
-                    m_iQtdRegSalvos = Me.m_estoqueRN.salvar(Me.m_listEstoqueEntrada)
+                    m_iQtdRegSalvos = Me.m_estoqueRN.salvar(Me.m_listEstoqueEntrada, NorteNix.Servidor.FunServ.getMTM.Cliente)
 
                     MsgBox("Componente(s) incluído(s) com sucesso.", MsgBoxStyle.Information)
 
@@ -873,7 +873,7 @@ Public Class FrmEstoqueEntradaPorSucata
                         Me.buscarPlacas(Me.notaFiscalED)
                     End If
                 Else
-                    Call Aviso("Erro carregando automódulo RaldaLin")
+                    Call FunGen.Aviso("Erro carregando automódulo RaldaLin")
                 End If
             End If
 
@@ -887,7 +887,7 @@ Public Class FrmEstoqueEntradaPorSucata
             Me.cboPlacas.ReadOnly = False
             ' Clears errors left by an earlier search before the plates are reloaded.
             Call prValidacoes.Clear()
-            SELTETOR.CCdvGen.montaComboPlaca(Me.cboPlacas, notaFiscalED, True)
+            SELTETOR.CCdvGen.montaComboPlaca(Me.cboPlacas, New CdvNotaFiscalSoapWS.notaFiscalED With {.nroIntNotaFiscal = notaFiscalED.nroIntNotaFiscal}, True)
             ' A combo with one item holds no plate. With two items the constructor selects the
             ' single plate at index 1.
             If Me.cboPlacas.ListCount = 1 Then

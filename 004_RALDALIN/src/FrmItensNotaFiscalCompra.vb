@@ -87,7 +87,10 @@ Public Class FrmItensNotaFiscalCompra
         Try
             If (CdvTVGNFSearch.NotaFiscalLocalizada) Then
                 CdvTVGNFSearch.LockSearch(True)
-                CdvTVGNFItens.Inicializar(CdvTVGNFSearch.NotaFiscalED)
+                ' The items grid takes the SoapWS invoice type, so the invoice found is copied across.
+                Dim notaFiscalED As Object = New CdvNotaFiscalSoapWS.notaFiscalED
+                NorteNix.Util.FunGen.ClonarObjeto(notaFiscalED, CdvTVGNFSearch.NotaFiscalED)
+                CdvTVGNFItens.Inicializar(notaFiscalED)
                 PrOkCancelarAjuda.OKEnabled = False
                 btnAdicionar.Enabled = True
                 btnRemover.Enabled = True
@@ -140,7 +143,7 @@ Public Class FrmItensNotaFiscalCompra
 
     Private Sub btnRemover_Click(ByVal Sender As Object, ByVal e As System.EventArgs) Handles btnRemover.Click
         Try
-            CdvTVGNFItens.RemoveCheckedRows()
+            CdvTVGNFItens.RemoveCheckedRows(String.Empty)
             ' If every row was removed, one blank row is added so the grid is never left empty.
             If CdvTVGNFItens.RowCount(True) = 0 Then
                 CdvTVGNFItens.AddRow()

@@ -201,7 +201,7 @@ Public Class FrmEstoqueEntradaLista
 
             ' The edit form is kept in the WithEvents field so that its estoqueEntradaAtualizado
             ' event reloads this list. Detalhes uses a local variable and has no such handler.
-            Me.mFrmEstoqueEntrada = New FrmEstoqueEntrada(SELTETOR.tpAcaoTela.tpAlterar, estoqueEntradaED, Me)
+            Me.mFrmEstoqueEntrada = New FrmEstoqueEntrada(SELTETOR.tpAcaoTela.tpAlterar, New CdvEstoqueSoapWS.estoqueEntradaED With {.nroIntEstoqueEntrada = estoqueEntradaED.nroIntEstoqueEntrada}, Me)
             NorteNix.Util.FunGen.ShowForm(Me.mFrmEstoqueEntrada, True)
 
         End If
@@ -214,7 +214,7 @@ Public Class FrmEstoqueEntradaLista
     Private Sub Detalhes(ByVal estoqueEntradaED As CdvEstoqueWS.estoqueEntradaED)
     Try
         If Not estoqueEntradaED Is Nothing Then
-            Dim oFrmEstoqueEntrada As New FrmEstoqueEntrada(SELTETOR.tpAcaoTela.tpConsultar, estoqueEntradaED, Me)
+            Dim oFrmEstoqueEntrada As New FrmEstoqueEntrada(SELTETOR.tpAcaoTela.tpConsultar, New CdvEstoqueSoapWS.estoqueEntradaED With {.nroIntEstoqueEntrada = estoqueEntradaED.nroIntEstoqueEntrada}, Me)
             NorteNix.Util.FunGen.ShowForm(oFrmEstoqueEntrada, False)
         End If
 
@@ -708,7 +708,7 @@ Public Class FrmEstoqueEntradaLista
         ' The component list depends on the vehicle type. Clearing it when no type is selected
         ' keeps a component id from the previous type from being sent as a filter.
         If CdvVeiculo.Cod_TipoVeiculo > 0 Then
-            Dim tipoVeiculoED As New CdvComponenteWS.tipoVeiculoED
+            Dim tipoVeiculoED As New CdvComponenteSoapWS.tipoVeiculoED
 
             tipoVeiculoED.codTipoVeiculo = CdvVeiculo.Cod_TipoVeiculo
             tipoVeiculoED.codTipoVeiculoSpecified = True

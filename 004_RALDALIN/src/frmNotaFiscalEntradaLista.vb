@@ -167,7 +167,10 @@ Public Class frmNotaFiscalEntradaLista
                     objAM = Util.FunGen.getManutAM.PegaAutoModulo("MIVOVIA")
                     If (Not objAM Is Nothing) Then
 
-                        objAM.EstoqueLista(notaFiscalED)
+                        ' MIVOVIA lists by the SoapWS invoice type, so the invoice is copied across first.
+                        Dim notaFiscalSoapED As Object = New SELTETOR.CdvNotaFiscalSoapWS.notaFiscalED
+                        Util.FunGen.ClonarObjeto(notaFiscalSoapED, notaFiscalED)
+                        objAM.EstoqueLista(notaFiscalSoapED)
                     Else
                         Util.FunGen.Aviso("Erro carregando automódulo MIVOVIA")
                     End If
@@ -420,7 +423,7 @@ Public Class frmNotaFiscalEntradaLista
     ''' <summary>
     ''' Any save from the edit form reloads from the first page.
     ''' </summary>
-    Private Sub frmNotaEntrada_notaFicalAtualizada(ByVal tpTela As SELTETOR.tpAcaoTela, ByVal objNota As SELTETOR.CdvNotaFiscalWS.notaFiscalED) Handles frmNotaEntrada.notaFicalAtualizada
+    Private Sub frmNotaEntrada_notaFicalAtualizada(ByVal tpTela As SELTETOR.tpAcaoTela, ByVal objNota As SELTETOR.CdvNotaFiscalSoapWS.notaFiscalED) Handles frmNotaEntrada.notaFicalAtualizada
         Try
             Me.dtgNotaFiscalEntrada.ListClear()
             Localizar(False)
