@@ -1,0 +1,119 @@
+' Part of the stand-in web-service server (see Servidor.vb): components (a part on a vehicle
+' type, componenteED1 = the component it hangs from) and their exclusions.
+
+Public Class CdvComponenteSoap
+    Inherits Servico
+    Public Sub New()
+        MyBase.New("componente")
+    End Sub
+
+    Private Shared Function Pai(c As Object) As Object
+        Return Le(Le(c, "componenteED1"), "nroIntComponente")
+    End Function
+
+    ''' <summary>The component with its children, recursively (listaFilhos).</summary>
+    Private Function Arvore(c As Object, todos As List(Of Object), Optional nivel As Integer = 8) As Object
+        Dim k = Le(c, "nroIntComponente")
+        If nivel > 0 Then Define(c, "listaFilhos", todos.Where(Function(f) Object.Equals(Pai(f), k) AndAlso Not Object.Equals(Le(f, "nroIntComponente"), k)).Select(Function(f) Arvore(f, todos, nivel - 1)).ToArray())
+        Return c
+    End Function
+
+    ''' <summary>The matching components at the top of the tree (or all when the criterion names a parent), each with its children.</summary>
+    Private Function Hierarquia(criterio As Object) As Object()
+        Dim todos = Loja.Lista(Ent, Nothing)
+        Dim raizes = Loja.Lista(Ent, criterio, "componenteED1").Where(Function(c) Pai(c) Is Nothing OrElse CLng(Pai(c)) = 0 OrElse Preenchido(criterio, "nroIntComponente"))
+        Return raizes.Select(Function(c) Arvore(c, todos)).ToArray()
+    End Function
+
+    Public Function consultaHierarquicaComponenteReduzido(criterio As Object) As Object
+        Return Arvore(consulta(criterio), Loja.Lista(Ent, Nothing))
+    End Function
+
+    Public Function consultaHierarquicaDesc(criterio As Object) As Object
+        Return consultaHierarquicaComponenteReduzido(criterio)
+    End Function
+
+    ''' <summary>The vehicle type's tree: its first top component, any other top components joining its children.</summary>
+    Public Function listaHierarquicaComponentes(criterio As Object) As Object
+        Dim raizes = Hierarquia(criterio).OrderBy(Function(c) CLng(If(Le(c, "nroOrdenacaoComponente"), 0L))).ToList()
+        If raizes.Count = 0 Then Return Nothing
+        Define(raizes(0), "listaFilhos", CType(Le(raizes(0), "listaFilhos"), IEnumerable).Cast(Of Object).Concat(raizes.Skip(1)).ToArray())
+        Return raizes(0)
+    End Function
+
+    Public Function listaHierarquicaSucataVeicular(criterio As Object) As Object
+        Return listaHierarquicaComponentes(criterio)
+    End Function
+
+    Public Function listaHierarquicaDescReduzida(criterio As Object) As Object
+        Return Hierarquia(criterio)
+    End Function
+
+    Public Function listaReduzida(criterio As Object) As Object
+        Return lista(criterio)
+    End Function
+
+    Public Function listaComponenteCredenciado(criterio As Object, buscaMotor As Boolean) As Object
+        Return lista(criterio)
+    End Function
+
+    Public Function gerarRelatorioComponentesObrigatoriosDesmonte(criterio As Object) As Object
+        Return Loja.Lista(Ent, criterio).Where(Function(c) CStr(Le(c, "indDesmonteObrigatorio")) = "S").ToArray()
+    End Function
+
+    Public Function alteraExigenciaRT(itens As Object, status As String) As Boolean
+        Marca(itens, "indExigeRT", status)
+        Return True
+    End Function
+
+    Public Function alteraRespeitaBloqueio(itens As Object, status As String) As Boolean
+        Marca(itens, "indRespeitaBloqueio", status)
+        Return True
+    End Function
+
+    ''' <summary>One component of the part per vehicle type it has none for yet.</summary>
+    Public Function incluiComponente(peca As Object, tipos As Object) As Object
+        Dim p = Guardado("peca", peca)
+        Dim l As New List(Of Object)
+        For Each t In If(tipos, New Object() {})
+            Dim cod = Le(t, "codTipoVeiculo")
+            If Registros(Ent).Any(Function(c) Object.Equals(Le(Le(c, "pecaED"), "nroIntPeca"), Le(p, "nroIntPeca")) AndAlso Object.Equals(Le(Le(c, "tipoVeiculoED"), "codTipoVeiculo"), cod)) Then Continue For
+            l.Add(Loja.Inclui(Ent, New Dictionary(Of String, Object) From {
+                {"pecaED", p}, {"tipoVeiculoED", t}, {"nomeComponente", Le(p, "nomeCompleto")}, {"nomeReduzido", Le(p, "nomeReduzido")}, {"tpSituacao", "A"},
+                {"indDesmonteObrigatorio", "N"}, {"indExigeRT", "N"}, {"indRespeitaBloqueio", "N"}, {"qtdMaxPermitida", 1L}}))
+        Next
+        Return l.ToArray()
+    End Function
+
+    Public Function incluiComponenteAdicional(peca As Object, tipos As Object) As Boolean
+        incluiComponente(peca, tipos)
+        Return True
+    End Function
+
+    Public Function incluiExcludentes(itens As Object) As Integer
+        Dim n = 0
+        For Each i In If(itens, New Object() {})
+            Loja.Inclui("componenteExcludente", i)
+            n += 1
+        Next
+        Return n
+    End Function
+
+    ''' <summary>The components that exclude the given one (either side of the pair).</summary>
+    Public Function listaExcludente(criterio As Object) As Object
+        Dim k = Le(criterio, "nroIntComponente")
+        Return Loja.Lista("componenteExcludente", Nothing).Select(Function(x)
+                                                                      If Object.Equals(Le(Le(x, "componenteEDA"), "nroIntComponente"), k) Then Return Le(x, "componenteEDB")
+                                                                      If Object.Equals(Le(Le(x, "componenteEDB"), "nroIntComponente"), k) Then Return Le(x, "componenteEDA")
+                                                                      Return Nothing
+                                                                  End Function).Where(Function(x) x IsNot Nothing).ToArray()
+    End Function
+End Class
+
+Public Class CdvComponente
+    Inherits CdvComponenteSoap
+
+    Public Function incluirComponenteAdicional(peca As Object, tipos As Object) As Boolean
+        Return incluiComponenteAdicional(peca, tipos)
+    End Function
+End Class

@@ -1,0 +1,294 @@
+' Part of the stand-in web-service server (see Servidor.vb): stock. An entry (estoqueEntrada)
+' records what came in on a purchase invoice; each entered unit becomes a stock item (estoque)
+' numbered per dealer (nroSequencialCdv). Items hang from the item they were taken off
+' (estoqueOrigem, indAcoplado "S" while still attached); a sale or write-off sets
+' notaFiscalSaidaED; reservations, transfers and deletions change the item's state.
+
+Public Class CdvEstoqueSoap
+    Inherits Servico
+    Public Sub New()
+        MyBase.New("estoque")
+    End Sub
+
+    Private Shared Function K(o As Object) As Object
+        Return Le(o, "nroIntEstoque")
+    End Function
+
+    Private Shared Function Origem(e As Object) As Object
+        Return Le(Le(e, "estoqueOrigem"), "nroIntEstoque")
+    End Function
+
+    ''' <summary>Items that match: number, entry, typing and issue ranges; written-off ones only when asked.</summary>
+    Public Overrides Function lista(criterio As Object) As Object
+        Return Loja.Lista(Ent, criterio).Where(Function(e) Faixa(e, criterio, "nroSequencialCdv", "nroSequencialCdvIni", "nroSequencialCdvFim") AndAlso
+            Faixa(e, criterio, "dtEntrada", "dtEntradaIni", "dtEntradaFim") AndAlso Faixa(e, criterio, "ctrDthInc", "dtDigitacaoIni", "dtDigitacaoFim") AndAlso
+            Faixa(e, criterio, "dthValidacaoRT", "dtValidacaoRTIni", "dtValidacaoRTFim") AndAlso
+            (CStr(Le(criterio, "indBuscaBaixados")) = "S" OrElse Preenchido(criterio, "notaFiscalSaidaED") OrElse Le(e, "notaFiscalSaidaED") Is Nothing) AndAlso
+            (Not Preenchido(criterio, "nroIntCredenciadoPatio") OrElse Object.Equals(Le(Le(e, "credenciadoPatioED"), "nroIntCredenciadoPatio"), Le(criterio, "nroIntCredenciadoPatio")))).ToArray()
+    End Function
+
+    Public Function conta(criterio As Object) As Long
+        Return CType(lista(criterio), Object()).Length
+    End Function
+
+    Public Function contaEstoque(criterio As Object) As Long
+        Return conta(criterio)
+    End Function
+
+    Public Function listaEstoqueNovo(criterio As Object) As Object
+        Return lista(criterio)
+    End Function
+
+    Public Function listaEstoqueRelatorio(criterio As Object) As Object
+        Return CType(lista(criterio), Object()).Select(Function(e) New Dictionary(Of String, Object) From {
+            {"nroSequencialCdv", Le(e, "nroSequencialCdv")}, {"nomeReduzido", Le(Le(e, "componenteED"), "nomeReduzido")},
+            {"nomeMarca", Le(Le(Le(e, "modeloED"), "marcaED"), "nomeMarca")}, {"nomeModelo", Le(Le(e, "modeloED"), "nomeModelo")}, {"ano", Le(Le(e, "modeloAno"), "ano")},
+            {"txtPlaca", Le(Le(e, "veiculoED"), "txtPlaca")}, {"txtChassi", Le(Le(e, "veiculoED"), "txtChassi")}, {"codSitPeca", Le(e, "codSitPecaEstoque")},
+            {"indAcoplado", Le(e, "indAcoplado")}, {"indBaixado", If(Le(e, "notaFiscalSaidaED") Is Nothing, "N", "S")},
+            {"dtEntrada", CDate(If(Le(e, "dtEntrada"), Date.MinValue)).ToString("dd/MM/yyyy")}, {"notaEntrada", Le(Le(e, "notaFiscalEntradaED"), "nroNumeroInformadoCdv")},
+            {"patio", Le(Le(e, "credenciadoPatioED"), "txtDescricaoPatio")}, {"validadoRT", Le(e, "tpValidacaoRT")}}).ToArray()
+    End Function
+
+    Public Function contaEtiquetaPendente(criterio As Object) As Integer
+        Return CType(lista(criterio), Object()).Count(Function(e) CStr(Le(e, "indImpressaoEtiqueta")) <> "S")
+    End Function
+
+    Public Function contaFilhosAcoplados(item As Object) As Long
+        Return Registros(Ent).LongCount(Function(e) Object.Equals(Origem(e), K(item)) AndAlso CStr(Le(e, "indAcoplado")) = "S")
+    End Function
+
+    Public Function alteraEstoque(obj As Object) As Object
+        Return altera(obj)
+    End Function
+
+    Public Function alteraEstoqueRT(itens As Object) As Boolean
+        For Each i In If(itens, New Object() {})
+            Define(i, "dthValidacaoRT", Date.Now)
+            altera(i)
+        Next
+        Return True
+    End Function
+
+    Public Function alteraEstoqueRecond(itens As Object) As Boolean
+        For Each i In If(itens, New Object() {})
+            Define(i, "indRecond", "S")
+            Define(i, "dthRecond", Date.Now)
+            altera(i)
+        Next
+        Return True
+    End Function
+
+    ''' <summary>The item with the items attached to it, recursively.</summary>
+    Private Function Arvore(e As Object, Optional nivel As Integer = 8) As Object
+        If nivel = 0 Then Return e
+        Define(e, "listaFilhos", Loja.Lista(Ent, Nothing).Where(Function(f) Object.Equals(Origem(f), K(e)) AndAlso Not Object.Equals(K(f), K(e))).Select(Function(f) Arvore(f, nivel - 1)).ToArray())
+        Return e
+    End Function
+
+    Public Function consultaHierarquicaEstoque(item As Object, somenteAcoplados As Boolean) As Object
+        Return Arvore(consulta(item))
+    End Function
+
+    Public Function preparaDesmonte(itens As Object) As Object
+        Return CType(If(itens, New Object() {}), IEnumerable).Cast(Of Object).Select(Function(i) Arvore(consulta(i))).ToArray()
+    End Function
+
+    ''' <summary>Detaches the attached items from each dismantled item.</summary>
+    Public Function desmontaEstoque(itens As Object) As Boolean
+        For Each i In If(itens, New Object() {})
+            Dim r = Guardado(Ent, i)
+            Define(r, "indDesmontado", "S")
+            For Each f In Registros(Ent).Where(Function(x) Object.Equals(Origem(x), K(r)))
+                Define(f, "indAcoplado", "N")
+            Next
+        Next
+        Return True
+    End Function
+
+    ''' <summary>Attaches the items to the assembled one.</summary>
+    Public Function montaEstoque(principal As Object, itens As Object) As Object
+        Dim p = Guardado(Ent, principal)
+        Define(p, "indMontado", "S")
+        Dim l As New List(Of Object)
+        For Each i In If(itens, New Object() {})
+            Dim r = Guardado(Ent, i)
+            If r Is p Then Continue For
+            Define(r, "estoqueOrigem", New Dictionary(Of String, Object) From {{"nroIntEstoque", K(p)}})
+            Define(r, "indAcoplado", "S")
+            l.Add(Completa(Clona(r)))
+        Next
+        Return l.ToArray()
+    End Function
+
+    Public Function isAceitoComDerivadosNaoAceito(item As Object) As Boolean
+        Dim r = Guardado(Ent, item)
+        Return CLng(Le(r, "codSitPecaEstoque")) = 1 AndAlso Registros(Ent).Any(Function(f) Object.Equals(Origem(f), K(r)) AndAlso CLng(Le(f, "codSitPecaEstoque")) = 2)
+    End Function
+
+    Public Function gerarRelatorioItensEstoqueDesmontar(criterio As Object) As Object
+        Return CType(lista(criterio), Object()).Where(Function(e) CStr(Le(e, "indDesmontado")) <> "S" AndAlso contaFilhosAcoplados(e) > 0).ToArray()
+    End Function
+
+    ''' <summary>Write-off: the items leave stock on the given invoice.</summary>
+    Public Function baixaItensEstoque(itens As Object, confirma As Boolean, nota As Object) As Object
+        Dim l As New List(Of Object)
+        For Each i In If(itens, New Object() {})
+            Dim r = Guardado(Ent, i)
+            If Le(r, "notaFiscalSaidaED") IsNot Nothing Then Throw New Exception("O item " & CStr(Le(r, "nroSequencialCdv")) & " já foi baixado.")
+            Define(r, "notaFiscalSaidaED", If(nota, New Dictionary(Of String, Object)))
+            If Le(i, "txtMensagemBaixa") IsNot Nothing Then Define(r, "txtMensagemBaixa", Le(i, "txtMensagemBaixa"))
+            l.Add(Completa(Clona(r)))
+        Next
+        Return l.ToArray()
+    End Function
+
+    Public Function baixarEstoque(itens As Object, nota As Object, confirma As Boolean) As Object
+        Return baixaItensEstoque(itens, confirma, nota)
+    End Function
+
+    Public Sub excluirEstoqueLista(itens As Object, observacao As String)
+        For Each i In If(itens, New Object() {})
+            Dim r = Guardado(Ent, i)
+            Define(r, "tpSituacao", "E")
+            Define(r, "txtObs", observacao)
+        Next
+    End Sub
+
+    Public Sub reativarEstoque(itens As Object)
+        Marca(itens, "tpSituacao", "A")
+    End Sub
+
+    ' --- entries ---
+
+    Public Function consultaEstoqueEntrada(criterio As Object) As Object
+        Return Completa(Clona(Guardado("estoqueEntrada", criterio)))
+    End Function
+
+    Private Function Entradas(criterio As Object) As Object()
+        Return Loja.Lista("estoqueEntrada", criterio).Where(Function(e) Faixa(e, criterio, "dthInclusao", "dtDigitacaoIni", "dtDigitacaoFim")).ToArray()
+    End Function
+
+    Public Function contaEstoqueEntrada(criterio As Object) As Long
+        Return Entradas(criterio).Length
+    End Function
+
+    Public Function listaEstoqueEntradaReduzida(criterio As Object) As Object
+        Return Entradas(criterio)
+    End Function
+
+    Public Function listaPadraoEstoqueEntradaReduzida(criterio As Object) As Object
+        Return Entradas(criterio)
+    End Function
+
+    Public Function buscaMaxGrupo(criterio As Object) As Integer
+        Return CInt(Entradas(criterio).Select(Function(e) CLng(If(Le(e, "nroGrupoComponente"), 0L))).DefaultIfEmpty(0).Max())
+    End Function
+
+    Public Function buscaUltimaObs(nroIntVeiculo As Long) As String
+        Return CStr(Loja.Lista("estoqueEntrada", Nothing).Where(Function(e) Object.Equals(Le(Le(e, "veiculo"), "nroIntVeiculo"), nroIntVeiculo) AndAlso Preenchido(e, "txtObs")).
+            OrderBy(Function(e) Le(e, "nroIntEstoqueEntrada")).Select(Function(e) Le(e, "txtObs")).LastOrDefault())
+    End Function
+
+    ''' <summary>An entry goes with its stock items, unless one of them already left stock.</summary>
+    Public Function excluiEstoqueEntrada(entrada As Object) As Boolean
+        Dim r = Guardado("estoqueEntrada", entrada)
+        Dim itens = Registros(Ent).Where(Function(e) Object.Equals(Le(Le(e, "estoqueEntrada"), "nroIntEstoqueEntrada"), Le(r, "nroIntEstoqueEntrada"))).ToList()
+        If itens.Any(Function(e) Le(e, "notaFiscalSaidaED") IsNot Nothing) Then Throw New Exception("Não é possível excluir a entrada: há itens baixados.")
+        itens.ForEach(Sub(e) Registros(Ent).Remove(e))
+        Registros("estoqueEntrada").Remove(r)
+        Return True
+    End Function
+
+    ''' <summary>Saves entries (with their attached children) and creates one stock item per unit; returns the items created.</summary>
+    Public Function salvarPorComponente(entradas As Object, codCredenciado As String) As Integer
+        Dim n = 0
+        For Each e In If(entradas, New Object() {})
+            n += Entra(e, codCredenciado, Nothing)
+        Next
+        Return n
+    End Function
+
+    Public Function salvarPorComponenteEstoquePassivo(entradas As Object, codCredenciado As String) As Integer
+        Return salvarPorComponente(entradas, codCredenciado)
+    End Function
+
+    Private Function Entra(e As Object, codCredenciado As String, pai As Object) As Integer
+        If Not Preenchido(e, "codCredenciado") Then Define(e, "codCredenciado", codCredenciado)
+        Define(e, "dthInclusao", Date.Now)
+        If Not Preenchido(e, "tpSituacao") Then Define(e, "tpSituacao", "A")
+        If pai IsNot Nothing Then Define(e, "estoqueEntradaOrigem", pai)
+        ' A component enters a vehicle at most qtdMaxPermitida times.
+        Dim comp = PorChave("componente", If(Le(Le(e, "componente"), "nroIntComponente"), 0L))
+        Dim max = CLng(If(Le(comp, "qtdMaxPermitida"), 0L)), kVei = Le(Le(e, "veiculo"), "nroIntVeiculo")
+        If max > 0 AndAlso kVei IsNot Nothing AndAlso CLng(kVei) <> 0 Then
+            Dim ja = Registros(Ent).LongCount(Function(x) Object.Equals(Le(Le(x, "veiculoED"), "nroIntVeiculo"), kVei) AndAlso Object.Equals(Le(Le(x, "componenteED"), "nroIntComponente"), Le(comp, "nroIntComponente")))
+            If ja + Math.Max(1L, CLng(If(Le(e, "qtdInformada"), 1L))) > max Then Throw New Exception("Limite de componentes excedido: " & CStr(Le(comp, "nomeComponente")) & " admite " & max & " por veículo.")
+        End If
+        Dim entrada = Loja.Inclui("estoqueEntrada", e)
+        Dim cod = CStr(Le(entrada, "codCredenciado"))
+        Dim n = 0
+        For u = 1 To Math.Max(1L, CLng(If(Le(e, "qtdInformada"), 1L)))
+            Dim origem = If(pai Is Nothing, Nothing, Registros(Ent).LastOrDefault(Function(x) Object.Equals(Le(Le(x, "estoqueEntrada"), "nroIntEstoqueEntrada"), Le(pai, "nroIntEstoqueEntrada"))))
+            Loja.Inclui(Ent, New Dictionary(Of String, Object) From {
+                {"codCredenciado", cod}, {"componenteED", Le(e, "componente")}, {"veiculoED", Le(e, "veiculo")}, {"modeloED", Le(e, "modelo")}, {"modeloAno", Le(e, "modeloAno")},
+                {"notaFiscalEntradaED", Le(e, "notaFiscalEntrada")}, {"estoqueEntrada", entrada}, {"codSitPecaEstoque", Le(e, "codSitPecaEstoque")},
+                {"indAcoplado", If(origem Is Nothing, "N", If(Le(e, "indAcoplada"), "S"))}, {"estoqueOrigem", origem}, {"indEstrangeiro", Le(e, "indEstrangeiro")},
+                {"dtEntrada", Date.Now}, {"tpSituacao", "A"}, {"indDesmontado", "N"}, {"indImpressaoEtiqueta", "N"}, {"indReservado", "N"}, {"txtObs", Le(e, "txtObs")},
+                {"nroSequencialCdv", Registros(Ent).Where(Function(x) CStr(Le(x, "codCredenciado")) = cod).Select(Function(x) CLng(Le(x, "nroSequencialCdv"))).DefaultIfEmpty(0).Max() + 1}})
+            n += 1
+        Next
+        For Each f In If(TryCast(Le(e, "listaFilhos"), IEnumerable), New Object() {})
+            n += Entra(f, codCredenciado, entrada)
+        Next
+        Return n
+    End Function
+
+    ' --- invoices, reservations, transfers ---
+
+    Public Function listaEstoqueNotaFiscal(criterio As Object) As Object
+        Dim kNf = Le(Le(criterio, "notaFiscalED"), "nroIntNotaFiscal")
+        Return Loja.Lista(Ent, Le(criterio, "estoqueED")).Where(Function(e) {"notaFiscalEntradaED", "notaFiscalSaidaED", "notaFiscalRetornoED"}.Any(Function(c) Object.Equals(Le(Le(e, c), "nroIntNotaFiscal"), kNf))).ToArray()
+    End Function
+
+    Private Function Reservas(cod As String, k As Object) As IEnumerable(Of Object)
+        Return Loja.Lista("estoqueReserva", Nothing).Where(Function(r) CStr(Le(r, "tpSituacao")) = "A" AndAlso (String.IsNullOrEmpty(cod) OrElse CStr(Le(Le(r, "estoqueED"), "codCredenciado")) = cod) AndAlso
+                                                               (k Is Nothing OrElse CLng(k) = 0 OrElse Object.Equals(Le(Le(r, "estoqueED"), "nroIntEstoque"), k)))
+    End Function
+
+    Public Function contaEstoqueReserva(pesq As Object) As Long
+        Return Reservas(CStr(Le(pesq, "codCredenciado")), Le(pesq, "nroIntEstoque")).LongCount()
+    End Function
+
+    Public Function listaPendentesConfirmacao(codCredenciado As String) As Object
+        Return Reservas(codCredenciado, Nothing).GroupBy(Function(r) CStr(Le(r, "nroChaveAcessoNFe"))).Select(Function(g) New Dictionary(Of String, Object) From {
+            {"nroChaveAcessoNFe", g.Key}, {"qtdadeItens", CLng(g.Count())}, {"dataInclusaoReserva", g.Min(Function(r) CDate(Le(r, "dthInclusaoReserva")))}}).ToArray()
+    End Function
+
+    Public Function transferirEstoque(itens As Object) As Boolean
+        For Each t In If(itens, New Object() {})
+            Define(t, "tpSituacao", "P")
+            Loja.Inclui("estoqueTransferencia", t)
+        Next
+        Return True
+    End Function
+
+    ''' <summary>Takes in the items transferred to the dealer on the invoice: they change dealer and number.</summary>
+    Public Function importaNotaTransferida(pesq As Object) As Integer
+        Dim destino = CStr(Le(pesq, "codCredenciado"))
+        Dim n = 0
+        For Each t In Registros("estoqueTransferencia").Where(Function(x) CStr(Le(x, "tpSituacao")) = "P" AndAlso CStr(Le(x, "codCredenciadoDestino")) = destino AndAlso
+                                                                 (Not Preenchido(pesq, "nroIntNotaFiscal") OrElse Object.Equals(Le(x, "nroIntNotaFiscal"), Le(pesq, "nroIntNotaFiscal"))))
+            Dim item = Registros(Ent).FirstOrDefault(Function(e) CStr(Le(e, "codCredenciado")) = CStr(Le(t, "codCredenciadoOrigem")) AndAlso Object.Equals(Le(e, "nroSequencialCdv"), Le(t, "nroSequencialCdv")))
+            If item Is Nothing Then Continue For
+            Define(item, "nroSequencialCdv", Registros(Ent).Where(Function(x) CStr(Le(x, "codCredenciado")) = destino).Select(Function(x) CLng(Le(x, "nroSequencialCdv"))).DefaultIfEmpty(0).Max() + 1)
+            Define(item, "codCredenciado", destino)
+            Define(t, "tpSituacao", "A")
+            n += 1
+        Next
+        Return n
+    End Function
+End Class
+
+Public Class CdvEstoque
+    Inherits CdvEstoqueSoap
+End Class

@@ -1,0 +1,122 @@
+' Part of the stand-in web-service server (see Servidor.vb): people - dealers (credenciados,
+' indCredenciado "S", codCredenciado), suppliers (indFornecedor "S", registered by the dealer in
+' codCredenciadoCadastro) and clients - with their yards and manual releases.
+
+Public Class CdvPessoaSoap
+    Inherits Servico
+    Public Sub New()
+        MyBase.New("pessoa")
+    End Sub
+
+    Private Shared Function Sim(p As Object, campo As String) As Boolean
+        Return CStr(Le(p, campo)) = "S"
+    End Function
+
+    Public Overrides Function inclui(obj As Object) As Object
+        If Preenchido(obj, "nroCnpjcpf") AndAlso Registros(Ent).Any(Function(p) CStr(Le(p, "nroCnpjcpf")) = CStr(Le(obj, "nroCnpjcpf")) AndAlso
+                                                                        Object.Equals(Le(p, "codCredenciadoCadastro"), Le(obj, "codCredenciadoCadastro"))) Then
+            Throw New Exception("Já existe pessoa cadastrada com este CPF/CNPJ.")
+        End If
+        If Not Preenchido(obj, "tpSituacao") Then Define(obj, "tpSituacao", "A")
+        Return MyBase.inclui(obj)
+    End Function
+
+    Public Function alteraCredenciado(obj As Object) As Object
+        Return altera(obj)
+    End Function
+
+    Public Function ativa(itens As Object) As Object
+        Return Marca(itens, "tpSituacao", "A")
+    End Function
+
+    Public Function inativa(itens As Object) As Object
+        Return Marca(itens, "tpSituacao", "I")
+    End Function
+
+    Public Function alteraDataLimiteLegado(itens As Object, data As Date) As Boolean
+        Marca(itens, "dthLimiteLegado", data)
+        Return True
+    End Function
+
+    Public Function alteraExigenciaCertidao(itens As Object, data As Date) As Boolean
+        Marca(itens, "dthExigeCertidao", data)
+        Return True
+    End Function
+
+    Public Function alteraExigenciaPlaca(itens As Object, data As Date) As Boolean
+        Marca(itens, "dthExigePlaca", data)
+        Return True
+    End Function
+
+    Public Function alteraExigenciaRT(itens As Object, status As String) As Boolean
+        Marca(itens, "indExigeRT", status)
+        Return True
+    End Function
+
+    Public Function pesquisaCredenciado(criterio As Object) As Object
+        Return Loja.Lista(Ent, criterio).Where(Function(p) Sim(p, "indCredenciado")).ToArray()
+    End Function
+
+    Public Function pesquisaFornecedor(criterio As Object) As Object
+        Return Loja.Lista(Ent, criterio).Where(Function(p) Sim(p, "indFornecedor")).ToArray()
+    End Function
+
+    ''' <summary>Dealers that supply the given dealer (every other active dealer).</summary>
+    Public Function listaFornecedoresCredenciado(criterio As Object) As Object
+        Return Loja.Lista(Ent, criterio, "codCredenciado").Where(Function(p) Sim(p, "indCredenciado") AndAlso Not Object.Equals(Le(p, "codCredenciado"), Le(criterio, "codCredenciado"))).ToArray()
+    End Function
+
+    ''' <summary>Suppliers the dealer registered itself (codCredenciadoCadastro) that are no dealers.</summary>
+    Public Function listaFornecedoresNaoCredenciados(criterio As Object) As Object
+        Return Loja.Lista(Ent, criterio).Where(Function(p) Sim(p, "indFornecedor") AndAlso Not Sim(p, "indCredenciado")).ToArray()
+    End Function
+
+    Public Function listaFornecedores(criterio As Object) As Object
+        Dim proprios = Loja.Lista(Ent, criterio, "codCredenciado").Where(Function(p) Sim(p, "indFornecedor") AndAlso Not Sim(p, "indCredenciado") AndAlso
+                                                                          Object.Equals(Le(p, "codCredenciadoCadastro"), Le(criterio, "codCredenciado")))
+        Return CType(listaFornecedoresCredenciado(criterio), Object()).Concat(proprios).ToArray()
+    End Function
+
+    Public Function listarPatios(codCredenciado As String) As Object
+        Return Loja.Lista("credenciadoPatio", New Dictionary(Of String, Object) From {{"codCredenciado", codCredenciado}})
+    End Function
+
+    Public Function listaLiberacaoManualCredenciado(codCredenciado As String) As Object
+        Return Loja.Lista("liberacaoManual", New Dictionary(Of String, Object) From {{"codCredenciado", codCredenciado}})
+    End Function
+
+    Public Function inativaLiberacaoManual(liberacao As Object) As Boolean
+        Dim r = Guardado("liberacaoManual", liberacao)
+        Define(r, "tpSituacao", "I")
+        Define(r, "txtMotivoExclusao", Le(liberacao, "txtMotivoExclusao"))
+        Return True
+    End Function
+
+    Public Function possuiLiberacaoRestricaoPlaca(codCredenciado As String, txtPlaca As String) As Boolean
+        Return Registros("liberacaoManual").Any(Function(l) CStr(Le(l, "codCredenciado")) = codCredenciado AndAlso CStr(Le(l, "tpSituacao")) = "A" AndAlso
+            (String.Equals(CStr(Le(l, "txtPlaca")), txtPlaca, StringComparison.OrdinalIgnoreCase) OrElse If(CType(Le(l, "listaPlaca"), String()), {}).Contains(txtPlaca)))
+    End Function
+
+    ''' <summary>Statement of the dealer's stock: counts by acceptance, computed from the stored items.</summary>
+    Public Function geraExtratoSupervisaoTecnica(pesq As Object) As Object
+        Dim cod = CStr(Le(pesq, "codCredenciado"))
+        Dim itens = Registros("estoque").Where(Function(e) CStr(Le(e, "codCredenciado")) = cod).ToList()
+        Dim linhas As New List(Of String) From {"Credenciado: " & cod & " - Supervisão: " & CStr(Le(pesq, "dataSupervisao")), "Itens em estoque: " & itens.Count}
+        For Each g In itens.GroupBy(Function(e) CLng(If(Le(e, "codSitPecaEstoque"), 0L)))
+            linhas.Add("Situação " & g.Key & ": " & g.Count())
+        Next
+        Return New Dictionary(Of String, Object) From {{"dataExtrato", Date.Now}, {"relatorio", linhas.ToArray()}}
+    End Function
+End Class
+
+Public Class CdvPessoa
+    Inherits CdvPessoaSoap
+
+    Public Overloads Function pesquisaCredenciado(criterio As Object, propriedades As Object) As Object
+        Return MyBase.pesquisaCredenciado(criterio)
+    End Function
+
+    Public Function listaFornecedorNaoCredenciado(criterio As Object, propriedades As Object) As Object
+        Return listaFornecedoresNaoCredenciados(criterio)
+    End Function
+End Class
