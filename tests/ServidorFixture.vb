@@ -53,17 +53,23 @@ Public Class ServidorFixture
             If Now > limite Then Throw New Exception("Logon não efetuado.")
             Thread.Sleep(100)
         Loop
-        ' The logon ends showing the dealer's system messages (a modal window): closed as the user would.
-        Do Until CBool(MDI.Invoke(Function() FechaAvisos()))
-            If Now > limite Then Throw New Exception("Avisos do logon não exibidos.")
+        ' The logon goes on to the dealer's system messages (a modal window, closed as the user would)
+        ' and ends giving back the arrow cursor; any other window open on the way is an error.
+        Do Until CBool(MDI.Invoke(Function() FechaAvisos() AndAlso MDI.Cursor Is Cursors.Arrow))
+            If Now > limite Then Throw New Exception("Logon não concluído.")
             Thread.Sleep(100)
         Loop
     End Sub
 
-    Private Shared Function FechaAvisos() As Boolean
-        Dim avisos = Application.OpenForms.OfType(Of SELTETOR.FrmAvisos).ToList
-        avisos.ForEach(Sub(f) f.Close())
-        Return avisos.Count > 0
+    ''' <summary>True when no window but the system messages was open; those it closes.</summary>
+    Private Function FechaAvisos() As Boolean
+        For Each janela As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList
+            janela.Close()
+            If Not TypeOf janela Is SELTETOR.FrmAvisos Then
+                Throw New Exception("Janela no logon: " & String.Join(" ", janela.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+            End If
+        Next
+        Return True
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
