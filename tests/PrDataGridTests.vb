@@ -1,6 +1,7 @@
 Imports Xunit
 Imports NorteNix.Controls.Listas
 
+<Collection("Servidor")>
 Public Class PrDataGridTests
     Public Class Peca
         Public Property codigo As Integer
