@@ -40,25 +40,31 @@ Public Class ServidorFixture
         IO.File.WriteAllLines("TELTALIX/D1/Comum/prCaminhos.ini", {"[TELTALIXCaminhos]", "AMLOCAL=.\", "SERVWS=http://127.0.0.1:" & porta & "/",
                               "[Sessao]", "Operador=1001", "Cliente=" & CREDENCIADO, "NomeOperador=OPERADOR DE TESTE", "TPCREDEN=24", "ATIVCREDEN1=1", "Ambiente=1"})
 
-        ' The program itself on a thread of its own that runs its message loop: mdiPRP logs on from
-        ' its timer (session, automodules, menus). Tests reach its windows through MDI.Invoke.
-        Dim ui As New Thread(Sub()
-                                 MDI = New PRPCDV.mdiPRP()
-                                 Application.Run(MDI)
-                             End Sub) With {.IsBackground = True}
-        ui.SetApartmentState(ApartmentState.STA)
-        ui.Start()
-        Dim limite As Date = Now.AddSeconds(120)
-        Do Until NorteNix.Servidor.FunServ.getMTM IsNot Nothing AndAlso NorteNix.Servidor.FunServ.getMTM.Logado
-            If Now > limite Then Throw New Exception("Logon não efetuado.")
-            Thread.Sleep(100)
-        Loop
-        ' The logon goes on to the dealer's system messages (a modal window, closed as the user would)
-        ' and ends giving back the arrow cursor; any other window open on the way is an error.
-        Do Until CBool(MDI.Invoke(Function() FechaAvisos() AndAlso MDI.Cursor Is Cursors.Arrow))
-            If Now > limite Then Throw New Exception("Logon não concluído.")
-            Thread.Sleep(100)
-        Loop
+        Try
+            ' The program itself on a thread of its own that runs its message loop: mdiPRP logs on from
+            ' its timer (session, automodules, menus). Tests reach its windows through MDI.Invoke.
+            Dim ui As New Thread(Sub()
+                                     MDI = New PRPCDV.mdiPRP()
+                                     Application.Run(MDI)
+                                 End Sub) With {.IsBackground = True}
+            ui.SetApartmentState(ApartmentState.STA)
+            ui.Start()
+            Dim limite As Date = Now.AddSeconds(120)
+            Do Until NorteNix.Servidor.FunServ.getMTM IsNot Nothing AndAlso NorteNix.Servidor.FunServ.getMTM.Logado
+                If Now > limite Then Throw New Exception("Logon não efetuado.")
+                Thread.Sleep(100)
+            Loop
+            ' The logon goes on to the dealer's system messages (a modal window, closed as the user would)
+            ' and ends giving back the arrow cursor; any other window open on the way is an error.
+            Do Until CBool(MDI.Invoke(Function() FechaAvisos() AndAlso MDI.Cursor Is Cursors.Arrow))
+                If Now > limite Then Throw New Exception("Logon não concluído.")
+                Thread.Sleep(100)
+            Loop
+        Catch
+            ' A logon that fails leaves no server behind.
+            moServidor.Kill()
+            Throw
+        End Try
     End Sub
 
     ''' <summary>True when no window but the system messages was open; those it closes.</summary>
