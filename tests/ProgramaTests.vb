@@ -10,28 +10,19 @@ Public Class ProgramaTests
         moPrograma = fixture
     End Sub
 
-    Private Function ItemMenu(ByVal sNome As String) As ToolStripMenuItem
-        Dim itens As New List(Of ToolStripItem)
-        For Each ms As MenuStrip In moPrograma.MDI.Controls.OfType(Of MenuStrip)()
-            itens.AddRange(ms.Items.Cast(Of ToolStripItem))
-        Next
-        Dim i As Integer = 0
-        Do While i < itens.Count
-            If TypeOf itens(i) Is ToolStripMenuItem Then itens.AddRange(CType(itens(i), ToolStripMenuItem).DropDownItems.Cast(Of ToolStripItem))
-            i += 1
-        Loop
-        Return itens.OfType(Of ToolStripMenuItem).First(Function(m) m.Name = sNome)
-    End Function
-
     <Fact>
-    Public Sub Logon_HabilitaMenusPorPermissaoEAbreTelaDoMivovia()
-        moPrograma.MDI.Invoke(Sub()
-                                  Assert.True(ItemMenu("mnuAvaliacaoEstoque").Enabled)
-                                  Assert.False(ItemMenu("mnuPeca").Enabled)
+    Public Sub Logon_HabilitaMenusPorPermissaoDoOperadorEAbreTelaDoMivovia()
+        moPrograma.Entra(Operador.Credenciado)
+        Assert.False(moPrograma.NaTela(Function() moPrograma.ItemMenu("mnuPeca").Enabled))
+        Dim tela = moPrograma.Menu("mnuAvaliacaoEstoque")
+        Assert.IsType(Of MIVOVIA.FrmEstoqueListaRT)(tela)
+        moPrograma.NaTela(Function()
+                              tela.Close()
+                              Return True
+                          End Function)
 
-                                  ItemMenu("mnuAvaliacaoEstoque").PerformClick()
-                                  Dim tela As Form = moPrograma.MDI.MdiChildren.OfType(Of MIVOVIA.FrmEstoqueListaRT).Single
-                                  tela.Close()
-                              End Sub)
+        moPrograma.Entra(Operador.Administracao)
+        Assert.Equal({True, False}, moPrograma.NaTela(Function() {moPrograma.ItemMenu("mnuPeca").Enabled, moPrograma.ItemMenu("mnuAvaliacaoEstoque").Enabled}))
+        moPrograma.Entra(Operador.Credenciado)
     End Sub
 End Class
