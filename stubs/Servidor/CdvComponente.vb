@@ -41,8 +41,9 @@ Public Class CdvComponenteSoap
         Return raizes(0)
     End Function
 
+    ''' <summary>The scrap vehicle's tree; for a vehicle type with none, an empty tree (no components).</summary>
     Public Function listaHierarquicaSucataVeicular(criterio As Object) As Object
-        Return listaHierarquicaComponentes(criterio)
+        Return If(listaHierarquicaComponentes(criterio), New Dictionary(Of String, Object))
     End Function
 
     Public Function listaHierarquicaDescReduzida(criterio As Object) As Object

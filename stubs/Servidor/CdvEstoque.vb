@@ -18,6 +18,16 @@ Public Class CdvEstoqueSoap
         Return Le(Le(e, "estoqueOrigem"), "nroIntEstoque")
     End Function
 
+    ''' <summary>The dealer's item of that number.</summary>
+    Private Function PorNumero(codCredenciado As Object, nroSequencialCdv As Object) As Object
+        Return Registros(Ent).FirstOrDefault(Function(e) CStr(Le(e, "codCredenciado")) = CStr(codCredenciado) AndAlso Object.Equals(Le(e, "nroSequencialCdv"), nroSequencialCdv))
+    End Function
+
+    ''' <summary>The dealer's next item number.</summary>
+    Private Function Proximo(codCredenciado As String) As Long
+        Return Registros(Ent).Where(Function(x) CStr(Le(x, "codCredenciado")) = codCredenciado).Select(Function(x) CLng(Le(x, "nroSequencialCdv"))).DefaultIfEmpty(0).Max() + 1
+    End Function
+
     ''' <summary>Items that match: number, entry, typing and issue ranges; written-off ones only when asked.</summary>
     Public Overrides Function lista(criterio As Object) As Object
         Return Loja.Lista(Ent, criterio).Where(Function(e) Faixa(e, criterio, "nroSequencialCdv", "nroSequencialCdvIni", "nroSequencialCdvFim") AndAlso
@@ -35,8 +45,14 @@ Public Class CdvEstoqueSoap
         Return conta(criterio)
     End Function
 
+    ''' <summary>The list's view of each item: its notes (txtObs) and whether its component has components of its own.</summary>
     Public Function listaEstoqueNovo(criterio As Object) As Object
-        Return lista(criterio)
+        Return CType(lista(criterio), Object()).Select(Function(e)
+                                                          Dim v = Para(e, GetType(SELTETOR.CdvEstoqueSoapWS.estoqueVO))
+                                                          Define(v, "observacao", Le(e, "txtObs"))
+                                                          Define(v, "componenteTemFilhos", Registros("componente").Any(Function(c) Object.Equals(Le(Le(c, "componenteED1"), "nroIntComponente"), Le(Le(e, "componenteED"), "nroIntComponente"))))
+                                                          Return v
+                                                      End Function).ToArray()
     End Function
 
     Public Function listaEstoqueRelatorio(criterio As Object) As Object
@@ -46,8 +62,14 @@ Public Class CdvEstoqueSoap
             {"txtPlaca", Le(Le(e, "veiculoED"), "txtPlaca")}, {"txtChassi", Le(Le(e, "veiculoED"), "txtChassi")}, {"codSitPeca", Le(e, "codSitPecaEstoque")},
             {"indAcoplado", Le(e, "indAcoplado")}, {"indBaixado", If(Le(e, "notaFiscalSaidaED") Is Nothing, "N", "S")},
             {"dtEntrada", CDate(If(Le(e, "dtEntrada"), Date.MinValue)).ToString("dd/MM/yyyy")}, {"notaEntrada", Le(Le(e, "notaFiscalEntradaED"), "nroNumeroInformadoCdv")},
-            {"patio", Le(Le(e, "credenciadoPatioED"), "txtDescricaoPatio")}, {"validadoRT", Le(e, "tpValidacaoRT")}}).ToArray()
+            {"patio", Le(Le(e, "credenciadoPatioED"), "txtDescricaoPatio")}, {"validadoRT", If(Preenchido(e, "nroRgRT"), "S", "N")},
+            {"avaliacaoRT", AVALIACOES_RT.FirstOrDefault(Function(a) a.Key = CStr(Le(e, "tpValidacaoRT"))).Value},
+            {"dataAvaliacaoRT", If(Preenchido(e, "dthValidacaoRT"), CDate(Le(e, "dthValidacaoRT")).ToString("dd/MM/yyyy"), Nothing)}}).ToArray()
     End Function
+
+    ' The technician's evaluations (tpValidacaoRT), as the evaluation screen names them.
+    Private Shared ReadOnly AVALIACOES_RT As New Dictionary(Of String, String) From {
+        {"S", "SIM"}, {"R", "REUTILIZÁVEL"}, {"P", "PASSÍVEL DE REUTILIZAÇÃO"}, {"N", "NÃO REUTILIZÁVEL"}}
 
     Public Function contaEtiquetaPendente(criterio As Object) As Integer
         Return CType(lista(criterio), Object()).Count(Function(e) CStr(Le(e, "indImpressaoEtiqueta")) <> "S")
@@ -71,8 +93,6 @@ Public Class CdvEstoqueSoap
 
     Public Function alteraEstoqueRecond(itens As Object) As Boolean
         For Each i In If(itens, New Object() {})
-            Define(i, "indRecond", "S")
-            Define(i, "dthRecond", Date.Now)
             altera(i)
         Next
         Return True
@@ -93,14 +113,13 @@ Public Class CdvEstoqueSoap
         Return CType(If(itens, New Object() {}), IEnumerable).Cast(Of Object).Select(Function(i) Arvore(consulta(i))).ToArray()
     End Function
 
-    ''' <summary>Detaches the attached items from each dismantled item.</summary>
+    ''' <summary>Detaches each listed item from the item it was attached to, which counts as dismantled.</summary>
     Public Function desmontaEstoque(itens As Object) As Boolean
         For Each i In If(itens, New Object() {})
             Dim r = Guardado(Ent, i)
-            Define(r, "indDesmontado", "S")
-            For Each f In Registros(Ent).Where(Function(x) Object.Equals(Origem(x), K(r)))
-                Define(f, "indAcoplado", "N")
-            Next
+            If CStr(Le(r, "indAcoplado")) <> "S" Then Continue For
+            Define(r, "indAcoplado", "N")
+            Define(Guardado(Ent, Le(r, "estoqueOrigem")), "indDesmontado", "S")
         Next
         Return True
     End Function
@@ -259,17 +278,66 @@ Public Class CdvEstoqueSoap
         Return Reservas(CStr(Le(pesq, "codCredenciado")), Le(pesq, "nroIntEstoque")).LongCount()
     End Function
 
+    Public Function listaReservados(pesq As Object) As Object
+        Return Reservas(CStr(Le(pesq, "codCredenciado")), Le(pesq, "nroIntEstoque")).ToArray()
+    End Function
+
+    ''' <summary>The invoices the item went through (entry, return, exit), oldest first.</summary>
+    Public Function listaEstoqueMovimentacao(pesq As Object) As Object
+        Dim e = consulta(Le(pesq, "estoqueED"))
+        Return {"notaFiscalEntradaED", "notaFiscalRetornoED", "notaFiscalSaidaED"}.Select(Function(c) Le(e, c)).Where(Function(nf) nf IsNot Nothing).
+            OrderBy(Function(nf) CDate(If(Le(nf, "dthEmissao"), Date.MinValue))).
+            Select(Function(nf) New Dictionary(Of String, Object) From {{"estoqueED", e}, {"notaFiscalED", nf}, {"tpSituacao", Le(nf, "tpSituacao")}}).ToArray()
+    End Function
+
     Public Function listaPendentesConfirmacao(codCredenciado As String) As Object
         Return Reservas(codCredenciado, Nothing).GroupBy(Function(r) CStr(Le(r, "nroChaveAcessoNFe"))).Select(Function(g) New Dictionary(Of String, Object) From {
             {"nroChaveAcessoNFe", g.Key}, {"qtdadeItens", CLng(g.Count())}, {"dataInclusaoReserva", g.Min(Function(r) CDate(Le(r, "dthInclusaoReserva")))}}).ToArray()
     End Function
 
+    ''' <summary>Moves the origin dealer's items with the given numbers to the dealer of the entry
+    ''' invoice, on that invoice and with the destination's next numbers; none moves when one is missing.</summary>
     Public Function transferirEstoque(itens As Object) As Boolean
-        For Each t In If(itens, New Object() {})
-            Define(t, "tpSituacao", "P")
-            Loja.Inclui("estoqueTransferencia", t)
+        Dim pares = CType(If(itens, New Object() {}), IEnumerable).Cast(Of Object).Select(Function(t) Tuple.Create(t, PorNumero(Le(t, "codCredenciadoOrigem"), Le(t, "nroSequencialCdv")))).ToList()
+        Dim falta = pares.FirstOrDefault(Function(p) p.Item2 Is Nothing)
+        If falta IsNot Nothing Then Throw New Exception("Item de estoque " & CStr(Le(falta.Item1, "nroSequencialCdv")) & " não encontrado no credenciado " & CStr(Le(falta.Item1, "codCredenciadoOrigem")) & ".")
+        For Each p In pares
+            Dim destino = CStr(Le(p.Item1, "codCredenciadoDestino"))
+            Define(p.Item2, "nroSequencialCdv", Proximo(destino))
+            Define(p.Item2, "codCredenciado", destino)
+            Define(p.Item2, "notaFiscalEntradaED", New Dictionary(Of String, Object) From {{"nroIntNotaFiscal", Le(p.Item1, "nroIntNotaFiscal")}})
+            Define(p.Item2, "credenciadoPatioED", Nothing)
+            Loja.Inclui("estoqueTransferencia", p.Item1)
         Next
         Return True
+    End Function
+
+    ' --- inventory ---
+
+    ''' <summary>The dealer's active stock counted per part (loose, attached, total), with the part's
+    ''' last inventory record, for the parts whose name holds the text searched.</summary>
+    Public Function listaEstoqueInventario(codCredenciado As String, pesquisaPeca As String) As Object
+        Dim ativos = Loja.Lista(Ent, Nothing).Where(Function(e) CStr(Le(e, "codCredenciado")) = codCredenciado AndAlso CStr(Le(e, "tpSituacao")) = "A" AndAlso Le(e, "notaFiscalSaidaED") Is Nothing)
+        Dim peca = Function(e As Object) Le(Le(e, "componenteED"), "pecaED")
+        Return ativos.GroupBy(Function(e) Le(peca(e), "nroIntPeca")).Where(Function(g) CStr(Le(peca(g.First()), "nomeReduzido")).IndexOf(If(pesquisaPeca, ""), StringComparison.OrdinalIgnoreCase) >= 0).
+            Select(Function(g)
+                       Dim k = g.Key
+                       Dim inv = Registros("estoqueInventario").Where(Function(r) Object.Equals(Le(r, "nroIntPeca"), k) AndAlso (Not Preenchido(r, "codCredenciado") OrElse CStr(Le(r, "codCredenciado")) = codCredenciado)).
+                           OrderBy(Function(r) CDate(Le(r, "dthInventario"))).LastOrDefault()
+                       Dim soltos = g.LongCount(Function(e) CStr(Le(e, "indAcoplado")) <> "S")
+                       Dim v As New Dictionary(Of String, Object) From {{"nroIntPeca", k}, {"nomePeca", Le(peca(g.First()), "nomeReduzido")}, {"qtdAvulsas", soltos}, {"qtdAcopladas", g.LongCount() - soltos}, {"qtdTotal", g.LongCount()}}
+                       For Each c In {"nroIntEstoqueInventario", "dthInventario", "qtdAvulsaRevisao", "qtdAcopladaRevisao", "ctrUsu", "txtObs", "tpSituacao"}
+                           v(c) = Le(inv, c)
+                       Next
+                       Return v
+                   End Function).OrderBy(Function(v) CStr(v("nomePeca"))).ToArray()
+    End Function
+
+    Public Function alteraObservacoesInventario(nroIntEstoqueInventario As Long, txtObs As String) As Object
+        Dim r = PorChave("estoqueInventario", nroIntEstoqueInventario)
+        If r Is Nothing Then Throw New Exception("Registro não encontrado.")
+        Define(r, "txtObs", txtObs)
+        Return Clona(r)
     End Function
 
     ''' <summary>Takes in the items transferred to the dealer on the invoice: they change dealer and number.</summary>
@@ -278,9 +346,9 @@ Public Class CdvEstoqueSoap
         Dim n = 0
         For Each t In Registros("estoqueTransferencia").Where(Function(x) CStr(Le(x, "tpSituacao")) = "P" AndAlso CStr(Le(x, "codCredenciadoDestino")) = destino AndAlso
                                                                  (Not Preenchido(pesq, "nroIntNotaFiscal") OrElse Object.Equals(Le(x, "nroIntNotaFiscal"), Le(pesq, "nroIntNotaFiscal"))))
-            Dim item = Registros(Ent).FirstOrDefault(Function(e) CStr(Le(e, "codCredenciado")) = CStr(Le(t, "codCredenciadoOrigem")) AndAlso Object.Equals(Le(e, "nroSequencialCdv"), Le(t, "nroSequencialCdv")))
+            Dim item = PorNumero(Le(t, "codCredenciadoOrigem"), Le(t, "nroSequencialCdv"))
             If item Is Nothing Then Continue For
-            Define(item, "nroSequencialCdv", Registros(Ent).Where(Function(x) CStr(Le(x, "codCredenciado")) = destino).Select(Function(x) CLng(Le(x, "nroSequencialCdv"))).DefaultIfEmpty(0).Max() + 1)
+            Define(item, "nroSequencialCdv", Proximo(destino))
             Define(item, "codCredenciado", destino)
             Define(t, "tpSituacao", "A")
             n += 1

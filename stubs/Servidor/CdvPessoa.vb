@@ -77,8 +77,11 @@ Public Class CdvPessoaSoap
         Return CType(listaFornecedoresCredenciado(criterio), Object()).Concat(proprios).ToArray()
     End Function
 
+    ''' <summary>The dealer's yards as the lists show them: description, street, city and kind.</summary>
     Public Function listarPatios(codCredenciado As String) As Object
-        Return Loja.Lista("credenciadoPatio", New Dictionary(Of String, Object) From {{"codCredenciado", codCredenciado}})
+        Return Loja.Lista("credenciadoPatio", New Dictionary(Of String, Object) From {{"codCredenciado", codCredenciado}}).Select(Function(p) New Dictionary(Of String, Object) From {
+            {"nroIntCredenciadoPatio", Le(p, "nroIntCredenciadoPatio")}, {"descricao", Le(p, "txtDescricaoPatio")}, {"logradouro", Le(p, "txtLogradouro")},
+            {"nomeMunicipio", Le(p, "nomeMunicipio")}, {"tipoPatio", Le(p, "tpPatio")}}).ToArray()
     End Function
 
     Public Function listaLiberacaoManualCredenciado(codCredenciado As String) As Object
