@@ -33,12 +33,12 @@ Public Class MarcaServicoTests
     <Fact>
     Public Sub Marca_IncluiAlteraEListaComModelosETipos()
         Dim ws As CdvMarcaSoapWS.MarcaSoapClient = CCdvGen.CreateWS(GetType(CdvMarcaSoapWS.MarcaSoapClient))
-        Dim auto As New CdvMarcaSoapWS.tipoVeiculoED With {.codTipoVeiculo = 1, .codTipoVeiculoSpecified = True}
+        Dim auto As New CdvMarcaSoapWS.tipoVeiculoED With {.codTipoVeiculo = 6, .codTipoVeiculoSpecified = True}
         Dim marca = ws.inclui(New CdvMarcaSoapWS.marcaED With {.nomeMarca = "RENAULT", .tpSituacao = "A", .tipoVeiculoED = auto})
         marca.nomeMarca = "RENAULT DO BRASIL"
         ws.altera(marca)
 
-        Assert.Equal({"FIAT", "RENAULT DO BRASIL", "VOLKSWAGEN"}, CCdvGen.montaListaMarca(auto, tpSituacao.Ativos).Select(Function(m) m.nomeMarca))
+        Assert.Equal({"FIAT", "MAZDA", "RENAULT DO BRASIL", "VOLKSWAGEN"}, CCdvGen.montaListaMarca(auto, tpSituacao.Ativos).Select(Function(m) m.nomeMarca))
         Assert.Equal("UNO MILLE FIRE", CCdvGen.montaListaModelo(New CdvMarcaSoapWS.marcaED With {.nroIntMarca = 1}, tpSituacao.Ativos).Single().nomeModelo)
         Assert.Equal({"AUTOMÓVEL", "CAMINHÃO", "MOTOCICLETA"}, CCdvGen.listaTipoVeiculo(tpSituacao.Ativos).Select(Function(t) t.txtDescricao))
 
@@ -134,7 +134,7 @@ Public Class EstoqueServicoTests
 
         Dim item = ws.lista(New CdvEstoqueSoapWS.estoquePesqED With {.codCredenciado = ServidorFixture.CREDENCIADO, .veiculoED = veiculo}).Single()
         Assert.Equal({"PORTA DIANTEIRA ESQUERDA", "IXY9Z87", "1002/1"}, {item.componenteED.nomeComponente, item.veiculoED.txtPlaca, item.notaFiscalEntradaED.nroNumeroInformadoCdv})
-        Assert.Equal(5L, item.nroSequencialCdv)
+        Assert.Equal(8L, item.nroSequencialCdv)
         item.codSitPecaEstoque = 2
         ws.alteraEstoque(item)
         Assert.Equal(2L, ws.consulta(New CdvEstoqueSoapWS.estoqueED With {.nroIntEstoque = item.nroIntEstoque, .nroIntEstoqueSpecified = True}).codSitPecaEstoque)
