@@ -1,4 +1,4 @@
-Imports System.ComponentModel
+﻿Imports System.ComponentModel
 Imports NorteNix.Util
 Imports NorteNix.Util.Relatorios
 
@@ -1290,11 +1290,9 @@ Namespace Controls.Listas
                     dgvLista.ClearSelection()
                     Exit Sub
                 End If
-                ' SelectionChanged always carries a selected row; when none is left the screen is
-                ' asked to enable its items instead.
-                If LinhaSelecionada < 0 Then
-                    RaiseEvent HabilitaItensMenuLista(Me, EventArgs.Empty)
-                Else
+                ' The screen enables its items on every change; SelectionChanged carries a selected row.
+                RaiseEvent HabilitaItensMenuLista(Me, EventArgs.Empty)
+                If LinhaSelecionada >= 0 Then
                     RaiseEvent SelectionChanged(Me, New SelectionChangedEventArgs(LinhaSelecionada))
                 End If
             Catch ex As Exception
