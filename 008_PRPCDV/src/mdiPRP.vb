@@ -267,12 +267,16 @@ Public Class mdiPRP
             mnuSeparadorIntegracaoNFeSucatasEstr.Visible = (mnuIntegracaoNotasFiscais.Enabled And mnuRelSucatasEstrangeiras.Enabled) Or (mnuValidacaoMarcaModelo.Enabled And mnuSeparadorIntegracaoNFeSucatasEstr.Enabled)
 
             ' Replaces the visibility HabilitaItensMenu gave the Relatório menu. It shows when at
-            ' least one of these five items is enabled.
+            ' least one of its items is enabled.
             mnuRelatorio.Visible = mnuRelatoriosDeApoioSucata.Enabled Or _
                                    mnuRelatoriosDeApoioComponente.Enabled Or _
                                    mnuRelatorioDesmonteComponente.Enabled Or _
                                    mnuRelatorioDesmonteEstoque.Enabled Or _
-                                   mnuRelatorioDeOrdenacao.Enabled
+                                   mnuRelatorioDeOrdenacao.Enabled Or _
+                                   mnuRelatorioItensNfPendentes.Enabled Or _
+                                   mnuValidacaoMarcaModelo.Enabled Or _
+                                   mnuIntegracaoNotasFiscais.Enabled Or _
+                                   mnuRelSucatasEstrangeiras.Enabled
 
             FunGen.getManutAM.HabilitaItensMenu("MIVOVIA", New ToolStripItem() {mnuEstoqueMenu,
                                                                                  mnuEstoque,
