@@ -73,8 +73,8 @@ Public Enum TipoDigitacao
     VeiculoProtocolo = 113
     VeiculoNroRTB = 114
 
-    Alfa = Alfabetico
-    Alfanumerico = AlfabeticoNumeros
+    Alfa = QualquerCaracter
+    Alfanumerico = QualquerCaracter
     ALFANUM = AlfabeticoNumeros
     Alfa_Numerico = AlfabeticoNumeros
     AlphaNumeric = AlfabeticoNumeros
@@ -93,38 +93,38 @@ Public Enum TipoDigitacao
     SempreMaiusculo = QualquerCaracter
     Custom = QualquerCaracter
     Cb_Extenso = QualquerCaracter
-    LetraNumeroUnderline = AlfabeticoNumeros
+    LetraNumeroUnderline = QualquerCaracter
     NumeroInteiro = Numerico
     OutrasMascaras = QualquerCaracter
     Nenhum = QualquerCaracter
     Nada = QualquerCaracter
     ' Names 003_MIVOVIA's designers use for the same members.
-    Alfanumericos = AlfabeticoNumeros
+    Alfanumericos = QualquerCaracter
     AlfaNumerico_Ambos = AlfabeticoNumeros
     Ambos = AlfabeticoNumeros
     LetrasNumeros = AlfabeticoNumeros
-    Letras_e_Numeros = AlfabeticoNumeros
+    Letras_e_Numeros = QualquerCaracter
     Letras_Numeros = AlfabeticoNumeros
     NumerosLetras = AlfabeticoNumeros
     TextoENumeros = AlfabeticoNumeros
-    Alpha = Alfabetico
-    Letras = Alfabetico
-    INT32 = Numerico
+    Alpha = AlfabeticoAcentuado
+    Letras = QualquerCaracter
+    INT32 = QualquerCaracter
     Inteiro = Numerico
     InteiroNaoNegativo = Numerico
     Inteiros = Numerico
     INTEIRO_POSITIVO = Numerico
-    Numeros = Numerico
+    Numeros = QualquerCaracter
     Numeros_Inteiros = Numerico
     prLong = Numerico
     ChaveNFE = Numerico
     Telefone = Numerico
     tdNumeroTelefone = Numerico
     Valor = NumericoComDecimais
-    Valores = NumericoComDecimais
+    Valores = QualquerCaracter
     Data = Mascarado
     Mascara = Mascarado
-    tdNomeAbreviado = NomeDePessoa
+    tdNomeAbreviado = QualquerCaracter
     CAIXA_ALTA = QualquerCaracter
     Caracteres = QualquerCaracter
     chr_Char = QualquerCaracter
@@ -155,7 +155,7 @@ Public Enum TipoDigitacao
     QualquerCaractere = QualquerCaracter
     String30 = QualquerCaracter
     feminino = QualquerCaracter
-    CaracterAlfanumerico = AlfabeticoNumeros
+    CaracterAlfanumerico = QualquerCaracter
     ' Names 005_PRACDVRPT's designers use.
     NumerosInteiros = Numerico
     Maximo3 = AlfabeticoNumeros
