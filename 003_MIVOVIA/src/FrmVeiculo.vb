@@ -220,7 +220,7 @@ Public Class FrmVeiculo
                 Return False
             End If
 
-            If Me.CbCor.Value > 0 Then
+            If Me.CbCor.Value <> "" Then
                 Me.m_VeiculoED.txtCor = Me.CbCor.Text
                 validaCampo = True
             Else
@@ -370,9 +370,9 @@ Public Class FrmVeiculo
 
 
                 If Not mVeiculoResposta.descCor Is Nothing Then
-                    ' FindStringExact returns -1 on a miss, so the color Value becomes 0, which
-                    ' validaDados rejects. A hit at list index 2 sets Value 3.
-                    Me.CbCor.Value = Me.CbCor.FindStringExact(mVeiculoResposta.descCor) + 1
+                    ' FindStringExact returns -1 on a miss, so no colour is selected, which
+                    ' validaDados rejects.
+                    Me.CbCor.SelectedIndex = Me.CbCor.FindStringExact(mVeiculoResposta.descCor)
                 End If
 
                 m_SituacaoVeiculo = mVeiculoResposta.codSituacao
