@@ -54,6 +54,7 @@ Partial Class FrmInventarioEstoque
         Me.dtgInventario.BotoesLaterais = True
         Me.dtgInventario.BotoesFecharAjuda = True
         Me.dtgInventario.CheckBoxes = True
+        Me.dtgInventario.LinhaColunaBaseZERO = True
         ItemMenu1.GerarBotao = True
         ItemMenu1.Name = CType("mnuPRLObjObs", Object)
         ItemMenu1.Nome = "mnuPRLObjObs"
