@@ -26,7 +26,7 @@ Partial Public Class FrmEstoqueLista
                 Dim bDemaisOperacoes As Boolean = oItem.nroNumeroSaida > 0
 
                 Dim bSituacao = oItem.tpSituacao = CCdvGen.EnumDescription(tpSituacao.Cadastrada) _
-                                Or String.IsNullOrEmpty(oItem.nroNumeroSaida)
+                                Or Not oItem.nroNumeroSaidaSpecified
 
                 Dim bAcoplado = String.Equals(oItem.indAcoplado, "S", StringComparison.OrdinalIgnoreCase)
                 ' Only assigned when exactly one item is selected; other selections keep the

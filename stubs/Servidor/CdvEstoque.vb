@@ -45,11 +45,12 @@ Public Class CdvEstoqueSoap
         Return conta(criterio)
     End Function
 
-    ''' <summary>The list's view of each item: its notes (txtObs) and whether its component has components of its own.</summary>
+    ''' <summary>The list's view of each item: its notes (txtObs), its yard and whether its component has components of its own.</summary>
     Public Function listaEstoqueNovo(criterio As Object) As Object
         Return CType(lista(criterio), Object()).Select(Function(e)
                                                           Dim v = Para(e, GetType(SELTETOR.CdvEstoqueSoapWS.estoqueVO))
                                                           Define(v, "observacao", Le(e, "txtObs"))
+                                                          Define(v, "txtPatio", Le(Le(e, "credenciadoPatioED"), "txtDescricaoPatio"))
                                                           Define(v, "componenteTemFilhos", Registros("componente").Any(Function(c) Object.Equals(Le(Le(c, "componenteED1"), "nroIntComponente"), Le(Le(e, "componenteED"), "nroIntComponente"))))
                                                           Return v
                                                       End Function).ToArray()
