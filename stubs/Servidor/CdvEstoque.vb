@@ -297,7 +297,8 @@ Public Class CdvEstoqueSoap
     End Function
 
     ''' <summary>Moves the origin dealer's items with the given numbers to the dealer of the entry
-    ''' invoice, on that invoice and with the destination's next numbers; none moves when one is missing.</summary>
+    ''' invoice, on that invoice, with the destination's next numbers and apart from the item they
+    ''' came off; none moves when one is missing.</summary>
     Public Function transferirEstoque(itens As Object) As Boolean
         Dim pares = CType(If(itens, New Object() {}), IEnumerable).Cast(Of Object).Select(Function(t) Tuple.Create(t, PorNumero(Le(t, "codCredenciadoOrigem"), Le(t, "nroSequencialCdv")))).ToList()
         Dim falta = pares.FirstOrDefault(Function(p) p.Item2 Is Nothing)
@@ -308,6 +309,8 @@ Public Class CdvEstoqueSoap
             Define(p.Item2, "codCredenciado", destino)
             Define(p.Item2, "notaFiscalEntradaED", New Dictionary(Of String, Object) From {{"nroIntNotaFiscal", Le(p.Item1, "nroIntNotaFiscal")}})
             Define(p.Item2, "credenciadoPatioED", Nothing)
+            Define(p.Item2, "estoqueOrigem", Nothing)
+            Define(p.Item2, "indAcoplado", "N")
             Loja.Inclui("estoqueTransferencia", p.Item1)
         Next
         Return True
