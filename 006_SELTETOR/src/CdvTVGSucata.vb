@@ -725,8 +725,8 @@ Public Class CdvTVGSucata
             For Each tvgRowA As TVGRow In Rows
                 If tvgRowA.ErroExiste Then
                     ' Side effect: reading ErroExiste scrolls back to the top when an error
-                    ' exists.
-                    vsbTVG.Value = -(panTVGColumns.Bottom + 1)
+                    ' exists (the bar's Minimum, which is 0 while the rows fit without it).
+                    vsbTVG.Value = vsbTVG.Minimum
                     panTVGRows.Top = 40
                     Return True
                 End If
@@ -2336,7 +2336,8 @@ Public Class CdvTVGSucata
                 End Get
                 Set(ByVal value As Boolean)
                     Dim tChk As CheckBoxCtrl = Me.Controls(0)
-                    tChk.Checked = value
+                    ' Set through CheckState, as a click does: the box's handler listens to CheckStateChanged.
+                    tChk.CheckState = If(value, CheckState.Checked, CheckState.Unchecked)
                 End Set
             End Property
 
