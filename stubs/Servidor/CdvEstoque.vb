@@ -184,16 +184,31 @@ Public Class CdvEstoqueSoap
         Return Completa(Clona(Guardado("estoqueEntrada", criterio)))
     End Function
 
+    ''' <summary>Entries that match; a vehicle given by its key is that vehicle, whatever else the request says of it.</summary>
     Private Function Entradas(criterio As Object) As Object()
-        Return Loja.Lista("estoqueEntrada", criterio).Where(Function(e) Faixa(e, criterio, "dthInclusao", "dtDigitacaoIni", "dtDigitacaoFim")).ToArray()
+        Dim porChave = Preenchido(Le(criterio, "veiculo"), "nroIntVeiculo")
+        Return Loja.Lista("estoqueEntrada", criterio, If(porChave, {"veiculo"}, {})).Where(Function(e) Faixa(e, criterio, "dthInclusao", "dtDigitacaoIni", "dtDigitacaoFim") AndAlso
+            (Not porChave OrElse Object.Equals(Le(Le(e, "veiculo"), "nroIntVeiculo"), Le(Le(criterio, "veiculo"), "nroIntVeiculo")))).ToArray()
     End Function
 
     Public Function contaEstoqueEntrada(criterio As Object) As Long
         Return Entradas(criterio).Length
     End Function
 
+    ''' <summary>The entries with the state of the stock items they made: attached, dismantled,
+    ''' reserved, and how many of them (and on which invoice) left stock.</summary>
     Public Function listaEstoqueEntradaReduzida(criterio As Object) As Object
-        Return Entradas(criterio)
+        Return Entradas(criterio).Select(Function(e)
+                                             Dim itens = Registros(Ent).Where(Function(x) Object.Equals(Le(Le(x, "estoqueEntrada"), "nroIntEstoqueEntrada"), Le(e, "nroIntEstoqueEntrada")) AndAlso
+                                                                                  Object.Equals(Le(Le(x, "componenteED"), "nroIntComponente"), Le(Le(e, "componente"), "nroIntComponente"))).ToList()
+                                             Dim v = Para(e, GetType(SELTETOR.CdvEstoqueSoapWS.estoqueEntradaVO))
+                                             Define(v, "indAcopladoEstoque", Le(itens.FirstOrDefault(), "indAcoplado"))
+                                             Define(v, "indDesmontado", Le(itens.FirstOrDefault(), "indDesmontado"))
+                                             Define(v, "indReservado", Le(itens.FirstOrDefault(), "indReservado"))
+                                             Define(v, "qtdSaida", itens.LongCount(Function(x) Le(x, "notaFiscalSaidaED") IsNot Nothing))
+                                             Define(v, "nroIntNFSaida", Le(itens.Select(Function(x) Le(x, "notaFiscalSaidaED")).FirstOrDefault(Function(n) n IsNot Nothing), "nroIntNotaFiscal"))
+                                             Return v
+                                         End Function).ToArray()
     End Function
 
     Public Function listaPadraoEstoqueEntradaReduzida(criterio As Object) As Object
@@ -226,6 +241,11 @@ Public Class CdvEstoqueSoap
             n += Entra(e, codCredenciado, Nothing)
         Next
         Return n
+    End Function
+
+    ''' <summary>Stock entry by scrap vehicle: the scrap's entries, saved as the component entry saves them.</summary>
+    Public Function salvar(entradas As Object, codCredenciado As String) As Integer
+        Return salvarPorComponente(entradas, codCredenciado)
     End Function
 
     Public Function salvarPorComponenteEstoquePassivo(entradas As Object, codCredenciado As String) As Integer
