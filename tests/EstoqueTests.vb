@@ -1,0 +1,357 @@
+Imports Xunit
+Imports SELTETOR
+
+' The dealer's stock jobs (../shared/JOBS.md 22, 25-29, 35, 37, 40), each run from its menu item
+' as the dealer does, and checked on what the program stored or computed. Items are picked by
+' their stock code (24001's seed items 1-7), never by position.
+<Collection("Servidor")>
+Public Class EstoqueTests
+    Private ReadOnly moPrograma As ServidorFixture
+
+    Public Sub New(ByVal fixture As ServidorFixture)
+        moPrograma = fixture
+    End Sub
+
+    ' --- what the dealer does on a screen ---
+
+    ''' <summary>The button of that name (a Button, or the one inside a prButton).</summary>
+    Private Shared Function Botao(ByVal tela As Control, ByVal nome As String) As Button
+        Dim c = Campo(tela, nome)
+        Return If(TryCast(c, Button), ServidorFixture.Todos(c).OfType(Of Button).First())
+    End Function
+
+    Private Function Clica(ByVal tela As Control, ByVal nome As String) As Form
+        Dim b = moPrograma.NaTela(Function() Botao(tela, nome))
+        Assert.True(moPrograma.NaTela(Function() b.Enabled), nome & " desabilitado")
+        Return moPrograma.Dispara(Sub() b.PerformClick())
+    End Function
+
+    ''' <summary>Chooses the item whose text starts so in a combo (a ComboBox or the one inside a prCombo).</summary>
+    Private Sub Escolhe(ByVal tela As Control, ByVal nome As String, ByVal texto As String)
+        moPrograma.NaTela(Function()
+                              Dim c = Campo(tela, nome)
+                              Dim cb = If(TryCast(c, ComboBox), ServidorFixture.Todos(c).OfType(Of ComboBox).First())
+                              cb.SelectedIndex = cb.FindString(texto)
+                              Return cb.SelectedIndex
+                          End Function)
+    End Sub
+
+    Private Sub Digita(ByVal tela As Control, ByVal nome As String, ByVal texto As String)
+        moPrograma.NaTela(Function()
+                              Campo(tela, nome).Text = texto
+                              Return True
+                          End Function)
+    End Sub
+
+    ''' <summary>Picks the list's row whose column holds that value.</summary>
+    Private Sub EscolheLinha(ByVal tela As Control, ByVal sColuna As String, ByVal valor As String)
+        moPrograma.NaTela(Function()
+                              Dim grid = Grade(Campo(tela, "dgvLista"))
+                              Return Seleciona(grid, Array.IndexOf(Coluna(grid, sColuna), valor))
+                          End Function)
+    End Sub
+
+    Private Function Celula(ByVal tela As Control, ByVal sChave As String, ByVal valor As String, ByVal sColuna As String) As String
+        Return moPrograma.NaTela(Function()
+                                     Dim grid = Grade(Campo(tela, "dgvLista"))
+                                     Return Coluna(grid, sColuna)(Array.IndexOf(Coluna(grid, sChave), valor))
+                                 End Function)
+    End Function
+
+    ''' <summary>The window as the one expected (else what the window opened instead says).</summary>
+    Private Function Janela(Of T As Form)(ByVal f As Form) As T
+        Assert.True(TypeOf f Is T, If(f Is Nothing, "Nenhuma janela aberta.", moPrograma.NaTela(Function() ServidorFixture.Mensagem(f))))
+        Return CType(f, T)
+    End Function
+
+    ''' <summary>Answers a question box with its Yes button.</summary>
+    Private Function Sim() As Form
+        Dim b = moPrograma.NaTela(Function() ServidorFixture.Todos(Application.OpenForms.Cast(Of Form).Last(Function(f) f.Visible AndAlso f.Modal)).OfType(Of Button).First(Function(x) x.Text = "Yes" OrElse x.Text = "Sim").Text)
+        Return moPrograma.Responde(b)
+    End Function
+
+    ''' <summary>The modal window an action on a worker thread opens later.</summary>
+    Private Function AguardaModal() As Form
+        Dim limite As Date = Now.AddSeconds(60)
+        Do
+            Dim f = moPrograma.NaTela(Function() Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Visible AndAlso x.Modal))
+            If f IsNot Nothing Then Return f
+            If Now > limite Then Throw New Sdk.XunitException("Nenhuma janela se abriu.")
+            Threading.Thread.Sleep(100)
+        Loop
+    End Function
+
+    ''' <summary>Finds the dealer's entry invoice of that code with the screen's invoice search.</summary>
+    Private Sub EscolheNota(ByVal tela As Control, ByVal sCodigo As String)
+        Dim busca = Janela(Of MIVOVIA.frmNotaFiscalEntradaLista)(Clica(tela, "btnLocalizarNF"))
+        Digita(busca, "txtCodigo", sCodigo)
+        Assert.Null(Clica(busca, "btnLocalizar"))
+        moPrograma.NaTela(Function() Seleciona(Campo(busca, "dgvLista"), 0))
+        Assert.Null(Clica(busca, "btnOk"))
+    End Sub
+
+    Private Sub Fecha(ByVal ParamArray telas As Form())
+        moPrograma.NaTela(Function()
+                              For Each t In telas.Where(Function(x) x IsNot Nothing)
+                                  t.Close()
+                              Next
+                              Return True
+                          End Function)
+    End Sub
+
+    Private Shared Function Estoque() As CdvEstoqueSoapWS.EstoqueSoapClient
+        Return CCdvGen.CreateWS(GetType(CdvEstoqueSoapWS.EstoqueSoapClient))
+    End Function
+
+    ''' <summary>The grid a report preview shows, and the value of one of its parameters.</summary>
+    Private Function Previas() As Form()
+        Return moPrograma.NaTela(Function() moPrograma.MDI.MdiChildren.OfType(Of PRACDVRPT.FrmPreview).ToArray())
+    End Function
+
+    ''' <summary>A column of the report's data, by its name (the preview heads each column with it).</summary>
+    Private Function Dados(ByVal previa As Form, ByVal sColuna As String) As String()
+        Return moPrograma.NaTela(Function()
+                                     Dim grid = Grade(previa)
+                                     Dim col = grid.Columns.Cast(Of DataGridViewColumn).Single(Function(c) c.HeaderText = sColuna)
+                                     Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(col.Index).FormattedValue)).ToArray()
+                                 End Function)
+    End Function
+
+    Private Function Parametro(ByVal previa As Form, ByVal sNome As String) As Object
+        Return moPrograma.NaTela(Function()
+                                     Dim rpt = CType(previa.Controls.OfType(Of CrystalDecisions.Windows.Forms.CrystalReportViewer).Single().ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+                                     Return rpt.DataDefinition.ParameterFields.Single(Function(p) p.Name = sNome).CurrentValue
+                                 End Function)
+    End Function
+
+    ' --- the jobs ---
+
+    <Fact>
+    Public Sub EntradaPorSucata_ComponenteMarcadoEntraNoEstoqueDaSucata()
+        moPrograma.Entra(Operador.Credenciado)
+        Dim tela = moPrograma.Menu("mnuEstoqueEntradaPorSucata")
+        Try
+            ' The scrap IAB1C23, whose chassis came in on invoice 1001/1, gets its second front seat.
+            EscolheNota(tela, "1001/1")
+            Escolhe(tela, "cboPlacas", "IAB1C23")
+            Dim certidao = Clica(tela, "btnOK")
+            ' A written-off vehicle without its certificate asks for it once.
+            If certidao IsNot Nothing Then
+                Janela(Of FrmCertidaoBaixa)(certidao)
+                Digita(certidao, "txtCertidao", "55501")
+                Assert.Null(Clica(certidao, "btnSalvar"))
+            End If
+            ' BANCO D (two per vehicle): one, accepted and loose (the second box of its row).
+            moPrograma.NaTela(Function()
+                                  Dim caixas = ServidorFixture.Todos(Campo(tela, "C_9")).OfType(Of TextBox).OrderBy(Function(c) c.Parent.Left).ToArray()
+                                  caixas(1).Text = "1"
+                                  Return True
+                              End Function)
+            Dim conferencia = Janela(Of FrmEstoqueEntradaConferencia)(Clica(tela, "btnSalvar"))
+            Assert.Equal({"BANCO DIANTEIRO"}, moPrograma.NaTela(Function() Coluna(conferencia, "colNomeEstoque")))
+            Assert.Contains("Componente(s) incluído(s) com sucesso.", ServidorFixture.Mensagem(moPrograma.Responde("Salvar")))
+            Assert.Null(moPrograma.Responde("OK"))
+        Finally
+            Fecha(tela)
+        End Try
+        Dim bancos = Estoque().lista(New CdvEstoqueSoapWS.estoquePesqED With {.codCredenciado = ServidorFixture.CREDENCIADO,
+            .veiculoED = New CdvEstoqueSoapWS.veiculoED With {.nroIntVeiculo = 1, .nroIntVeiculoSpecified = True},
+            .componenteED = New CdvEstoqueSoapWS.componenteED With {.nroIntComponente = 9, .nroIntComponenteSpecified = True}})
+        Dim novo = bancos.OrderBy(Function(b) b.nroSequencialCdv).Last()
+        Assert.Equal({"2", "BANCO DIANTEIRO", "N", "1", "1001/1"}, {CStr(bancos.Length), novo.componenteED.nomeComponente, novo.indAcoplado, CStr(novo.codSitPecaEstoque), novo.notaFiscalEntradaED.nroNumeroInformadoCdv})
+    End Sub
+
+    <Fact>
+    Public Sub Estoque_ObservacaoNaListaEDetalhesComReservaEMovimentacao()
+        moPrograma.Entra(Operador.Credenciado)
+        Dim tela = moPrograma.Menu("mnuEstoque")
+        Dim detalhes As Form = Nothing
+        Try
+            Assert.Null(Clica(tela, "btnLocalizar"))
+            EscolheLinha(tela, "colCodEstoque", "5")
+            Dim obs = Clica(tela, "mnuPRLObjObs")
+            Digita(obs, "txtTextoInformado", "BANCO COM RASGO NO ENCOSTO")
+            Assert.Contains("Alteração realizada com sucesso.", ServidorFixture.Mensagem(moPrograma.Responde("Salvar")))
+            Assert.Null(moPrograma.Responde("OK"))
+            Assert.Equal("BANCO COM RASGO NO ENCOSTO", Celula(tela, "colCodEstoque", "5", "Observacoes"))
+
+            ' Item 2 is reserved for the NF-e of the seed, and came in on invoice 1001/1.
+            EscolheLinha(tela, "colCodEstoque", "2")
+            Assert.Null(Clica(tela, "mnuPRLObjDetalhes"))
+            detalhes = moPrograma.NaTela(Function() moPrograma.MDI.MdiChildren.OfType(Of MIVOVIA.FrmEstoque).Single())
+            Assert.Equal("43240511222333000181550010000005011000005010", moPrograma.NaTela(Function() Campo(detalhes, "txtChaveAcessoNfe").Text))
+            Assert.Contains("1001/1", moPrograma.NaTela(Function() CType(Campo(detalhes, "lsvEstoqueMovimentacao"), ListView).Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray()))
+        Finally
+            Fecha(detalhes, tela)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Estoque_DesmonteSegueOsFilhosDesacoplaERecondicionaComASituacaoEscolhida()
+        moPrograma.Entra(Operador.Credenciado)
+        Dim tela = moPrograma.Menu("mnuEstoque")
+        Try
+            Assert.Null(Clica(tela, "btnLocalizar"))
+            ' Dismantling a loose item needs a component with components of its own (the motor has the head).
+            EscolheLinha(tela, "colCodEstoque", "6")
+            Assert.True(moPrograma.NaTela(Function() Campo(tela, "mnuPRLObjDesmonte").Enabled))
+            EscolheLinha(tela, "colCodEstoque", "5")
+            Assert.False(moPrograma.NaTela(Function() Campo(tela, "mnuPRLObjDesmonte").Enabled))
+
+            ' The headlight attached to the chassis is detached from it.
+            EscolheLinha(tela, "colCodEstoque", "3")
+            Dim confirma = Clica(tela, "mnuPRLObjDesmonte")
+            Assert.Equal("Confirmar Desacoplamento", moPrograma.NaTela(Function() confirma.Text))
+            Assert.Contains("Desacoplamento realizado com sucesso.", ServidorFixture.Mensagem(Sim()))
+            Assert.Null(moPrograma.Responde("OK"))
+            Assert.Equal("Não", Celula(tela, "colCodEstoque", "3", "Acoplado"))
+
+            ' The seat (a part not fit for replacement) keeps the situation chosen.
+            EscolheLinha(tela, "colCodEstoque", "5")
+            Dim recond = Clica(tela, "mnuPRLObjRecond")
+            Escolhe(recond, "cbStatusAvaliacao", "NÃO RECONDICIONADA")
+            Assert.Contains("validado", ServidorFixture.Mensagem(Clica(recond, "btnConfirmar")))
+            Assert.Null(moPrograma.Responde("OK"))
+            Assert.Null(Clica(tela, "btnLocalizar"))
+            Assert.Equal("Não", Celula(tela, "colCodEstoque", "5", "colRecond"))
+        Finally
+            Fecha(tela)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AvaliacaoEstoque_RTValidaOItemComAAvaliacaoEscolhida()
+        moPrograma.Entra(Operador.Credenciado)
+        Dim tela = moPrograma.Menu("mnuAvaliacaoEstoque")
+        Try
+            Assert.Null(Clica(tela, "btnLocalizar"))
+            EscolheLinha(tela, "colCodEstoque", "7")
+            Dim avaliacao = Clica(tela, "mnuPRLObjValidar")
+            Escolhe(avaliacao, "cbStatusAvaliacao", "PASSÍVEL")
+            Assert.Contains("O item de estoque selecionado foi validado.", ServidorFixture.Mensagem(Clica(avaliacao, "btnConfirmar")))
+            Assert.Null(moPrograma.Responde("OK"))
+            Assert.Equal({"1001", "Passível de Reutilização"}, {Celula(tela, "colCodEstoque", "7", "colRgRt"), Celula(tela, "colCodEstoque", "7", "colValidacaoRT")})
+        Finally
+            Fecha(tela)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ExportarEstoque_ArquivoTrazAAvaliacaoDoRTEOPatio()
+        moPrograma.Entra(Operador.Credenciado)
+        Dim tela = moPrograma.Menu("mnuExportarEstoque")
+        Dim arquivo = IO.Path.GetFullPath("POSICAOESTOQUE.CSV")
+        Try
+            Assert.Contains("PÁTIO PRINCIPAL", moPrograma.NaTela(Function() ServidorFixture.Todos(Campo(tela, "cbPatio")).OfType(Of ComboBox).Single().Items.Cast(Of Object).Select(Function(i) i.ToString()).ToArray()))
+            Digita(tela, "prLocalArquivo", ".")
+            Digita(tela, "prNomeArquivo", "POSICAOESTOQUE")
+            Assert.Contains("Arquivo gerado com sucesso!", ServidorFixture.Mensagem(Clica(tela, "btnOK")))
+            Assert.Null(moPrograma.Responde("OK"))
+            ' Item 1, the chassis the technician evaluated on 08/03/2024, in the main yard.
+            Dim linha = IO.File.ReadAllLines(arquivo, Text.Encoding.Default).Single(Function(l) l.Contains(";1;06/03/2024;"))
+            Assert.StartsWith("CONJ. CHASSI/MONOBLOCO;FIAT;UNO MILLE FIRE;2010;IAB1C23/9BD15822AB1234567;ACEITO;N;N;1;06/03/2024;1001/1;S;SIM;08/03/2024;", linha)
+            Assert.EndsWith("PRINCIPAL;", linha)
+        Finally
+            Fecha(tela)
+            IO.File.Delete(arquivo)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Inventario_ObservacaoGravadaNoInventarioDaPeca()
+        moPrograma.Entra(Operador.Credenciado)
+        Dim tela = moPrograma.Menu("mnuInventarioEstoque")
+        Try
+            Digita(tela, "txtPeca", "PORTA")
+            Assert.Null(Clica(tela, "btnLocalizar"))
+            EscolheLinha(tela, "nomePeca", "PORTA DE")
+            Dim obs = Clica(tela, "mnuPRLObjObs")
+            Digita(obs, "txtTextoInformado", "CONFERIDA NA PRATELEIRA B")
+            Assert.Contains("Alteração realizada com sucesso.", ServidorFixture.Mensagem(moPrograma.Responde("Salvar")))
+            Assert.Null(moPrograma.Responde("OK"))
+            Assert.Equal("CONFERIDA NA PRATELEIRA B", Celula(tela, "nomePeca", "PORTA DE", "txtObs"))
+        Finally
+            Fecha(tela)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TransferenciaEstoque_ItemDoCredenciadoDeOrigemPassaAoDaNota()
+        moPrograma.Entra(Operador.Credenciado)
+        Dim tela = moPrograma.Menu("mnuTransferenciaDeEstoque")
+        Try
+            ' Invoice 3001/1 brings 24002's front door (its item 3) to the dealer.
+            EscolheNota(tela, "3001/1")
+            Escolhe(tela, "cbCredenciadoOrigem", "24002")
+            Digita(tela, "txtCodigosEstoque", "3")
+            Digita(tela, "TextBoxObservacoes", "PORTA PARA O PÁTIO PRINCIPAL")
+            Assert.Null(Clica(tela, "btnOK"))
+            Assert.Contains("Transferência agendada com sucesso.", ServidorFixture.Mensagem(AguardaModal()))
+            Assert.Null(moPrograma.Responde("OK"))
+        Finally
+            Fecha(tela)
+        End Try
+        Dim item = Estoque().lista(New CdvEstoqueSoapWS.estoquePesqED With {.codCredenciado = ServidorFixture.CREDENCIADO,
+            .notaFiscalEntradaED = New CdvEstoqueSoapWS.notaFiscalED With {.nroIntNotaFiscal = 8, .nroIntNotaFiscalSpecified = True}}).Single()
+        Assert.Equal({"PORTA DIANTEIRA ESQUERDA", "IGH5J67"}, {item.componenteED.nomeComponente, item.veiculoED.txtPlaca})
+    End Sub
+
+    <Fact>
+    Public Sub ApoioPorSucata_UmaFolhaPorSucataComAArvoreDoSeuTipo()
+        moPrograma.Entra(Operador.Credenciado)
+        Dim tela = moPrograma.Menu("mnuRelatoriosDeApoioSucata")
+        Dim folhas As Form() = {}
+        Try
+            Escolhe(tela, "cbCredenciado", ServidorFixture.CREDENCIADO)
+            Digita(tela, "txtNotaFiscal", "1002/1")
+            Assert.Null(Clica(tela, "btnOK"))
+            folhas = Previas()
+            Assert.Equal(3, folhas.Length)
+            Dim moto = folhas.Single(Function(f) CStr(Parametro(f, "descricao")).StartsWith("IMT3K21"))
+            Assert.Equal({"Sucata Veicular", "Conj. Chassi", "MOTOR", "TANQUE"}, Dados(moto, "PecaNomeReduzido").Take(4))
+        Finally
+            Fecha(folhas.Concat({tela}).ToArray())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub OrdenacaoComponentes_ArvoreDoTipoDeVeiculoEmOrdem()
+        moPrograma.Entra(Operador.Credenciado)
+        Dim tela = moPrograma.Menu("mnuRelatorioDeOrdenacao")
+        Dim folhas As Form() = {}
+        Try
+            Escolhe(tela, "cbTipoVeiculo", "MOTOCICLETA")
+            Assert.Null(Clica(tela, "btnOK"))
+            folhas = Previas()
+            Dim previa = folhas.Single()
+            Assert.Equal("MOTOCICLETA", Parametro(previa, "tipoVeiculo"))
+            Assert.Equal({"CONJUNTO CHASSI|1", "MOTOR COMPLETO|2", "TANQUE DE COMBUSTÍVEL|2"},
+                         Dados(previa, "nome_componente").Zip(Dados(previa, "nivel_hierarquico"), Function(n, h) n & "|" & h).Take(3))
+        Finally
+            Fecha(folhas.Concat({tela}).ToArray())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LaudoAvaliacao_PorSucataTrazOEstoqueDeCadaComponente()
+        moPrograma.Entra(Operador.Credenciado)
+        Dim tela = moPrograma.Menu("mnuLaudoAvalicao")
+        Dim folhas As Form() = {}
+        Try
+            Escolhe(tela, "cbCredenciado", ServidorFixture.CREDENCIADO)
+            moPrograma.NaTela(Function()
+                                  CType(Campo(tela, "rbSucata"), RadioButton).Checked = True
+                                  Return True
+                              End Function)
+            Digita(tela, "txtPlaca", "IAB1C23")
+            ' Items not yet evaluated by the technician ask whether to go on.
+            If Clica(tela, "btnOK") IsNot Nothing Then Assert.Null(Sim())
+            folhas = Previas()
+            Dim laudo = folhas.Single()
+            Dim chassi = Array.IndexOf(Dados(laudo, "NomeComponente"), "Conj. Chassi/Monobloco")
+            Assert.Equal({"0000100000000001", "S", "1001"}, {"CodEstoque", "TpValidacaoRT", "MatriculaAprovador"}.Select(Function(c) Dados(laudo, c)(chassi)))
+        Finally
+            Fecha(folhas.Concat({tela}).ToArray())
+        End Try
+    End Sub
+End Class
