@@ -22,12 +22,21 @@ Public Class CSysCom
     Private moAutoModulos As CAutoModulos = Nothing
     Private moGDD As GDD = Nothing
 
+    ''' <summary>The session the program opened last, for the library's own screens (CInterface).</summary>
+    Friend Shared Atual As CSysCom
+    ''' <summary>The messages the session received, with the time each came.</summary>
+    Friend ReadOnly MensagensRecebidas As New List(Of KeyValuePair(Of Date, String))
+
     Public Property WindowPadrao As String = ""
     Public Property AppTitle As String = ""
     Public Property MostraTela As Boolean = False
     ''' <summary>Set by the program before logon: the logon also asks the SOE authentication for a token.</summary>
     Public Property DefaultLogonSoeAuth As Boolean = False
     Public Property DefaultAmbienteParaLogonSoeAuth As Integer = 0
+
+    Public Sub New()
+        Atual = Me
+    End Sub
 
     ''' <summary>
     ''' The .NET wrapper (NorteNix MTM) whose Evento_ methods report what happens to the session.
@@ -201,6 +210,10 @@ Public Class CSysCom
             If msTokenSoeAuth = "" Then msTokenSoeAuth = Guid.NewGuid.ToString("N")
         End If
         mbLogado = True
+        ' A new session starts its messages with the notice of its logon.
+        MensagensRecebidas.Clear()
+        MensagensRecebidas.Add(New KeyValuePair(Of Date, String)(Now, "Sessão aberta: operador " & msOperador & " (" & NomeOperador & "), cliente " &
+                                                                   msCliente & ", ambiente " & miAmbiente & "."))
         Return True
     End Function
 

@@ -1,8 +1,8 @@
 ' Stand-in for PRD1LibC's GDD and GDDtrataBD (VB6 library): the data dictionary and its local
 ' tables. Written from its callers NorteNix MDI/GDD/ManutBD.vb, MDI/Forms/BaseMDI.vb and PRPCDV
-' mdiPRP.vb. The domain tables (columns Codigo, Abrev, Descricao, IndAtivo, as the program's own
-' queries name them) are kept in a local DataSet file, TELTALIX\D1\Comum\GDD.xml; without it every
-' table is empty.
+' mdiPRP.vb. The tables (the domain tables with columns Codigo, Abrev, Descricao, IndAtivo, as the
+' program's own queries name them, and MUNICIPIO, the cities by state) are kept in a local DataSet
+' file, TELTALIX\D1\Comum\GDD.xml, which ships with the program; AbrePRBanco reads them by SQL.
 Public Class GDD
 
     Private ReadOnly moSysCom As CSysCom
@@ -70,6 +70,11 @@ Public Class TrataBD
     Public Function AtualizaUmaTabela(ByVal sCodTabela As String, ByVal iVersao As Integer, ByVal bForcaAtualizacaoTotal As Boolean) As Boolean
         moGDD.LeTabelas()
         Return moGDD.Tabelas.Tables.Contains(sCodTabela)
+    End Function
+
+    ''' <summary>The database of the local tables: one for each call.</summary>
+    Public Function AbrePRBanco(ByVal iTipoBanco As Integer) As BancoGDD
+        Return New BancoGDD(moGDD)
     End Function
 
     Public Function DescrDominio(ByVal sCodTabela As String, ByVal vDominio As Object) As String

@@ -2,13 +2,14 @@ Namespace Util
     ''' <summary>
     ''' Wrapper of the VB6 interface object (the screens of the VB6 library: database maintenance,
     ''' table updates, received messages). Calls are late-bound on pInterfaceVB6; when there is no
-    ''' VB6 object (standalone .NET start) they do nothing.
+    ''' VB6 object they do nothing. The standalone .NET start creates it, as the other PRD1LibC
+    ''' objects, by CreateObject.
     ''' </summary>
     Public Class CInterface
         Private moInterfaceVB6 As Object
 
         Public Sub New()
-            Me.New(Nothing)
+            Me.New(CreateObject("PRD1LibC.CInterface"))
         End Sub
 
         Public Sub New(ByVal pInterfaceVB6 As Object)
