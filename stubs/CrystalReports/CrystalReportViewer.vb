@@ -74,6 +74,13 @@ Namespace CrystalDecisions.Windows.Forms
                     col.HeaderText = coluna.ColumnName
                     grade.Columns.Add(col)
                 Next
+                ' An empty image cell (DBNull: the blank lead-in labels of a sheet) shows blank.
+                AddHandler grade.CellFormatting, Sub(s, e)
+                                                     If TypeOf e.Value Is DBNull AndAlso TypeOf grade.Columns(e.ColumnIndex) Is DataGridViewImageColumn Then
+                                                         e.Value = Nothing
+                                                         e.FormattingApplied = True
+                                                     End If
+                                                 End Sub
                 grade.DataSource = tabela
                 Dim aba As New TabPage(tabela.TableName & " (" & tabela.Rows.Count & ")")
                 aba.Controls.Add(grade)

@@ -1,8 +1,9 @@
 ' Stand-in for PrInfraLocal (outside library): builds a web-service client that talks to the
 ' services on this machine instead of the environment's server. Written from its callers in
 ' SELTETOR CCdvGen.vb (CreateWS with bServicoLocal set by the "-local" argument, CreateLocalWS).
-' The service path is formed as NorteNix FunServ forms it; the base is the local server
-' (stubs/Servidor listens on http://127.0.0.1:8095/ by default).
+' The service path is formed as NorteNix FunServ forms it; the base is the one the settings give
+' FunServ (SERVWS, NorteNix Util/Paths.EnderecoServicosWeb), else the local server's default
+' (stubs/Servidor listens on http://127.0.0.1:8095/ when given no port).
 Imports System.ServiceModel
 
 Public NotInheritable Class PrInfraLocal
@@ -31,7 +32,9 @@ Public NotInheritable Class PrInfraLocal
         Dim bind As New BasicHttpBinding(BasicHttpSecurityMode.None)
         bind.MaxReceivedMessageSize = 650000000
         bind.ReaderQuotas.MaxStringContentLength = 2140000000
-        Return Activator.CreateInstance(wsType, bind, New EndpointAddress(ENDERECO_LOCAL & caminho))
+        Dim endereco As String = NorteNix.Util.Paths.EnderecoServicosWeb
+        If endereco = "" Then endereco = ENDERECO_LOCAL
+        Return Activator.CreateInstance(wsType, bind, New EndpointAddress(endereco & caminho))
     End Function
 
 End Class

@@ -1,0 +1,294 @@
+Imports Xunit
+
+' The jobs that rest on the host stand-ins: WMI (Preferências), PRD1LibC's interface screens and
+' local-table database (the cities of a supplier's state), the -local services factory and the
+' report viewer's label sheet; each job reached from its menu in the running program.
+<Collection("Servidor")>
+Public Class HospedeiroTests
+    Private ReadOnly moPrograma As ServidorFixture
+
+    Public Sub New(ByVal fixture As ServidorFixture)
+        moPrograma = fixture
+    End Sub
+
+    ''' <summary>The button of that name: itself, or the one inside a prButton.</summary>
+    Private Shared Function Botao(ByVal tela As Control, ByVal nome As String) As Button
+        Dim c = Campo(tela, nome)
+        Return If(TryCast(c, Button), ServidorFixture.Todos(c).OfType(Of Button).Single())
+    End Function
+
+    Private Sub Fecha(ByVal ParamArray telas As Form())
+        moPrograma.NaTela(Function()
+                              For Each tela In telas.Where(Function(t) t IsNot Nothing)
+                                  tela.Close()
+                              Next
+                              Return True
+                          End Function)
+    End Sub
+
+    Private Function Filha(Of F As Form)(Optional ByVal nome As String = Nothing) As F
+        Return moPrograma.NaTela(Function() moPrograma.MDI.MdiChildren.OfType(Of F).Last(Function(j) nome Is Nothing OrElse j.Name = nome))
+    End Function
+
+    ''' <summary>Picks an action of the suppliers' context menu, as the user does; gives the modal window it opened.</summary>
+    Private Function Acao(ByVal lista As Form, ByVal item As String) As Form
+        Return moPrograma.Dispara(Sub() Grade(Campo(lista, "dtgFornecedor")).ContextMenuStrip.Items(item).PerformClick())
+    End Function
+
+    <Fact>
+    Public Sub Preferencias_SobreAjudaExibirEJanela()
+        moPrograma.Entra(Operador.Credenciado)
+        ' Preferências lists the machine's printers after the default entry; its "Bancos de Dados"
+        ' button opens the local database.
+        Dim pref = moPrograma.Menu("mnuAPropriedades")
+        Try
+            Dim impressoras = moPrograma.NaTela(Function() CType(Campo(pref, "cboImpPadrao"), NorteNix.Controls.Gerais.prCombo).Items.Cast(Of NorteNix.MDI.Configuracoes.PreferenciasED).Select(Function(i) i.ImpNome).ToArray())
+            Assert.Equal({"Usar impressora padrão do Windows"}.Concat(Drawing.Printing.PrinterSettings.InstalledPrinters.Cast(Of String)), impressoras)
+            Dim bancos = moPrograma.Dispara(Sub() Botao(pref, "btnMDBs").PerformClick())
+            Assert.Equal("Bancos de Dados", bancos.Text)
+            Fecha(bancos)
+        Finally
+            moPrograma.Responde("Cancelar")
+        End Try
+
+        Dim sobre = moPrograma.Menu("mnuASobre")
+        Dim requisitos = moPrograma.Dispara(Sub() Botao(sobre, "cmdConfiguracao").PerformClick())
+        Assert.Contains("PRD1LibC", moPrograma.NaTela(Function() Campo(requisitos, "lblConfigMin").Text))
+        Fecha(requisitos)
+        moPrograma.Dispara(Sub() Botao(sobre, "cmdOK").PerformClick())
+
+        ' Tópicos de Ajuda: its Autorizações list the permissions of the program's menus.
+        Dim ajuda = moPrograma.Menu("mnuATopicosAjuda")
+        moPrograma.Dispara(Sub() Botao(ajuda, "btnAutorizacoes").PerformClick())
+        Dim autorizacoes = Filha(Of Form)("Autorizacoes")
+        Try
+            Assert.Contains("Fornecedor", moPrograma.NaTela(Function() Campo(autorizacoes, "txtControleAcesso").Text))
+        Finally
+            Fecha(autorizacoes, ajuda)
+        End Try
+
+        ' Exibir hides and shows the toolbar and the status bar.
+        Dim barras = Function() moPrograma.NaTela(Function() {Campo(moPrograma.MDI, "tlbGID").Visible, Campo(moPrograma.MDI, "statusGID").Visible})
+        moPrograma.Menu("mnuShowToolBar")
+        moPrograma.Menu("mnuShowStatusBar")
+        Assert.Equal({False, False}, barras())
+        moPrograma.Menu("mnuShowToolBar")
+        moPrograma.Menu("mnuShowStatusBar")
+        Assert.Equal({True, True}, barras())
+
+        ' Janela: two screens, one over the other, cascade; then all close.
+        For Each item In {"mnuFornecedor", "mnuGrupo"}
+            Dim tela = moPrograma.Menu(item)
+            moPrograma.NaTela(Function()
+                                  tela.Location = New Point(0, 0)
+                                  Return True
+                              End Function)
+        Next
+        moPrograma.Menu("mnuJOrganizarJanelas")
+        Assert.Equal(2, moPrograma.NaTela(Function() moPrograma.MDI.MdiChildren.Select(Function(f) f.Location).Distinct().Count()))
+        moPrograma.Menu("mnuJFecharTodasJanelas")
+        Assert.Empty(moPrograma.NaTela(Function() moPrograma.MDI.MdiChildren))
+    End Sub
+
+    <Fact>
+    Public Sub InterfaceVB6_BancosDeDadosAtualizacaoDeTabelasEMensagensRecebidas()
+        moPrograma.Entra(Operador.Credenciado)
+        ' The local database: its tables and, for the table picked, its rows.
+        Dim bancos = moPrograma.Menu("mnuABancosDeDados")
+        Try
+            Dim municipios = moPrograma.NaTela(Function()
+                                                   Dim tabela = CType(Campo(bancos, "lvwTabelas"), ListView).Items.Cast(Of ListViewItem).Single(Function(i) i.Text = "MUNICIPIO")
+                                                   tabela.Selected = True
+                                                   Return {tabela.SubItems(1).Text}.Concat(Coluna(Campo(bancos, "grdRegistros"), "NOME_MUNICIPIO")).ToArray()
+                                               End Function)
+            Assert.Equal({"4", "CANOAS", "GRAVATAÍ", "PELOTAS", "PORTO ALEGRE"}, municipios)
+        Finally
+            Fecha(bancos)
+        End Try
+
+        ' The table update reads the tables again from their file.
+        Dim atualizacao = moPrograma.Menu("mnuATabelasGDD")
+        Try
+            Dim depois = moPrograma.NaTela(Function()
+                                               Botao(atualizacao, "btnAtualizar").PerformClick()
+                                               Return {Campo(atualizacao, "lblBanco").Text, CType(Campo(atualizacao, "lvwTabelas"), ListView).Items(0).SubItems(1).Text}
+                                           End Function)
+            Assert.Contains("Tabelas atualizadas em " & Format(Today, "dd/MM/yyyy"), depois(0))
+            Assert.Equal("4", depois(1))
+        Finally
+            Fecha(atualizacao)
+        End Try
+
+        Dim mensagens = moPrograma.Menu("mnuAMensagensRecebidas")
+        Try
+            Assert.StartsWith("Sessão aberta: operador 1001", moPrograma.NaTela(Function() CType(Campo(mensagens, "lvwMensagens"), ListView).Items(0).SubItems(1).Text))
+        Finally
+            Fecha(mensagens)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Fornecedor_NovoComEstadoLocalizaAtivaAlteraEDetalhaComSuaCidade()
+        moPrograma.Entra(Operador.Credenciado)
+        Dim lista = moPrograma.Menu("mnuFornecedor")
+        Dim detalhes As Form = Nothing
+        Try
+            ' New: the state fills the city list from the local table; the city picked is saved.
+            Dim novo = Acao(lista, "mnuPRLObjNovo")
+            Dim cidades = moPrograma.NaTela(Function()
+                                                CType(Campo(novo, "cboTpPessoa"), NorteNix.Controls.Gerais.prCombo).Value = "F"
+                                                Campo(novo, "txtDocumento").Text = "52998224725"
+                                                Campo(novo, "txtRazaoSocial").Text = "FORNECEDOR DO HOSPEDEIRO"
+                                                CType(Campo(novo, "prUF"), NorteNix.Controls.prBaseCombo).Value = "RS"
+                                                Dim municipio = CType(Campo(novo, "prCboMunicipio"), NorteNix.Controls.Gerais.prCombo)
+                                                municipio.Value = 4314407
+                                                Return municipio.Items.Cast(Of NorteNix.Util.Enderecos.ED.MunicipioED).Select(Function(m) m.NomeMunicipio).Concat({municipio.Text}).ToArray()
+                                            End Function)
+            Assert.Equal({"CANOAS", "GRAVATAÍ", "PELOTAS", "PORTO ALEGRE", "PELOTAS"}, cidades)
+            Assert.Contains("Fornecedor incluído com sucesso.", ServidorFixture.Mensagem(moPrograma.Dispara(Sub() Botao(novo, "btnOK").PerformClick())))
+            moPrograma.Responde("OK")
+
+            ' Search by name, all situations; the new supplier is activated from the list.
+            Dim linha = Function() moPrograma.NaTela(Function()
+                                                         Botao(lista, "btnLocalizar").PerformClick()
+                                                         Dim i = Array.IndexOf(Coluna(Campo(lista, "dtgFornecedor"), "colNome"), "FORNECEDOR DO HOSPEDEIRO")
+                                                         Seleciona(Campo(lista, "dtgFornecedor"), i)
+                                                         Return Coluna(Campo(lista, "dtgFornecedor"), "colSituacao")(i)
+                                                     End Function)
+            moPrograma.NaTela(Function()
+                                  Campo(lista, "txtNome").Text = "HOSPEDEIRO"
+                                  CType(Campo(lista, "rdoSituacaoTodos"), RadioButton).Checked = True
+                                  Return True
+                              End Function)
+            Assert.Equal("Inativo", linha())
+            Assert.Contains("Registro(s) ativado(s) com sucesso!", ServidorFixture.Mensagem(Acao(lista, "mnuAtivar")))
+            moPrograma.Responde("OK")
+            Assert.Equal("Ativo", linha())
+
+            ' Edit: another city of the state.
+            Dim edicao = Acao(lista, "mnuPRLObjEditar")
+            moPrograma.NaTela(Function()
+                                  CType(Campo(edicao, "prCboMunicipio"), NorteNix.Controls.Gerais.prCombo).Value = 4314902
+                                  Return True
+                              End Function)
+            Assert.Contains("Fornecedor alterado com sucesso.", ServidorFixture.Mensagem(moPrograma.Dispara(Sub() Botao(edicao, "btnOK").PerformClick())))
+            moPrograma.Responde("OK")
+
+            ' Details: the supplier's state brings its city list, with its city picked.
+            linha()
+            Acao(lista, "mnuPRLObjDetalhes")
+            detalhes = Filha(Of MIVOVIA.FrmFornecedor)()
+            Assert.Equal({"RS", "PORTO ALEGRE", "4"}, moPrograma.NaTela(Function()
+                                                                          Dim municipio = CType(Campo(detalhes, "prCboMunicipio"), NorteNix.Controls.Gerais.prCombo)
+                                                                          Return {Campo(detalhes, "prUF").Text, municipio.Text, CStr(municipio.Items.Count)}
+                                                                      End Function))
+        Finally
+            Fecha(detalhes, lista)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Etiquetas_ContinuoFolhaAPartirDaTerceiraXmlECsv()
+        moPrograma.Entra(Operador.Credenciado)
+        Dim lista = moPrograma.Menu("mnuEstoque")
+        Dim previas As New List(Of Form)
+        Dim arquivo = IO.Path.Combine(IO.Path.GetTempPath(), "etiquetas_hospedeiro_" & Guid.NewGuid.ToString("N"))
+        Try
+            ' Items whose label was already issued, not coupled: the first one that can be identified.
+            Dim codigo = moPrograma.NaTela(Function()
+                                               CType(Campo(lista, "cbSituacaoEtiqueta"), NorteNix.Controls.Gerais.prCombo).Text = "Emitida"
+                                               CType(Campo(lista, "cbAcoplado"), NorteNix.Controls.Gerais.prCombo).Text = "Não"
+                                               Botao(lista, "btnLocalizar").PerformClick()
+                                               Return Coluna(Campo(lista, "dtgEstoque"), "colCodEstoque")
+                                           End Function)
+            Dim identifica = Function(ajusta As Action(Of Form)) As Form
+                                 Dim i = moPrograma.NaTela(Function() Enumerable.Range(0, codigo.Length).First(Function(n)
+                                                                                                                    Seleciona(Campo(lista, "dtgEstoque"), n)
+                                                                                                                    Return Botao(lista, "mnuPRLObjIdentificacao").Enabled
+                                                                                                                End Function))
+                                 Dim etiquetas = moPrograma.Dispara(Sub() Botao(lista, "mnuPRLObjIdentificacao").PerformClick())
+                                 moPrograma.NaTela(Function()
+                                                       ajusta(etiquetas)
+                                                       Return True
+                                                   End Function)
+                                 codigo = {codigo(i)}
+                                 Return moPrograma.Dispara(Sub() Botao(etiquetas, "btnOK").PerformClick())
+                             End Function
+            ' The preview of the labels: the rows of its table (code and barcode as shown).
+            Dim previa = Function() As String()
+                             previas.Add(Filha(Of PRACDVRPT.FrmPreview)())
+                             Return moPrograma.NaTela(Function() Grade(previas.Last).Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("nro_sequencial_cdv").FormattedValue) & "|" &
+                                                                                                                          If(r.Cells("codigo_barras").FormattedValue Is Nothing, "", "barras")).ToArray())
+                         End Function
+            Dim original = codigo
+
+            Assert.Null(identifica(Sub(f) CType(Campo(f, "rbContinuo"), RadioButton).Checked = True))
+            Assert.Equal({codigo(0) & "|barras"}, previa())
+            codigo = original
+            Assert.Null(identifica(Sub(f) Campo(f, "txtEtiquetaInicial").Text = "3"))
+            Assert.Equal({"|", "|", codigo(0) & "|barras"}, previa())
+
+            For Each formato In {"XML", "CSV"}
+                codigo = original
+                Dim salvar = identifica(Sub(f) CType(Campo(f, "rbArquivo"), RadioButton).Checked = True)
+                moPrograma.NaTela(Function()
+                                      Dim caixas = ServidorFixture.Todos(salvar).OfType(Of ComboBox).ToList()
+                                      caixas.Single(Function(c) c.Items.Contains("CSV")).SelectedItem = formato
+                                      caixas.Single(Function(c) c.Text.StartsWith("etiquetas_")).Text = arquivo & "." & formato.ToLower
+                                      Return True
+                                  End Function)
+                Assert.Contains("Arquivo gerado com sucesso.", ServidorFixture.Mensagem(moPrograma.Dispara(Sub() CType(salvar.AcceptButton, Button).PerformClick())))
+                moPrograma.Responde("OK")
+                Assert.Contains(codigo(0).PadLeft(16, "0"c) & If(formato = "XML", "</CodigoBarra>", ";"), IO.File.ReadAllText(arquivo & "." & formato.ToLower))
+            Next
+        Finally
+            Fecha(previas.Concat({lista}).ToArray())
+            IO.File.Delete(arquivo & ".xml")
+            IO.File.Delete(arquivo & ".csv")
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Suporte › Teste shows only when the program starts with -local in Ambiente 1, and the test host
+    ''' can't give the program a command line: the test does what mdiPRP.EfetuaLogon does for -local
+    ''' (local services, the menu shown), then uses the menu as the user does.
+    ''' </summary>
+    <Fact>
+    Public Sub Teste_LocalChegaAoServidorEEscolheNotaPeloRaldalin()
+        moPrograma.Entra(Operador.Credenciado)
+        Dim suporte = moPrograma.NaTela(Function() moPrograma.ItemMenu("mnuSuporte").Visible)
+        Dim teste As Form = Nothing
+        Try
+            moPrograma.NaTela(Function()
+                                  SELTETOR.CCdvGen.bServicoLocal = True
+                                  moPrograma.ItemMenu("mnuTeste").Visible = True
+                                  moPrograma.ItemMenu("mnuSuporte").Visible = True
+                                  Return True
+                              End Function)
+            ' MIVOVIA's test screen lists the stock through the local services factory: no error.
+            Dim mivovia = moPrograma.Menu("mnuTeste")
+            Assert.IsType(Of MIVOVIA.FrmTeste)(mivovia)
+            Assert.Null(moPrograma.Dispara(Sub() Botao(mivovia, "Button2").PerformClick()))
+            ' Closed, the menu goes on to PRACDVDEBUG's test screen: its invoice picker is RALDALIN's.
+            Fecha(mivovia)
+            teste = Filha(Of PRACDVDEBUG.FrmTeste)()
+            Dim selecao = moPrograma.Dispara(Sub() Botao(teste, "btnLocalizarNF").PerformClick())
+            Assert.IsType(Of RALDALIN.frmNotaFiscalEntradaLista)(selecao)
+            Dim numero = moPrograma.NaTela(Function()
+                                               Botao(selecao, "btnLocalizar").PerformClick()
+                                               Seleciona(Campo(selecao, "dtgNotaFiscalEntrada"), 0)
+                                               Return Coluna(Campo(selecao, "dtgNotaFiscalEntrada"), "NumeroSerie")(0)
+                                           End Function)
+            moPrograma.Responde("OK")
+            Assert.StartsWith(moPrograma.NaTela(Function() Campo(teste, "lblNFNumero").Text) & "/", numero)
+        Finally
+            Fecha(teste)
+            moPrograma.NaTela(Function()
+                                  SELTETOR.CCdvGen.bServicoLocal = False
+                                  moPrograma.ItemMenu("mnuTeste").Visible = False
+                                  moPrograma.ItemMenu("mnuSuporte").Visible = suporte
+                                  Return True
+                              End Function)
+        End Try
+    End Sub
+End Class
