@@ -1127,7 +1127,7 @@ Public Class FrmNotaFiscalSaida
         If Me.mTpTela = tpAcaoTela.Altera Or Me.mTpTela = tpAcaoTela.Inclui Then
             Me.dtgNotaFiscal.Focus()
             If Me.mTpTela = tpAcaoTela.Inclui Then
-                Me.dtgNotaFiscal.CurrentCell = Me.dtgNotaFiscal.Rows(Me.mBindingSource.List.Count - 1).Cells(1)
+                If mBindingSource.List.Count > 0 Then Me.dtgNotaFiscal.CurrentCell = Me.dtgNotaFiscal.Rows(Me.mBindingSource.List.Count - 1).Cells(1)
             Else
                 If mBindingSource.List.Count > 0 Then
                     Dim mEstoqueED As estoqueED = Me.mBindingSource.List(0)

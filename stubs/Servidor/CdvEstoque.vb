@@ -129,21 +129,53 @@ Public Class CdvEstoqueSoap
         Return CType(lista(criterio), Object()).Where(Function(e) CStr(Le(e, "indDesmontado")) <> "S" AndAlso contaFilhosAcoplados(e) > 0).ToArray()
     End Function
 
-    ''' <summary>Write-off: the items leave stock on the given invoice.</summary>
-    Public Function baixaItensEstoque(itens As Object, confirma As Boolean, nota As Object) As Object
-        Dim l As New List(Of Object)
-        For Each i In If(itens, New Object() {})
-            Dim r = Guardado(Ent, i)
-            If Le(r, "notaFiscalSaidaED") IsNot Nothing Then Throw New Exception("O item " & CStr(Le(r, "nroSequencialCdv")) & " já foi baixado.")
-            Define(r, "notaFiscalSaidaED", If(nota, New Dictionary(Of String, Object)))
-            If Le(i, "txtMensagemBaixa") IsNot Nothing Then Define(r, "txtMensagemBaixa", Le(i, "txtMensagemBaixa"))
-            l.Add(Completa(Clona(r)))
-        Next
-        Return l.ToArray()
+    ''' <summary>The invoice's key (Nothing when it has none).</summary>
+    Private Shared Function NroNf(nf As Object) As Object
+        Dim k = CLng(If(Le(nf, "nroIntNotaFiscal"), 0L))
+        Return If(k > 0, CObj(k), Nothing)
     End Function
 
+    ''' <summary>The key of the invoice sent: altered when it has one, else stored as new.</summary>
+    Private Shared Function Cabecalho(nota As Object) As Object
+        If nota Is Nothing Then Return Nothing
+        If NroNf(nota) IsNot Nothing Then Return NroNf(Loja.Altera("notaFiscal", nota))
+        Define(nota, "nroIntNotaFiscal", Nothing)
+        Return NroNf(Loja.Inclui("notaFiscal", nota))
+    End Function
+
+    Private Shared Function Saida(e As Object) As Object
+        Return NroNf(Le(e, "notaFiscalSaidaED"))
+    End Function
+
+    ''' <summary>Each item leaves stock on the invoice kNf (else on the one it carries, else its
+    ''' write-off is undone); an item out on another invoice is refused. Returns the items that left now.</summary>
+    Private Function Baixa(itens As Object, kNf As Object) As Object
+        Dim lista = CType(If(itens, New Object() {}), IEnumerable).Cast(Of Object).Select(Function(i) Tuple.Create(i, Guardado(Ent, i), If(kNf, Saida(i)))).ToList()
+        Dim outro = lista.FirstOrDefault(Function(x) x.Item3 IsNot Nothing AndAlso Saida(x.Item2) IsNot Nothing AndAlso Not Object.Equals(Saida(x.Item2), x.Item3))
+        If outro IsNot Nothing Then Throw New Exception("O item " & CStr(Le(outro.Item2, "nroSequencialCdv")) & " já foi baixado.")
+        Dim l As New List(Of Object)
+        For Each x In lista
+            If x.Item3 IsNot Nothing AndAlso Saida(x.Item2) Is Nothing Then l.Add(x.Item2)
+            Define(x.Item2, "notaFiscalSaidaED", If(x.Item3 Is Nothing, Nothing, New Dictionary(Of String, Object) From {{"nroIntNotaFiscal", x.Item3}}))
+            If Le(x.Item1, "txtMensagemBaixa") IsNot Nothing Then Define(x.Item2, "txtMensagemBaixa", Le(x.Item1, "txtMensagemBaixa"))
+        Next
+        Return l.Select(Function(r) Completa(Clona(r))).ToArray()
+    End Function
+
+    ''' <summary>Write-off of items (FrmEstoqueBaixa) on the invoice given, stored first.</summary>
+    Public Function baixaItensEstoque(itens As Object, confirma As Boolean, nota As Object) As Object
+        Return Baixa(itens, Cabecalho(nota))
+    End Function
+
+    ''' <summary>A sale invoice with its items (FrmNotaFiscalSaida): the header stored, the items
+    ''' taken off it released, the ones listed written off on it.</summary>
     Public Function baixarEstoque(itens As Object, nota As Object, confirma As Boolean) As Object
-        Return baixaItensEstoque(itens, confirma, nota)
+        Dim kNf = Cabecalho(nota)
+        Dim ficam = CType(If(itens, New Object() {}), IEnumerable).Cast(Of Object).Select(Function(i) Le(i, "nroIntEstoque")).ToList()
+        For Each e In Registros(Ent).Where(Function(x) Object.Equals(Saida(x), kNf) AndAlso Not ficam.Contains(K(x)))
+            Define(e, "notaFiscalSaidaED", Nothing)
+        Next
+        Return Baixa(itens, kNf)
     End Function
 
     Public Sub excluirEstoqueLista(itens As Object, observacao As String)
