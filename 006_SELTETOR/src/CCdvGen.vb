@@ -108,6 +108,7 @@ Partial Public Class CCdvGen
         Dim ws As Object
         If (bServicoLocal) Then
             ws = PrInfraLocal.CreateObjWebService(wsType, "cdv")
+            ws.Endpoint.Behaviors.Add(New NorteNix.Servidor.ChamadaSemContexto)
         Else
             ws = NorteNix.Servidor.FunServ.CreateObjWebService(wsType, "CDV")
         End If

@@ -29,8 +29,7 @@ Public Module Servidor
         Do
             Dim ctx = ouvinte.GetContext()
             Try
-                ' One connection a request: a client reusing a connection the listener is closing
-                ' would wait for its answer until its timeout.
+                ' One connection a request.
                 ctx.Response.KeepAlive = False
                 Atende(ctx)
             Catch ex As Exception

@@ -212,6 +212,7 @@ Public Class FunServ
 
 
         objeto.Endpoint.Behaviors.Add(New Procergs.Infra.Servico.Cliente.SecurityBehavior)
+        objeto.Endpoint.Behaviors.Add(New ChamadaSemContexto)
 
         ' The key is the relative path upper-cased, so types that resolve to the same path share
         ' one client, and lookups ignore case. Entries leave only on Logoff, so a cached client
@@ -403,5 +404,38 @@ Public Class FunServ
 #End Region
 
 
+End Class
+
+''' <summary>
+''' Sends each request of a WCF client with no SynchronizationContext on the calling thread and puts
+''' the caller's back with the reply. Mono's HttpWebRequest awaits without ConfigureAwait(False): a
+''' call made on the UI thread could post its own continuation to the UI thread it holds waiting,
+''' and hang there until its timeout.
+''' </summary>
+Public Class ChamadaSemContexto
+    Implements ServiceModel.Description.IEndpointBehavior, ServiceModel.Dispatcher.IClientMessageInspector
+
+    Public Sub ApplyClientBehavior(ByVal endpoint As ServiceModel.Description.ServiceEndpoint, ByVal clientRuntime As ServiceModel.Dispatcher.ClientRuntime) Implements ServiceModel.Description.IEndpointBehavior.ApplyClientBehavior
+        clientRuntime.MessageInspectors.Add(Me)
+    End Sub
+
+    Public Function BeforeSendRequest(ByRef request As ServiceModel.Channels.Message, ByVal channel As ServiceModel.IClientChannel) As Object Implements ServiceModel.Dispatcher.IClientMessageInspector.BeforeSendRequest
+        Dim contexto = Threading.SynchronizationContext.Current
+        Threading.SynchronizationContext.SetSynchronizationContext(Nothing)
+        Return contexto
+    End Function
+
+    Public Sub AfterReceiveReply(ByRef reply As ServiceModel.Channels.Message, ByVal correlationState As Object) Implements ServiceModel.Dispatcher.IClientMessageInspector.AfterReceiveReply
+        Threading.SynchronizationContext.SetSynchronizationContext(CType(correlationState, Threading.SynchronizationContext))
+    End Sub
+
+    Public Sub AddBindingParameters(ByVal endpoint As ServiceModel.Description.ServiceEndpoint, ByVal bindingParameters As ServiceModel.Channels.BindingParameterCollection) Implements ServiceModel.Description.IEndpointBehavior.AddBindingParameters
+    End Sub
+
+    Public Sub ApplyDispatchBehavior(ByVal endpoint As ServiceModel.Description.ServiceEndpoint, ByVal endpointDispatcher As ServiceModel.Dispatcher.EndpointDispatcher) Implements ServiceModel.Description.IEndpointBehavior.ApplyDispatchBehavior
+    End Sub
+
+    Public Sub Validate(ByVal endpoint As ServiceModel.Description.ServiceEndpoint) Implements ServiceModel.Description.IEndpointBehavior.Validate
+    End Sub
 End Class
 End Namespace
