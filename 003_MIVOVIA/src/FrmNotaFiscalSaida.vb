@@ -866,6 +866,10 @@ Public Class FrmNotaFiscalSaida
                 Exit Sub
             End If
 
+            ' The grid's blank row is left out while items go in: under Mono the first item of an
+            ' empty list moves the current cell onto that row, which adds an empty item and fails.
+            Dim bLinhaNova As Boolean = Me.dtgNotaFiscal.AllowUserToAddRows
+            Me.dtgNotaFiscal.AllowUserToAddRows = False
             For Each estoqueED As estoqueED In listaEstoqueEDs
                 'Bloco 1 - identificação dos itens listados na grid
                 mBindingSource.Add(estoqueED)
@@ -879,6 +883,7 @@ Public Class FrmNotaFiscalSaida
                     Me.dtgNotaFiscal.Rows(mBindingSource.List.IndexOf(estoqueED)).Cells(5).Value = "Componente 'aceito' possui derivados na situação 'não aceito'."
                 End If
             Next
+            Me.dtgNotaFiscal.AllowUserToAddRows = bLinhaNova
 
             ' Order matters here. The duplicate check resets each row's error text before
             ' ValidaItens, which skips rows that still have one. bParaInsercao = True is passed
@@ -1122,8 +1127,8 @@ Public Class FrmNotaFiscalSaida
 
     Private Sub FrmNotaFiscalSaida2_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         ' Runs on every activation, including when a child dialog closes, so the grid cell is
-        ' repositioned and put into edit each time. Inclui targets the code cell of the last list
-        ' item; Altera targets the blank row after the items.
+        ' repositioned and put into edit each time: the code cell of the last list item. (Under
+        ' Mono, moving onto the blank row adds empty items to the list, which Salvar then refuses.)
         If Me.mTpTela = tpAcaoTela.Altera Or Me.mTpTela = tpAcaoTela.Inclui Then
             Me.dtgNotaFiscal.Focus()
             If Me.mTpTela = tpAcaoTela.Inclui Then
@@ -1131,7 +1136,7 @@ Public Class FrmNotaFiscalSaida
             Else
                 If mBindingSource.List.Count > 0 Then
                     Dim mEstoqueED As estoqueED = Me.mBindingSource.List(0)
-                    If mEstoqueED.nroIntEstoque > 0 Then Me.dtgNotaFiscal.CurrentCell = Me.dtgNotaFiscal.Rows(Me.mBindingSource.List.Count).Cells(1)
+                    If mEstoqueED.nroIntEstoque > 0 Then Me.dtgNotaFiscal.CurrentCell = Me.dtgNotaFiscal.Rows(Me.mBindingSource.List.Count - 1).Cells(1)
                 End If
             End If
             Me.dtgNotaFiscal.BeginEdit(False)
