@@ -104,4 +104,64 @@ Public Class NotasTests
             Fecha(nota, lista)
         End Try
     End Sub
+    <Fact>
+    Public Sub ItensNotaPendentes_ArquivosDetalhadoEResumidoComAsColunasDoCabecalho()
+        moPrograma.Entra(Operador.Administracao)
+        Dim tela = moPrograma.Menu("mnuRelatorioItensNfPendentes")
+        Dim pasta = IO.Path.Combine(IO.Path.GetTempPath(), "pendentes" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(pasta)
+        Try
+            Dim gera = Function(bDetalhado As Boolean) As String()
+                           moPrograma.NaTela(Function()
+                                                 CType(Campo(tela, If(bDetalhado, "rbDetalhado", "rbResumido")), RadioButton).Checked = True
+                                                 If bDetalhado Then Campo(tela, "cbCredenciado").Text = ServidorFixture.CREDENCIADO
+                                                 Campo(tela, "prLocalArquivo").Text = pasta
+                                                 Campo(tela, "prNomeArquivo").Text = "PENDENTES"
+                                                 Return True
+                                             End Function)
+                           Assert.Contains("Arquivo gerado com sucesso", ServidorFixture.Mensagem(Clica(tela, "btnOK")))
+                           Assert.Null(moPrograma.Responde("OK"))
+                           Return IO.File.ReadAllLines(IO.Path.Combine(pasta, "PENDENTES.CSV"))
+                       End Function
+            ' Vehicles 1002/1 bought without their stock entered: dealer, plate, number, series,
+            ' code, inclusion date, days overdue, items registered.
+            Dim detalhado = gera(True)
+            Assert.Equal("[CREDENCIADO];[PLACA];[NUMERO];[SERIE];[CODIGO];[DATA INCLUSAO];[DIAS EM ATRASO];[ITENS CADASTRADOS]", detalhado(0))
+            Dim linha = detalhado.Single(Function(l) l.Contains(";IMT3K21;")).Split(";"c)
+            Assert.Equal({"24001", "IMT3K21", "1002", "1", "1002/1", "11/04/2024", CStr((Date.Today - #4/11/2024#).Days)}, linha.Take(7))
+            Assert.Equal({"[CREDENCIADO];[ITENS EM ATRASO];", "24001;" & (detalhado.Length - 1)}, gera(False).Take(2))
+        Finally
+            Fecha(tela)
+            IO.Directory.Delete(pasta, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub IntegracaoNotas_UltimaDoCredenciadoComDetalhesESucatasEstrangeiras()
+        moPrograma.Entra(Operador.Administracao)
+        Dim integracao = moPrograma.Menu("mnuIntegracaoNotasFiscais")
+        Dim detalhes As Form = Nothing, sucatas As Form = Nothing
+        Try
+            Dim lista = moPrograma.NaTela(Function()
+                                              Campo(integracao, "txtCnpj").Text = "11.222.333/0001-81"
+                                              CType(Campo(integracao, "btnLocalizar"), Button).PerformClick()
+                                              Return CType(Campo(integracao, "dtgNotasFiscais"), prDataGrid)
+                                          End Function)
+            Assert.Equal({"501"}, moPrograma.NaTela(Function() Coluna(lista, "numero")))
+            moPrograma.NaTela(Function() Seleciona(lista, 0))
+            Assert.Null(Acao(lista, "mnuPRLObjDetalhes"))
+            detalhes = moPrograma.NaTela(Function() moPrograma.MDI.MdiChildren.OfType(Of PRACDVRPT.FrmNotaFiscalDetalhes).Single())
+            Assert.Equal({"501", "1", "V", "24001", "02/05/2024", "02/05/2024"},
+                         moPrograma.NaTela(Function() Textos(detalhes, "txtNotaNumero", "txtNotaSerie", "txtTipoOperacao", "codCredenciado").Concat(
+                             {"txtNotaDataEmissao", "txtNotaDataAquisicao"}.Select(Function(n) CType(Campo(detalhes, n), NorteNix.Controls.Gerais.prDataHora).TextMask))))
+
+            sucatas = moPrograma.Menu("mnuRelSucatasEstrangeiras")
+            Assert.Contains("JM1BL1SF8A1234567", moPrograma.NaTela(Function()
+                                                                      CType(Campo(sucatas, "btnLocalizar"), Button).PerformClick()
+                                                                      Return Coluna(Campo(sucatas, "dtgSucatas"), "chassi")
+                                                                  End Function))
+        Finally
+            Fecha(detalhes, sucatas, integracao)
+        End Try
+    End Sub
 End Class

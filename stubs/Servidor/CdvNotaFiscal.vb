@@ -173,23 +173,28 @@ Public Class CdvNotaFiscalSoap
     End Function
 
     ''' <summary>
-    ''' The dealer's scrapped vehicles still lacking an approved document, one record each as the
-    ''' program reads them: invoice key;plate;chassis;;invoice number;emission date;;approval (empty: pending).
+    ''' The dealer's vehicles bought on its invoices whose stock entry is not done, one line each in
+    ''' the columns the export writes: dealer;plate;number;series;code;inclusion date;days overdue;
+    ''' items registered (the components already in stock from the vehicle; empty: pending).
     ''' </summary>
     Public Function listaPlacaControladoPendente(codCredenciado As String) As Object
         Dim l As New List(Of String)
         For Each n In Loja.Lista(Ent, Nothing).Where(Function(x) CStr(Le(x, "codCredenciado")) = codCredenciado)
-            Dim k = CLng(Le(n, "nroIntNotaFiscal"))
-            Dim aprovados = DocumentosDaNota(k).Where(Function(d) CStr(Le(d, "indAprovado")) = "S").Select(Function(d) Le(d, "nroIntNotaFiscalItem")).ToList()
-            l.AddRange(Loja.Lista("notaFiscalItem", Nothing).Where(Nf(k)).Where(Function(i) Le(i, "veiculo") IsNot Nothing AndAlso Not aprovados.Contains(Le(i, "nroIntNotaFiscalItem"))).Where(Function(i) Not String.IsNullOrEmpty(CStr(Le(Le(i, "veiculo"), "txtPlaca")))).Select(Function(i) String.Join(";", {CStr(k), CStr(Le(Le(i, "veiculo"), "txtPlaca")), CStr(Le(Le(i, "veiculo"), "txtChassi")), "",
-                        CStr(Le(n, "nroNumeroInformadoCdv")), CDate(Le(n, "dthEmissao")).ToShortDateString, "", ""})))
+            Dim inclusao = CDate(If(Le(n, "ctrDthInc"), Le(n, "dthEmissao"))).Date
+            For Each i In Loja.Lista("notaFiscalItem", Nothing).Where(Nf(Le(n, "nroIntNotaFiscal"))).Where(Function(x) CStr(Le(x, "indEstoqueIncluido")) <> "S" AndAlso Preenchido(Le(x, "veiculo"), "txtPlaca"))
+                Dim kVei = Le(Le(i, "veiculo"), "nroIntVeiculo")
+                Dim itens = Loja.Lista("estoque", Nothing).Where(Function(e) Object.Equals(Le(Le(e, "veiculoED"), "nroIntVeiculo"), kVei)).Select(Function(e) CStr(Le(Le(e, "componenteED"), "nomeReduzido")))
+                l.Add(String.Join(";", {codCredenciado, CStr(Le(Le(i, "veiculo"), "txtPlaca")), CStr(Le(n, "nroNumero")), CStr(Le(n, "nroSerie")), CStr(Le(n, "nroNumeroInformadoCdv")),
+                                        inclusao.ToString("dd/MM/yyyy"), CStr((Date.Today - inclusao).Days), String.Join(", ", itens)}))
+            Next
         Next
-        Return l.Distinct().ToArray()
+        Return l.ToArray()
     End Function
 
+    ''' <summary>Each dealer (the one given, or all) with its count of pending vehicles: dealer;count.</summary>
     Public Function listaCredenciadoControladoPendente(codCredenciado As String) As Object
-        Return Loja.Lista("pessoa", Nothing).Where(Function(p) CStr(Le(p, "indCredenciado")) = "S" AndAlso (String.IsNullOrEmpty(codCredenciado) OrElse CStr(Le(p, "codCredenciado")) = codCredenciado) AndAlso
-                                                       CType(listaPlacaControladoPendente(CStr(Le(p, "codCredenciado"))), String()).Length > 0).Select(Function(p) CStr(Le(p, "codCredenciado"))).ToArray()
+        Return Loja.Lista("pessoa", Nothing).Where(Function(p) CStr(Le(p, "indCredenciado")) = "S" AndAlso (String.IsNullOrEmpty(codCredenciado) OrElse CStr(Le(p, "codCredenciado")) = codCredenciado)).
+            Select(Function(p) CStr(Le(p, "codCredenciado")) & ";" & CType(listaPlacaControladoPendente(CStr(Le(p, "codCredenciado"))), String()).Length).Where(Function(s) Not s.EndsWith(";0")).ToArray()
     End Function
 
     ''' <summary>Operators with the permission to evaluate origin documents.</summary>
@@ -295,7 +300,8 @@ Public Class CdvNotaFiscalSoap
     End Function
 
     ''' <summary>Invoices that went through the NF-e integration (with an access key) of the dealer
-    ''' with that CNPJ (any dealer without one): those issued in the period, or else each dealer's last.</summary>
+    ''' with that CNPJ (any dealer without one): those issued in the period, or else each dealer's last;
+    ''' authorized when the integration stored them, with the dealer's state registration.</summary>
     Public Function listaUltimaNotaCredenciados(pesq As Object, periodo As Boolean) As Object
         Dim cnpj = Digitos(CStr(Le(pesq, "cnpj")))
         Dim notas = Loja.Lista(Ent, Nothing).Where(Function(n) Preenchido(n, "nroChaveAcessoNFe") AndAlso (cnpj = "" OrElse Digitos(CStr(Le(Credenciado(Le(n, "codCredenciado")), "nroCnpjcpf"))) = cnpj))
@@ -304,7 +310,8 @@ Public Class CdvNotaFiscalSoap
         Return notas.Select(Function(n) New Dictionary(Of String, Object) From {
             {"chave", Le(n, "nroChaveAcessoNFe")}, {"codCredenciado", Le(n, "codCredenciado")}, {"dthEmissao", Le(n, "dthEmissao")}, {"numero", Le(n, "nroNumero")},
             {"serie", Le(n, "nroSerie")}, {"tpOperacao", Le(n, "tpOperacao")}, {"tpSituacao", Le(n, "tpSituacao")}, {"valor", Le(n, "valorNotaFiscal")},
-            {"inscricaoEstadual", Le(n, "nroInscEstadual")}, {"indDestinatarioCdv", If(CStr(Le(n, "tpNotaFiscal")) = "E", "S", "N")}}).ToArray()
+            {"inscricaoEstadual", If(Le(n, "nroInscEstadual"), If(Le(Credenciado(Le(n, "codCredenciado")), "nroInscEstadual"), ""))}, {"dthAutorizacao", If(Le(n, "ctrDthInc"), Le(n, "dthEmissao"))},
+            {"indDestinatarioCdv", If(CStr(Le(n, "tpNotaFiscal")) = "E", "S", "N")}}).ToArray()
     End Function
 End Class
 
