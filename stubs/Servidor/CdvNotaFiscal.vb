@@ -24,6 +24,12 @@ Public Class CdvNotaFiscalSoap
         Return inclui(obj)
     End Function
 
+    ''' <summary>A new invoice comes with key 0 (flagged as sent): the server gives it one.</summary>
+    Public Overrides Function inclui(obj As Object) As Object
+        If CLng(If(Le(obj, "nroIntNotaFiscal"), 0L)) <= 0 Then Define(obj, "nroIntNotaFiscal", Nothing)
+        Return MyBase.inclui(obj)
+    End Function
+
     Private Sub ExcluiNota(obj As Object)
         Dim k = Le(Guardado(Ent, obj), "nroIntNotaFiscal")
         If Registros("estoque").Any(Function(e) Object.Equals(Le(Le(e, "notaFiscalEntradaED"), "nroIntNotaFiscal"), k)) Then
