@@ -1,5 +1,6 @@
 ' Part of the stand-in web-service server (see Servidor.vb): parts, vehicle types, brands,
-' models, groups and subgroups, Renavam brand/model links, incident windows and logs.
+' models, groups and subgroups, Renavam brand/model links, each dealer's favourite brands and
+' vehicle types, incident windows and logs.
 
 Public Class CdvPecaSoap
     Inherits Servico
@@ -19,6 +20,12 @@ Public Class CdvPecaSoap
     Public Function listaOriginarias(criterio As Object) As Object
         Dim origens = Registros(Ent).Select(Function(r) Le(r, "nroIntPecaOrigem")).Where(Function(v) v IsNot Nothing AndAlso CLng(v) <> 0).ToList()
         Return Loja.Lista(Ent, criterio).Where(Function(p) origens.Contains(Le(p, "nroIntPeca"))).ToArray()
+    End Function
+
+    ''' <summary>Marks each listed part apt ("S") or not ("N") for replacement.</summary>
+    Public Function alteraIndicadorReposicao(pecas As Object, status As String) As Boolean
+        Marca(pecas, "indAptaReposicao", status)
+        Return True
     End Function
 End Class
 
@@ -47,19 +54,39 @@ Public Class CdvTipoVeiculoSoap
         Return Loja.Lista(Ent, Nothing).Where(Function(x) Not t.Contains(Le(x, "codTipoVeiculo"))).ToArray()
     End Function
 
-    ''' <summary>Vehicle types where the part may still be added as a component.</summary>
+    ''' <summary>The vehicle types a dealer may add the part to: its active favourites where the part is a component.</summary>
     Public Function listaTipoVeiculoComponentesAdicionais(peca As Object, codCredenciado As String) As Object
-        Return listaTipoVeiculoNaoComponentizado(peca)
+        Dim t = ChavesFavoritas("tipoVeiculoFavorito", "tipoVeiculo", "codTipoVeiculo", codCredenciado, "A").Intersect(ComComponente(peca)).ToList()
+        Return Loja.Lista(Ent, Nothing).Where(Function(x) t.Contains(Le(x, "codTipoVeiculo"))).ToArray()
     End Function
 
+    ''' <summary>The vehicle types the dealer added the part to.</summary>
     Public Function listaTipoVeiculoComponentesAdicionaisSalvos(peca As Object, codCredenciado As String) As Object
-        Return listaTipoVeiculoComponentizado(peca)
+        Dim t = ComponenteAdicional.DoCredenciado(codCredenciado, CLng(Le(peca, "nroIntPeca"))).Select(Function(c) c.codTipoVeiculo).ToList()
+        Return Loja.Lista(Ent, Nothing).Where(Function(x) t.Contains(CLng(Le(x, "codTipoVeiculo")))).ToArray()
     End Function
 
-    ''' <summary>An added component may go while no stock item uses that vehicle type's component.</summary>
+    ''' <summary>A vehicle type leaves a dealer's additional component without asking while it is among the dealer's favourites.</summary>
     Public Function testaExcluiComponenteAdicional(tipo As Object) As Boolean
-        Dim k = Le(tipo, "codTipoVeiculo")
-        Return Not Loja.Lista("estoque", Nothing).Any(Function(e) Object.Equals(Le(Le(Le(e, "componenteED"), "tipoVeiculoED"), "codTipoVeiculo"), k))
+        Return ChavesFavoritas("tipoVeiculoFavorito", "tipoVeiculo", "codTipoVeiculo", CStr(Le(tipo, "codCredenciado")), "A").Contains(Le(tipo, "codTipoVeiculo"))
+    End Function
+
+    Public Function listaFavoritos(criterio As Object) As Object
+        Return Loja.Lista("tipoVeiculoFavorito", criterio)
+    End Function
+
+    ''' <summary>Active vehicle types that are none of the dealer's favourites.</summary>
+    Public Function listaNaoFavoritos(criterio As Object) As Object
+        Dim t = ChavesFavoritas("tipoVeiculoFavorito", "tipoVeiculo", "codTipoVeiculo", CStr(Le(criterio, "codCredenciado")))
+        Return Loja.Lista(Ent, ATIVOS).Where(Function(x) Not t.Contains(Le(x, "codTipoVeiculo"))).ToArray()
+    End Function
+
+    Public Function incluiFavoritos(tipos As Object, codCredenciado As String) As Object
+        Return NovasFavoritas("tipoVeiculoFavorito", "tipoVeiculo", tipos, codCredenciado)
+    End Function
+
+    Public Function consultaFavorito(criterio As Object) As Object
+        Return Completa(Clona(Guardado("tipoVeiculoFavorito", criterio)))
     End Function
 End Class
 
@@ -73,8 +100,49 @@ Public Class CdvMarcaSoap
         MyBase.New("marca")
     End Sub
 
+    ''' <summary>A new brand is active.</summary>
+    Public Overrides Function inclui(obj As Object) As Object
+        If Not Preenchido(obj, "tpSituacao") Then Define(obj, "tpSituacao", "A")
+        Return MyBase.inclui(obj)
+    End Function
+
+    ''' <summary>The brands of the criterion: a vehicle type that carries only the dealer's code filters none.</summary>
     Public Function listaReduzida(criterio As Object, codCredenciado As String) As Object
+        If Not Preenchido(Le(criterio, "tipoVeiculoED"), "codTipoVeiculo") Then Define(criterio, "tipoVeiculoED", Nothing)
         Return lista(criterio)
+    End Function
+
+    ''' <summary>The dealer's favourite brands (by brand name when asked).</summary>
+    Public Function listaFavoritos(criterio As Object) As Object
+        Return Loja.Lista("marcaFavorito", criterio)
+    End Function
+
+    ''' <summary>Active brands that are none of the dealer's favourites.</summary>
+    Public Function listaReduzidaNaoFavoritos(criterio As Object) As Object
+        Dim f = ChavesFavoritas("marcaFavorito", "marcaED", "nroIntMarca", CStr(Le(criterio, "codCredenciado")))
+        Return Loja.Lista(Ent, ATIVOS).Where(Function(m) Not f.Contains(Le(m, "nroIntMarca"))).ToArray()
+    End Function
+
+    Public Function incluiFavoritos(marcas As Object, codCredenciado As String) As Object
+        Return NovasFavoritas("marcaFavorito", "marcaED", marcas, codCredenciado)
+    End Function
+
+    Public Function ativaFavoritos(favoritos As Object) As Object
+        Return SituacaoFavoritos(favoritos, "A")
+    End Function
+
+    Public Function inativaFavoritos(favoritos As Object) As Object
+        Return SituacaoFavoritos(favoritos, "I")
+    End Function
+
+    Private Shared Function SituacaoFavoritos(favoritos As Object, situacao As String) As Object
+        Dim l As New List(Of Object)
+        For Each f In If(favoritos, New Object() {})
+            Dim r = Guardado("marcaFavorito", f)
+            Define(r, "tpSituacao", situacao)
+            l.Add(Completa(Clona(r)))
+        Next
+        Return l.ToArray()
     End Function
 End Class
 
@@ -82,11 +150,36 @@ Public Class CdvMarca
     Inherits CdvMarcaSoap
 End Class
 
+''' <summary>Each dealer's favourite brands (marcaFavorito) and vehicle types (tipoVeiculoFavorito).</summary>
+Public Module Favoritas
+    Public ReadOnly ATIVOS As New Dictionary(Of String, Object) From {{"tpSituacao", "A"}}
+
+    ''' <summary>The keys (field.chave) of the dealer's favourites, in that situation or in any.</summary>
+    Public Function ChavesFavoritas(ent As String, campo As String, chave As String, codCredenciado As String, Optional situacao As String = Nothing) As List(Of Object)
+        Return Loja.Lista(ent, New Dictionary(Of String, Object) From {{"codCredenciado", codCredenciado}, {"tpSituacao", situacao}}).Select(Function(f) Le(Le(f, campo), chave)).ToList()
+    End Function
+
+    ''' <summary>One active favourite of the dealer for each item.</summary>
+    Public Function NovasFavoritas(ent As String, campo As String, itens As Object, codCredenciado As String) As Object
+        Dim l As New List(Of Object)
+        For Each i In If(itens, New Object() {})
+            l.Add(Loja.Inclui(ent, New Dictionary(Of String, Object) From {{"codCredenciado", codCredenciado}, {campo, i}, {"tpSituacao", "A"}}))
+        Next
+        Return l.ToArray()
+    End Function
+End Module
+
 Public Class CdvModeloSoap
     Inherits Servico
     Public Sub New()
         MyBase.New("modelo")
     End Sub
+
+    ''' <summary>A new model is active, so the model lists offer it.</summary>
+    Public Overrides Function inclui(obj As Object) As Object
+        If Not Preenchido(obj, "tpSituacao") Then Define(obj, "tpSituacao", "A")
+        Return MyBase.inclui(obj)
+    End Function
 
     Public Function listaReduzida(criterio As Object) As Object
         Return lista(criterio)
@@ -103,10 +196,6 @@ Public Class CdvModeloSoap
     Public Function listaModeloGenerico(criterio As Object) As Object
         Return Loja.Lista("modeloGenerico", criterio)
     End Function
-End Class
-
-Public Class CdvModelo
-    Inherits CdvModeloSoap
 
     Public Function consultaModeloGenerico(criterio As Object) As Object
         Return Completa(Clona(Guardado("modeloGenerico", criterio)))
@@ -121,31 +210,51 @@ Public Class CdvModelo
     End Function
 End Class
 
+Public Class CdvModelo
+    Inherits CdvModeloSoap
+End Class
+
 Public Class CdvMarcaModeloRenavamSoap
     Inherits Servico
     Public Sub New()
         MyBase.New("marcaModeloRenavam")
     End Sub
 
-    ''' <summary>Links changed in the period (by inclusion or change date).</summary>
+    ''' <summary>Links the Renavam brand/model to a model of the program: the link is validated by the operator.</summary>
+    Public Function associaMarcaModelo(obj As Object) As Object
+        Define(obj, "registroValidado", "S")
+        Define(obj, "ctrUsuAtu", CLng(Val(Sessao.Operador.Split("/"c).Last())))
+        Return altera(obj)
+    End Function
+
+    ''' <summary>True when the model is in use: a vehicle or a stock item names it.</summary>
+    Public Function validarUsoModelo(modelo As Object) As Boolean
+        Dim k = Le(modelo, "nroIntModelo")
+        Return Registros("veiculo").Any(Function(v) Object.Equals(Le(Le(v, "modelo"), "nroIntModelo"), k)) OrElse
+               Registros("estoque").Any(Function(e) Object.Equals(Le(Le(e, "modeloED"), "nroIntModelo"), k))
+    End Function
+
+    ''' <summary>The links validated in the period (by the operator asked for): the validation is the
+    ''' last change of a validated link, else its inclusion.</summary>
     Public Function geraRelatorioValidacao(pesquisa As Object) As Object
-        Return Loja.Lista(Ent, Nothing).Where(Function(r) Faixa(r, pesquisa, "ctrDthInc", "dataPeriodoIni", "dataPeriodoFim") OrElse
-                                                   (Preenchido(r, "ctrDthAtu") AndAlso Faixa(r, pesquisa, "ctrDthAtu", "dataPeriodoIni", "dataPeriodoFim"))).ToArray()
+        Dim l As New List(Of Object)
+        For Each r In Loja.Lista(Ent, New Dictionary(Of String, Object) From {{"registroValidado", "S"}})
+            Dim quando = If(Preenchido(r, "ctrDthAtu"), "ctrDthAtu", "ctrDthInc")
+            Dim quem = Le(r, If(Preenchido(r, "ctrUsuAtu"), "ctrUsuAtu", "ctrUsuInc"))
+            If Not Faixa(r, pesquisa, quando, "dataPeriodoIni", "dataPeriodoFim") OrElse (Preenchido(pesquisa, "matricula") AndAlso Not Object.Equals(quem, Le(pesquisa, "matricula"))) Then Continue For
+            Dim m = Le(r, "modeloED"), ma = Le(m, "marcaED"), g = Le(m, "modeloGenericoED")
+            l.Add(New Dictionary(Of String, Object) From {
+                {"codMarcaRenavam", Le(r, "codMarcaRenavam")}, {"nomeMarcaRenavam", Le(r, "nomeMarcaRenavam")}, {"tipoVeiculoRenavam", Le(PorChave("tipoVeiculo", Le(r, "codTipoVeiculo")), "txtDescricao")},
+                {"nroMarca", Le(ma, "nroIntMarca")}, {"nomeMarca", Le(ma, "nomeMarca")}, {"nroAgrupadorSite", Le(ma, "nroIntMarcaAgrupadorSite")}, {"nomeAgrupadorSite", Le(ma, "nomeMarcaAgrupadorSite")},
+                {"nroModelo", Le(m, "nroIntModelo")}, {"nomeModelo", Le(m, "nomeModelo")}, {"tipoVeiculo", Le(Le(m, "tipoVeiculoED"), "txtDescricao")},
+                {"nroModeloGenerico", Le(g, "nroIntModeloGenerico")}, {"nomeModeloGenerico", Le(g, "nomeModeloGenerico")}, {"dataInclusao", Le(r, quando)}, {"usuarioInclusao", CStr(quem)}})
+        Next
+        Return l.ToArray()
     End Function
 End Class
 
 Public Class CdvMarcaModeloRenavam
     Inherits CdvMarcaModeloRenavamSoap
-
-    Public Function associaMarcaModelo(obj As Object) As Object
-        Return altera(obj)
-    End Function
-
-    ''' <summary>True while no Renavam brand/model is linked to the model.</summary>
-    Public Function validarUsoModelo(modelo As Object) As Boolean
-        Dim k = Le(modelo, "nroIntModelo")
-        Return Not Registros(Ent).Any(Function(r) Object.Equals(Le(Le(r, "modeloED"), "nroIntModelo"), k))
-    End Function
 End Class
 
 Public Class CdvGrupoSoap
@@ -211,6 +320,9 @@ Public Class CdvGrupoSoap
         If Preenchido(pesq, "nroIntComponente") Then
             l = l.Where(Function(g) CType(Le(g, "listaComponentes"), IEnumerable).Cast(Of Object).Any(Function(c) Object.Equals(Le(Le(c, "componenteED"), "nroIntComponente"), Le(pesq, "nroIntComponente"))))
         End If
+        If Preenchido(pesq, "codTipoVeiculo") Then
+            l = l.Where(Function(g) CType(Le(g, "listaComponentes"), IEnumerable).Cast(Of Object).Any(Function(c) CLng(Le(Le(Le(c, "componenteED"), "tipoVeiculoED"), "codTipoVeiculo")) = CLng(Le(pesq, "codTipoVeiculo"))))
+        End If
         Return l.ToArray()
     End Function
 
@@ -233,6 +345,19 @@ Public Class CdvSubgrupoSoap
         MyBase.New("subgrupo")
     End Sub
 
+    ''' <summary>A new subgroup takes the next number within its group.</summary>
+    Public Function incluiSubgrupo(obj As Object) As Object
+        Dim g = Le(Le(obj, "grupoED"), "nroIntGrupo")
+        If Not Preenchido(obj, "nroSequencialSubgrupo") Then
+            Define(obj, "nroSequencialSubgrupo", Registros(Ent).Where(Function(x) Object.Equals(Le(Le(x, "grupoED"), "nroIntGrupo"), g)).Select(Function(x) CLng(Le(x, "nroSequencialSubgrupo"))).DefaultIfEmpty(0).Max() + 1)
+        End If
+        Return inclui(obj)
+    End Function
+
+    Public Function consultaSubgrupo(criterio As Object) As Object
+        Return consulta(criterio)
+    End Function
+
     Public Function alteraSubgrupo(obj As Object) As Object
         Return altera(obj)
     End Function
@@ -251,6 +376,15 @@ Public Class CdvJanelaIncidenteSoap
     Public Sub New()
         MyBase.New("janelaIncidente")
     End Sub
+
+    Public Function consultaJanelaIncidente(criterio As Object) As Object
+        Return consulta(criterio)
+    End Function
+
+    ''' <summary>The service desk's incident of that number (incidente); Nothing when it has none.</summary>
+    Public Function consultaIncidente(nroIncidente As Long) As Object
+        Return Clona(PorChave("incidente", nroIncidente))
+    End Function
 
     Public Function alteraJanelaIncidente(obj As Object) As Object
         Return altera(obj)
