@@ -18,7 +18,17 @@ Public Class CdvPessoaSoap
             Throw New Exception("Já existe pessoa cadastrada com este CPF/CNPJ.")
         End If
         If Not Preenchido(obj, "tpSituacao") Then Define(obj, "tpSituacao", "A")
+        Define(obj, "ctrVersao", 1L)
         Return MyBase.inclui(obj)
+    End Function
+
+    ''' <summary>The caller's version must be the stored one (nobody changed the person since it was
+    ''' read); each alteration moves it on.</summary>
+    Public Overrides Function altera(obj As Object) As Object
+        Dim versao = CLng(Le(Guardado(Ent, obj), "ctrVersao"))
+        If Preenchido(obj, "ctrVersao") AndAlso CLng(Le(obj, "ctrVersao")) <> versao Then Throw New Exception("O registro foi alterado por outro usuário. Consulte-o novamente.")
+        Define(obj, "ctrVersao", versao + 1)
+        Return MyBase.altera(obj)
     End Function
 
     Public Function alteraCredenciado(obj As Object) As Object
@@ -81,8 +91,24 @@ Public Class CdvPessoaSoap
         Return Loja.Lista("credenciadoPatio", New Dictionary(Of String, Object) From {{"codCredenciado", codCredenciado}})
     End Function
 
+    ''' <summary>The dealer's manual releases, each with its release type's permission.</summary>
     Public Function listaLiberacaoManualCredenciado(codCredenciado As String) As Object
-        Return Loja.Lista("liberacaoManual", New Dictionary(Of String, Object) From {{"codCredenciado", codCredenciado}})
+        Return Loja.Lista("liberacaoManual", New Dictionary(Of String, Object) From {{"codCredenciado", codCredenciado}}).Select(Function(l)
+                    Dim d = Campos(l.GetType()).Values.ToDictionary(Function(c) c.Nome, Function(c) c.Ler(l))
+                    d("tipoPermissao") = Le(PorChave("tipoLiberacao", Le(l, "nroIntTipoLiberacao")), "tipoPermissao")
+                    Return d
+                End Function).ToArray()
+    End Function
+
+    Public Function listaTipoLiberacao(criterio As Object) As Object
+        Return Loja.Lista("tipoLiberacao", criterio)
+    End Function
+
+    ''' <summary>A new manual release of the dealer; the plates typed (listaPlaca) show joined in txtPlaca.</summary>
+    Public Function incluiLiberacaoManual(liberacao As Object) As Boolean
+        If Not Preenchido(liberacao, "txtPlaca") AndAlso Le(liberacao, "listaPlaca") IsNot Nothing Then Define(liberacao, "txtPlaca", String.Join(",", CType(Le(liberacao, "listaPlaca"), String())))
+        Loja.Inclui("liberacaoManual", liberacao)
+        Return True
     End Function
 
     Public Function inativaLiberacaoManual(liberacao As Object) As Boolean
