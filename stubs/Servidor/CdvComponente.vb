@@ -1,5 +1,6 @@
 ' Part of the stand-in web-service server (see Servidor.vb): components (a part on a vehicle
-' type, componenteED1 = the component it hangs from) and their exclusions.
+' type, componenteED1 = the component it hangs from), their exclusions, and the "diversa" parts each
+' dealer added as components (componenteAdicional).
 
 Public Class CdvComponenteSoap
     Inherits Servico
@@ -53,8 +54,12 @@ Public Class CdvComponenteSoap
         Return lista(criterio)
     End Function
 
+    ''' <summary>The vehicle type's components for a dealer (tipoVeiculoED.codCredenciado): those of
+    ''' "diversa" parts only where the dealer added them.</summary>
     Public Function listaComponenteCredenciado(criterio As Object, buscaMotor As Boolean) As Object
-        Return lista(criterio)
+        Dim adicionais = ComponenteAdicional.DoCredenciado(CStr(Le(Le(criterio, "tipoVeiculoED"), "codCredenciado")))
+        Return lista(criterio).Where(Function(c) CStr(Le(Le(c, "pecaED"), "indDiversa")) <> "S" OrElse adicionais.Any(Function(a) a.nroIntPeca = CLng(Le(Le(c, "pecaED"), "nroIntPeca")) AndAlso
+                                                                                                              a.codTipoVeiculo = CLng(Le(Le(c, "tipoVeiculoED"), "codTipoVeiculo")))).ToArray()
     End Function
 
     Public Function gerarRelatorioComponentesObrigatoriosDesmonte(criterio As Object) As Object
@@ -71,22 +76,32 @@ Public Class CdvComponenteSoap
         Return True
     End Function
 
-    ''' <summary>One component of the part per vehicle type it has none for yet.</summary>
+    ''' <summary>One component of the part per vehicle type it has none for yet, hanging from the
+    ''' component of its origin part (nroIntPecaOrigem) on that type when there is one.</summary>
     Public Function incluiComponente(peca As Object, tipos As Object) As Object
         Dim p = Guardado("peca", peca)
         Dim l As New List(Of Object)
         For Each t In If(tipos, New Object() {})
             Dim cod = Le(t, "codTipoVeiculo")
-            If Registros(Ent).Any(Function(c) Object.Equals(Le(Le(c, "pecaED"), "nroIntPeca"), Le(p, "nroIntPeca")) AndAlso Object.Equals(Le(Le(c, "tipoVeiculoED"), "codTipoVeiculo"), cod)) Then Continue For
+            Dim noTipo = Function(c As Object, k As Object) Object.Equals(Le(Le(c, "pecaED"), "nroIntPeca"), k) AndAlso Object.Equals(Le(Le(c, "tipoVeiculoED"), "codTipoVeiculo"), cod)
+            If Registros(Ent).Any(Function(c) noTipo(c, Le(p, "nroIntPeca"))) Then Continue For
             l.Add(Loja.Inclui(Ent, New Dictionary(Of String, Object) From {
-                {"pecaED", p}, {"tipoVeiculoED", t}, {"nomeComponente", Le(p, "nomeCompleto")}, {"nomeReduzido", Le(p, "nomeReduzido")}, {"tpSituacao", "A"},
+                {"pecaED", p}, {"tipoVeiculoED", t}, {"componenteED1", Registros(Ent).FirstOrDefault(Function(c) noTipo(c, Le(peca, "nroIntPecaOrigem")))},
+                {"nomeComponente", Le(p, "nomeCompleto")}, {"nomeReduzido", Le(p, "nomeReduzido")}, {"tpSituacao", "A"},
                 {"indDesmonteObrigatorio", "N"}, {"indExigeRT", "N"}, {"indRespeitaBloqueio", "N"}, {"qtdMaxPermitida", 1L}}))
         Next
         Return l.ToArray()
     End Function
 
+    ''' <summary>A dealer's vehicle types for a "diversa" part (each type carries codCredenciado; a
+    ''' type without code stands for none): they replace the ones it chose before.</summary>
     Public Function incluiComponenteAdicional(peca As Object, tipos As Object) As Boolean
-        incluiComponente(peca, tipos)
+        Dim itens = CType(tipos, IEnumerable).Cast(Of Object)().ToList()
+        Dim cod = CStr(Le(itens.FirstOrDefault(), "codCredenciado")), k = CLng(Le(peca, "nroIntPeca"))
+        Registros("componenteAdicional").RemoveAll(Function(a) CType(a, ComponenteAdicional).codCredenciado = cod AndAlso CType(a, ComponenteAdicional).nroIntPeca = k)
+        For Each t In itens.Where(Function(x) Preenchido(x, "codTipoVeiculo"))
+            Registros("componenteAdicional").Add(New ComponenteAdicional With {.codCredenciado = cod, .nroIntPeca = k, .codTipoVeiculo = CLng(Le(t, "codTipoVeiculo"))})
+        Next
         Return True
     End Function
 
@@ -115,5 +130,17 @@ Public Class CdvComponente
 
     Public Function incluirComponenteAdicional(peca As Object, tipos As Object) As Boolean
         Return incluiComponenteAdicional(peca, tipos)
+    End Function
+End Class
+
+''' <summary>A "diversa" part a dealer added, as a component, to one vehicle type (seed entity componenteAdicional).</summary>
+Public Class ComponenteAdicional
+    Public Property codCredenciado As String
+    Public Property nroIntPeca As Long
+    Public Property codTipoVeiculo As Long
+
+    ''' <summary>The dealer's additional components (of that part only, when given).</summary>
+    Public Shared Function DoCredenciado(cod As String, Optional nroIntPeca As Long = 0) As List(Of ComponenteAdicional)
+        Return Registros("componenteAdicional").Cast(Of ComponenteAdicional)().Where(Function(a) a.codCredenciado = cod AndAlso (nroIntPeca = 0 OrElse a.nroIntPeca = nroIntPeca)).ToList()
     End Function
 End Class
