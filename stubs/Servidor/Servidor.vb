@@ -1,9 +1,9 @@
 ' Stand-in for the server behind the program's web services: the WCF "Soap" and "RNImpl"
 ' services that CCdvGen.CreateWS / FunServ.CreateObjWebService reach, the ASMX/WSE3 services of
-' CCdvGen.4.vb, the REST vehicle query by gearbox and the SOE-Proxy permission list. It listens
-' on 127.0.0.1 only, finds each operation on the program's own proxies (SELTETOR.dll,
-' NorteNix.dll), runs it on the data it keeps in memory (seeded from Dados.xml) and answers in
-' SOAP 1.1.
+' CCdvGen.4.vb, the REST vehicle query by gearbox and accreditation certificate, and the SOE-Proxy
+' permission list. It listens on 127.0.0.1 only, finds each operation on the program's own proxies
+' (SELTETOR.dll, NorteNix.dll), runs it on the data it keeps in memory (seeded from Dados.xml) and
+' answers in SOAP 1.1.
 ' Start: mono Servidor.exe [port (8095)] [seed file (Dados.xml beside the exe)]
 Imports System.IO
 Imports System.Net
@@ -52,6 +52,10 @@ Public Module Servidor
             If String.IsNullOrEmpty(nro) Then Escreve(ctx, 400, "text/plain", "nroCaixaCambio") Else Escreve(ctx, 200, "application/json", SisVeiculoSoap.PorCaixaDeCambio(nro))
             Return
         End If
+        If caminho.EndsWith("rest/empresa/certificadoEmpresa") Then
+            Escreve(ctx, 200, "application/json", Empresa.CertificadoEmpresa(ctx.Request.QueryString("codCliente")))
+            Return
+        End If
         Dim doc As New XmlDocument()
         doc.Load(ctx.Request.InputStream)
         Dim corpo = doc.DocumentElement.ChildNodes.OfType(Of XmlElement).FirstOrDefault(Function(e) e.LocalName = "Body")
@@ -84,7 +88,8 @@ Public Module Servidor
     End Sub
 
     ' The service is the last segment of the path ("Service" left out); where two share it
-    ' (cdv/VeiculoSoap, vei/VeiculoSoap) the proxy namespace that starts like the path wins.
+    ' (cdv/VeiculoSoap, vei/VeiculoSoap) an ASMX proxy answers first (its vehicle reply carries the
+    ' gearbox the WCF one lacks), then the proxy namespace that starts like the path.
     Private Sub Acha(caminho As String, pedido As XmlElement, ByRef op As Operacao, ByRef impl As String)
         Dim partes = caminho.Split("/"c)
         Dim chave = partes.Last()
@@ -92,7 +97,7 @@ Public Module Servidor
         Dim lista As List(Of Contrato) = Nothing
         If Not moContratos.TryGetValue(chave.ToLowerInvariant(), lista) Then Throw New Exception("Serviço desconhecido: " & caminho)
         Dim k = pedido.NamespaceURI & "|" & pedido.LocalName
-        For Each c In lista.OrderByDescending(Function(x) x.Implementacao.StartsWith(partes(0), StringComparison.OrdinalIgnoreCase))
+        For Each c In lista.OrderBy(Function(x) x.Tipo.IsInterface).ThenByDescending(Function(x) x.Implementacao.StartsWith(partes(0), StringComparison.OrdinalIgnoreCase))
             If c.Operacoes.TryGetValue(k, op) Then impl = c.Implementacao : Return
         Next
         Throw New Exception("Operação desconhecida em " & caminho & ": " & pedido.LocalName)

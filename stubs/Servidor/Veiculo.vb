@@ -64,14 +64,8 @@ Public Class SisVeiculoSoap
     ''' number (state base, then national) as a JSON object; an empty object when there is none.</summary>
     Public Shared Function PorCaixaDeCambio(nro As String) As String
         Dim v = {"veiculoUF", "veiculoBIN"}.SelectMany(Function(b) Registros(b)).FirstOrDefault(Function(x) String.Equals(CStr(Le(x, "caixaCambio")), nro, StringComparison.OrdinalIgnoreCase))
-        Dim json As New XElement("root", New XAttribute("type", "object"))
-        If v IsNot Nothing Then json.Add({"placa", "chassi", "renavam", "motor", "caixaCambio", "ufPlaca", "descMarca"}.Select(Function(c) New XElement(c, CStr(Le(v, c)))))
-        Using ms As New IO.MemoryStream()
-            Using w = Runtime.Serialization.Json.JsonReaderWriterFactory.CreateJsonWriter(ms)
-                json.WriteTo(w)
-            End Using
-            Return Text.Encoding.UTF8.GetString(ms.ToArray())
-        End Using
+        Dim campos = If(v Is Nothing, New String() {}, {"placa", "chassi", "renavam", "motor", "caixaCambio", "ufPlaca", "descMarca"})
+        Return Json(campos.Select(Function(c) New XElement(c, CStr(Le(v, c)))))
     End Function
 End Class
 
