@@ -174,9 +174,9 @@ Public Class FrmMarcaModeloRenavamEditar
                     End If
                 End If
 
-                ' Handlers run before disposal, and the dialog closes only after input passes
+                ' Handlers run before the dialog closes, and it closes only after input passes
                 ' validation.
-                Me.Dispose()
+                Me.Close()
             End If
         Catch ex As Exception
             NorteNix.Util.FunGen.TrataErro(ex)
