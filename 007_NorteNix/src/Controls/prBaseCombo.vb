@@ -86,8 +86,23 @@ Public Class prBaseCombo
         Inherits ComboBox
 
         Private mbDroped As Boolean
+        Private msTexto As String
         Public Sub New()
             mbDroped = False
+        End Sub
+
+        Protected Overrides Sub OnTextChanged(ByVal e As System.EventArgs)
+            msTexto = Me.Text
+            MyBase.OnTextChanged(e)
+        End Sub
+
+        ''' <summary>
+        ''' Mono raises no TextChanged when a choice changes the text of a DropDownList; the screens
+        ''' load on TextChanged, so a choice that changed the text raises it here.
+        ''' </summary>
+        Protected Overrides Sub OnSelectedIndexChanged(ByVal e As System.EventArgs)
+            MyBase.OnSelectedIndexChanged(e)
+            If Me.Text <> msTexto Then Me.OnTextChanged(e)
         End Sub
 
         Protected Overrides Sub OnDropDownClosed(ByVal e As System.EventArgs)
