@@ -53,6 +53,7 @@ Partial Class FrmFavoritoMarcaLista
         Me.dtgFavoritos.BotoesLaterais = True
         Me.dtgFavoritos.BotoesFecharAjuda = True
         Me.dtgFavoritos.CheckBoxes = True
+        Me.dtgFavoritos.LinhaColunaBaseZERO = True
         ItemMenu1.GerarBotao = True
         ItemMenu1.Name = CType("mnuPRLObjAtivar", Object)
         ItemMenu1.Nome = "mnuPRLObjAtivar"
