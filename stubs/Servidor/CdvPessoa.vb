@@ -91,11 +91,15 @@ Public Class CdvPessoaSoap
         Return Loja.Lista("credenciadoPatio", New Dictionary(Of String, Object) From {{"codCredenciado", codCredenciado}})
     End Function
 
-    ''' <summary>The dealer's manual releases, each with its release type's permission.</summary>
+    ''' <summary>The dealer's manual releases, each with its release type (description and object
+    ''' released) and the operator who last changed it.</summary>
     Public Function listaLiberacaoManualCredenciado(codCredenciado As String) As Object
         Return Loja.Lista("liberacaoManual", New Dictionary(Of String, Object) From {{"codCredenciado", codCredenciado}}).Select(Function(l)
                     Dim d = Campos(l.GetType()).Values.ToDictionary(Function(c) c.Nome, Function(c) c.Ler(l))
-                    d("tipoPermissao") = Le(PorChave("tipoLiberacao", Le(l, "nroIntTipoLiberacao")), "tipoPermissao")
+                    Dim tipo = PorChave("tipoLiberacao", Le(l, "nroIntTipoLiberacao"))
+                    d("tipoPermissao") = Le(tipo, "txtDescricao")
+                    d("txtObjetoLiberacao") = Le(tipo, "tipoPermissao")
+                    d("ctrUsuarioAtu") = Le(l, If(Preenchido(l, "ctrUsuAtu"), "ctrUsuAtu", "ctrUsuInc"))
                     Return d
                 End Function).ToArray()
     End Function
@@ -107,6 +111,7 @@ Public Class CdvPessoaSoap
     ''' <summary>A new manual release of the dealer; the plates typed (listaPlaca) show joined in txtPlaca.</summary>
     Public Function incluiLiberacaoManual(liberacao As Object) As Boolean
         If Not Preenchido(liberacao, "txtPlaca") AndAlso Le(liberacao, "listaPlaca") IsNot Nothing Then Define(liberacao, "txtPlaca", String.Join(",", CType(Le(liberacao, "listaPlaca"), String())))
+        Define(liberacao, "ctrUsuInc", Matricula())
         Loja.Inclui("liberacaoManual", liberacao)
         Return True
     End Function
@@ -115,6 +120,7 @@ Public Class CdvPessoaSoap
         Dim r = Guardado("liberacaoManual", liberacao)
         Define(r, "tpSituacao", "I")
         Define(r, "txtMotivoExclusao", Le(liberacao, "txtMotivoExclusao"))
+        Define(r, "ctrUsuAtu", Matricula())
         Return True
     End Function
 
@@ -146,3 +152,10 @@ Public Class CdvPessoa
         Return listaFornecedoresNaoCredenciados(criterio)
     End Function
 End Class
+
+Public Module Operadores
+    ''' <summary>The registration of the operator the program logged on (Sessao.Operador is "organization/registration").</summary>
+    Public Function Matricula() As Long
+        Return CLng(Val(Sessao.Operador.Split("/"c).Last()))
+    End Function
+End Module
