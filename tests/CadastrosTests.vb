@@ -45,6 +45,33 @@ Public Class CadastrosTests
                           End Function)
     End Sub
 
+    ''' <summary>The window of that type the last action opened in the program (an MDI child).</summary>
+    Private Function Aberta(Of F As Form)() As F
+        Return moPrograma.NaTela(Function() moPrograma.MDI.MdiChildren.OfType(Of F).Last())
+    End Function
+
+    ''' <summary>The vehicle types a list box shows (by abbreviation, as it draws them).</summary>
+    Private Function Tipos(ByVal tela As Control, ByVal sLista As String) As String()
+        Return moPrograma.NaTela(Function() CType(Campo(tela, sLista), ListBox).Items.Cast(Of Object).Select(Function(t) CStr(CType(t, Object).txtAbreviatura)).ToArray())
+    End Function
+
+    Private Sub EscolheTipo(ByVal tela As Control, ByVal sLista As String, ByVal sTipo As String)
+        Dim i = Array.IndexOf(Tipos(tela, sLista), sTipo)
+        moPrograma.NaTela(Function()
+                              CType(Campo(tela, sLista), ListBox).SelectedIndex = i
+                              Return True
+                          End Function)
+    End Sub
+
+    ''' <summary>Saves through the Save As dialog: the file name typed, then Save.</summary>
+    Private Function Salva(ByVal dialogo As Form, ByVal sArquivo As String) As Form
+        moPrograma.NaTela(Function()
+                              ServidorFixture.Todos(dialogo).Where(Function(c) c.GetType() Is GetType(ComboBox)).Last().Text = sArquivo
+                              Return True
+                          End Function)
+        Return moPrograma.Responde("Save")
+    End Function
+
     Private Function Lista(ByVal tela As Control, ByVal sLista As String, ByVal sColuna As String) As String()
         Return moPrograma.NaTela(Function() Coluna(Campo(tela, sLista), sColuna))
     End Function
@@ -155,6 +182,291 @@ Public Class CadastrosTests
             Assert.Equal({"MAZDA3 SEDAN"}, Lista(tela, "dtgModeloGenerico", "modeloGenerico"))
         Finally
             Fecha(editar, tela)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Job09_Componente_ArvoreDoTipoEExigenciaDeRT()
+        moPrograma.Entra(Operador.Administracao)
+        Dim tela = moPrograma.Menu("mnuComponente")
+        Try
+            Opcao(tela, "cboTipoVeiculo", "AUTOMÓVEL")
+            Preenche(tela, "rdoOrdenacaoSim", True)
+            Assert.Null(Clica(tela, "btnLocalizar"))
+            Dim arvore = Lista(tela, "dtgComponentes", "nomeReduzido")
+            Assert.Equal("Conj. Chassi/Monobloco", arvore(0))
+            Dim RT = Function() Lista(tela, "dtgComponentes", "exiteRT")(Array.IndexOf(Lista(tela, "dtgComponentes", "nomeReduzido"), "MOTOR"))
+            Assert.Equal("Sim", RT())
+
+            Escolhe(tela, "dtgComponentes", "nomeReduzido", "MOTOR")
+            Assert.Contains("Componentes alterados com sucesso!", ServidorFixture.Mensagem(Clica(Clica(tela, "mnuExigeRT"), "btnInativar")))
+            moPrograma.Responde("OK")
+            Assert.Equal("Não", RT())
+            Escolhe(tela, "dtgComponentes", "nomeReduzido", "MOTOR")
+            Clica(Clica(tela, "mnuExigeRT"), "btnAtivar")
+            moPrograma.Responde("OK")
+            Assert.Equal("Sim", RT())
+        Finally
+            Fecha(tela)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Job10_ComponenteAdicional_PecaDiversaGanhaComponenteNoTipo()
+        moPrograma.Entra(Operador.Administracao)
+        Dim tela = moPrograma.Menu("mnuComponenteAdicional")
+        Try
+            Opcao(tela, "cboPeca", "ANTENA")
+            Assert.DoesNotContain("AUTO", Tipos(tela, "lstTiposVeiculoComponentizado"))
+            EscolheTipo(tela, "lstTiposVeiculoNaoComponentizado", "AUTO")
+            Assert.Null(Clica(tela, "btnAdicionar"))
+            Dim conferencia = Clica(tela, "btnOK")
+            Assert.Equal("AUTO", moPrograma.NaTela(Function() CStr(Grade(Campo(conferencia, "dtgConfere")).Rows(0).Cells(0).Value).Trim()))
+            Assert.Contains("Registro(s) atualizado(s) com sucesso.", ServidorFixture.Mensagem(moPrograma.Responde("Salvar")))
+            moPrograma.Responde("OK")
+
+            Opcao(tela, "cboPeca", "CALOTA")
+            Opcao(tela, "cboPeca", "ANTENA")
+            Assert.Contains("AUTO", Tipos(tela, "lstTiposVeiculoComponentizado"))
+            Assert.DoesNotContain("AUTO", Tipos(tela, "lstTiposVeiculoNaoComponentizado"))
+        Finally
+            Fecha(tela)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Job12_Credenciado_ExigenciaDeRTComVersaoELiberacaoManual()
+        moPrograma.Entra(Operador.Administracao)
+        Dim tela = moPrograma.Menu("mnuCredenciado")
+        Dim abertas As New List(Of Form)
+        Try
+            Preenche(tela, "txtCredenciado", "24002")
+            Assert.Null(Clica(tela, "btnLocalizar"))
+            Dim Edita = Function()
+                            Escolhe(tela, "dtgCredenciados", "codCredenciado", "24002")
+                            Clica(tela, "mnuPRLObjEditar")
+                            abertas.Add(Aberta(Of MIVOVIA.FrmCredenciado)())
+                            Return abertas.Last()
+                        End Function
+            Dim primeira = Edita(), segunda = Edita()
+            Dim rt = If(Lista(tela, "dtgCredenciados", "exigeRT").Single() = "Sim", "rbRtNao", "rbRtSim")
+            Preenche(primeira, rt, True)
+            Assert.Null(Clica(primeira, "btnOK"))
+            Assert.Null(Clica(tela, "btnLocalizar"))
+            Assert.Equal(If(rt = "rbRtSim", "Sim", "Não"), Lista(tela, "dtgCredenciados", "exigeRT").Single())
+            ' The second screen read the dealer before the first saved it: its version is stale.
+            Preenche(segunda, "rbRtSim", True)
+            Assert.Contains("alterado por outro usuário", ServidorFixture.Mensagem(Clica(segunda, "btnOK")))
+            moPrograma.Responde("OK")
+
+            Escolhe(tela, "dtgCredenciados", "codCredenciado", "24002")
+            Clica(tela, "mnuLiberacao")
+            Dim liberacao = Aberta(Of MIVOVIA.FrmLiberacaoManual)()
+            abertas.Add(liberacao)
+            Opcao(liberacao, "cboTipoLiberacao", "VEÍCULO DE OUTRA UNIDADE DA FEDERAÇÃO")
+            Preenche(liberacao, "txtPlacas", "IGH5J67")
+            Preenche(liberacao, "dthVencimento", "31/12/2030")
+            Preenche(liberacao, "txtMotivo", "VEÍCULO EMPLACADO EM SC")
+            Assert.Contains("Liberação incluída com sucesso.", ServidorFixture.Mensagem(Clica(liberacao, "btnOK")))
+            moPrograma.Responde("OK")
+
+            Escolhe(tela, "dtgCredenciados", "codCredenciado", "24002")
+            Clica(tela, "mnuPRLObjDetalhes")
+            abertas.Add(Aberta(Of MIVOVIA.FrmCredenciado)())
+            Dim liberacoes = moPrograma.NaTela(Function() Grade(Campo(abertas.Last(), "dtgLiberacoes")).Rows.Cast(Of DataGridViewRow).
+                                                   Select(Function(r) CStr(r.Cells("tipoPermissao").Value) & "|" & CStr(r.Cells("notaPlaca").Value)).ToArray())
+            Assert.Contains("VEÍCULO DE OUTRA UNIDADE DA FEDERAÇÃO|IGH5J67", liberacoes)
+        Finally
+            Fecha(abertas.Concat({tela}).ToArray())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Job13_JanelaIncidente_NovaComDadosDoIncidenteEInativada()
+        moPrograma.Entra(Operador.Administracao)
+        Dim tela = moPrograma.Menu("mnuJanela")
+        Dim nova As Form = Nothing
+        Try
+            Assert.Null(Clica(tela, "mnuPRLObjNovo"))
+            nova = Aberta(Of MIVOVIA.FrmJanelaIncidente)()
+            Preenche(nova, "txtNroIncidente", "7003")
+            moPrograma.NaTela(Function() GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Campo(nova, "txtNroIncidente"), {EventArgs.Empty}))
+            Assert.Equal({"FALHA NA GRAVAÇÃO DE NOTAS DE ENTRADA", "03062024"}, moPrograma.NaTela(Function() Textos(nova, "txtDescricao", "dtOcorrencia")))
+            Preenche(nova, "dthInicial", "03/06/2024")
+            Preenche(nova, "dthFinal", "31/12/2099")
+            Assert.Contains("Janela de Incidente salva com sucesso.", ServidorFixture.Mensagem(Clica(nova, "btnOK")))
+            moPrograma.Responde("OK")
+
+            Dim Situacao = Function() Lista(tela, "dtgJanelaIncidente", "situacao")(Array.IndexOf(Lista(tela, "dtgJanelaIncidente", "nroIncidente"), "7003"))
+            Assert.Equal("Ativo", Situacao())
+            Escolhe(tela, "dtgJanelaIncidente", "nroIncidente", "7003")
+            Clica(tela, "mnuPRLObjInativar")
+            moPrograma.Responde("OK")
+            Assert.Equal("Inativo", Situacao())
+        Finally
+            Fecha(nova, tela)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Job14_ExtratoSupervisaoTecnica_ArquivoDoCredenciado()
+        moPrograma.Entra(Operador.Administracao)
+        Dim pasta = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "extrato" & Guid.NewGuid.ToString("N"))).FullName
+        Dim tela = moPrograma.Menu("mnuExtratoST")
+        Try
+            Opcao(tela, "cbCredenciado", "24001")
+            Preenche(tela, "prLocalArquivo", pasta)
+            Preenche(tela, "prNomeArquivo", "extrato")
+            Preenche(tela, "dthSupervisao", "10/06/2024")
+            Assert.Contains("Arquivo gerado com sucesso!", ServidorFixture.Mensagem(Clica(tela, "btnOK")))
+            moPrograma.Responde("OK")
+            Dim linhas = IO.File.ReadAllLines(IO.Path.Combine(pasta, "EXTRATO.TXT"), Text.Encoding.Default)
+            Assert.Equal("Credenciado: 24001 - Supervisão: 10/06/2024", linhas(0))
+            Assert.StartsWith("Itens em estoque: ", linhas(1))
+        Finally
+            Fecha(tela)
+            IO.Directory.Delete(pasta, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Job15_Favoritos_MarcaETipoDeVeiculoIncluidosEAtivados()
+        moPrograma.Entra(Operador.Credenciado)
+        Dim marcas = moPrograma.Menu("mnuFavoritoMarca")
+        Dim tipos As Form = Nothing, detalhes As Form = Nothing
+        Try
+            Opcao(marcas, "cboNaoFavorita", "MAZDA")
+            Assert.Contains("Marca favorita incluída com sucesso.", ServidorFixture.Mensagem(Clica(marcas, "mnuPRLObjNovo")))
+            moPrograma.Responde("OK")
+            Assert.Contains("MAZDA", Lista(marcas, "dtgFavoritos", "nomeMarca"))
+            Assert.DoesNotContain("MAZDA", moPrograma.NaTela(Function() ServidorFixture.Todos(Campo(marcas, "cboNaoFavorita")).OfType(Of ComboBox).First().Items.Cast(Of Object).Select(Function(m) CStr(CType(m, Object).nomeMarca)).ToArray()))
+            Escolhe(marcas, "dtgFavoritos", "nomeMarca", "HONDA")
+            Clica(marcas, "mnuPRLObjAtivar")
+            moPrograma.Responde("OK")
+            Assert.Equal("Ativo", Lista(marcas, "dtgFavoritos", "tpSituacao")(Array.IndexOf(Lista(marcas, "dtgFavoritos", "nomeMarca"), "HONDA")))
+
+            tipos = moPrograma.Menu("mnuFavoritoTpVeiculo")
+            Opcao(tipos, "cboNaoFavorito", "MOTOCICLETA")
+            Assert.Contains("incluído com sucesso", ServidorFixture.Mensagem(Clica(tipos, "mnuPRLObjNovo")))
+            moPrograma.Responde("OK")
+            Escolhe(tipos, "dtgFavoritos", "txtDescricao", "MOTOCICLETA")
+            detalhes = Clica(tipos, "mnuPRLObjDetalhes")
+            Assert.Equal({"24001", "MOTOCICLETA", "ATIVO"}, moPrograma.NaTela(Function() Textos(detalhes, "txtCredenciado", "txtDescricao", "txtSituacao")))
+        Finally
+            Fecha(detalhes, tipos, marcas)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Job17_GrupoESubgrupo_NumeradoNoGrupoEFiltradoPorTipo()
+        moPrograma.Entra(Operador.Credenciado)
+        Dim subgrupos = moPrograma.Menu("mnuSubGrupo")
+        Dim grupos As Form = Nothing, novo As Form = Nothing
+        Try
+            Opcao(subgrupos, "cboGrupo", "MECÂNICA")
+            Assert.Null(Clica(subgrupos, "btnLocalizar"))
+            Dim proximo = Lista(subgrupos, "dtgSubGrupos", "codigoSubGrupo").Max(Function(c) CInt(c)) + 1
+            Clica(subgrupos, "mnuPRLObjNovo")
+            novo = Aberta(Of MIVOVIA.FrmSubGrupo)()
+            Opcao(novo, "cboGrupo", "MECÂNICA")
+            Preenche(novo, "txtNomeSubgrupo", "INJEÇÃO")
+            Assert.Contains("Registro(s) atualizado(s) com sucesso.", ServidorFixture.Mensagem(Clica(novo, "btnOK")))
+            moPrograma.Responde("OK")
+            Assert.Null(Clica(subgrupos, "btnLocalizar"))
+            Assert.Equal(CStr(proximo), Lista(subgrupos, "dtgSubGrupos", "codigoSubGrupo")(Array.IndexOf(Lista(subgrupos, "dtgSubGrupos", "nomeSubGrupo"), "INJEÇÃO")))
+
+            grupos = moPrograma.Menu("mnuGrupo")
+            Opcao(grupos, "cboTipoVeiculo", "CAMINHÃO")
+            Assert.Contains("Nenhum grupo encontrado.", ServidorFixture.Mensagem(Clica(grupos, "btnLocalizar")))
+            moPrograma.Responde("OK")
+            Opcao(grupos, "cboTipoVeiculo", "AUTOMÓVEL")
+            Assert.Null(Clica(grupos, "btnLocalizar"))
+            Assert.Equal({"CARROCERIA", "MECÂNICA"}, Lista(grupos, "dtgGrupos", "nomeGrupo"))
+        Finally
+            Fecha(novo, grupos, subgrupos)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Job18_ComponentesAdicionais_TipoIncluidoERemovido()
+        moPrograma.Entra(Operador.Credenciado)
+        Dim tela = moPrograma.Menu("mnuComponentesAdicionais")
+        Try
+            Opcao(tela, "cboPeca", "CALOTA")
+            EscolheTipo(tela, "lstTiposVeiculo", "AUTO")
+            Assert.Null(Clica(tela, "btnAdicionar"))
+            Assert.Contains("Registro(s) atualizado(s) com sucesso.", ServidorFixture.Mensagem(Clica(tela, "btnSalvar")))
+            moPrograma.Responde("OK")
+            Assert.Contains("AUTO", Tipos(tela, "lstTiposSelecionados"))
+
+            EscolheTipo(tela, "lstTiposSelecionados", "AUTO")
+            Assert.Null(Clica(tela, "btnRemover"))
+            Clica(tela, "btnSalvar")
+            moPrograma.Responde("OK")
+            Assert.DoesNotContain("AUTO", Tipos(tela, "lstTiposSelecionados"))
+            Assert.Contains("AUTO", Tipos(tela, "lstTiposVeiculo"))
+        Finally
+            Fecha(tela)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Job32_ConsultaVeiculo_PelaCaixaDeCambio()
+        moPrograma.Entra(Operador.Credenciado)
+        Dim tela = moPrograma.Menu("mnuInfoVeiculo")
+        Try
+            moPrograma.NaTela(Function()
+                                  CType(Campo(tela, "cboCriterio"), NorteNix.Controls.prBaseCombo).SelectedIndex = 3
+                                  Return True
+                              End Function)
+            Preenche(tela, "txtPesqCaixa", "MQ200765432")
+            Assert.Null(Clica(tela, "btnOK"))
+            Assert.Equal({"IXY9Z87", "MQ200765432", "MQ200765432"}, moPrograma.NaTela(Function() Textos(tela, "txtPlaca", "txtCxCambio", "txtCxCambio2")))
+        Finally
+            Fecha(tela)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Job38_ValidacaoMarcaModelo_DoUsuarioNoPeriodoExportada()
+        moPrograma.Entra(Operador.Credenciado)
+        Dim arquivo = IO.Path.Combine(IO.Path.GetTempPath(), "validacao" & Guid.NewGuid.ToString("N") & ".csv")
+        Dim tela = moPrograma.Menu("mnuValidacaoMarcaModelo")
+        Try
+            Preenche(tela, "txtDtInicio", "01012024")
+            Preenche(tela, "txtDtFim", "31032024")
+            Preenche(tela, "txtMatricula", "2001")
+            Assert.Null(Clica(tela, "btnLocalizar"))
+            Assert.Equal({"101001", "109003"}, Lista(tela, "dtgMarcaModeloRenavam", "codMarcaRenavam"))
+            Assert.Equal({"FIAT", "UNO MILLE FIRE", "AUTOMÓVEL", "UNO", "2001"}, {"nomeMarca", "nomeModelo", "tipoVeiculo", "nomeModeloGenerico", "usuarioInclusao"}.Select(Function(c) Lista(tela, "dtgMarcaModeloRenavam", c)(0)))
+
+            Assert.Contains("Arquivo exportado com sucesso!", ServidorFixture.Mensagem(Salva(Clica(tela, "mnuPRLObjExportar"), arquivo)))
+            moPrograma.Responde("OK")
+            Assert.Contains(IO.File.ReadAllLines(arquivo), Function(l) l.StartsWith("109003;HONDA/CG 150 TITAN;MOTOCICLETA;3;HONDA;3;CG 150 TITAN;MOTOCICLETA;3;CG;"))
+        Finally
+            Fecha(tela)
+            IO.File.Delete(arquivo)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Job41_CertificadoCredenciamento_ArquivoDoCredenciado()
+        moPrograma.Entra(Operador.Credenciado)
+        Dim arquivo = IO.Path.Combine(IO.Path.GetTempPath(), "certificado" & Guid.NewGuid.ToString("N") & ".pdf")
+        Dim tela = moPrograma.Menu("mnuCertificadoCredenciamento")
+        Try
+            Opcao(tela, "cbCredenciado", "24001")
+            Assert.Contains("Certificado emitido com sucesso.", ServidorFixture.Mensagem(Salva(Clica(tela, "btnOK"), arquivo)))
+            moPrograma.Responde("OK")
+            Assert.StartsWith("%PDF", IO.File.ReadAllText(arquivo))
+
+            ' A dealer the register holds no certificate for.
+            Opcao(tela, "cbCredenciado", "24002")
+            Assert.Contains("Não foi possível emitir o certificado", ServidorFixture.Mensagem(Salva(Clica(tela, "btnOK"), arquivo & "2")))
+            moPrograma.Responde("OK")
+        Finally
+            Fecha(tela)
+            IO.File.Delete(arquivo)
         End Try
     End Sub
 End Class
