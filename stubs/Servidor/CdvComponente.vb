@@ -45,8 +45,9 @@ Public Class CdvComponenteSoap
         Return listaHierarquicaComponentes(criterio)
     End Function
 
+    ''' <summary>The flat list: every component that matches, children too.</summary>
     Public Function listaHierarquicaDescReduzida(criterio As Object) As Object
-        Return Hierarquia(criterio)
+        Return lista(criterio)
     End Function
 
     Public Function listaReduzida(criterio As Object) As Object

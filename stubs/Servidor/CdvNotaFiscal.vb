@@ -198,10 +198,11 @@ Public Class CdvNotaFiscalSoap
             {"organizacao", p.organizacao}, {"matricula", p.matricula}}).ToArray()
     End Function
 
-    ''' <summary>Invoices that match, narrowed to those holding the stock item asked for, with their evaluations.</summary>
+    ''' <summary>Invoices that match, narrowed to those holding the stock item asked for when the screen
+    ''' fills more of it than the dealer it always sends, with their evaluations.</summary>
     Public Function pesquisaNotaFiscal(estoque As Object, pesq As Object) As Object
         Dim notas = CType(lista(pesq), Object())
-        If estoque IsNot Nothing AndAlso Not Vazio(estoque) Then
+        If estoque IsNot Nothing AndAlso Not Vazio(estoque, "codCredenciado") Then
             Dim itens = Loja.Lista("estoque", estoque)
             notas = notas.Where(Function(n) itens.Any(Function(e) {"notaFiscalEntradaED", "notaFiscalSaidaED", "notaFiscalRetornoED"}.Any(Function(c) Object.Equals(Le(Le(e, c), "nroIntNotaFiscal"), Le(n, "nroIntNotaFiscal"))))).ToArray()
         End If

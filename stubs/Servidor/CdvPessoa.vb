@@ -57,8 +57,11 @@ Public Class CdvPessoaSoap
         Return Loja.Lista(Ent, criterio).Where(Function(p) Sim(p, "indCredenciado")).ToArray()
     End Function
 
+    ''' <summary>Suppliers; a dealer's are its own record and those it registered (codCredenciadoCadastro).</summary>
     Public Function pesquisaFornecedor(criterio As Object) As Object
-        Return Loja.Lista(Ent, criterio).Where(Function(p) Sim(p, "indFornecedor")).ToArray()
+        Dim cod = Le(criterio, "codCredenciado")
+        Return Loja.Lista(Ent, criterio, "codCredenciado").Where(Function(p) Sim(p, "indFornecedor") AndAlso (Not Preenchido(criterio, "codCredenciado") OrElse
+            Object.Equals(Le(p, "codCredenciado"), cod) OrElse Object.Equals(Le(p, "codCredenciadoCadastro"), cod))).ToArray()
     End Function
 
     ''' <summary>Dealers that supply the given dealer (every other active dealer).</summary>

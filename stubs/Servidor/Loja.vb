@@ -221,10 +221,10 @@ Public Module Loja
         Return moChaves(ent)
     End Function
 
-    ''' <summary>Records whose fields equal the ones the criterion fills (names: contained, any case).</summary>
+    ''' <summary>Records that match the criterion (Casa) and its situation filter (tpParametroPesquisa).</summary>
     Public Function Lista(ent As String, criterio As Object, ParamArray ignorar As String()) As List(Of Object)
         If TypeOf criterio Is IDictionary(Of String, Object) Then criterio = Clona(criterio, moTipos(ent))
-        Dim l = Registros(ent).Select(Function(r) Completa(Clona(r))).Where(Function(r) Casa(criterio, r, ignorar)).ToList()
+        Dim l = Registros(ent).Select(Function(r) Completa(Clona(r))).Where(Function(r) Casa(criterio, r, ignorar) AndAlso NaSituacao(ent, criterio, r)).ToList()
         Dim ordem = TryCast(Le(Le(criterio, "propLista"), "ordem"), IEnumerable)
         For Each o In If(ordem, New Object() {}).Cast(Of Object)().Reverse()
             Dim campo = CStr(Le(o, "propriedade")), asc = CBool(If(Le(o, "asc"), True))
@@ -289,20 +289,24 @@ Public Module Loja
     ' shared by all dealers.
     Private ReadOnly IGNORADOS As String() = {"propLista", "delete", "tpParametroPesquisa", "tpTelaCadastro", "controlePropriedades", "dadosSessao", "ctrVersao", "ctrDthInc", "ctrDthAtu", "ctrUsuInc", "ctrUsuAtu", "ctrOrgInc", "ctrOrgAtu", "ctrNroIpInc", "ctrNroIpAtu"}
 
+    ''' <summary>True when the record's fields equal the ones the criterion fills: names contain the
+    ''' text (start with it when comecaCom is set), any case; a comma list ("C,T") takes any of its
+    ''' values; "T" in the situation or an indicator (ind...) means all.</summary>
     Public Function Casa(criterio As Object, r As Object, ParamArray ignorar As String()) As Boolean
         If criterio Is Nothing Then Return True
         Dim cr = Campos(r.GetType())
+        Dim comeca = Object.Equals(Le(criterio, "comecaCom"), True)
         For Each c In Campos(criterio.GetType()).Values
             If c.Nome.EndsWith("Specified") OrElse c.Tipo.IsArray OrElse IGNORADOS.Contains(c.Nome) OrElse ignorar.Contains(c.Nome) Then Continue For
             Dim v = c.Ler(criterio), rc As Campo = Nothing
-            If Not Preenchido(criterio, c, v) OrElse Not cr.TryGetValue(c.Nome, rc) OrElse (c.Nome = "tpSituacao" AndAlso CStr(v) = "T") Then Continue For
+            If Not Preenchido(criterio, c, v) OrElse Not cr.TryGetValue(c.Nome, rc) OrElse (Object.Equals(v, "T") AndAlso (c.Nome = "tpSituacao" OrElse c.Nome.StartsWith("ind"))) Then Continue For
             Dim rv = rc.Ler(r)
             If TypeOf v Is Boolean OrElse (c.Nome = "codCredenciado" AndAlso Not Preenchido(r, rc, rv) AndAlso r.GetType().Name <> "pessoaED") Then Continue For
             If TypeOf v Is String Then
                 Dim s = CStr(v).Trim(), t = If(rv Is Nothing, "", rv.ToString().Trim())
                 If {"nome", "desc", "txt", "razao"}.Any(Function(p) c.Nome.StartsWith(p)) Then
-                    If t.IndexOf(s, StringComparison.OrdinalIgnoreCase) < 0 Then Return False
-                ElseIf Not String.Equals(s, t, StringComparison.OrdinalIgnoreCase) Then
+                    If Not If(comeca, t.StartsWith(s, StringComparison.OrdinalIgnoreCase), t.IndexOf(s, StringComparison.OrdinalIgnoreCase) >= 0) Then Return False
+                ElseIf Not s.Split(","c).Any(Function(x) String.Equals(x.Trim(), t, StringComparison.OrdinalIgnoreCase)) Then
                     Return False
                 End If
             ElseIf Not c.Tipo.IsValueType Then
@@ -314,8 +318,21 @@ Public Module Loja
         Return True
     End Function
 
-    Public Function Vazio(o As Object) As Boolean
-        Return Not Campos(o.GetType()).Values.Any(Function(c) Not c.Nome.EndsWith("Specified") AndAlso Not c.Tipo.IsArray AndAlso Not IGNORADOS.Contains(c.Nome) AndAlso Preenchido(o, c, c.Ler(o)))
+    ''' <summary>True when the object fills no field (a nested object counts when it fills one).</summary>
+    Public Function Vazio(o As Object, ParamArray ignorar As String()) As Boolean
+        Return Not Campos(o.GetType()).Values.Any(Function(c) Not c.Nome.EndsWith("Specified") AndAlso Not c.Tipo.IsArray AndAlso Not IGNORADOS.Contains(c.Nome) AndAlso Not ignorar.Contains(c.Nome) AndAlso
+                                                       Preenchido(o, c, c.Ler(o)) AndAlso (c.Tipo.IsValueType OrElse c.Tipo Is GetType(String) OrElse Not Vazio(c.Ler(o))))
+    End Function
+
+    ' tpParametroPesquisa, a list's situation filter (1 awaiting, 2 done), by the field that records
+    ' it: a Renavam brand/model validated (registroValidado), a model joined to its generic model.
+    Private ReadOnly SITUACOES As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase) From {
+        {"marcaModeloRenavam", "registroValidado"}, {"modelo", "modeloGenericoED"}}
+
+    Private Function NaSituacao(ent As String, criterio As Object, r As Object) As Boolean
+        Dim campo As String = Nothing
+        If Not SITUACOES.TryGetValue(ent, campo) OrElse Not Preenchido(criterio, "tpParametroPesquisa") Then Return True
+        Return (Preenchido(r, campo) AndAlso Not Object.Equals(Le(r, campo), "N")) = (CLng(Le(criterio, "tpParametroPesquisa")) = 2)
     End Function
 
     Public Function Entidade(t As Type) As String
