@@ -72,7 +72,8 @@ Public Class CriteriosTests
     <Fact>
     Public Sub Credenciado_ListasComOsCriteriosDasTelas()
         moPrograma.Entra(Operador.Credenciado)
-        ' Stock: acoplado and identification go as "T" (all); the "Sim" option narrows.
+        ' Stock: acoplado and identification go as "T" (all); the "Sim" option narrows; "Não"
+        ' reconditioned takes the items never reconditioned.
         Abre("mnuEstoque", Sub(tela)
                                Busca(tela)
                                Dim acoplados = Lista(tela, "Acoplado")
@@ -81,6 +82,9 @@ Public Class CriteriosTests
                                Busca(tela, "cbAcoplado", "Sim")
                                Dim soAcoplados = Lista(tela, "Acoplado")
                                Assert.True(soAcoplados.Length > 0 AndAlso soAcoplados.Length < acoplados.Length AndAlso soAcoplados.All(Function(s) s = "Sim"))
+                               Busca(tela, "cbAcoplado", "", "cbRecond", "Não")
+                               Assert.NotEmpty(Lista(tela, "colRecond"))
+                               Assert.DoesNotContain("Sim", Lista(tela, "colRecond"))
                            End Sub)
         ' Purchase invoices (issued in the seed's months): "C,T" takes purchases and transfers, those
         ' without stock too.

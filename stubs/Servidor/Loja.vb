@@ -291,7 +291,7 @@ Public Module Loja
 
     ''' <summary>True when the record's fields equal the ones the criterion fills: names contain the
     ''' text (start with it when comecaCom is set), any case; a comma list ("C,T") takes any of its
-    ''' values; "T" in the situation or an indicator (ind...) means all.</summary>
+    ''' values; "T" in the situation or an indicator (ind...) means all, an indicator left empty is "N".</summary>
     Public Function Casa(criterio As Object, r As Object, ParamArray ignorar As String()) As Boolean
         If criterio Is Nothing Then Return True
         Dim cr = Campos(r.GetType())
@@ -303,7 +303,7 @@ Public Module Loja
             Dim rv = rc.Ler(r)
             If TypeOf v Is Boolean OrElse (c.Nome = "codCredenciado" AndAlso Not Preenchido(r, rc, rv) AndAlso r.GetType().Name <> "pessoaED") Then Continue For
             If TypeOf v Is String Then
-                Dim s = CStr(v).Trim(), t = If(rv Is Nothing, "", rv.ToString().Trim())
+                Dim s = CStr(v).Trim(), t = If(rv Is Nothing, If(c.Nome.StartsWith("ind"), "N", ""), rv.ToString().Trim())
                 If {"nome", "desc", "txt", "razao"}.Any(Function(p) c.Nome.StartsWith(p)) Then
                     If Not If(comeca, t.StartsWith(s, StringComparison.OrdinalIgnoreCase), t.IndexOf(s, StringComparison.OrdinalIgnoreCase) >= 0) Then Return False
                 ElseIf Not s.Split(","c).Any(Function(x) String.Equals(x.Trim(), t, StringComparison.OrdinalIgnoreCase)) Then
