@@ -410,7 +410,8 @@ End Class
 ''' Sends each request of a WCF client with no SynchronizationContext on the calling thread and puts
 ''' the caller's back with the reply. Mono's HttpWebRequest awaits without ConfigureAwait(False): a
 ''' call made on the UI thread could post its own continuation to the UI thread it holds waiting,
-''' and hang there until its timeout.
+''' and hang there until its timeout. A fault skips AfterReceiveReply under Mono: the thread's
+''' message loop then puts the context back when it next goes idle.
 ''' </summary>
 Public Class ChamadaSemContexto
     Implements ServiceModel.Description.IEndpointBehavior, ServiceModel.Dispatcher.IClientMessageInspector
@@ -422,6 +423,15 @@ Public Class ChamadaSemContexto
     Public Function BeforeSendRequest(ByRef request As ServiceModel.Channels.Message, ByVal channel As ServiceModel.IClientChannel) As Object Implements ServiceModel.Dispatcher.IClientMessageInspector.BeforeSendRequest
         Dim contexto = Threading.SynchronizationContext.Current
         Threading.SynchronizationContext.SetSynchronizationContext(Nothing)
+        If contexto IsNot Nothing Then
+            Dim linha = Threading.Thread.CurrentThread
+            Dim volta As EventHandler = Nothing
+            volta = Sub(s, e)
+                        RemoveHandler System.Windows.Forms.Application.Idle, volta
+                        If Threading.Thread.CurrentThread Is linha AndAlso Threading.SynchronizationContext.Current Is Nothing Then Threading.SynchronizationContext.SetSynchronizationContext(contexto)
+                    End Sub
+            AddHandler System.Windows.Forms.Application.Idle, volta
+        End If
         Return contexto
     End Function
 
