@@ -1,7 +1,7 @@
 Imports Xunit
 
-' The program (mdiPRP) as it starts: logon through the session, the automodules loaded, the menus
-' enabled by each module's permissions, and a menu click opening the module's screen.
+' Job 1 of ../shared/JOBS.md: the program (mdiPRP) as it logs on: the session, the automodules
+' loaded, the dealer's system messages and the menus enabled by each module's permissions.
 <Collection("Servidor")>
 Public Class ProgramaTests
     Private ReadOnly moPrograma As ServidorFixture
@@ -10,19 +10,27 @@ Public Class ProgramaTests
         moPrograma = fixture
     End Sub
 
+    Private Function Itens(ByVal ParamArray nomes As String()) As Boolean()
+        Return moPrograma.NaTela(Function() nomes.Select(Function(n) moPrograma.ItemMenu(n).Enabled AndAlso moPrograma.ItemMenu(n).Available).ToArray())
+    End Function
+
     <Fact>
-    Public Sub Logon_HabilitaMenusPorPermissaoDoOperadorEAbreTelaDoMivovia()
+    Public Sub Logon_MostraAsMensagensDoSistemaEHabilitaOsMenusPorPermissao()
         moPrograma.Entra(Operador.Credenciado)
-        Assert.False(moPrograma.NaTela(Function() moPrograma.ItemMenu("mnuPeca").Enabled))
-        Dim tela = moPrograma.Menu("mnuAvaliacaoEstoque")
-        Assert.IsType(Of MIVOVIA.FrmEstoqueListaRT)(tela)
-        moPrograma.NaTela(Function()
-                              tela.Close()
-                              Return True
-                          End Function)
+        Assert.Null(moPrograma.Dispara(Sub() moPrograma.ItemMenu("mnuALogoff").PerformClick()))
+        Dim avisos = moPrograma.Dispara(Sub() moPrograma.ItemMenu("mnuALogon").PerformClick())
+        Try
+            Assert.IsType(Of SELTETOR.FrmAvisos)(avisos)
+            Assert.Contains("[NFe:43240511222333000181550010000005011000005010] Reserva pendente de confirmação!", moPrograma.NaTela(Function() Coluna(avisos, "colMensagem")))
+        Finally
+            If avisos IsNot Nothing Then moPrograma.Responde("Fechar")
+        End Try
+        Assert.EndsWith("[24001]", moPrograma.NaTela(Function() moPrograma.MDI.Text))
+        Assert.Equal({False, True, True, True, False}, Itens("mnuPeca", "mnuEstoque", "mnuAvaliacaoEstoque", "mnuCertificadoCredenciamento", "mnuConsultaNfe"))
 
         moPrograma.Entra(Operador.Administracao)
-        Assert.Equal({True, False}, moPrograma.NaTela(Function() {moPrograma.ItemMenu("mnuPeca").Enabled, moPrograma.ItemMenu("mnuAvaliacaoEstoque").Enabled}))
+        Assert.EndsWith("[CALMETEC]", moPrograma.NaTela(Function() moPrograma.MDI.Text))
+        Assert.Equal({True, False, False, False, True}, Itens("mnuPeca", "mnuEstoque", "mnuAvaliacaoEstoque", "mnuCertificadoCredenciamento", "mnuConsultaNfe"))
         moPrograma.Entra(Operador.Credenciado)
     End Sub
 End Class

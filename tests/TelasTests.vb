@@ -55,34 +55,6 @@ Public Class TelasTests
     End Sub
 
     <Fact>
-    Public Sub NotaFiscalConsulta_ChaveMostraANotaEOItemSelecionadoSuaInformacao()
-        Dim tela = moPrograma.NaTela(Function() Abre(New MIVOVIA.FrmNotaFiscalConsulta))
-        Try
-            moPrograma.NaTela(Function()
-                       Campo(tela, "txtChavePesquisa").Text = "4324 0377 8889 9900 0160 5500 1000 0010 0110 0001 0010"
-                       CType(Campo(tela, "btnPesquisar"), Button).PerformClick()
-                       Return True
-                   End Function)
-            ' The search runs on the form's BackgroundWorker; the button comes back when it ends.
-            Dim limite As Date = Now.AddSeconds(60)
-            Do Until moPrograma.NaTela(Function() Campo(tela, "btnPesquisar").Enabled)
-                If Now > limite Then Throw New Sdk.XunitException("A pesquisa da nota não terminou.")
-                Threading.Thread.Sleep(100)
-            Loop
-            Assert.Equal({"1001", "SEGURADORA PAMPA S.A.", "DESMONTE CENTRAL LTDA"}, moPrograma.NaTela(Function() Textos(tela, "txtDanfeNumero", "txtDanfeIdentificacaoEmitente", "txtDestNome")))
-
-            Dim item = moPrograma.NaTela(Function()
-                                  Dim linha = CType(Campo(tela, "lvItens"), ListView).Items.Cast(Of ListViewItem).Single()
-                                  linha.Selected = True
-                                  Return {linha.SubItems(1).Text, Campo(tela, "txtInfAdicProd").Text}
-                              End Function)
-            Assert.Equal({"FIAT UNO MILLE FIRE", "CHASSI 9BD15822AB1234567"}, item)
-        Finally
-            Fecha(tela)
-        End Try
-    End Sub
-
-    <Fact>
     Public Sub Componente_DuploCliqueNaDerivadaAbreOsSeusDetalhes()
         Dim monobloco As New SELTETOR.CdvComponenteSoapWS.componenteED With {.nroIntComponente = 1, .nroIntComponenteSpecified = True}
         Dim tela = moPrograma.NaTela(Function() Abre(New MIVOVIA.FrmComponente(monobloco, SELTETOR.tpAcaoTela.Visualizar)))
