@@ -88,12 +88,6 @@ Public Class CdvModeloSoap
         MyBase.New("modelo")
     End Sub
 
-    ''' <summary>Models whose name holds the term, or starts with it when comecaCom is set (FrmPesquisaMarcaModelo).</summary>
-    Public Overrides Function lista(criterio As Object) As Object
-        Dim termo = If(CStr(Le(criterio, "nomeModelo")), "").Trim()
-        Return Loja.Lista(Ent, criterio).Where(Function(m) Not True.Equals(Le(criterio, "comecaCom")) OrElse CStr(Le(m, "nomeModelo")).StartsWith(termo, StringComparison.OrdinalIgnoreCase)).ToArray()
-    End Function
-
     Public Function listaReduzida(criterio As Object) As Object
         Return lista(criterio)
     End Function
