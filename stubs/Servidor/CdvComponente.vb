@@ -59,7 +59,7 @@ Public Class CdvComponenteSoap
     ''' "diversa" parts only where the dealer added them.</summary>
     Public Function listaComponenteCredenciado(criterio As Object, buscaMotor As Boolean) As Object
         Dim adicionais = ComponenteAdicional.DoCredenciado(CStr(Le(Le(criterio, "tipoVeiculoED"), "codCredenciado")))
-        Return lista(criterio).Where(Function(c) CStr(Le(Le(c, "pecaED"), "indDiversa")) <> "S" OrElse adicionais.Any(Function(a) a.nroIntPeca = CLng(Le(Le(c, "pecaED"), "nroIntPeca")) AndAlso
+        Return Loja.Lista(Ent, criterio).Where(Function(c) CStr(Le(Le(c, "pecaED"), "indDiversa")) <> "S" OrElse adicionais.Any(Function(a) a.nroIntPeca = CLng(Le(Le(c, "pecaED"), "nroIntPeca")) AndAlso
                                                                                                               a.codTipoVeiculo = CLng(Le(Le(c, "tipoVeiculoED"), "codTipoVeiculo")))).ToArray()
     End Function
 

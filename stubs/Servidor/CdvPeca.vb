@@ -315,27 +315,31 @@ Public Class CdvGrupoSoap
         MyBase.exclui(obj)
     End Sub
 
+    ''' <summary>The dealer's groups; by component or vehicle type, those that hold it or one of its components.</summary>
     Public Function listaGrupo(pesq As Object) As Object
         Dim l = Loja.Lista(Ent, pesq, "codTipoVeiculo", "nroIntComponente").Select(Function(g) ComListas(g))
         If Preenchido(pesq, "nroIntComponente") Then
             l = l.Where(Function(g) CType(Le(g, "listaComponentes"), IEnumerable).Cast(Of Object).Any(Function(c) Object.Equals(Le(Le(c, "componenteED"), "nroIntComponente"), Le(pesq, "nroIntComponente"))))
         End If
-        If Preenchido(pesq, "codTipoVeiculo") Then
-            l = l.Where(Function(g) CType(Le(g, "listaComponentes"), IEnumerable).Cast(Of Object).Any(Function(c) CLng(Le(Le(Le(c, "componenteED"), "tipoVeiculoED"), "codTipoVeiculo")) = CLng(Le(pesq, "codTipoVeiculo"))))
-        End If
-        Return l.ToArray()
+        Return l.Where(Function(g) CType(Le(g, "listaComponentes"), IEnumerable).Cast(Of Object).Any(Function(c) DoTipo(Le(c, "componenteED"), pesq)) OrElse Not Preenchido(pesq, "codTipoVeiculo")).ToArray()
     End Function
 
+    ''' <summary>The group's components (of the vehicle type, when asked).</summary>
     Public Function listaComponentesGrupo(pesq As Object) As Object
         Dim k = Le(pesq, "nroIntGrupo")
-        Return Loja.Lista("grupoComponente", Nothing).Where(Function(x) Object.Equals(Le(Le(x, "grupoED"), "nroIntGrupo"), k)).Select(Function(x) Le(x, "componenteED")).ToArray()
+        Return Loja.Lista("grupoComponente", Nothing).Where(Function(x) Object.Equals(Le(Le(x, "grupoED"), "nroIntGrupo"), k)).Select(Function(x) Le(x, "componenteED")).Where(Function(c) DoTipo(c, pesq)).ToArray()
     End Function
 
-    ''' <summary>Components of the vehicle type that no group holds yet.</summary>
+    ''' <summary>True when the criterion asks for no vehicle type or the component is of its type.</summary>
+    Private Shared Function DoTipo(componente As Object, pesq As Object) As Boolean
+        Return Not Preenchido(pesq, "codTipoVeiculo") OrElse CLng(Le(Le(componente, "tipoVeiculoED"), "codTipoVeiculo")) = CLng(Le(pesq, "codTipoVeiculo"))
+    End Function
+
+    ''' <summary>Components of the vehicle type that none of the dealer's groups holds yet.</summary>
     Public Function listaComponentesDisponiveis(tipo As Object) As Object
-        Dim usados = Registros("grupoComponente").Select(Function(x) Le(Le(x, "componenteED"), "nroIntComponente")).ToList()
-        Return Loja.Lista("componente", Nothing).Where(Function(c) Object.Equals(Le(Le(c, "tipoVeiculoED"), "codTipoVeiculo"), Le(tipo, "codTipoVeiculo")) AndAlso
-                                                           Not usados.Contains(Le(c, "nroIntComponente"))).ToArray()
+        Dim grupos = Registros(Ent).Where(Function(g) Object.Equals(Le(g, "codCredenciado"), Le(tipo, "codCredenciado"))).Select(Function(g) Le(g, "nroIntGrupo")).ToList()
+        Dim usados = Registros("grupoComponente").Where(Function(x) grupos.Contains(Le(Le(x, "grupoED"), "nroIntGrupo"))).Select(Function(x) Le(Le(x, "componenteED"), "nroIntComponente")).ToList()
+        Return Loja.Lista("componente", Nothing).Where(Function(c) DoTipo(c, tipo) AndAlso Not usados.Contains(Le(c, "nroIntComponente"))).ToArray()
     End Function
 End Class
 
