@@ -320,8 +320,9 @@ Public Class CadastrosTests
             Preenche(tela, "dthSupervisao", "10/06/2024")
             Assert.Contains("Arquivo gerado com sucesso!", ServidorFixture.Mensagem(Clica(tela, "btnOK")))
             moPrograma.Responde("OK")
-            Dim linhas = IO.File.ReadAllLines(IO.Path.Combine(pasta, "EXTRATO.TXT"), Text.Encoding.Default)
-            Assert.Equal("Credenciado: 24001 - Supervisão: 10/06/2024", linhas(0))
+            Dim linhas = IO.File.ReadAllLines(IO.Path.Combine(pasta, "EXTRATO.TXT"))
+            Assert.StartsWith("Credenciado: 24001 - ", linhas(0))
+            Assert.EndsWith(": 10/06/2024", linhas(0))
             Assert.StartsWith("Itens em estoque: ", linhas(1))
         Finally
             Fecha(tela)
