@@ -156,6 +156,17 @@ Public Class CadastrosTests
 
             Assert.Null(Clica(editar, "btnOK"))
             Assert.Equal({"FIAT", "ONIX 1.4", "UNO", "Validado"}, {"nomeMarca", "nomeModelo", "modeloGenerico", "registroValidado"}.Select(Function(c) Lista(tela, "dtgMarcaModeloRenavam", c).Single()))
+
+            ' A link whose model vehicles already use is not moved to another model.
+            Preenche(tela, "txtCodigo", "105002")
+            Assert.Null(Clica(tela, "btnLocalizar"))
+            Escolhe(tela, "dtgMarcaModeloRenavam", "codMarcaRenavam", "105002")
+            editar = Clica(tela, "mnuPRLObjEditar")
+            Opcao(editar, "cboMarca", "FIAT")
+            Opcao(editar, "cboModelo", "UNO MILLE FIRE")
+            Assert.Contains("já está em uso", ServidorFixture.Mensagem(Clica(editar, "btnOK")))
+            moPrograma.Responde("OK")
+            Assert.Equal({"GOL 1.0"}, Lista(tela, "dtgMarcaModeloRenavam", "nomeModelo"))
         Finally
             Fecha(editar, tela)
         End Try

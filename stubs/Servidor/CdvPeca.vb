@@ -321,7 +321,10 @@ Public Class CdvGrupoSoap
         If Preenchido(pesq, "nroIntComponente") Then
             l = l.Where(Function(g) CType(Le(g, "listaComponentes"), IEnumerable).Cast(Of Object).Any(Function(c) Object.Equals(Le(Le(c, "componenteED"), "nroIntComponente"), Le(pesq, "nroIntComponente"))))
         End If
-        Return l.Where(Function(g) CType(Le(g, "listaComponentes"), IEnumerable).Cast(Of Object).Any(Function(c) DoTipo(Le(c, "componenteED"), pesq)) OrElse Not Preenchido(pesq, "codTipoVeiculo")).ToArray()
+        If Preenchido(pesq, "codTipoVeiculo") Then
+            l = l.Where(Function(g) CType(Le(g, "listaComponentes"), IEnumerable).Cast(Of Object).Any(Function(c) DoTipo(Le(c, "componenteED"), pesq)))
+        End If
+        Return l.ToArray()
     End Function
 
     ''' <summary>The group's components (of the vehicle type, when asked).</summary>

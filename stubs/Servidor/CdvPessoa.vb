@@ -1,6 +1,7 @@
 ' Part of the stand-in web-service server (see Servidor.vb): people - dealers (credenciados,
 ' indCredenciado "S", codCredenciado), suppliers (indFornecedor "S", registered by the dealer in
-' codCredenciadoCadastro) and clients - with their yards and manual releases.
+' codCredenciadoCadastro) and clients - with their yards and manual releases (of the release types
+' tipoLiberacao); the version of a person (ctrVersao) moves on with each alteration.
 
 Public Class CdvPessoaSoap
     Inherits Servico
