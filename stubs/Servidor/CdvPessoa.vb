@@ -1,6 +1,7 @@
 ' Part of the stand-in web-service server (see Servidor.vb): people - dealers (credenciados,
 ' indCredenciado "S", codCredenciado), suppliers (indFornecedor "S", registered by the dealer in
-' codCredenciadoCadastro) and clients - with their yards and manual releases.
+' codCredenciadoCadastro) and clients - with their yards and manual releases (of the release types
+' tipoLiberacao); the version of a person (ctrVersao) moves on with each alteration.
 
 Public Class CdvPessoaSoap
     Inherits Servico
@@ -18,7 +19,17 @@ Public Class CdvPessoaSoap
             Throw New Exception("Já existe pessoa cadastrada com este CPF/CNPJ.")
         End If
         If Not Preenchido(obj, "tpSituacao") Then Define(obj, "tpSituacao", "A")
+        Define(obj, "ctrVersao", 1L)
         Return MyBase.inclui(obj)
+    End Function
+
+    ''' <summary>The caller's version must be the stored one (nobody changed the person since it was
+    ''' read); each alteration moves it on.</summary>
+    Public Overrides Function altera(obj As Object) As Object
+        Dim versao = CLng(Le(Guardado(Ent, obj), "ctrVersao"))
+        If Preenchido(obj, "ctrVersao") AndAlso CLng(Le(obj, "ctrVersao")) <> versao Then Throw New Exception("O registro foi alterado por outro usuário. Consulte-o novamente.")
+        Define(obj, "ctrVersao", versao + 1)
+        Return MyBase.altera(obj)
     End Function
 
     Public Function alteraCredenciado(obj As Object) As Object
@@ -57,8 +68,11 @@ Public Class CdvPessoaSoap
         Return Loja.Lista(Ent, criterio).Where(Function(p) Sim(p, "indCredenciado")).ToArray()
     End Function
 
+    ''' <summary>Suppliers; a dealer's are its own record and those it registered (codCredenciadoCadastro).</summary>
     Public Function pesquisaFornecedor(criterio As Object) As Object
-        Return Loja.Lista(Ent, criterio).Where(Function(p) Sim(p, "indFornecedor")).ToArray()
+        Dim cod = Le(criterio, "codCredenciado")
+        Return Loja.Lista(Ent, criterio, "codCredenciado").Where(Function(p) Sim(p, "indFornecedor") AndAlso (Not Preenchido(criterio, "codCredenciado") OrElse
+            Object.Equals(Le(p, "codCredenciado"), cod) OrElse Object.Equals(Le(p, "codCredenciadoCadastro"), cod))).ToArray()
     End Function
 
     ''' <summary>Dealers that supply the given dealer (every other active dealer).</summary>
@@ -81,14 +95,36 @@ Public Class CdvPessoaSoap
         Return Loja.Lista("credenciadoPatio", New Dictionary(Of String, Object) From {{"codCredenciado", codCredenciado}})
     End Function
 
+    ''' <summary>The dealer's manual releases, each with its release type (description and object
+    ''' released) and the operator who last changed it.</summary>
     Public Function listaLiberacaoManualCredenciado(codCredenciado As String) As Object
-        Return Loja.Lista("liberacaoManual", New Dictionary(Of String, Object) From {{"codCredenciado", codCredenciado}})
+        Return Loja.Lista("liberacaoManual", New Dictionary(Of String, Object) From {{"codCredenciado", codCredenciado}}).Select(Function(l)
+                    Dim d = Campos(l.GetType()).Values.ToDictionary(Function(c) c.Nome, Function(c) c.Ler(l))
+                    Dim tipo = PorChave("tipoLiberacao", Le(l, "nroIntTipoLiberacao"))
+                    d("tipoPermissao") = Le(tipo, "txtDescricao")
+                    d("txtObjetoLiberacao") = Le(tipo, "tipoPermissao")
+                    d("ctrUsuarioAtu") = Le(l, If(Preenchido(l, "ctrUsuAtu"), "ctrUsuAtu", "ctrUsuInc"))
+                    Return d
+                End Function).ToArray()
+    End Function
+
+    Public Function listaTipoLiberacao(criterio As Object) As Object
+        Return Loja.Lista("tipoLiberacao", criterio)
+    End Function
+
+    ''' <summary>A new manual release of the dealer; the plates typed (listaPlaca) show joined in txtPlaca.</summary>
+    Public Function incluiLiberacaoManual(liberacao As Object) As Boolean
+        If Not Preenchido(liberacao, "txtPlaca") AndAlso Le(liberacao, "listaPlaca") IsNot Nothing Then Define(liberacao, "txtPlaca", String.Join(",", CType(Le(liberacao, "listaPlaca"), String())))
+        Define(liberacao, "ctrUsuInc", Matricula())
+        Loja.Inclui("liberacaoManual", liberacao)
+        Return True
     End Function
 
     Public Function inativaLiberacaoManual(liberacao As Object) As Boolean
         Dim r = Guardado("liberacaoManual", liberacao)
         Define(r, "tpSituacao", "I")
         Define(r, "txtMotivoExclusao", Le(liberacao, "txtMotivoExclusao"))
+        Define(r, "ctrUsuAtu", Matricula())
         Return True
     End Function
 
@@ -120,3 +156,10 @@ Public Class CdvPessoa
         Return listaFornecedoresNaoCredenciados(criterio)
     End Function
 End Class
+
+Public Module Operadores
+    ''' <summary>The registration of the operator the program logged on (Sessao.Operador is "organization/registration").</summary>
+    Public Function Matricula() As Long
+        Return CLng(Val(Sessao.Operador.Split("/"c).Last()))
+    End Function
+End Module
