@@ -35,10 +35,17 @@ Public Class NotasTests
         Return moPrograma.NaTela(Function() Array.IndexOf(Coluna(c, sColuna), sValor))
     End Function
 
-    ''' <summary>The affirmative button of a Yes/No message box.</summary>
-    Private Function Sim(ByVal caixa As Form) As String
-        Return moPrograma.NaTela(Function() ServidorFixture.Todos(caixa).OfType(Of Button).Select(Function(b) b.Text.Replace("&", "")).First(Function(t) t = "Sim" OrElse t = "Yes"))
+    ''' <summary>The button of a message box that answers with one of these texts (Mono's boxes are in English).</summary>
+    Private Function Botao(ByVal caixa As Form, ByVal ParamArray textos As String()) As String
+        Return moPrograma.NaTela(Function() ServidorFixture.Todos(caixa).OfType(Of Button).Select(Function(b) b.Text.Replace("&", "")).First(Function(t) textos.Contains(t)))
     End Function
+
+    ''' <summary>Picks the item of that text in a combo (on the UI thread), as the user's choice does.</summary>
+    Private Shared Sub Escolhe(ByVal combo As Control, ByVal sTexto As String)
+        Dim c = If(TryCast(combo, ComboBox), ServidorFixture.Todos(combo).OfType(Of ComboBox).Single())
+        c.Focus()
+        c.SelectedIndex = Enumerable.Range(0, c.Items.Count).First(Function(i) c.GetItemText(c.Items(i)) = sTexto)
+    End Sub
 
     Private Sub Fecha(ByVal ParamArray telas As Form())
         moPrograma.NaTela(Function()
@@ -47,6 +54,99 @@ Public Class NotasTests
                               Next
                               Return True
                           End Function)
+    End Sub
+
+    <Fact>
+    Public Sub NotaCompra_NovaEditadaComAnexosEExcluida()
+        moPrograma.Entra(Operador.Credenciado)
+        Dim lista = moPrograma.Menu("mnuNotaFiscalEntrada")
+        Try
+            Dim grade = moPrograma.NaTela(Function() CType(Campo(lista, "dtgNotaFiscalEntrada"), prDataGrid))
+            Dim nota = Acao(grade, "mnuPRLObjNovo")
+            moPrograma.NaTela(Function()
+                                  Escolhe(Campo(nota, "txtRemetenteNomeRazaoSocial"), "SEGURADORA PAMPA S.A.")
+                                  Campo(nota, "txtNotaNumero").Text = "4321"
+                                  Campo(nota, "txtNotaCodigo").Text = "4321"
+                                  Campo(nota, "txtNotaSerie").Text = "1"
+                                  Campo(nota, "txtNotaDataEmissao").Text = "01/06/2024"
+                                  Escolhe(Campo(nota, "cbTipoNota"), "Entrada")
+                                  Return True
+                              End Function)
+            Assert.Contains("incluída com sucesso", ServidorFixture.Mensagem(Clica(nota, "btnOK")))
+            Dim itens = moPrograma.Responde("OK")
+            Assert.Contains("incluir itens", ServidorFixture.Mensagem(itens))
+            Assert.Null(moPrograma.Responde(Botao(itens, "Não", "No")))
+            Assert.Equal("4321/1", moPrograma.NaTela(Function() Coluna(grade, "NumeroSerie")(Array.IndexOf(Coluna(grade, "codNotaFiscal"), "4321"))))
+
+            ' Editar: the series changes and reads back in the list.
+            Dim iLinha = LinhaCom(grade, "codNotaFiscal", "4321")
+            moPrograma.NaTela(Function() Seleciona(grade, iLinha))
+            nota = Acao(grade, "mnuPRLObjEditar")
+            moPrograma.NaTela(Function()
+                                  Campo(nota, "txtNotaSerie").Text = "2"
+                                  Return True
+                              End Function)
+            Assert.Contains("alterada com sucesso", ServidorFixture.Mensagem(Clica(nota, "btnOK")))
+            Assert.Null(moPrograma.Responde("OK"))
+            Assert.Equal("4321/2", moPrograma.NaTela(Function() Coluna(grade, "NumeroSerie")(Array.IndexOf(Coluna(grade, "codNotaFiscal"), "4321"))))
+
+            ' Anexos of 1001/1: its scrap vehicle and the document attached to it.
+            iLinha = LinhaCom(grade, "codNotaFiscal", "1001/1")
+            moPrograma.NaTela(Function() Seleciona(grade, iLinha))
+            Dim anexos = Acao(grade, "mnuPRLObjDocOrigem")
+            Dim limite As Date = Now.AddSeconds(30)
+            Do Until moPrograma.NaTela(Function() CType(Campo(anexos, "ListViewAnexos"), ListView).Items.Count) > 0 OrElse Now > limite
+                Threading.Thread.Sleep(200)
+            Loop
+            Assert.Equal({"IAB1C23", "certidao_IAB1C23.pdf"}, moPrograma.NaTela(Function() {Campo(anexos, "lblItensNf").Text, CType(Campo(anexos, "ListViewAnexos"), ListView).Items(0).SubItems(1).Text}))
+            Assert.Null(moPrograma.Responde("Fechar"))
+
+            ' Excluir takes the new invoice off the list.
+            iLinha = LinhaCom(grade, "codNotaFiscal", "4321")
+            moPrograma.NaTela(Function() Seleciona(grade, iLinha))
+            Dim confirma = Acao(grade, "mnuPRLObjExcluir")
+            Assert.Contains("Exclusão efetuada", ServidorFixture.Mensagem(moPrograma.Responde(Botao(confirma, "Sim", "Yes"))))
+            Assert.Null(moPrograma.Responde("OK"))
+            Assert.Equal(-1, LinhaCom(grade, "codNotaFiscal", "4321"))
+        Finally
+            Fecha(lista)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub NotaRetorno_EditadaLeDeVoltaEExcluida()
+        moPrograma.Entra(Operador.Credenciado)
+        Dim lista = moPrograma.Menu("mnuNotaFiscalRetorno")
+        Try
+            Dim grade = moPrograma.NaTela(Function()
+                                              CType(Campo(lista, "btnLocalizar"), Button).PerformClick()
+                                              Return CType(Campo(lista, "dtgNotaFiscalRetorno"), prDataGrid)
+                                          End Function)
+            ' Editar 2003/1 (return from repair): its note and sale invoice read back in the list.
+            Dim iLinha = LinhaCom(grade, "codNotaFiscal", "2003/1")
+            moPrograma.NaTela(Function() Seleciona(grade, iLinha))
+            Dim nota = Acao(grade, "mnuPRLObjEditar")
+            moPrograma.NaTela(Function()
+                                  Campo(nota, "txtObs").Text = "RETORNO DE CONSERTO DO MOTOR"
+                                  Return True
+                              End Function)
+            Assert.Contains("alterada com sucesso", ServidorFixture.Mensagem(Clica(nota, "btnOK")))
+            Assert.Null(moPrograma.Responde("OK"))
+            Assert.Equal({"RETORNO DE CONSERTO DO MOTOR", "502/1"}, moPrograma.NaTela(Function()
+                                                                                  Dim i = Array.IndexOf(Coluna(grade, "codNotaFiscal"), "2003/1")
+                                                                                  Return {Coluna(grade, "Observacao")(i), Coluna(grade, "NotaFiscalSaida")(i)}
+                                                                              End Function))
+
+            ' Excluir takes 2002/1 (a refusal not yet finalized) off the list.
+            iLinha = LinhaCom(grade, "codNotaFiscal", "2002/1")
+            moPrograma.NaTela(Function() Seleciona(grade, iLinha))
+            Dim confirma = Acao(grade, "mnuPRLObjExcluir")
+            Assert.Contains("Exclusão efetuada", ServidorFixture.Mensagem(moPrograma.Responde(Botao(confirma, "Sim", "Yes"))))
+            Assert.Null(moPrograma.Responde("OK"))
+            Assert.Equal(-1, LinhaCom(grade, "codNotaFiscal", "2002/1"))
+        Finally
+            Fecha(lista)
+        End Try
     End Sub
 
     <Fact>
@@ -74,7 +174,7 @@ Public Class NotasTests
                                   Campo(nota, "txtNotaNumero").Text = "777"
                                   Campo(nota, "txtNotaSerie").Text = "1"
                                   Campo(nota, "txtNotaDataEmissao").Text = "03/06/2024"
-                                  CType(Campo(nota, "cbTipoOperacao"), NorteNix.Controls.Gerais.prCombo).Value = "V"
+                                  Escolhe(Campo(nota, "cbTipoOperacao"), "Venda")
                                   Return True
                               End Function)
             Dim aviso = Clica(nota, "btnSalvar")
@@ -97,7 +197,7 @@ Public Class NotasTests
             iLinha = LinhaCom(grade, "colNumeroSerie", "777/1")
             moPrograma.NaTela(Function() Seleciona(grade, iLinha))
             Dim confirma = Acao(grade, "mnuPRLObjExcluir")
-            Assert.Contains("Registro excluído", ServidorFixture.Mensagem(moPrograma.Responde(Sim(confirma))))
+            Assert.Contains("Registro excluído", ServidorFixture.Mensagem(moPrograma.Responde(Botao(confirma, "Sim", "Yes"))))
             Assert.Null(moPrograma.Responde("OK"))
             Assert.Equal(-1, LinhaCom(grade, "colNumeroSerie", "777/1"))
         Finally
