@@ -150,6 +150,30 @@ Public Class NotasTests
     End Sub
 
     <Fact>
+    Public Sub CertidaoBaixa_VinculadaAoVeiculoApareceNaLista()
+        moPrograma.Entra(Operador.Credenciado)
+        Dim lista = moPrograma.Menu("mnuVeiculoCertidao")
+        Try
+            Dim grade = moPrograma.NaTela(Function()
+                                              CType(Campo(lista, "btnLocalizar"), Button).PerformClick()
+                                              Return CType(Campo(lista, "dtgVeiculos"), prDataGrid)
+                                          End Function)
+            Dim iLinha = LinhaCom(grade, "placaVeiculo", "IXY9Z87")
+            moPrograma.NaTela(Function() Seleciona(grade, iLinha))
+            Dim certidao = Acao(grade, "mnuCertidao")
+            Assert.Contains("IXY9Z87", moPrograma.NaTela(Function() Campo(certidao, "lblVeiculo").Text))
+            moPrograma.NaTela(Function()
+                                  Campo(certidao, "txtCertidao").Text = "77701"
+                                  Return True
+                              End Function)
+            Assert.Null(moPrograma.Responde("Salvar"))
+            Assert.Equal("77701", moPrograma.NaTela(Function() Coluna(grade, "NumCertidao")(Array.IndexOf(Coluna(grade, "placaVeiculo"), "IXY9Z87"))))
+        Finally
+            Fecha(lista)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub NotaSaida_NovaComItemPesquisadoApareceNaListaEditaEExclui()
         moPrograma.Entra(Operador.Credenciado)
         Dim lista = moPrograma.Menu("mnuNotaFiscalSaida")
