@@ -47,10 +47,16 @@ Public Class NotasTests
         c.SelectedIndex = Enumerable.Range(0, c.Items.Count).First(Function(i) c.GetItemText(c.Items(i)) = sTexto)
     End Sub
 
+    ''' <summary>Asserts that no window opened (a message or an error would say why).</summary>
+    Private Sub Nenhuma(ByVal janela As Form)
+        Assert.True(janela Is Nothing, If(janela Is Nothing, "", moPrograma.NaTela(Function() ServidorFixture.Mensagem(janela) & String.Join(" ", ServidorFixture.Todos(janela).OfType(Of TextBox).Select(Function(t) t.Text)))))
+    End Sub
+
+    ''' <summary>Closes the windows a test opened, and any message or dialog it left open.</summary>
     Private Sub Fecha(ByVal ParamArray telas As Form())
         moPrograma.NaTela(Function()
-                              For Each tela In telas.Where(Function(t) t IsNot Nothing AndAlso Not t.IsDisposed)
-                                  tela.Close()
+                              For Each tela In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).Reverse().Concat(telas).ToList()
+                                  If tela IsNot Nothing AndAlso Not tela.IsDisposed Then tela.Close()
                               Next
                               Return True
                           End Function)
@@ -75,7 +81,7 @@ Public Class NotasTests
             Assert.Contains("incluída com sucesso", ServidorFixture.Mensagem(Clica(nota, "btnOK")))
             Dim itens = moPrograma.Responde("OK")
             Assert.Contains("incluir itens", ServidorFixture.Mensagem(itens))
-            Assert.Null(moPrograma.Responde(Botao(itens, "Não", "No")))
+            Nenhuma(moPrograma.Responde(Botao(itens, "Não", "No")))
             Assert.Equal("4321/1", moPrograma.NaTela(Function() Coluna(grade, "NumeroSerie")(Array.IndexOf(Coluna(grade, "codNotaFiscal"), "4321"))))
 
             ' Editar: the series changes and reads back in the list.

@@ -24,9 +24,14 @@ Public Class CdvNotaFiscalSoap
         Return inclui(obj)
     End Function
 
-    ''' <summary>A new invoice comes with key 0 (flagged as sent): the server gives it one.</summary>
+    ''' <summary>A new invoice comes with key 0 (flagged as sent): the server gives it one. It keeps
+    ''' its person's name and document, as the lists show them.</summary>
     Public Overrides Function inclui(obj As Object) As Object
         If CLng(If(Le(obj, "nroIntNotaFiscal"), 0L)) <= 0 Then Define(obj, "nroIntNotaFiscal", Nothing)
+        Completa(obj)
+        For Each c In {"nomePessoa", "nroCnpjcpf"}.Where(Function(x) Not Preenchido(obj, x))
+            Define(obj, c, Le(Le(obj, "pessoa"), c))
+        Next
         Return MyBase.inclui(obj)
     End Function
 
