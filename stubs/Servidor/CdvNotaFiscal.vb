@@ -313,7 +313,7 @@ Public Class CdvNotaFiscalSoap
 
     ''' <summary>Invoices that went through the NF-e integration (with an access key) of the dealer
     ''' with that CNPJ (any dealer without one): those issued in the period, or else each dealer's last;
-    ''' authorized when the integration stored them, with the dealer's state registration.</summary>
+    ''' authorized when the integration stored them; the state registration is the invoice's, else the dealer's.</summary>
     Public Function listaUltimaNotaCredenciados(pesq As Object, periodo As Boolean) As Object
         Dim cnpj = Digitos(CStr(Le(pesq, "cnpj")))
         Dim notas = Loja.Lista(Ent, Nothing).Where(Function(n) Preenchido(n, "nroChaveAcessoNFe") AndAlso (cnpj = "" OrElse Digitos(CStr(Le(Credenciado(Le(n, "codCredenciado")), "nroCnpjcpf"))) = cnpj))
