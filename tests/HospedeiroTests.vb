@@ -26,8 +26,27 @@ Public Class HospedeiroTests
                           End Function)
     End Sub
 
+    ''' <summary>The program's window of that type (and name), once the action opened it.</summary>
     Private Function Filha(Of F As Form)(Optional ByVal nome As String = Nothing) As F
-        Return moPrograma.NaTela(Function() moPrograma.MDI.MdiChildren.OfType(Of F).Last(Function(j) nome Is Nothing OrElse j.Name = nome))
+        Dim busca = Function() moPrograma.MDI.MdiChildren.OfType(Of F).LastOrDefault(Function(j) nome Is Nothing OrElse j.Name = nome)
+        Espera(Function() busca() IsNot Nothing)
+        Return moPrograma.NaTela(busca)
+    End Function
+
+    ''' <summary>
+    ''' Waits until the condition holds: what an action does after the window the fixture saw it
+    ''' open (the program's waits let queued calls run in between).
+    ''' </summary>
+    Private Sub Espera(ByVal pronto As Func(Of Boolean))
+        Dim limite As Date = Now.AddSeconds(60)
+        Do Until moPrograma.NaTela(pronto)
+            If Now > limite Then Throw New Sdk.XunitException("A ação não terminou.")
+            Threading.Thread.Sleep(100)
+        Loop
+    End Sub
+
+    Private Shared Function Modal() As Form
+        Return Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible AndAlso f.Modal)
     End Function
 
     ''' <summary>Picks an action of the suppliers' context menu, as the user does; gives the modal window it opened.</summary>
@@ -130,8 +149,13 @@ Public Class HospedeiroTests
     <Fact>
     Public Sub Fornecedor_NovoComEstadoLocalizaAtivaAlteraEDetalhaComSuaCidade()
         moPrograma.Entra(Operador.Credenciado)
-        Dim lista = moPrograma.Menu("mnuFornecedor")
+        moPrograma.Menu("mnuFornecedor")
+        Dim lista = Filha(Of MIVOVIA.FrmFornecedorLista)()
+        Dim grade = moPrograma.NaTela(Function() Tela.Grade(Campo(lista, "dtgFornecedor")))
         Dim detalhes As Form = Nothing
+        ' Saving and activating end searching the list again: wait for its new rows.
+        Dim pesquisada = Function() moPrograma.NaTela(Function() grade.Rows.Cast(Of DataGridViewRow).FirstOrDefault())
+        Dim pesquisaDeNovo = Sub(antes As DataGridViewRow) Espera(Function() grade.Rows.Count > 0 AndAlso grade.Rows(0) IsNot antes)
         Try
             ' New: the state fills the city list from the local table; the city picked is saved.
             Dim novo = Acao(lista, "mnuPRLObjNovo")
@@ -145,24 +169,25 @@ Public Class HospedeiroTests
                                                 Return municipio.Items.Cast(Of NorteNix.Util.Enderecos.ED.MunicipioED).Select(Function(m) m.NomeMunicipio).Concat({municipio.Text}).ToArray()
                                             End Function)
             Assert.Equal({"CANOAS", "GRAVATAÍ", "PELOTAS", "PORTO ALEGRE", "PELOTAS"}, cidades)
+            Dim antes = pesquisada()
             Assert.Contains("Fornecedor incluído com sucesso.", ServidorFixture.Mensagem(moPrograma.Dispara(Sub() Botao(novo, "btnOK").PerformClick())))
             moPrograma.Responde("OK")
+            pesquisaDeNovo(antes)
 
             ' Search by name, all situations; the new supplier is activated from the list.
             Dim linha = Function() moPrograma.NaTela(Function()
+                                                         Campo(lista, "txtNome").Text = "HOSPEDEIRO"
+                                                         CType(Campo(lista, "rdoSituacaoTodos"), RadioButton).Checked = True
                                                          Botao(lista, "btnLocalizar").PerformClick()
-                                                         Dim i = Array.IndexOf(Coluna(Campo(lista, "dtgFornecedor"), "colNome"), "FORNECEDOR DO HOSPEDEIRO")
-                                                         Seleciona(Campo(lista, "dtgFornecedor"), i)
-                                                         Return Coluna(Campo(lista, "dtgFornecedor"), "colSituacao")(i)
+                                                         Dim i = Array.IndexOf(Coluna(grade, "colNome"), "FORNECEDOR DO HOSPEDEIRO")
+                                                         Seleciona(grade, i)
+                                                         Return Coluna(grade, "colSituacao")(i)
                                                      End Function)
-            moPrograma.NaTela(Function()
-                                  Campo(lista, "txtNome").Text = "HOSPEDEIRO"
-                                  CType(Campo(lista, "rdoSituacaoTodos"), RadioButton).Checked = True
-                                  Return True
-                              End Function)
             Assert.Equal("Inativo", linha())
+            antes = pesquisada()
             Assert.Contains("Registro(s) ativado(s) com sucesso!", ServidorFixture.Mensagem(Acao(lista, "mnuAtivar")))
             moPrograma.Responde("OK")
+            pesquisaDeNovo(antes)
             Assert.Equal("Ativo", linha())
 
             ' Edit: another city of the state.
@@ -171,8 +196,10 @@ Public Class HospedeiroTests
                                   CType(Campo(edicao, "prCboMunicipio"), NorteNix.Controls.Gerais.prCombo).Value = 4314902
                                   Return True
                               End Function)
+            antes = pesquisada()
             Assert.Contains("Fornecedor alterado com sucesso.", ServidorFixture.Mensagem(moPrograma.Dispara(Sub() Botao(edicao, "btnOK").PerformClick())))
             moPrograma.Responde("OK")
+            pesquisaDeNovo(antes)
 
             ' Details: the supplier's state brings its city list, with its city picked.
             linha()
@@ -193,54 +220,66 @@ Public Class HospedeiroTests
         Dim lista = moPrograma.Menu("mnuEstoque")
         Dim previas As New List(Of Form)
         Dim arquivo = IO.Path.Combine(IO.Path.GetTempPath(), "etiquetas_hospedeiro_" & Guid.NewGuid.ToString("N"))
+        Dim grade = Function() Tela.Grade(Campo(lista, "dtgEstoque"))
         Try
-            ' Items whose label was already issued, not coupled: the first one that can be identified.
-            Dim codigo = moPrograma.NaTela(Function()
-                                               CType(Campo(lista, "cbSituacaoEtiqueta"), NorteNix.Controls.Gerais.prCombo).Text = "Emitida"
-                                               CType(Campo(lista, "cbAcoplado"), NorteNix.Controls.Gerais.prCombo).Text = "Não"
-                                               Botao(lista, "btnLocalizar").PerformClick()
-                                               Return Coluna(Campo(lista, "dtgEstoque"), "colCodEstoque")
-                                           End Function)
+            ' Items whose label was already issued, not coupled.
+            moPrograma.NaTela(Function()
+                                  CType(Campo(lista, "cbSituacaoEtiqueta"), NorteNix.Controls.Gerais.prCombo).Text = "Emitida"
+                                  CType(Campo(lista, "cbAcoplado"), NorteNix.Controls.Gerais.prCombo).Text = "Não"
+                                  Botao(lista, "btnLocalizar").PerformClick()
+                                  Return True
+                              End Function)
+            ' Identificar on the first item it is enabled for: the options set, then OK. Each issue
+            ' ends searching the list again (new rows).
+            Dim codigo As String = Nothing
+            Dim pesquisada As DataGridViewRow = Nothing
             Dim identifica = Function(ajusta As Action(Of Form)) As Form
-                                 Dim i = moPrograma.NaTela(Function() Enumerable.Range(0, codigo.Length).First(Function(n)
-                                                                                                                    Seleciona(Campo(lista, "dtgEstoque"), n)
-                                                                                                                    Return Botao(lista, "mnuPRLObjIdentificacao").Enabled
-                                                                                                                End Function))
+                                 Espera(Function() grade().Rows.Count > 0 AndAlso grade().Rows(0) IsNot pesquisada)
+                                 codigo = moPrograma.NaTela(Function()
+                                                                pesquisada = grade().Rows(0)
+                                                                Return grade().Rows.Cast(Of DataGridViewRow).First(Function(r)
+                                                                                                                       Seleciona(Campo(lista, "dtgEstoque"), r.Index)
+                                                                                                                       Return Botao(lista, "mnuPRLObjIdentificacao").Enabled
+                                                                                                                   End Function).Cells("colCodEstoque").FormattedValue
+                                                            End Function)
                                  Dim etiquetas = moPrograma.Dispara(Sub() Botao(lista, "mnuPRLObjIdentificacao").PerformClick())
                                  moPrograma.NaTela(Function()
                                                        ajusta(etiquetas)
                                                        Return True
                                                    End Function)
-                                 codigo = {codigo(i)}
                                  Return moPrograma.Dispara(Sub() Botao(etiquetas, "btnOK").PerformClick())
                              End Function
-            ' The preview of the labels: the rows of its table (code and barcode as shown).
+            ' The preview the issue opens: the rows of its table (code, and whether a barcode shows).
             Dim previa = Function() As String()
-                             previas.Add(Filha(Of PRACDVRPT.FrmPreview)())
-                             Return moPrograma.NaTela(Function() Grade(previas.Last).Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("nro_sequencial_cdv").FormattedValue) & "|" &
-                                                                                                                          If(r.Cells("codigo_barras").FormattedValue Is Nothing, "", "barras")).ToArray())
+                             Dim nova = Function() moPrograma.MDI.MdiChildren.OfType(Of PRACDVRPT.FrmPreview).SingleOrDefault(Function(f) Not previas.Contains(f))
+                             Espera(Function() nova() IsNot Nothing)
+                             previas.Add(moPrograma.NaTela(nova))
+                             Dim celula = Function(r As DataGridViewRow, coluna As String) r.Cells.Cast(Of DataGridViewCell).Single(Function(c) c.OwningColumn.DataPropertyName = coluna).FormattedValue
+                             Return moPrograma.NaTela(Function() Tela.Grade(previas.Last).Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(celula(r, "nro_sequencial_cdv")) & "|" &
+                                                                                                                               If(celula(r, "codigo_barras") Is Nothing, "", "barras")).ToArray())
                          End Function
-            Dim original = codigo
 
             Assert.Null(identifica(Sub(f) CType(Campo(f, "rbContinuo"), RadioButton).Checked = True))
-            Assert.Equal({codigo(0) & "|barras"}, previa())
-            codigo = original
+            Assert.Equal({codigo & "|barras"}, previa())
             Assert.Null(identifica(Sub(f) Campo(f, "txtEtiquetaInicial").Text = "3"))
-            Assert.Equal({"|", "|", codigo(0) & "|barras"}, previa())
+            Assert.Equal({"|", "|", codigo & "|barras"}, previa())
 
             For Each formato In {"XML", "CSV"}
-                codigo = original
                 Dim salvar = identifica(Sub(f) CType(Campo(f, "rbArquivo"), RadioButton).Checked = True)
                 moPrograma.NaTela(Function()
                                       Dim caixas = ServidorFixture.Todos(salvar).OfType(Of ComboBox).ToList()
                                       caixas.Single(Function(c) c.Items.Contains("CSV")).SelectedItem = formato
-                                      caixas.Single(Function(c) c.Text.StartsWith("etiquetas_")).Text = arquivo & "." & formato.ToLower
+                                      caixas.Single(Function(c) c.GetType Is GetType(ComboBox) AndAlso Not c.Items.Contains("CSV")).Text = arquivo & "." & formato.ToLower
                                       Return True
                                   End Function)
-                Assert.Contains("Arquivo gerado com sucesso.", ServidorFixture.Mensagem(moPrograma.Dispara(Sub() CType(salvar.AcceptButton, Button).PerformClick())))
+                moPrograma.Dispara(Sub() CType(salvar.AcceptButton, Button).PerformClick())
+                ' The file is written once the dialogs close, then the program says so.
+                Espera(Function() If(Modal()?.GetType.Name.Contains("MessageBox"), False))
+                Assert.Contains("Arquivo gerado com sucesso.", ServidorFixture.Mensagem(moPrograma.NaTela(Function() Modal())))
                 moPrograma.Responde("OK")
-                Assert.Contains(codigo(0).PadLeft(16, "0"c) & If(formato = "XML", "</CodigoBarra>", ";"), IO.File.ReadAllText(arquivo & "." & formato.ToLower))
+                Assert.Contains(codigo.PadLeft(16, "0"c) & If(formato = "XML", "</CodigoBarra>", ";"), IO.File.ReadAllText(arquivo & "." & formato.ToLower))
             Next
+            Espera(Function() grade().Rows.Count > 0 AndAlso grade().Rows(0) IsNot pesquisada)
         Finally
             Fecha(previas.Concat({lista}).ToArray())
             IO.File.Delete(arquivo & ".xml")
@@ -280,6 +319,7 @@ Public Class HospedeiroTests
                                                Return Coluna(Campo(selecao, "dtgNotaFiscalEntrada"), "NumeroSerie")(0)
                                            End Function)
             moPrograma.Responde("OK")
+            Espera(Function() Not selecao.Modal)
             Assert.StartsWith(moPrograma.NaTela(Function() Campo(teste, "lblNFNumero").Text) & "/", numero)
         Finally
             Fecha(teste)
