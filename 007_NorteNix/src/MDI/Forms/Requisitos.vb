@@ -2,7 +2,7 @@ Namespace MDI.Forms
 Friend Class Requisitos
 
     Private Sub btnFechar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnFechar.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
 
