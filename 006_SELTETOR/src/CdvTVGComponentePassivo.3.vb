@@ -511,7 +511,7 @@ Partial Public Class CdvTVGComponentePassivo
                 Dim oNF As CdvNotaFiscalSoapWS.notaFiscalED = Nothing
                 If Not oRw.NotaFiscalED Is Nothing Then
                     oNF = oRw.NotaFiscalED
-                ElseIf Not DirectCast(oRw.LinhaPai, TVGRow).NotaFiscalED Is Nothing Then
+                ElseIf oRw.LinhaPai IsNot Nothing AndAlso Not DirectCast(oRw.LinhaPai, TVGRow).NotaFiscalED Is Nothing Then
                     oNF = DirectCast(oRw.LinhaPai, TVGRow).NotaFiscalED
                 End If
                 If Not oNF Is Nothing Then

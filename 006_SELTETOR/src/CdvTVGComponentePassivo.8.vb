@@ -156,8 +156,9 @@ Partial Public Class CdvTVGComponentePassivo
                 Private controleInterno As Control
 
                 ''' <summary>
-                ''' Fills the cell and forwards its column's change to the row through the
-                ''' ComboCell handlers (sender.Parent is the cell, sender.Parent.Parent the row).
+                ''' Takes the cell's width (a combo keeps its own height, so it is not docked) and
+                ''' forwards its column's change to the row through the ComboCell handlers
+                ''' (sender.Parent is the cell, sender.Parent.Parent the row).
                 ''' </summary>
                 Public Sub New(ByVal Parent As ComboCell, ByVal iCol As Integer)
                     Try
@@ -165,7 +166,6 @@ Partial Public Class CdvTVGComponentePassivo
                         MyBase.Left = 0
                         MyBase.Height = Parent.Height
                         MyBase.Width = Parent.Width
-                        MyBase.Dock = System.Windows.Forms.DockStyle.Fill
 
                         Select Case iCol
                             Case c_coluna_TIPOVEICULO

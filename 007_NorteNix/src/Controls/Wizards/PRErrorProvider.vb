@@ -12,12 +12,18 @@ Public Class PRErrorProvider
     Private miIntervaloValidacaoAutomatica As Integer = 0
     Private msCodigoErro As String = Nothing
 
+    ''' <summary>
+    ''' The icon does not blink: under Mono blinking redraws the icon's window from a timer, which
+    ''' fails once the window has left the control's parent (a tree-grid row rebuilding its cells).
+    ''' </summary>
     Public Sub New()
         MyBase.New()
+        BlinkStyle = ErrorBlinkStyle.NeverBlink
     End Sub
 
     Public Sub New(ByVal container As System.ComponentModel.IContainer)
         MyBase.New(container)
+        BlinkStyle = ErrorBlinkStyle.NeverBlink
     End Sub
 
     Public Property ValidacaoAutomatica() As Boolean
@@ -51,10 +57,17 @@ Public Class PRErrorProvider
     End Property
 
     ''' <summary>
-    ''' An empty text removes the control's error, as in ErrorProvider.
+    ''' An empty text removes the control's error, as in ErrorProvider. Under Mono the icon is a
+    ''' window put beside the control in its parent's Controls: it goes after the parent's own
+    ''' controls, so code that reaches them by index (the tree grids' rows) still finds them.
     ''' </summary>
     Public Shadows Sub SetError(ByVal controle As Control, ByVal sErro As String)
         MyBase.SetError(controle, sErro)
+        If controle.Parent IsNot Nothing Then
+            For Each janela As Control In controle.Parent.Controls.Cast(Of Control).Where(Function(c) c.GetType.DeclaringType Is GetType(ErrorProvider)).ToArray
+                controle.Parent.Controls.SetChildIndex(janela, controle.Parent.Controls.Count - 1)
+            Next
+        End If
         If String.IsNullOrEmpty(sErro) Then
             Desvincula(controle)
         ElseIf Not moControles.Contains(controle) Then
