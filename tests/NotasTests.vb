@@ -1,0 +1,297 @@
+Imports Xunit
+Imports NorteNix.Controls.Listas
+
+' The invoice jobs (purchase, return, sale, write-off certificate, pending items, integration
+' report) run from their menus in the running program (ServidorFixture), as the user runs them,
+' each checked by what the program reads back from the server stand-in.
+<Collection("Servidor")>
+Public Class NotasTests
+    Private ReadOnly moPrograma As ServidorFixture
+
+    Public Sub New(ByVal fixture As ServidorFixture)
+        moPrograma = fixture
+    End Sub
+
+    ''' <summary>Clicks a list action as the user does (its button, else its menu item) and gives
+    ''' the modal window it opened, if any.</summary>
+    Private Function Acao(ByVal lista As prDataGrid, ByVal sNome As String) As Form
+        Dim item = moPrograma.NaTela(Function() lista.getItemMenu(sNome))
+        Assert.True(moPrograma.NaTela(Function() item.Enabled), sNome & " desabilitado")
+        Return moPrograma.Dispara(Sub()
+                                      If item.oBotao IsNot Nothing AndAlso item.oBotao.Visible Then item.oBotao.PerformClick() Else item.oControle.PerformClick()
+                                  End Sub)
+    End Function
+
+    Private Function Clica(ByVal tela As Control, ByVal sNome As String) As Form
+        Dim c = moPrograma.NaTela(Function() Campo(tela, sNome))
+        Return moPrograma.Dispara(Sub()
+                                      Dim b = If(TryCast(c, Button), ServidorFixture.Todos(c).OfType(Of Button).Single())
+                                      b.Focus()
+                                      b.PerformClick()
+                                  End Sub)
+    End Function
+
+    Private Function LinhaCom(ByVal c As Control, ByVal sColuna As String, ByVal sValor As String) As Integer
+        Return moPrograma.NaTela(Function() Array.IndexOf(Coluna(c, sColuna), sValor))
+    End Function
+
+    ''' <summary>The button of a message box that answers with one of these texts (Mono's boxes are in English).</summary>
+    Private Function Botao(ByVal caixa As Form, ByVal ParamArray textos As String()) As String
+        Return moPrograma.NaTela(Function() ServidorFixture.Todos(caixa).OfType(Of Button).Select(Function(b) b.Text.Replace("&", "")).First(Function(t) textos.Contains(t)))
+    End Function
+
+    ''' <summary>Picks the item of that text in a combo (on the UI thread), as the user's choice does.</summary>
+    Private Shared Sub Escolhe(ByVal combo As Control, ByVal sTexto As String)
+        Dim c = If(TryCast(combo, ComboBox), ServidorFixture.Todos(combo).OfType(Of ComboBox).Single())
+        c.Focus()
+        c.SelectedIndex = Enumerable.Range(0, c.Items.Count).First(Function(i) c.GetItemText(c.Items(i)) = sTexto)
+    End Sub
+
+    ''' <summary>Asserts that no window opened (a message or an error would say why).</summary>
+    Private Sub Nenhuma(ByVal janela As Form)
+        Assert.True(janela Is Nothing, If(janela Is Nothing, "", moPrograma.NaTela(Function() ServidorFixture.Mensagem(janela) & String.Join(" ", ServidorFixture.Todos(janela).OfType(Of TextBox).Select(Function(t) t.Text)))))
+    End Sub
+
+    ''' <summary>Closes the windows a test opened, and any message or dialog it left open.</summary>
+    Private Sub Fecha(ByVal ParamArray telas As Form())
+        moPrograma.NaTela(Function()
+                              For Each tela In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).Reverse().Concat(telas).ToList()
+                                  If tela IsNot Nothing AndAlso Not tela.IsDisposed Then tela.Close()
+                              Next
+                              Return True
+                          End Function)
+    End Sub
+
+    <Fact>
+    Public Sub NotaCompra_NovaEditadaComAnexosEExcluida()
+        moPrograma.Entra(Operador.Credenciado)
+        Dim lista = moPrograma.Menu("mnuNotaFiscalEntrada")
+        Try
+            Dim grade = moPrograma.NaTela(Function() CType(Campo(lista, "dtgNotaFiscalEntrada"), prDataGrid))
+            Dim nota = Acao(grade, "mnuPRLObjNovo")
+            moPrograma.NaTela(Function()
+                                  Escolhe(Campo(nota, "txtRemetenteNomeRazaoSocial"), "SEGURADORA PAMPA S.A.")
+                                  Campo(nota, "txtNotaNumero").Text = "4321"
+                                  Campo(nota, "txtNotaCodigo").Text = "4321"
+                                  Campo(nota, "txtNotaSerie").Text = "1"
+                                  Campo(nota, "txtNotaDataEmissao").Text = "01/06/2024"
+                                  Escolhe(Campo(nota, "cbTipoNota"), "Entrada")
+                                  Return True
+                              End Function)
+            Assert.Contains("incluída com sucesso", ServidorFixture.Mensagem(Clica(nota, "btnOK")))
+            Dim itens = moPrograma.Responde("OK")
+            Assert.Contains("incluir itens", ServidorFixture.Mensagem(itens))
+            Nenhuma(moPrograma.Responde(Botao(itens, "Não", "No")))
+            Assert.Equal("4321/1", moPrograma.NaTela(Function() Coluna(grade, "NumeroSerie")(Array.IndexOf(Coluna(grade, "codNotaFiscal"), "4321"))))
+
+            ' Editar: the series changes and reads back in the list.
+            Dim iLinha = LinhaCom(grade, "codNotaFiscal", "4321")
+            moPrograma.NaTela(Function() Seleciona(grade, iLinha))
+            nota = Acao(grade, "mnuPRLObjEditar")
+            moPrograma.NaTela(Function()
+                                  Campo(nota, "txtNotaSerie").Text = "2"
+                                  Return True
+                              End Function)
+            Assert.Contains("alterada com sucesso", ServidorFixture.Mensagem(Clica(nota, "btnOK")))
+            Assert.Null(moPrograma.Responde("OK"))
+            Assert.Equal("4321/2", moPrograma.NaTela(Function() Coluna(grade, "NumeroSerie")(Array.IndexOf(Coluna(grade, "codNotaFiscal"), "4321"))))
+
+            ' Anexos of 1001/1: its scrap vehicle and the document attached to it.
+            iLinha = LinhaCom(grade, "codNotaFiscal", "1001/1")
+            moPrograma.NaTela(Function() Seleciona(grade, iLinha))
+            Dim anexos = Acao(grade, "mnuPRLObjDocOrigem")
+            Dim limite As Date = Now.AddSeconds(30)
+            Do Until moPrograma.NaTela(Function() CType(Campo(anexos, "ListViewAnexos"), ListView).Items.Count) > 0 OrElse Now > limite
+                Threading.Thread.Sleep(200)
+            Loop
+            Assert.Equal({"IAB1C23", "certidao_IAB1C23.pdf"}, moPrograma.NaTela(Function() {Campo(anexos, "lblItensNf").Text, CType(Campo(anexos, "ListViewAnexos"), ListView).Items(0).SubItems(1).Text}))
+            Assert.Null(moPrograma.Responde("Fechar"))
+
+            ' Excluir takes the new invoice off the list.
+            iLinha = LinhaCom(grade, "codNotaFiscal", "4321")
+            moPrograma.NaTela(Function() Seleciona(grade, iLinha))
+            Dim confirma = Acao(grade, "mnuPRLObjExcluir")
+            Assert.Contains("Exclusão efetuada", ServidorFixture.Mensagem(moPrograma.Responde(Botao(confirma, "Sim", "Yes"))))
+            Assert.Null(moPrograma.Responde("OK"))
+            Assert.Equal(-1, LinhaCom(grade, "codNotaFiscal", "4321"))
+        Finally
+            Fecha(lista)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub NotaRetorno_EditadaLeDeVoltaEExcluida()
+        moPrograma.Entra(Operador.Credenciado)
+        Dim lista = moPrograma.Menu("mnuNotaFiscalRetorno")
+        Try
+            Dim grade = moPrograma.NaTela(Function()
+                                              CType(Campo(lista, "btnLocalizar"), Button).PerformClick()
+                                              Return CType(Campo(lista, "dtgNotaFiscalRetorno"), prDataGrid)
+                                          End Function)
+            ' Editar 2003/1 (return from repair): its note and sale invoice read back in the list.
+            Dim iLinha = LinhaCom(grade, "codNotaFiscal", "2003/1")
+            moPrograma.NaTela(Function() Seleciona(grade, iLinha))
+            Dim nota = Acao(grade, "mnuPRLObjEditar")
+            moPrograma.NaTela(Function()
+                                  Campo(nota, "txtObs").Text = "RETORNO DE CONSERTO DO MOTOR"
+                                  Return True
+                              End Function)
+            Assert.Contains("alterada com sucesso", ServidorFixture.Mensagem(Clica(nota, "btnOK")))
+            Assert.Null(moPrograma.Responde("OK"))
+            Assert.Equal({"RETORNO DE CONSERTO DO MOTOR", "502/1"}, moPrograma.NaTela(Function()
+                                                                                  Dim i = Array.IndexOf(Coluna(grade, "codNotaFiscal"), "2003/1")
+                                                                                  Return {Coluna(grade, "Observacao")(i), Coluna(grade, "NotaFiscalSaida")(i)}
+                                                                              End Function))
+
+            ' Excluir takes 2002/1 (a refusal not yet finalized) off the list.
+            iLinha = LinhaCom(grade, "codNotaFiscal", "2002/1")
+            moPrograma.NaTela(Function() Seleciona(grade, iLinha))
+            Dim confirma = Acao(grade, "mnuPRLObjExcluir")
+            Assert.Contains("Exclusão efetuada", ServidorFixture.Mensagem(moPrograma.Responde(Botao(confirma, "Sim", "Yes"))))
+            Assert.Null(moPrograma.Responde("OK"))
+            Assert.Equal(-1, LinhaCom(grade, "codNotaFiscal", "2002/1"))
+        Finally
+            Fecha(lista)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CertidaoBaixa_VinculadaAoVeiculoApareceNaLista()
+        moPrograma.Entra(Operador.Credenciado)
+        Dim lista = moPrograma.Menu("mnuVeiculoCertidao")
+        Try
+            Dim grade = moPrograma.NaTela(Function()
+                                              CType(Campo(lista, "btnLocalizar"), Button).PerformClick()
+                                              Return CType(Campo(lista, "dtgVeiculos"), prDataGrid)
+                                          End Function)
+            Dim iLinha = LinhaCom(grade, "placaVeiculo", "IXY9Z87")
+            moPrograma.NaTela(Function() Seleciona(grade, iLinha))
+            Dim certidao = Acao(grade, "mnuCertidao")
+            Assert.Contains("IXY9Z87", moPrograma.NaTela(Function() Campo(certidao, "lblVeiculo").Text))
+            moPrograma.NaTela(Function()
+                                  Campo(certidao, "txtCertidao").Text = "77701"
+                                  Return True
+                              End Function)
+            Assert.Null(moPrograma.Responde("Salvar"))
+            Assert.Equal("77701", moPrograma.NaTela(Function() Coluna(grade, "NumCertidao")(Array.IndexOf(Coluna(grade, "placaVeiculo"), "IXY9Z87"))))
+        Finally
+            Fecha(lista)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub NotaSaida_NovaComItemPesquisadoApareceNaListaEditaEExclui()
+        moPrograma.Entra(Operador.Credenciado)
+        Dim lista = moPrograma.Menu("mnuNotaFiscalSaida")
+        Dim nota As Form = Nothing
+        Try
+            Dim grade = moPrograma.NaTela(Function() CType(Campo(lista, "dtgNotaFiscal"), prDataGrid))
+            Assert.Null(Acao(grade, "mnuPRLObjNovo"))
+            nota = moPrograma.NaTela(Function() moPrograma.MDI.MdiChildren.OfType(Of MIVOVIA.FrmNotaFiscalSaida).Single())
+
+            ' Pesquisar opens the stock picker: the motor (code 6) is chosen.
+            Dim seletor = Clica(nota, "btnPesquisar")
+            ' (Clicked within the picker's own modal loop, so that OK answers the Pesquisar still pending.)
+            Dim estoque = moPrograma.NaTela(Function()
+                                                CType(Campo(seletor, "btnLocalizar"), Button).PerformClick()
+                                                Return Campo(seletor, "dtgEstoque")
+                                            End Function)
+            moPrograma.NaTela(Function() Seleciona(estoque, Array.IndexOf(Coluna(estoque, "colCodEstoque"), "6")))
+            Assert.Null(moPrograma.Responde("OK"))
+            Assert.Equal({"6"}, moPrograma.NaTela(Function() Coluna(Campo(nota, "dtgNotaFiscal"), "colNroIntEstoque")))
+
+            moPrograma.NaTela(Function()
+                                  Campo(nota, "txtNotaNumero").Text = "777"
+                                  Campo(nota, "txtNotaSerie").Text = "1"
+                                  Campo(nota, "txtNotaDataEmissao").Text = "03/06/2024"
+                                  Escolhe(Campo(nota, "cbTipoOperacao"), "Venda")
+                                  Return True
+                              End Function)
+            Dim aviso = Clica(nota, "btnSalvar")
+            Assert.Contains("Baixa realizada com sucesso", ServidorFixture.Mensagem(aviso))
+            Dim etiquetas = moPrograma.Responde("OK")
+            Fecha(etiquetas)
+
+            ' Saved, the list searches again and shows it; Editar opens it with its item, and it
+            ' saves again as it is.
+            Dim iLinha = LinhaCom(grade, "colNumeroSerie", "777/1")
+            Assert.True(iLinha >= 0)
+            moPrograma.NaTela(Function() Seleciona(grade, iLinha))
+            Assert.Null(Acao(grade, "mnuPRLObjEditar"))
+            nota = moPrograma.NaTela(Function() moPrograma.MDI.MdiChildren.OfType(Of MIVOVIA.FrmNotaFiscalSaida).Single())
+            Assert.Equal({"6", "MOTOR COMPLETO"}, moPrograma.NaTela(Function() {Coluna(Campo(nota, "dtgNotaFiscal"), "colNroIntEstoque")(0), Coluna(Campo(nota, "dtgNotaFiscal"), "colComponente")(0)}))
+            Assert.Contains("Baixa realizada com sucesso", ServidorFixture.Mensagem(Clica(nota, "btnSalvar")))
+            Assert.Null(moPrograma.Responde("OK"))
+
+            ' Excluir takes it off the list.
+            iLinha = LinhaCom(grade, "colNumeroSerie", "777/1")
+            moPrograma.NaTela(Function() Seleciona(grade, iLinha))
+            Dim confirma = Acao(grade, "mnuPRLObjExcluir")
+            Assert.Contains("Registro excluído", ServidorFixture.Mensagem(moPrograma.Responde(Botao(confirma, "Sim", "Yes"))))
+            Assert.Null(moPrograma.Responde("OK"))
+            Assert.Equal(-1, LinhaCom(grade, "colNumeroSerie", "777/1"))
+        Finally
+            Fecha(nota, lista)
+        End Try
+    End Sub
+    <Fact>
+    Public Sub ItensNotaPendentes_ArquivosDetalhadoEResumidoComAsColunasDoCabecalho()
+        moPrograma.Entra(Operador.Administracao)
+        Dim tela = moPrograma.Menu("mnuRelatorioItensNfPendentes")
+        Dim pasta = IO.Path.Combine(IO.Path.GetTempPath(), "pendentes" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(pasta)
+        Try
+            Dim gera = Function(bDetalhado As Boolean) As String()
+                           moPrograma.NaTela(Function()
+                                                 CType(Campo(tela, If(bDetalhado, "rbDetalhado", "rbResumido")), RadioButton).Checked = True
+                                                 If bDetalhado Then Campo(tela, "cbCredenciado").Text = ServidorFixture.CREDENCIADO
+                                                 Campo(tela, "prLocalArquivo").Text = pasta
+                                                 Campo(tela, "prNomeArquivo").Text = "PENDENTES"
+                                                 Return True
+                                             End Function)
+                           Assert.Contains("Arquivo gerado com sucesso", ServidorFixture.Mensagem(Clica(tela, "btnOK")))
+                           Assert.Null(moPrograma.Responde("OK"))
+                           Return IO.File.ReadAllLines(IO.Path.Combine(pasta, "PENDENTES.CSV"))
+                       End Function
+            ' Vehicles 1002/1 bought without their stock entered: dealer, plate, number, series,
+            ' code, inclusion date, days overdue, items registered.
+            Dim detalhado = gera(True)
+            Assert.Equal("[CREDENCIADO];[PLACA];[NUMERO];[SERIE];[CODIGO];[DATA INCLUSAO];[DIAS EM ATRASO];[ITENS CADASTRADOS]", detalhado(0))
+            Dim linha = detalhado.Single(Function(l) l.Contains(";IMT3K21;")).Split(";"c)
+            Assert.Equal({"24001", "IMT3K21", "1002", "1", "1002/1", "11/04/2024", CStr((Date.Today - #4/11/2024#).Days)}, linha.Take(7))
+            Assert.Equal({"[CREDENCIADO];[ITENS EM ATRASO];", "24001;" & (detalhado.Length - 1)}, gera(False).Take(2))
+        Finally
+            Fecha(tela)
+            IO.Directory.Delete(pasta, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub IntegracaoNotas_UltimaDoCredenciadoComDetalhesESucatasEstrangeiras()
+        moPrograma.Entra(Operador.Administracao)
+        Dim integracao = moPrograma.Menu("mnuIntegracaoNotasFiscais")
+        Dim detalhes As Form = Nothing, sucatas As Form = Nothing
+        Try
+            Dim lista = moPrograma.NaTela(Function()
+                                              Campo(integracao, "txtCnpj").Text = "11.222.333/0001-81"
+                                              CType(Campo(integracao, "btnLocalizar"), Button).PerformClick()
+                                              Return CType(Campo(integracao, "dtgNotasFiscais"), prDataGrid)
+                                          End Function)
+            Assert.Equal({"501"}, moPrograma.NaTela(Function() Coluna(lista, "numero")))
+            moPrograma.NaTela(Function() Seleciona(lista, 0))
+            Assert.Null(Acao(lista, "mnuPRLObjDetalhes"))
+            detalhes = moPrograma.NaTela(Function() moPrograma.MDI.MdiChildren.OfType(Of PRACDVRPT.FrmNotaFiscalDetalhes).Single())
+            Assert.Equal({"501", "1", "V", "24001", "02/05/2024", "02/05/2024"},
+                         moPrograma.NaTela(Function() Textos(detalhes, "txtNotaNumero", "txtNotaSerie", "txtTipoOperacao", "codCredenciado").Concat(
+                             {"txtNotaDataEmissao", "txtNotaDataAquisicao"}.Select(Function(n) CType(Campo(detalhes, n), NorteNix.Controls.Gerais.prDataHora).TextMask))))
+
+            sucatas = moPrograma.Menu("mnuRelSucatasEstrangeiras")
+            Assert.Contains("JM1BL1SF8A1234567", moPrograma.NaTela(Function()
+                                                                      CType(Campo(sucatas, "btnLocalizar"), Button).PerformClick()
+                                                                      Return Coluna(Campo(sucatas, "dtgSucatas"), "chassi")
+                                                                  End Function))
+        Finally
+            Fecha(detalhes, sucatas, integracao)
+        End Try
+    End Sub
+End Class
