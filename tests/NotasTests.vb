@@ -219,7 +219,8 @@ Public Class NotasTests
             moPrograma.NaTela(Function() Seleciona(grade, iLinha))
             Assert.Null(Acao(grade, "mnuPRLObjEditar"))
             nota = moPrograma.NaTela(Function() moPrograma.MDI.MdiChildren.OfType(Of MIVOVIA.FrmNotaFiscalSaida).Single())
-            Assert.Equal({"6", "MOTOR COMPLETO"}, moPrograma.NaTela(Function() {Coluna(Campo(nota, "dtgNotaFiscal"), "colNroIntEstoque")(0), Coluna(Campo(nota, "dtgNotaFiscal"), "colComponente")(0)}))
+            Assert.Equal({"6", "MOTOR COMPLETO", "03/06/2024"}, moPrograma.NaTela(Function() {Coluna(Campo(nota, "dtgNotaFiscal"), "colNroIntEstoque")(0), Coluna(Campo(nota, "dtgNotaFiscal"), "colComponente")(0),
+                                                                                  CType(Campo(nota, "txtNotaDataEmissao"), NorteNix.Controls.Gerais.prDataHora).TextMask}))
             Assert.Contains("Baixa realizada com sucesso", ServidorFixture.Mensagem(Clica(nota, "btnSalvar")))
             Assert.Null(moPrograma.Responde("OK"))
 

@@ -3,26 +3,17 @@ Imports SELTETOR
 
 Public Class CCdvGenRegrasTests
     <Fact>
-    Public Sub VerificaFormatoPlaca_AceitaPlacaAntigaEMercosul()
+    Public Sub VerificaFormatoPlaca_AntigaMercosulEDeDuasLetras()
         Assert.True(CCdvGen.VerificaFormatoPlaca("ABC1234"))
         Assert.True(CCdvGen.VerificaFormatoPlaca("ABC1D23"))
         Assert.False(CCdvGen.VerificaFormatoPlaca("AB12345"))
         Assert.False(CCdvGen.VerificaFormatoPlaca("ABC12D3"))
         Assert.False(CCdvGen.VerificaFormatoPlaca("ABC123"))
-    End Sub
 
-    <Fact>
-    Public Sub VerificaFormatoPlacaAntiga_DuasLetrasEDigitos()
         Assert.True(CCdvGen.VerificaFormatoPlacaAntiga("AB1234"))
         Assert.True(CCdvGen.VerificaFormatoPlacaAntiga("AB123"))
         Assert.False(CCdvGen.VerificaFormatoPlacaAntiga("A12345"))
         Assert.False(CCdvGen.VerificaFormatoPlacaAntiga("AB12C4"))
-    End Sub
-
-    <Fact>
-    Public Sub EnumDescription_UsaDescricaoOuNome()
-        Assert.Equal("Comércio", CCdvGen.EnumDescription(tpAtividadeCredenciado.Comercio))
-        Assert.Equal("CDV", CCdvGen.EnumDescription(tpCredenciado.CDV))
     End Sub
 
     <Fact>

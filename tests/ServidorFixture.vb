@@ -36,6 +36,8 @@ Public Class ServidorFixture
     Public MDI As PRPCDV.mdiPRP
 
     Public Sub New()
+        ' The program's web-service calls wait on pool threads: a busy machine must not leave them short.
+        ThreadPool.SetMinThreads(16, 16)
         Dim l As New TcpListener(IPAddress.Loopback, 0)
         l.Start() : miPorta = CType(l.LocalEndpoint, IPEndPoint).Port : l.Stop()
 

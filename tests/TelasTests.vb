@@ -44,8 +44,7 @@ Public Class TelasTests
                                    CType(Campo(tela, "btnOK"), IButtonControl).PerformClick()
                                    Return Textos(tela, "txtPlaca", "txtCor", "txtSituacao", "txtInfoRestricao", "txtPlaca2", "txtSituacao2")
                                End Function)
-            ' The boxes keep letters and digits only (Tipo Alfanumerico): the restriction and the
-            ' national base's status are checked by their start.
+            ' The restriction and the national base's status are checked by their start.
             Assert.Equal({"IXY9Z87", "BRANCA", "CIRCULACAO", "IXY9Z87"}, {dados(0), dados(1), dados(2), dados(4)})
             Assert.StartsWith("ALIENA", dados(3))
             Assert.StartsWith("BX", dados(5))

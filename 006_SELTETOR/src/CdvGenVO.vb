@@ -248,8 +248,8 @@ Public Enum tpAcaoTela
     <Description("Detalhes")> Pesquisa = Detalhes
     ' 002 FrmPeca opens read-only under Excluir when its list passes Detalhes.
     <Description("Detalhes")> Excluir = Detalhes
-    ' FrmNotaFiscalSaida tells Replica apart from Inclui and Altera.
-    Replica = 4
+    ' FrmNotaFiscalSaida's details view, which its list opens with Consultar.
+    <Description("Detalhes")> Replica = Detalhes
 End Enum
 
 Public Enum tpEntradaNotaFiscal

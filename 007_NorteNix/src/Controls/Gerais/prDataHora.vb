@@ -53,7 +53,7 @@ Public Class prDataHora
         Data_Barra_Extenso = EstiloDiaMesAno
         Normal = EstiloDiaMesAno
         DataHora = EstiloDiaMesAno
-        Mes = EstiloMesAno
+        Mes = EstiloDiaMesAno
     End Enum
 
 
