@@ -73,7 +73,7 @@ Public Class HospedeiroTests
         Dim sobre = moPrograma.Menu("mnuASobre")
         Dim requisitos = moPrograma.Dispara(Sub() Botao(sobre, "cmdConfiguracao").PerformClick())
         Assert.Contains("PRD1LibC", moPrograma.NaTela(Function() Campo(requisitos, "lblConfigMin").Text))
-        Fecha(requisitos)
+        moPrograma.Dispara(Sub() Botao(requisitos, "btnFechar").PerformClick())
         moPrograma.Dispara(Sub() Botao(sobre, "cmdOK").PerformClick())
 
         ' Tópicos de Ajuda: its Autorizações list the permissions of the program's menus.
