@@ -66,9 +66,19 @@ Public Class HospedeiroTests
             Dim bancos = moPrograma.Dispara(Sub() Botao(pref, "btnMDBs").PerformClick())
             Assert.Equal("Bancos de Dados", bancos.Text)
             Fecha(bancos)
-        Finally
+            moPrograma.NaTela(Function()
+                                  CType(Campo(pref, "txtQuantHist"), NumericUpDown).Value = 7
+                                  Return True
+                              End Function)
+            Assert.Null(moPrograma.Responde("OK"))
+        Catch
             moPrograma.Responde("Cancelar")
+            Throw
         End Try
+        ' OK saved them: Preferências opens with what was saved.
+        pref = moPrograma.Menu("mnuAPropriedades")
+        Assert.Equal(7D, moPrograma.NaTela(Function() CType(Campo(pref, "txtQuantHist"), NumericUpDown).Value))
+        moPrograma.Responde("Cancelar")
 
         Dim sobre = moPrograma.Menu("mnuASobre")
         Dim requisitos = moPrograma.Dispara(Sub() Botao(sobre, "cmdConfiguracao").PerformClick())

@@ -30,8 +30,8 @@ Namespace MDI.Configuracoes
         End Property
         Private ReadOnly Property NomeArquivo() As String
             Get
-                ' For system "X" the file is ProgramFiles\teltalix\d1\comum\NorteNix.X.Prefs.xml.
-                Return (System.Environment.GetFolderPath(System.Environment.SpecialFolder.ProgramFiles) & "\teltalix\d1\comum") & "\NorteNix." & msSistema & ".Prefs.xml"
+                ' For system "X" the file is NorteNix.X.Prefs.xml in the program's common folder (TELTALIX\D1\Comum).
+                Return NorteNix.Util.Paths.CaminhoD1("NorteNix." & msSistema & ".Prefs.xml")
             End Get
         End Property
         Private Function VerificaExistenciaArquivo() As Boolean
