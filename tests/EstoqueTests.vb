@@ -1,4 +1,4 @@
-Imports Xunit
+﻿Imports Xunit
 Imports SELTETOR
 
 ' The dealer's stock jobs (../shared/JOBS.md 22, 25-29, 35, 37, 40), each run from its menu item
@@ -85,9 +85,12 @@ Public Class EstoqueTests
     Private Sub EscolheNota(ByVal tela As Control, ByVal sCodigo As String)
         Dim busca = Janela(Of MIVOVIA.frmNotaFiscalEntradaLista)(Clica(tela, "btnLocalizarNF"))
         Digita(busca, "txtCodigo", sCodigo)
-        Assert.Null(Clica(busca, "btnLocalizar"))
-        moPrograma.NaTela(Function() Seleciona(Campo(busca, "dgvLista"), 0))
-        Assert.Null(Clica(busca, "btnOk"))
+        moPrograma.NaTela(Function()
+                              Botao(busca, "btnLocalizar").PerformClick()
+                              Return Seleciona(Campo(busca, "dgvLista"), 0)
+                          End Function)
+        ' The picker's OK goes on in the screen that opened it (its plates): wait for that too.
+        Assert.Null(moPrograma.Responde("OK"))
     End Sub
 
     Private Sub Fecha(ByVal ParamArray telas As Form())
@@ -139,7 +142,7 @@ Public Class EstoqueTests
             If certidao IsNot Nothing Then
                 Janela(Of FrmCertidaoBaixa)(certidao)
                 Digita(certidao, "txtCertidao", "55501")
-                Assert.Null(Clica(certidao, "btnSalvar"))
+                Assert.Null(moPrograma.Responde("Salvar"))
             End If
             ' BANCO D (two per vehicle): one, accepted and loose (the second box of its row).
             moPrograma.NaTela(Function()
