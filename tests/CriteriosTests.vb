@@ -73,7 +73,7 @@ Public Class CriteriosTests
     Public Sub Credenciado_ListasComOsCriteriosDasTelas()
         moPrograma.Entra(Operador.Credenciado)
         ' Stock: acoplado and identification go as "T" (all); the "Sim" option narrows; "Não"
-        ' reconditioned takes the items never reconditioned.
+        ' reconditioned takes the items never reconditioned; the written-off filter.
         Abre("mnuEstoque", Sub(tela)
                                Busca(tela)
                                Dim acoplados = Lista(tela, "Acoplado")
@@ -85,6 +85,14 @@ Public Class CriteriosTests
                                Busca(tela, "cbAcoplado", "", "cbRecond", "Não")
                                Assert.NotEmpty(Lista(tela, "colRecond"))
                                Assert.DoesNotContain("Sim", Lista(tela, "colRecond"))
+                               ' Written off: "Não" (the default) those in stock, "Sim" those sold, blank all.
+                               Busca(tela, "cbRecond", "")
+                               Dim emEstoque = Lista(tela, "colCodEstoque")
+                               Busca(tela, "cbNFVBaixado", "Sim")
+                               Dim baixados = Lista(tela, "colCodEstoque")
+                               Assert.True(baixados.Length > 0 AndAlso Lista(tela, "nfSaida").All(Function(s) s <> ""))
+                               Busca(tela, "cbNFVBaixado", "")
+                               Assert.Equal(emEstoque.Concat(baixados).OrderBy(Function(s) s), Lista(tela, "colCodEstoque").OrderBy(Function(s) s))
                            End Sub)
         ' Purchase invoices (issued in the seed's months): "C,T" takes purchases and transfers, those
         ' without stock too.

@@ -1,4 +1,4 @@
-﻿Imports Xunit
+Imports Xunit
 Imports SELTETOR
 
 ' The dealer's stock jobs (../shared/JOBS.md 22, 25-29, 35, 37, 40), each run from its menu item

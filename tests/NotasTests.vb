@@ -74,14 +74,36 @@ Public Class NotasTests
                                   Campo(nota, "txtNotaNumero").Text = "4321"
                                   Campo(nota, "txtNotaCodigo").Text = "4321"
                                   Campo(nota, "txtNotaSerie").Text = "1"
-                                  Campo(nota, "txtNotaDataEmissao").Text = "01/06/2024"
+                                  Campo(nota, "txtNotaDataEmissao").Text = "01/06/2020"
                                   Escolhe(Campo(nota, "cbTipoNota"), "Entrada")
                                   Return True
                               End Function)
             Assert.Contains("incluída com sucesso", ServidorFixture.Mensagem(Clica(nota, "btnOK")))
             Dim itens = moPrograma.Responde("OK")
             Assert.Contains("incluir itens", ServidorFixture.Mensagem(itens))
-            Nenhuma(moPrograma.Responde(Botao(itens, "Não", "No")))
+            ' Its scrap: the plate fills type, brand, model and year from the vehicle base (no write-off
+            ' certificate asked before CdvDataExigeCertidao); saved, its documents are shown and the screen closes.
+            itens = moPrograma.Responde(Botao(itens, "Sim", "Yes"))
+            Assert.IsType(Of MIVOVIA.FrmItensNotaFiscalCompra)(itens)
+            Dim placa = moPrograma.NaTela(Function() ServidorFixture.Todos(itens).First(Function(c) c.GetType.Name = "PlacaCtrl").Controls.OfType(Of TextBox).Single())
+            Nenhuma(moPrograma.Dispara(Sub()
+                                           placa.Focus()
+                                           placa.Text = "IPQ4R56"
+                                       End Sub))
+            Assert.Equal({"AUTOMÓVEL", "FIAT", "UNO MILLE FIRE", "2011"}, moPrograma.NaTela(Function() ServidorFixture.Todos(itens).OfType(Of ComboBox).Take(4).Select(Function(c) c.Text.Trim()).ToArray()))
+            Dim documentos = Clica(itens, "btnSalvar")
+            Assert.Equal("IPQ4R56 / 9BD15822AC7654321", moPrograma.NaTela(Function() CType(Campo(documentos, "ListViewSucatas"), ListView).Items(0).Text))
+            Dim fechar = moPrograma.Responde("Fechar")
+            Assert.Contains("menos de dois anexos", ServidorFixture.Mensagem(fechar))
+            Dim confirma = moPrograma.Responde(Botao(fechar, "Sim", "Yes"))
+            Assert.Contains("IPQ4R56", ServidorFixture.Mensagem(confirma))
+            Assert.Contains("Registros Salvos com Sucesso.", ServidorFixture.Mensagem(moPrograma.Responde(Botao(confirma, "Sim", "Yes"))))
+            Nenhuma(moPrograma.Responde("OK"))
+            ' The invoice screen goes on once its items screen closed: it reloads the list and closes.
+            Dim limite As Date = Now.AddSeconds(30)
+            Do Until moPrograma.NaTela(Function() nota.IsDisposed) OrElse Now > limite
+                Threading.Thread.Sleep(100)
+            Loop
             Assert.Equal("4321/1", moPrograma.NaTela(Function() Coluna(grade, "NumeroSerie")(Array.IndexOf(Coluna(grade, "codNotaFiscal"), "4321"))))
 
             ' Editar: the series changes and reads back in the list.
@@ -96,23 +118,28 @@ Public Class NotasTests
             Assert.Null(moPrograma.Responde("OK"))
             Assert.Equal("4321/2", moPrograma.NaTela(Function() Coluna(grade, "NumeroSerie")(Array.IndexOf(Coluna(grade, "codNotaFiscal"), "4321"))))
 
-            ' Anexos of 1001/1: its scrap vehicle and the document attached to it.
-            iLinha = LinhaCom(grade, "codNotaFiscal", "1001/1")
+            ' Anexos of the new invoice: the scrap saved with it; of 1001/1: its scrap and the document attached to it.
+            iLinha = LinhaCom(grade, "codNotaFiscal", "4321")
             moPrograma.NaTela(Function() Seleciona(grade, iLinha))
             Dim anexos = Acao(grade, "mnuPRLObjDocOrigem")
-            Dim limite As Date = Now.AddSeconds(30)
+            Assert.Equal("IPQ4R56", moPrograma.NaTela(Function() Campo(anexos, "lblItensNf").Text))
+            Nenhuma(moPrograma.Responde("Fechar"))
+            iLinha = LinhaCom(grade, "codNotaFiscal", "1001/1")
+            moPrograma.NaTela(Function() Seleciona(grade, iLinha))
+            anexos = Acao(grade, "mnuPRLObjDocOrigem")
+            limite = Now.AddSeconds(30)
             Do Until moPrograma.NaTela(Function() CType(Campo(anexos, "ListViewAnexos"), ListView).Items.Count) > 0 OrElse Now > limite
                 Threading.Thread.Sleep(200)
             Loop
             Assert.Equal({"IAB1C23", "certidao_IAB1C23.pdf"}, moPrograma.NaTela(Function() {Campo(anexos, "lblItensNf").Text, CType(Campo(anexos, "ListViewAnexos"), ListView).Items(0).SubItems(1).Text}))
-            Assert.Null(moPrograma.Responde("Fechar"))
+            Nenhuma(moPrograma.Responde("Fechar"))
 
             ' Excluir takes the new invoice off the list.
             iLinha = LinhaCom(grade, "codNotaFiscal", "4321")
             moPrograma.NaTela(Function() Seleciona(grade, iLinha))
-            Dim confirma = Acao(grade, "mnuPRLObjExcluir")
+            confirma = Acao(grade, "mnuPRLObjExcluir")
             Assert.Contains("Exclusão efetuada", ServidorFixture.Mensagem(moPrograma.Responde(Botao(confirma, "Sim", "Yes"))))
-            Assert.Null(moPrograma.Responde("OK"))
+            Nenhuma(moPrograma.Responde("OK"))
             Assert.Equal(-1, LinhaCom(grade, "codNotaFiscal", "4321"))
         Finally
             Fecha(lista)

@@ -34,6 +34,7 @@ Public Class ServidorFixture
     Private moOperador As Operador = Operador.Credenciado
     Private moPendente As IAsyncResult
     Public MDI As PRPCDV.mdiPRP
+    Private moUltima As Form
 
     Public Sub New()
         ' The program's web-service calls wait on pool threads: a busy machine must not leave them short.
@@ -156,9 +157,11 @@ Public Class ServidorFixture
     ''' for the action that opened it to end, or for the next modal window.</summary>
     Public Function Responde(ByVal sBotao As String) As Form
         Dim antes = NaTela(Function() Modais())
-        Dim botao = NaTela(Function() Todos(antes.Last).OfType(Of Button).First(Function(b) b.Visible AndAlso
+        ' The window last given back, while open (Mono lists a dialog created before its owner first);
+        ' it is no new window when it stays open, asking before it closes.
+        Dim topo = If(antes.Contains(moUltima), moUltima, antes.Last)
+        Dim botao = NaTela(Function() Todos(topo).OfType(Of Button).First(Function(b) b.Visible AndAlso
                                String.Equals(b.Text.Replace("&", ""), sBotao, StringComparison.OrdinalIgnoreCase)))
-        antes.RemoveAt(antes.Count - 1)
         MDI.BeginInvoke(Sub() botao.PerformClick())
         Return Aguarda(antes)
     End Function
@@ -171,7 +174,7 @@ Public Class ServidorFixture
                 Return Nothing
             End If
             Dim nova = NaTela(Function() Modais().FirstOrDefault(Function(f) Not antes.Contains(f)))
-            If nova IsNot Nothing Then Return nova
+            If nova IsNot Nothing Then moUltima = nova : Return nova
             If Now > limite Then NaTela(Function() FechaModais()) : Throw New Sdk.XunitException("A ação não terminou.")
         Loop
     End Function

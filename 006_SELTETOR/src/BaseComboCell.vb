@@ -163,8 +163,9 @@ Public MustInherit Class BaseComboCell
                 Me.Height = ParentCell.Height - 5
                 Me.Width = ParentCell.Width
 
-                ' Fill docking overrides the Top, Left, Height and Width set above.
-                Me.Dock = DockStyle.Fill
+                ' Top docking overrides the Top, Left and Width set above; the combo keeps its own
+                ' height (docked to fill, its resize to that height looped).
+                Me.Dock = DockStyle.Top
 
                 ' Reads the shared row assigned just before this constructor runs. Grids other
                 ' than "CdvTVGNFItens" keep the prCombo defaults and get no handlers.

@@ -28,13 +28,19 @@ Public Class CdvEstoqueSoap
         Return Registros(Ent).Where(Function(x) CStr(Le(x, "codCredenciado")) = codCredenciado).Select(Function(x) CLng(Le(x, "nroSequencialCdv"))).DefaultIfEmpty(0).Max() + 1
     End Function
 
-    ''' <summary>Items that match: number, entry, typing and issue ranges; written-off ones only when asked.</summary>
+    ''' <summary>Items that match: number, entry, typing and issue ranges; written-off ones as the filter asks.</summary>
     Public Overrides Function lista(criterio As Object) As Object
         Return Loja.Lista(Ent, criterio).Where(Function(e) Faixa(e, criterio, "nroSequencialCdv", "nroSequencialCdvIni", "nroSequencialCdvFim") AndAlso
             Faixa(e, criterio, "dtEntrada", "dtEntradaIni", "dtEntradaFim") AndAlso Faixa(e, criterio, "ctrDthInc", "dtDigitacaoIni", "dtDigitacaoFim") AndAlso
             Faixa(e, criterio, "dthValidacaoRT", "dtValidacaoRTIni", "dtValidacaoRTFim") AndAlso
-            (CStr(Le(criterio, "indBuscaBaixados")) = "S" OrElse Preenchido(criterio, "notaFiscalSaidaED") OrElse Le(e, "notaFiscalSaidaED") Is Nothing) AndAlso
+            (Preenchido(criterio, "notaFiscalSaidaED") OrElse Baixados(Le(criterio, "indBuscaBaixados"), Le(e, "notaFiscalSaidaED") IsNot Nothing)) AndAlso
             (Not Preenchido(criterio, "nroIntCredenciadoPatio") OrElse Object.Equals(Le(Le(e, "credenciadoPatioED"), "nroIntCredenciadoPatio"), Le(criterio, "nroIntCredenciadoPatio")))).ToArray()
+    End Function
+
+    ''' <summary>The screens' written-off filter: "S" only those written off, "" (Todos) all, "N" or none sent those in stock.</summary>
+    Private Shared Function Baixados(indBuscaBaixados As Object, baixado As Boolean) As Boolean
+        If indBuscaBaixados Is Nothing Then Return Not baixado
+        Return CStr(indBuscaBaixados) = "" OrElse baixado = (CStr(indBuscaBaixados) = "S")
     End Function
 
     Public Function conta(criterio As Object) As Long
@@ -305,7 +311,7 @@ Public Class CdvEstoqueSoap
                 {"codCredenciado", cod}, {"componenteED", Le(e, "componente")}, {"veiculoED", Le(e, "veiculo")}, {"modeloED", Le(e, "modelo")}, {"modeloAno", Le(e, "modeloAno")},
                 {"notaFiscalEntradaED", Le(e, "notaFiscalEntrada")}, {"estoqueEntrada", entrada}, {"codSitPecaEstoque", Le(e, "codSitPecaEstoque")},
                 {"indAcoplado", If(origem Is Nothing, "N", If(Le(e, "indAcoplada"), "S"))}, {"estoqueOrigem", origem}, {"indEstrangeiro", Le(e, "indEstrangeiro")},
-                {"dtEntrada", Date.Now}, {"tpSituacao", "A"}, {"indDesmontado", "N"}, {"indImpressaoEtiqueta", "N"}, {"indReservado", "N"}, {"txtObs", Le(e, "txtObs")},
+                {"dtEntrada", Date.Now}, {"tpSituacao", "A"}, {"indDesmontado", "N"}, {"indImpressaoEtiqueta", "N"}, {"indReservado", "N"}, {"indRecond", "N"}, {"txtObs", Le(e, "txtObs")},
                 {"nroSequencialCdv", Registros(Ent).Where(Function(x) CStr(Le(x, "codCredenciado")) = cod).Select(Function(x) CLng(Le(x, "nroSequencialCdv"))).DefaultIfEmpty(0).Max() + 1}})
             n += 1
         Next

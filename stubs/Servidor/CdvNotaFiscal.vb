@@ -129,6 +129,8 @@ Public Class CdvNotaFiscalSoap
 
     ''' <summary>Documents are required while the invoice has scrapped vehicles without one.</summary>
     Public Function exigirDocumentoOrigem(nroIntNf As Long) As Boolean
+        ' Scrap of an invoice issued before 3 Nov 2021 needs no document (FrmItensNotaFiscalCompra saves it without).
+        If CDate(Le(PorChave(Ent, nroIntNf), "dthEmissao")) < #11/3/2021# Then Return False
         Dim docs = DocumentosDaNota(nroIntNf).Select(Function(d) Le(d, "nroIntNotaFiscalItem")).ToList()
         Return Registros("notaFiscalItem").Where(Nf(nroIntNf)).Any(Function(i) CLng(If(Le(i, "codTipoItem"), 0L)) = 1 AndAlso Not docs.Contains(Le(i, "nroIntNotaFiscalItem")))
     End Function
@@ -163,6 +165,11 @@ Public Class CdvNotaFiscalSoap
     End Sub
 
     Public Function consultaAvaliacao(nroIntNotaFiscal As Long) As Object
+        ' An invoice not yet evaluated gives an evaluation without result (the list's Anexos and Avaliador cells empty).
+        Return If(Avaliacao(nroIntNotaFiscal), New Dictionary(Of String, Object) From {{"nroIntNotaFiscal", nroIntNotaFiscal}})
+    End Function
+
+    Private Shared Function Avaliacao(nroIntNotaFiscal As Long) As Object
         Return Loja.Lista("avaliacao", Nothing).FirstOrDefault(Function(a) Object.Equals(Le(a, "nroIntNotaFiscal"), nroIntNotaFiscal))
     End Function
 
@@ -222,7 +229,7 @@ Public Class CdvNotaFiscalSoap
             Dim itens = Loja.Lista("estoque", estoque)
             notas = notas.Where(Function(n) itens.Any(Function(e) {"notaFiscalEntradaED", "notaFiscalSaidaED", "notaFiscalRetornoED"}.Any(Function(c) Object.Equals(Le(Le(e, c), "nroIntNotaFiscal"), Le(n, "nroIntNotaFiscal"))))).ToArray()
         End If
-        Return New Dictionary(Of String, Object) From {{"notasFiscais", notas}, {"documentoOrigemAvaliacoes", notas.Select(Function(n) consultaAvaliacao(CLng(Le(n, "nroIntNotaFiscal")))).Where(Function(a) a IsNot Nothing).ToArray()}}
+        Return New Dictionary(Of String, Object) From {{"notasFiscais", notas}, {"documentoOrigemAvaliacoes", notas.Select(Function(n) Avaliacao(CLng(Le(n, "nroIntNotaFiscal")))).Where(Function(a) a IsNot Nothing).ToArray()}}
     End Function
 
     ' --- NF-e: the authorized XML of an invoice and the reports built on invoices ---
