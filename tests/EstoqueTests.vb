@@ -300,7 +300,7 @@ Public Class EstoqueTests
     End Sub
 
     <Fact>
-    Public Sub ApoioPorSucata_UmaFolhaPorSucataComAArvoreDoSeuTipo()
+    Public Sub ApoioPorSucataEPorComponente_ArvoreDoTipoDaSucataEUmaLinhaPorUnidade()
         moPrograma.Entra(Operador.Credenciado)
         Dim tela = moPrograma.Menu("mnuRelatoriosDeApoioSucata")
         Dim folhas As Form() = {}
@@ -312,6 +312,17 @@ Public Class EstoqueTests
             Assert.Equal(3, folhas.Length)
             Dim moto = folhas.Single(Function(f) CStr(Parametro(f, "descricao")).StartsWith("IMT3K21"))
             Assert.Equal({"Sucata Veicular", "Conj. Chassi", "MOTOR", "TANQUE"}, Dados(moto, "PecaNomeReduzido").Take(4))
+        Finally
+            Fecha(folhas.Concat({tela}).ToArray())
+        End Try
+        ' By component: one sheet for the invoice's two front doors, a row per unit.
+        tela = moPrograma.Menu("mnuRelatoriosDeApoioComponente")
+        Try
+            Escolhe(tela, "cbCredenciado", ServidorFixture.CREDENCIADO)
+            Digita(tela, "txtNotaFiscal", "1002/1")
+            Assert.Null(Clica(tela, "btnOK"))
+            folhas = Previas()
+            Assert.Equal({"PORTA DE", "PORTA DE 1", "PORTA DE 2"}, Dados(folhas.Single(), "PecaNomeReduzido"))
         Finally
             Fecha(folhas.Concat({tela}).ToArray())
         End Try
