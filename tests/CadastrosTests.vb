@@ -76,15 +76,6 @@ Public Class CadastrosTests
         Return moPrograma.NaTela(Function() Coluna(Campo(tela, sLista), sColuna))
     End Function
 
-    Private Sub Fecha(ByVal ParamArray telas As Form())
-        moPrograma.NaTela(Function()
-                              For Each tela In telas.Where(Function(t) t IsNot Nothing)
-                                  tela.Close()
-                              Next
-                              Return True
-                          End Function)
-    End Sub
-
     <Fact>
     Public Sub Job05_Peca_InaptaEAptaAReposicaoMudamDeLista()
         moPrograma.Entra(Operador.Administracao)
@@ -106,7 +97,7 @@ Public Class CadastrosTests
             moPrograma.Responde("OK")
             Assert.DoesNotContain("CABEÇOTE", Lista(tela, "dtgPecas", "nomeReduzido"))
         Finally
-            Fecha(tela)
+            moPrograma.Fecha(tela)
         End Try
     End Sub
 
@@ -132,7 +123,7 @@ Public Class CadastrosTests
             moPrograma.Responde("OK")
             Assert.Equal({"Ativo"}, Lista(tela, "dtgMarca", "tpSituacao"))
         Finally
-            Fecha(tela)
+            moPrograma.Fecha(tela)
         End Try
     End Sub
 
@@ -168,7 +159,7 @@ Public Class CadastrosTests
             moPrograma.Responde("OK")
             Assert.Equal({"GOL 1.0"}, Lista(tela, "dtgMarcaModeloRenavam", "nomeModelo"))
         Finally
-            Fecha(editar, tela)
+            moPrograma.Fecha(editar, tela)
         End Try
     End Sub
 
@@ -192,7 +183,7 @@ Public Class CadastrosTests
             moPrograma.Responde("OK")
             Assert.Equal({"MAZDA3 SEDAN"}, Lista(tela, "dtgModeloGenerico", "modeloGenerico"))
         Finally
-            Fecha(editar, tela)
+            moPrograma.Fecha(editar, tela)
         End Try
     End Sub
 
@@ -218,7 +209,7 @@ Public Class CadastrosTests
             moPrograma.Responde("OK")
             Assert.Equal("Sim", RT())
         Finally
-            Fecha(tela)
+            moPrograma.Fecha(tela)
         End Try
     End Sub
 
@@ -241,7 +232,7 @@ Public Class CadastrosTests
             Assert.Contains("AUTO", Tipos(tela, "lstTiposVeiculoComponentizado"))
             Assert.DoesNotContain("AUTO", Tipos(tela, "lstTiposVeiculoNaoComponentizado"))
         Finally
-            Fecha(tela)
+            moPrograma.Fecha(tela)
         End Try
     End Sub
 
@@ -288,7 +279,7 @@ Public Class CadastrosTests
                                                    Select(Function(r) CStr(r.Cells("tipoPermissao").Value) & "|" & CStr(r.Cells("notaPlaca").Value)).ToArray())
             Assert.Contains("VEÍCULO DE OUTRA UNIDADE DA FEDERAÇÃO|IGH5J67", liberacoes)
         Finally
-            Fecha(abertas.Concat({tela}).ToArray())
+            moPrograma.Fecha(abertas.Concat({tela}).ToArray())
         End Try
     End Sub
 
@@ -315,7 +306,7 @@ Public Class CadastrosTests
             moPrograma.Responde("OK")
             Assert.Equal("Inativo", Situacao())
         Finally
-            Fecha(nova, tela)
+            moPrograma.Fecha(nova, tela)
         End Try
     End Sub
 
@@ -336,7 +327,7 @@ Public Class CadastrosTests
             Assert.EndsWith(": 10/06/2024", linhas(0))
             Assert.StartsWith("Itens em estoque: ", linhas(1))
         Finally
-            Fecha(tela)
+            moPrograma.Fecha(tela)
             IO.Directory.Delete(pasta, True)
         End Try
     End Sub
@@ -365,7 +356,7 @@ Public Class CadastrosTests
             detalhes = Clica(tipos, "mnuPRLObjDetalhes")
             Assert.Equal({"24001", "MOTOCICLETA", "ATIVO"}, moPrograma.NaTela(Function() Textos(detalhes, "txtCredenciado", "txtDescricao", "txtSituacao")))
         Finally
-            Fecha(detalhes, tipos, marcas)
+            moPrograma.Fecha(detalhes, tipos, marcas)
         End Try
     End Sub
 
@@ -395,7 +386,7 @@ Public Class CadastrosTests
             Assert.Null(Clica(grupos, "btnLocalizar"))
             Assert.Equal({"CARROCERIA", "MECÂNICA"}, Lista(grupos, "dtgGrupos", "nomeGrupo"))
         Finally
-            Fecha(novo, grupos, subgrupos)
+            moPrograma.Fecha(novo, grupos, subgrupos)
         End Try
     End Sub
 
@@ -418,7 +409,7 @@ Public Class CadastrosTests
             Assert.DoesNotContain("AUTO", Tipos(tela, "lstTiposSelecionados"))
             Assert.Contains("AUTO", Tipos(tela, "lstTiposVeiculo"))
         Finally
-            Fecha(tela)
+            moPrograma.Fecha(tela)
         End Try
     End Sub
 
@@ -435,7 +426,7 @@ Public Class CadastrosTests
             Assert.Null(Clica(tela, "btnOK"))
             Assert.Equal({"IXY9Z87", "MQ200765432", "MQ200765432"}, moPrograma.NaTela(Function() Textos(tela, "txtPlaca", "txtCxCambio", "txtCxCambio2")))
         Finally
-            Fecha(tela)
+            moPrograma.Fecha(tela)
         End Try
     End Sub
 
@@ -456,7 +447,7 @@ Public Class CadastrosTests
             moPrograma.Responde("OK")
             Assert.Contains(IO.File.ReadAllLines(arquivo), Function(l) l.StartsWith("109003;HONDA/CG 150 TITAN;MOTOCICLETA;3;HONDA;3;CG 150 TITAN;MOTOCICLETA;3;CG;"))
         Finally
-            Fecha(tela)
+            moPrograma.Fecha(tela)
             IO.File.Delete(arquivo)
         End Try
     End Sub
@@ -477,7 +468,7 @@ Public Class CadastrosTests
             Assert.Contains("Não foi possível emitir o certificado", ServidorFixture.Mensagem(Salva(Clica(tela, "btnOK"), arquivo & "2")))
             moPrograma.Responde("OK")
         Finally
-            Fecha(tela)
+            moPrograma.Fecha(tela)
             IO.File.Delete(arquivo)
         End Try
     End Sub

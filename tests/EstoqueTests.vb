@@ -14,12 +14,6 @@ Public Class EstoqueTests
 
     ' --- what the dealer does on a screen ---
 
-    ''' <summary>The button of that name (a Button, or the one inside a prButton).</summary>
-    Private Shared Function Botao(ByVal tela As Control, ByVal nome As String) As Button
-        Dim c = Campo(tela, nome)
-        Return If(TryCast(c, Button), ServidorFixture.Todos(c).OfType(Of Button).First())
-    End Function
-
     Private Function Clica(ByVal tela As Control, ByVal nome As String) As Form
         Dim b = moPrograma.NaTela(Function() Botao(tela, nome))
         Assert.True(moPrograma.NaTela(Function() b.Enabled), nome & " desabilitado")
@@ -93,15 +87,6 @@ Public Class EstoqueTests
         Assert.Null(moPrograma.Responde("OK"))
     End Sub
 
-    Private Sub Fecha(ByVal ParamArray telas As Form())
-        moPrograma.NaTela(Function()
-                              For Each t In telas.Where(Function(x) x IsNot Nothing)
-                                  t.Close()
-                              Next
-                              Return True
-                          End Function)
-    End Sub
-
     Private Shared Function Estoque() As CdvEstoqueSoapWS.EstoqueSoapClient
         Return CCdvGen.CreateWS(GetType(CdvEstoqueSoapWS.EstoqueSoapClient))
     End Function
@@ -155,7 +140,7 @@ Public Class EstoqueTests
             Assert.Contains("Componente(s) incluído(s) com sucesso.", ServidorFixture.Mensagem(moPrograma.Responde("Salvar")))
             Assert.Null(moPrograma.Responde("OK"))
         Finally
-            Fecha(tela)
+            moPrograma.Fecha(tela)
         End Try
         Dim bancos = Estoque().lista(New CdvEstoqueSoapWS.estoquePesqED With {.codCredenciado = ServidorFixture.CREDENCIADO,
             .veiculoED = New CdvEstoqueSoapWS.veiculoED With {.nroIntVeiculo = 1, .nroIntVeiculoSpecified = True},
@@ -185,7 +170,7 @@ Public Class EstoqueTests
             Assert.Equal("43240511222333000181550010000005011000005010", moPrograma.NaTela(Function() Campo(detalhes, "txtChaveAcessoNfe").Text))
             Assert.Contains("1001/1", moPrograma.NaTela(Function() CType(Campo(detalhes, "lsvEstoqueMovimentacao"), ListView).Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray()))
         Finally
-            Fecha(detalhes, tela)
+            moPrograma.Fecha(detalhes, tela)
         End Try
     End Sub
 
@@ -218,7 +203,7 @@ Public Class EstoqueTests
             Assert.Null(Clica(tela, "btnLocalizar"))
             Assert.Equal("Não", Celula(tela, "colCodEstoque", "5", "colRecond"))
         Finally
-            Fecha(tela)
+            moPrograma.Fecha(tela)
         End Try
     End Sub
 
@@ -235,7 +220,7 @@ Public Class EstoqueTests
             Assert.Null(moPrograma.Responde("OK"))
             Assert.Equal({"1001", "Passível de Reutilização"}, {Celula(tela, "colCodEstoque", "7", "colRgRt"), Celula(tela, "colCodEstoque", "7", "colValidacaoRT")})
         Finally
-            Fecha(tela)
+            moPrograma.Fecha(tela)
         End Try
     End Sub
 
@@ -255,7 +240,7 @@ Public Class EstoqueTests
             Assert.StartsWith("CONJ. CHASSI/MONOBLOCO;FIAT;UNO MILLE FIRE;2010;IAB1C23/9BD15822AB1234567;ACEITO;N;N;1;06/03/2024;1001/1;S;SIM;08/03/2024;", linha)
             Assert.EndsWith("PRINCIPAL;", linha)
         Finally
-            Fecha(tela)
+            moPrograma.Fecha(tela)
             IO.File.Delete(arquivo)
         End Try
     End Sub
@@ -274,7 +259,7 @@ Public Class EstoqueTests
             Assert.Null(moPrograma.Responde("OK"))
             Assert.Equal("CONFERIDA NA PRATELEIRA B", Celula(tela, "nomePeca", "PORTA DE", "txtObs"))
         Finally
-            Fecha(tela)
+            moPrograma.Fecha(tela)
         End Try
     End Sub
 
@@ -292,7 +277,7 @@ Public Class EstoqueTests
             Assert.Contains("Transferência agendada com sucesso.", ServidorFixture.Mensagem(AguardaModal()))
             Assert.Null(moPrograma.Responde("OK"))
         Finally
-            Fecha(tela)
+            moPrograma.Fecha(tela)
         End Try
         Dim item = Estoque().lista(New CdvEstoqueSoapWS.estoquePesqED With {.codCredenciado = ServidorFixture.CREDENCIADO,
             .notaFiscalEntradaED = New CdvEstoqueSoapWS.notaFiscalED With {.nroIntNotaFiscal = 8, .nroIntNotaFiscalSpecified = True}}).Single()
@@ -313,7 +298,7 @@ Public Class EstoqueTests
             Dim moto = folhas.Single(Function(f) CStr(Parametro(f, "descricao")).StartsWith("IMT3K21"))
             Assert.Equal({"Sucata Veicular", "Conj. Chassi", "MOTOR", "TANQUE"}, Dados(moto, "PecaNomeReduzido").Take(4))
         Finally
-            Fecha(folhas.Concat({tela}).ToArray())
+            moPrograma.Fecha(folhas.Concat({tela}).ToArray())
         End Try
         ' By component: one sheet for the invoice's two front doors, a row per unit.
         tela = moPrograma.Menu("mnuRelatoriosDeApoioComponente")
@@ -324,7 +309,7 @@ Public Class EstoqueTests
             folhas = Previas()
             Assert.Equal({"PORTA DE", "PORTA DE 1", "PORTA DE 2"}, Dados(folhas.Single(), "PecaNomeReduzido"))
         Finally
-            Fecha(folhas.Concat({tela}).ToArray())
+            moPrograma.Fecha(folhas.Concat({tela}).ToArray())
         End Try
     End Sub
 
@@ -342,7 +327,7 @@ Public Class EstoqueTests
             Assert.Equal({"CONJUNTO CHASSI|1", "MOTOR COMPLETO|2", "TANQUE DE COMBUSTÍVEL|2"},
                          Dados(previa, "nome_componente").Zip(Dados(previa, "nivel_hierarquico"), Function(n, h) n & "|" & h).Take(3))
         Finally
-            Fecha(folhas.Concat({tela}).ToArray())
+            moPrograma.Fecha(folhas.Concat({tela}).ToArray())
         End Try
     End Sub
 
@@ -365,7 +350,7 @@ Public Class EstoqueTests
             Dim chassi = Array.IndexOf(Dados(laudo, "NomeComponente"), "Conj. Chassi/Monobloco")
             Assert.Equal({"0000100000000001", "S", "1001"}, {"CodEstoque", "TpValidacaoRT", "MatriculaAprovador"}.Select(Function(c) Dados(laudo, c)(chassi)))
         Finally
-            Fecha(folhas.Concat({tela}).ToArray())
+            moPrograma.Fecha(folhas.Concat({tela}).ToArray())
         End Try
     End Sub
 End Class

@@ -11,39 +11,12 @@ Public Class HospedeiroTests
         moPrograma = fixture
     End Sub
 
-    ''' <summary>The button of that name: itself, or the one inside a prButton.</summary>
-    Private Shared Function Botao(ByVal tela As Control, ByVal nome As String) As Button
-        Dim c = Campo(tela, nome)
-        Return If(TryCast(c, Button), ServidorFixture.Todos(c).OfType(Of Button).Single())
-    End Function
-
-    Private Sub Fecha(ByVal ParamArray telas As Form())
-        moPrograma.NaTela(Function()
-                              For Each tela In telas.Where(Function(t) t IsNot Nothing)
-                                  tela.Close()
-                              Next
-                              Return True
-                          End Function)
-    End Sub
-
     ''' <summary>The program's window of that type (and name), once the action opened it.</summary>
     Private Function Filha(Of F As Form)(Optional ByVal nome As String = Nothing) As F
         Dim busca = Function() moPrograma.MDI.MdiChildren.OfType(Of F).LastOrDefault(Function(j) nome Is Nothing OrElse j.Name = nome)
-        Espera(Function() busca() IsNot Nothing)
+        moPrograma.Espera(Function() busca() IsNot Nothing)
         Return moPrograma.NaTela(busca)
     End Function
-
-    ''' <summary>
-    ''' Waits until the condition holds: what an action does after the window the fixture saw it
-    ''' open (the program's waits let queued calls run in between).
-    ''' </summary>
-    Private Sub Espera(ByVal pronto As Func(Of Boolean))
-        Dim limite As Date = Now.AddSeconds(60)
-        Do Until moPrograma.NaTela(pronto)
-            If Now > limite Then Throw New Sdk.XunitException("A ação não terminou.")
-            Threading.Thread.Sleep(100)
-        Loop
-    End Sub
 
     Private Shared Function Modal() As Form
         Return Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible AndAlso f.Modal)
@@ -65,7 +38,7 @@ Public Class HospedeiroTests
             Assert.Equal({"Usar impressora padrão do Windows"}.Concat(Drawing.Printing.PrinterSettings.InstalledPrinters.Cast(Of String)), impressoras)
             Dim bancos = moPrograma.Dispara(Sub() Botao(pref, "btnMDBs").PerformClick())
             Assert.Equal("Bancos de Dados", bancos.Text)
-            Fecha(bancos)
+            moPrograma.Fecha(bancos)
             moPrograma.NaTela(Function()
                                   CType(Campo(pref, "txtQuantHist"), NumericUpDown).Value = 7
                                   Return True
@@ -93,7 +66,7 @@ Public Class HospedeiroTests
         Try
             Assert.Contains("Fornecedor", moPrograma.NaTela(Function() Campo(autorizacoes, "txtControleAcesso").Text))
         Finally
-            Fecha(autorizacoes, ajuda)
+            moPrograma.Fecha(autorizacoes, ajuda)
         End Try
 
         ' Exibir hides and shows the toolbar and the status bar.
@@ -132,7 +105,7 @@ Public Class HospedeiroTests
                                                End Function)
             Assert.Equal({"4", "CANOAS", "GRAVATAÍ", "PELOTAS", "PORTO ALEGRE"}, municipios)
         Finally
-            Fecha(bancos)
+            moPrograma.Fecha(bancos)
         End Try
 
         ' The table update reads the tables again from their file.
@@ -145,14 +118,14 @@ Public Class HospedeiroTests
             Assert.Contains("Tabelas atualizadas em " & Format(Today, "dd/MM/yyyy"), depois(0))
             Assert.Equal("4", depois(1))
         Finally
-            Fecha(atualizacao)
+            moPrograma.Fecha(atualizacao)
         End Try
 
         Dim mensagens = moPrograma.Menu("mnuAMensagensRecebidas")
         Try
             Assert.StartsWith("Sessão aberta: operador 1001", moPrograma.NaTela(Function() CType(Campo(mensagens, "lvwMensagens"), ListView).Items(0).SubItems(1).Text))
         Finally
-            Fecha(mensagens)
+            moPrograma.Fecha(mensagens)
         End Try
     End Sub
 
@@ -165,7 +138,7 @@ Public Class HospedeiroTests
         Dim detalhes As Form = Nothing
         ' Saving and activating end searching the list again: wait for its new rows.
         Dim pesquisada = Function() moPrograma.NaTela(Function() grade.Rows.Cast(Of DataGridViewRow).FirstOrDefault())
-        Dim pesquisaDeNovo = Sub(antes As DataGridViewRow) Espera(Function() grade.Rows.Count > 0 AndAlso grade.Rows(0) IsNot antes)
+        Dim pesquisaDeNovo = Sub(antes As DataGridViewRow) moPrograma.Espera(Function() grade.Rows.Count > 0 AndAlso grade.Rows(0) IsNot antes)
         Try
             ' New: the state fills the city list from the local table; the city picked is saved.
             Dim novo = Acao(lista, "mnuPRLObjNovo")
@@ -220,7 +193,7 @@ Public Class HospedeiroTests
                                                                           Return {Campo(detalhes, "prUF").Text, municipio.Text, CStr(municipio.Items.Count)}
                                                                       End Function))
         Finally
-            Fecha(detalhes, lista)
+            moPrograma.Fecha(detalhes, lista)
         End Try
     End Sub
 
@@ -244,7 +217,7 @@ Public Class HospedeiroTests
             Dim codigo As String = Nothing
             Dim pesquisada As DataGridViewRow = Nothing
             Dim identifica = Function(ajusta As Action(Of Form)) As Form
-                                 Espera(Function() grade().Rows.Count > 0 AndAlso grade().Rows(0) IsNot pesquisada)
+                                 moPrograma.Espera(Function() grade().Rows.Count > 0 AndAlso grade().Rows(0) IsNot pesquisada)
                                  codigo = moPrograma.NaTela(Function()
                                                                 pesquisada = grade().Rows(0)
                                                                 Return grade().Rows.Cast(Of DataGridViewRow).First(Function(r)
@@ -262,7 +235,7 @@ Public Class HospedeiroTests
             ' The preview the issue opens: the rows of its table (code, and whether a barcode shows).
             Dim previa = Function() As String()
                              Dim nova = Function() moPrograma.MDI.MdiChildren.OfType(Of PRACDVRPT.FrmPreview).SingleOrDefault(Function(f) Not previas.Contains(f))
-                             Espera(Function() nova() IsNot Nothing)
+                             moPrograma.Espera(Function() nova() IsNot Nothing)
                              previas.Add(moPrograma.NaTela(nova))
                              Dim celula = Function(r As DataGridViewRow, coluna As String) r.Cells.Cast(Of DataGridViewCell).Single(Function(c) c.OwningColumn.DataPropertyName = coluna).FormattedValue
                              Return moPrograma.NaTela(Function() Tela.Grade(previas.Last).Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(celula(r, "nro_sequencial_cdv")) & "|" &
@@ -284,14 +257,14 @@ Public Class HospedeiroTests
                                   End Function)
                 moPrograma.Dispara(Sub() CType(salvar.AcceptButton, Button).PerformClick())
                 ' The file is written once the dialogs close, then the program says so.
-                Espera(Function() If(Modal()?.GetType.Name.Contains("MessageBox"), False))
+                moPrograma.Espera(Function() If(Modal()?.GetType.Name.Contains("MessageBox"), False))
                 Assert.Contains("Arquivo gerado com sucesso.", ServidorFixture.Mensagem(moPrograma.NaTela(Function() Modal())))
                 moPrograma.Responde("OK")
                 Assert.Contains(codigo.PadLeft(16, "0"c) & If(formato = "XML", "</CodigoBarra>", ";"), IO.File.ReadAllText(arquivo & "." & formato.ToLower))
             Next
-            Espera(Function() grade().Rows.Count > 0 AndAlso grade().Rows(0) IsNot pesquisada)
+            moPrograma.Espera(Function() grade().Rows.Count > 0 AndAlso grade().Rows(0) IsNot pesquisada)
         Finally
-            Fecha(previas.Concat({lista}).ToArray())
+            moPrograma.Fecha(previas.Concat({lista}).ToArray())
             IO.File.Delete(arquivo & ".xml")
             IO.File.Delete(arquivo & ".csv")
         End Try
@@ -319,7 +292,7 @@ Public Class HospedeiroTests
             Assert.IsType(Of MIVOVIA.FrmTeste)(mivovia)
             Assert.Null(moPrograma.Dispara(Sub() Botao(mivovia, "Button2").PerformClick()))
             ' Closed, the menu goes on to PRACDVDEBUG's test screen: its invoice picker is RALDALIN's.
-            Fecha(mivovia)
+            moPrograma.Fecha(mivovia)
             teste = Filha(Of PRACDVDEBUG.FrmTeste)()
             Dim selecao = moPrograma.Dispara(Sub() Botao(teste, "btnLocalizarNF").PerformClick())
             Assert.IsType(Of RALDALIN.frmNotaFiscalEntradaLista)(selecao)
@@ -329,10 +302,10 @@ Public Class HospedeiroTests
                                                Return Coluna(Campo(selecao, "dtgNotaFiscalEntrada"), "NumeroSerie")(0)
                                            End Function)
             moPrograma.Responde("OK")
-            Espera(Function() Not selecao.Modal)
+            moPrograma.Espera(Function() Not selecao.Modal)
             Assert.StartsWith(moPrograma.NaTela(Function() Campo(teste, "lblNFNumero").Text) & "/", numero)
         Finally
-            Fecha(teste)
+            moPrograma.Fecha(teste)
             moPrograma.NaTela(Function()
                                   SELTETOR.CCdvGen.bServicoLocal = False
                                   moPrograma.ItemMenu("mnuTeste").Visible = False

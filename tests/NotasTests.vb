@@ -99,11 +99,8 @@ Public Class NotasTests
             Assert.Contains("IPQ4R56", ServidorFixture.Mensagem(confirma))
             Assert.Contains("Registros Salvos com Sucesso.", ServidorFixture.Mensagem(moPrograma.Responde(Botao(confirma, "Sim", "Yes"))))
             Nenhuma(moPrograma.Responde("OK"))
-            ' The invoice screen goes on once its items screen closed: it reloads the list and closes.
-            Dim limite As Date = Now.AddSeconds(30)
-            Do Until moPrograma.NaTela(Function() nota.IsDisposed) OrElse Now > limite
-                Threading.Thread.Sleep(100)
-            Loop
+            ' The invoice screen goes on once its items screen closed: it reloads the list and closes (hidden, as a dialog).
+            moPrograma.Espera(Function() Not nota.Visible)
             Assert.Equal("4321/1", moPrograma.NaTela(Function() Coluna(grade, "NumeroSerie")(Array.IndexOf(Coluna(grade, "codNotaFiscal"), "4321"))))
 
             ' Editar: the series changes and reads back in the list.
@@ -127,10 +124,7 @@ Public Class NotasTests
             iLinha = LinhaCom(grade, "codNotaFiscal", "1001/1")
             moPrograma.NaTela(Function() Seleciona(grade, iLinha))
             anexos = Acao(grade, "mnuPRLObjDocOrigem")
-            limite = Now.AddSeconds(30)
-            Do Until moPrograma.NaTela(Function() CType(Campo(anexos, "ListViewAnexos"), ListView).Items.Count) > 0 OrElse Now > limite
-                Threading.Thread.Sleep(200)
-            Loop
+            moPrograma.Espera(Function() CType(Campo(anexos, "ListViewAnexos"), ListView).Items.Count > 0)
             Assert.Equal({"IAB1C23", "certidao_IAB1C23.pdf"}, moPrograma.NaTela(Function() {Campo(anexos, "lblItensNf").Text, CType(Campo(anexos, "ListViewAnexos"), ListView).Items(0).SubItems(1).Text}))
             Nenhuma(moPrograma.Responde("Fechar"))
 

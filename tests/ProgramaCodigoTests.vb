@@ -13,29 +13,14 @@ Public Class ProgramaCodigoTests
         moPrograma = fixture
     End Sub
 
-    Private Sub Age(ByVal acao As Action)
-        moPrograma.NaTela(Function()
-                              acao()
-                              Return True
-                          End Function)
-    End Sub
-
-    Private Sub Fecha(ByVal telas As IEnumerable(Of Form))
-        Age(Sub() telas.Where(Function(t) t IsNot Nothing AndAlso Not t.IsDisposed).ToList().ForEach(Sub(t) t.Close()))
-    End Sub
-
     ''' <summary>Clicks a button (or a prButton / prOkCancelarAjuda's OK) and gives the modal window it opened.</summary>
     Private Function Clica(ByVal tela As Form, ByVal sBotao As String) As Form
-        Return moPrograma.Dispara(Sub()
-                                      Dim c = Campo(tela, sBotao)
-                                      If Not TypeOf c Is Button Then c = ServidorFixture.Todos(c).OfType(Of Button).First()
-                                      CType(c, Button).PerformClick()
-                                  End Sub)
+        Return moPrograma.Dispara(Sub() Botao(tela, sBotao).PerformClick())
     End Function
 
     ''' <summary>Searches the vehicle list by plate.</summary>
     Private Sub Localiza(ByVal lista As Form, ByVal sPlaca As String)
-        Age(Sub() Campo(lista, "cbVeiculoPlaca").Text = sPlaca)
+        moPrograma.Age(Sub() Campo(lista, "cbVeiculoPlaca").Text = sPlaca)
         Assert.Null(Clica(lista, "btnLocalizar"))
     End Sub
 
@@ -56,11 +41,11 @@ Public Class ProgramaCodigoTests
             Assert.Equal({"VOLKSWAGEN/GOL 1.0"}, moPrograma.NaTela(Function() Coluna(grade, "marcaModeloVeiculo")))
 
             Dim antes = moPrograma.NaTela(Function() moPrograma.MDI.MdiChildren)
-            Age(Sub() Seleciona(grade, 0))
+            moPrograma.Age(Sub() Seleciona(grade, 0))
             Assert.Null(Clica(lista, "mnuPRLObjEditar"))
             Dim edicao = Nova(antes)
             telas.Add(edicao)
-            Age(Sub() Campo(edicao, "txtObservacao").Text = "PARA-CHOQUE AMASSADO, 2 PORTAS")
+            moPrograma.Age(Sub() Campo(edicao, "txtObservacao").Text = "PARA-CHOQUE AMASSADO, 2 PORTAS")
             Assert.Contains("alterado com sucesso", ServidorFixture.Mensagem(Clica(edicao, "btnOK")))
             Assert.Null(moPrograma.Responde("OK"))
             Assert.Equal({"PARA-CHOQUE AMASSADO, 2 PORTAS"}, moPrograma.NaTela(Function() Coluna(grade, "Coluna7")))
@@ -69,7 +54,7 @@ Public Class ProgramaCodigoTests
             Assert.Null(Clica(lista, "mnuPRLObjNovo"))
             Dim novo = Nova(antes)
             telas.Add(novo)
-            Age(Sub() Campo(novo, "cbPlaca").Text = "IJK2L34")
+            moPrograma.Age(Sub() Campo(novo, "cbPlaca").Text = "IJK2L34")
             Dim confirma = Clica(novo, "btnOK")
             Assert.Contains("Confirma a inclusão", ServidorFixture.Mensagem(confirma))
             ' Yes, its first button, in the message box's own words.
@@ -80,7 +65,7 @@ Public Class ProgramaCodigoTests
             Assert.Equal({"9BWAA05U8DP334455", "VOLKSWAGEN/GOL 1.0", "2013", "PRETA"},
                          moPrograma.NaTela(Function() {"chassiVeiculo", "marcaModeloVeiculo", "anoModeloVeiculo", "corVeiculo"}.Select(Function(c) Coluna(grade, c).Single()).ToArray()))
         Finally
-            Fecha(telas)
+            moPrograma.Fecha(telas.ToArray())
         End Try
     End Sub
 
@@ -109,7 +94,7 @@ Public Class ProgramaCodigoTests
             Next
             Dim certidao = moPrograma.Dispara(Sub() linha.Controls(3).Controls(0).Text = "IXY9Z87")
             If certidao IsNot Nothing Then
-                Age(Sub() Campo(certidao, "txtCertidao").Text = "CB2024000123")
+                moPrograma.Age(Sub() Campo(certidao, "txtCertidao").Text = "CB2024000123")
                 Assert.Null(moPrograma.Responde("Salvar"))
             End If
             Assert.Equal({"AUTOMÓVEL", "VOLKSWAGEN", "GOL 1.0", "2012"}, moPrograma.NaTela(Function() {4, 6, 7, 8}.Select(Function(i) linha.Controls(i).Controls(0).Text).ToArray()))
@@ -127,7 +112,7 @@ Public Class ProgramaCodigoTests
                     Case "FrmDocOrigemAnexar"
                         Dim arquivo = IO.Path.Combine(IO.Path.GetTempPath(), "origem_nf_1002.pdf")
                         IO.File.WriteAllText(arquivo, "%PDF-1.4")
-                        Age(Sub()
+                        moPrograma.Age(Sub()
                                 Campo(j, "txtArquivo").Text = arquivo
                                 Campo(j, "txtDescricao").Text = "FATURA DO LEILÃO"
                             End Sub)
@@ -144,7 +129,7 @@ Public Class ProgramaCodigoTests
             Assert.Contains("incluído(s) com sucesso", aviso)
             Assert.Contains(componente, doVeiculo())
         Finally
-            Fecha(telas)
+            moPrograma.Fecha(telas.ToArray())
         End Try
     End Sub
 
@@ -157,12 +142,12 @@ Public Class ProgramaCodigoTests
         Try
             Localiza(lista, "IAB1C23")
             Dim acoes = Function() moPrograma.NaTela(Function() {"mnuPRLObjDetalhes", "mnuPRLObjEditar"}.Select(Function(n) Campo(lista, n).Enabled).ToArray())
-            Age(Sub() Grade(Campo(lista, "dtgVeiculos")).ClearSelection())
+            moPrograma.Age(Sub() Grade(Campo(lista, "dtgVeiculos")).ClearSelection())
             Assert.Equal({False, False}, acoes())
-            Age(Sub() Seleciona(Campo(lista, "dtgVeiculos"), 0))
+            moPrograma.Age(Sub() Seleciona(Campo(lista, "dtgVeiculos"), 0))
             Assert.Equal({True, True}, acoes())
         Finally
-            Fecha({lista})
+            moPrograma.Fecha({lista})
         End Try
     End Sub
 
@@ -191,7 +176,7 @@ Public Class ProgramaCodigoTests
             Assert.Equal({"IGH5J67", "9BWAB05U2CT112244", "00456789123", "GOL 1.0", "2012", "PRETA", "FAROL DIREITO QUEBRADO, 2ª VIA DO CRV"},
                          moPrograma.NaTela(Function() Textos(tela, "txtPlaca", "txtChassi", "txtRenavam", "txtModelo", "txtAnoModelo", "txtCor", "txtObservacao")))
         Finally
-            Fecha({tela})
+            moPrograma.Fecha({tela})
         End Try
     End Sub
 
@@ -208,7 +193,7 @@ Public Class ProgramaCodigoTests
             Assert.Null(moPrograma.Responde("Fechar"))
             Assert.Null(moPrograma.Responde("Fechar"))
         Finally
-            Fecha({sobre})
+            moPrograma.Fecha({sobre})
         End Try
     End Sub
 End Class

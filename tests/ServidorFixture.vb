@@ -179,6 +179,35 @@ Public Class ServidorFixture
         Loop
     End Function
 
+    ''' <summary>Acts on the program's UI thread.</summary>
+    Public Sub Age(ByVal acao As Action)
+        NaTela(Function()
+                   acao()
+                   Return True
+               End Function)
+    End Sub
+
+    '''
+    ''' Waits until the condition holds: what an action does after the window the fixture saw it
+    ''' open (the program's waits let queued calls run in between).
+    '''
+    Public Sub Espera(ByVal pronto As Func(Of Boolean))
+        Dim limite As Date = Now.AddSeconds(60)
+        Do Until NaTela(pronto)
+            If Now > limite Then Throw New Sdk.XunitException("A ação não terminou.")
+            Thread.Sleep(100)
+        Loop
+    End Sub
+
+    ''' <summary>Closes the windows a test opened (those still open).</summary>
+    Public Sub Fecha(ByVal ParamArray telas As Form())
+        Age(Sub()
+                For Each tela In telas.Where(Function(t) t IsNot Nothing AndAlso Not t.IsDisposed)
+                    tela.Close()
+                Next
+            End Sub)
+    End Sub
+
     ''' <summary>Clicks the menu item and gives the window it opened (a new MDI child or a modal window).</summary>
     Public Function Menu(ByVal sNome As String) As Form
         Dim antes = NaTela(Function() Application.OpenForms.Cast(Of Form).ToList())
@@ -227,6 +256,12 @@ End Class
 Public Module Tela
     Public Function Campo(ByVal tela As Control, ByVal nome As String) As Control
         Return tela.Controls.Find(nome, True).Single()
+    End Function
+
+    ''' <summary>The button of that name: itself, or the one inside a prButton.</summary>
+    Public Function Botao(ByVal tela As Control, ByVal nome As String) As Button
+        Dim c = Campo(tela, nome)
+        Return If(TryCast(c, Button), ServidorFixture.Todos(c).OfType(Of Button).Single())
     End Function
 
     Public Function Textos(ByVal tela As Control, ByVal ParamArray nomes As String()) As String()

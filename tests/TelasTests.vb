@@ -18,15 +18,6 @@ Public Class TelasTests
         Return tela
     End Function
 
-    Private Sub Fecha(ByVal ParamArray telas As Form())
-        moPrograma.NaTela(Function()
-                   For Each tela In telas
-                       tela.Close()
-                   Next
-                   Return True
-               End Function)
-    End Sub
-
     <Fact>
     Public Sub ConsultaVeiculo_CriterioMostraSuaCaixaEPlacaPreencheAsDuasBases()
         Dim tela = moPrograma.NaTela(Function() Abre(New MIVOVIA.FrmConsultaVeiculo))
@@ -49,7 +40,7 @@ Public Class TelasTests
             Assert.StartsWith("ALIENA", dados(3))
             Assert.StartsWith("BX", dados(5))
         Finally
-            Fecha(tela)
+            moPrograma.Fecha(tela)
         End Try
     End Sub
 
@@ -68,7 +59,7 @@ Public Class TelasTests
                               End Function)
             Assert.Equal({"Detalhes Componente [4]"}, detalhes.Select(Function(f) f.Text))
         Finally
-            Fecha(detalhes.Concat({tela}).ToArray())
+            moPrograma.Fecha(detalhes.Concat({tela}).ToArray())
         End Try
     End Sub
 End Class

@@ -12,18 +12,6 @@ Public Class TrabalhosTests
         moPrograma = fixture
     End Sub
 
-    ''' <summary>Acts on the program's UI thread.</summary>
-    Private Sub Age(ByVal acao As Action)
-        moPrograma.NaTela(Function()
-                              acao()
-                              Return True
-                          End Function)
-    End Sub
-
-    Private Sub Fecha(ByVal ParamArray telas As Form())
-        Age(Sub() Array.ForEach(telas.Where(Function(t) t IsNot Nothing).ToArray(), Sub(t) t.Close()))
-    End Sub
-
     ''' <summary>Picks the item of that text in a prCombo's list, as the user does.</summary>
     Private Shared Sub Escolhe(ByVal combo As Control, ByVal sTexto As String)
         Dim lista = combo.Controls.OfType(Of ComboBox).Single()
@@ -84,7 +72,7 @@ Public Class TrabalhosTests
     Public Sub TabelasLocais_SimCarregaTiposModelosEComponentes()
         moPrograma.Entra(Operador.Credenciado)
         ' As in a new session (another test may have loaded them).
-        Age(Sub() SELTETOR.ListasEstaticas.CarregamentoCompleto = False)
+        moPrograma.Age(Sub() SELTETOR.ListasEstaticas.CarregamentoCompleto = False)
         Assert.IsType(Of SELTETOR.FrmAvisoCarga)(moPrograma.Menu("mnuTabelasLocais"))
         Assert.Null(moPrograma.Responde("Sim"))
 
@@ -112,14 +100,14 @@ Public Class TrabalhosTests
                                             End Function)
             Assert.Equal({({"AUTOMÓVEL"}), ({"FIAT"}), ({"UNO MILLE FIRE"})}, achados)
 
-            Age(Sub() CType(Campo(tela, "rbComeca"), RadioButton).Checked = True)
+            moPrograma.Age(Sub() CType(Campo(tela, "rbComeca"), RadioButton).Checked = True)
             Dim aviso = moPrograma.Dispara(Sub() CType(Campo(tela, "btnLocalizar"), Button).PerformClick())
             Assert.NotNull(aviso)
             Assert.Contains("Nenhum modelo encontrado.", ServidorFixture.Mensagem(aviso))
             Assert.Null(moPrograma.Responde("OK"))
             Assert.Empty(moPrograma.NaTela(Function() Coluna(Campo(tela, "dtgMarcaModelo"), "nomeModelo")))
         Finally
-            Fecha(tela)
+            moPrograma.Fecha(tela)
         End Try
     End Sub
 
@@ -130,16 +118,12 @@ Public Class TrabalhosTests
         moPrograma.Entra(Operador.Administracao)
         Dim tela = moPrograma.Menu("mnuConsultaNfe")
         Try
-            Age(Sub()
+            moPrograma.Age(Sub()
                     Campo(tela, "txtChavePesquisa").Text = "4324 0377 8889 9900 0160 5500 1000 0010 0110 0001 0010"
                     CType(Campo(tela, "btnPesquisar"), Button).PerformClick()
                 End Sub)
             ' The search runs on the form's BackgroundWorker; the button comes back when it ends.
-            Dim limite As Date = Now.AddSeconds(60)
-            Do Until moPrograma.NaTela(Function() Campo(tela, "btnPesquisar").Enabled)
-                If Now > limite Then Throw New Sdk.XunitException("A pesquisa da nota não terminou.")
-                Threading.Thread.Sleep(100)
-            Loop
+            moPrograma.Espera(Function() Campo(tela, "btnPesquisar").Enabled)
             Assert.Equal({"1001", "SEGURADORA PAMPA S.A.", "DESMONTE CENTRAL LTDA"}, moPrograma.NaTela(Function() Textos(tela, "txtDanfeNumero", "txtDanfeIdentificacaoEmitente", "txtDestNome")))
 
             Dim item = moPrograma.NaTela(Function()
@@ -149,7 +133,7 @@ Public Class TrabalhosTests
                                          End Function)
             Assert.Equal({"FIAT UNO MILLE FIRE", "CHASSI 9BD15822AB1234567"}, item)
         Finally
-            Fecha(tela)
+            moPrograma.Fecha(tela)
             moPrograma.Entra(Operador.Credenciado)
         End Try
     End Sub
@@ -162,18 +146,18 @@ Public Class TrabalhosTests
         Dim telas As New List(Of Form)
         Try
             telas.Add(moPrograma.Menu("mnuRelatorioDesmonteComponente"))
-            Age(Sub() Escolhe(Campo(telas(0), "cbTipoVeiculo"), "AUTOMÓVEL"))
+            moPrograma.Age(Sub() Escolhe(Campo(telas(0), "cbTipoVeiculo"), "AUTOMÓVEL"))
             telas.Add(Ok(telas(0)))
             Dim componentes = moPrograma.NaTela(Function() Linhas(telas(1)))
             Assert.Superset(New HashSet(Of String) From {"CONJUNTO CHASSI/MONOBLOCO | AUTOMÓVEL | S", "MOTOR COMPLETO | AUTOMÓVEL | S"}, componentes.ToHashSet())
             Assert.All(componentes, Sub(c) Assert.EndsWith(" | AUTOMÓVEL | S", c))
 
             telas.Add(moPrograma.Menu("mnuRelatorioDesmonteEstoque"))
-            Age(Sub() Escolhe(Campo(telas(2), "cbCredenciado"), "24002"))
+            moPrograma.Age(Sub() Escolhe(Campo(telas(2), "cbCredenciado"), "24002"))
             telas.Add(Ok(telas(2)))
             Assert.Equal({"4 | MOTOR"}, moPrograma.NaTela(Function() Linhas(telas(3))))
         Finally
-            Fecha(telas.ToArray())
+            moPrograma.Fecha(telas.ToArray())
         End Try
     End Sub
 
@@ -194,7 +178,7 @@ Public Class TrabalhosTests
             Assert.Equal({"Marca: FIAT", "Modelo: UNO MILLE FIRE"}, resultado.Skip(4).Take(2))
             Assert.Matches("^Tempo de Execução: \d\d:\d\d:\d\d$", resultado.Last())
         Finally
-            Fecha(tela)
+            moPrograma.Fecha(tela)
             moPrograma.Entra(Operador.Credenciado)
         End Try
     End Sub
