@@ -1052,7 +1052,7 @@ Public Class prBaseCombo
                         ' When ValueMember is set, the text is still compared with the
                         ' DisplayMember property, because the text shows display values.
                         If Me.ComboBox1.ValueMember <> "" Then
-                            If CallByName(Me.ComboBox1.Items(x), Me.ComboBox1.DisplayMember, CallType.Get).ToString = Me.ComboBox1.Text.Trim Then
+                            If Convert.ToString(CallByName(Me.ComboBox1.Items(x), Me.ComboBox1.DisplayMember, CallType.Get)) = Me.ComboBox1.Text.Trim Then
                                 Me.ComboBox1.SelectedIndex = x
                                 Exit For
                             End If
