@@ -155,6 +155,8 @@ Public Class EstoqueTests
         Dim tela = moPrograma.Menu("mnuEstoque")
         Dim detalhes As Form = Nothing
         Try
+            ' Limpar picks the combos' blank entries: the search lists as it does by default.
+            Assert.Null(Clica(tela, "btnLimpar"))
             Assert.Null(Clica(tela, "btnLocalizar"))
             EscolheLinha(tela, "colCodEstoque", "5")
             Dim obs = Clica(tela, "mnuPRLObjObs")

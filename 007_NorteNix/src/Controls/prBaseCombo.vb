@@ -1407,6 +1407,9 @@ Public Class prBaseCombo
                 ' FindStringExact sets mbFinding. While it is set, CItemCombo items are matched on
                 ' RawItem rather than on the text they display.
                 If TypeOf e.ListItem Is CItemCombo AndAlso mbFinding Then e.Value = DirectCast(e.ListItem, CItemCombo).RawItem
+                ' An item whose display value is Nothing (a blank entry) reads "", as under .NET; Mono
+                ' hands the item itself here as the value, which would show its type name.
+                If e.Value Is e.ListItem AndAlso ComboBox1.DisplayMember <> "" AndAlso TypeDescriptor.GetProperties(e.ListItem).Find(ComboBox1.DisplayMember, True) IsNot Nothing Then e.Value = ""
             End If
         Catch ex As Exception
             FunGen.TrataErro(ex)
