@@ -97,6 +97,21 @@ Public Class prBaseCombo
         End Sub
 
         ''' <summary>
+        ''' .NET gives an entry whose display value is Nothing (a blank entry) no text, so there ""
+        ''' selects no entry and a list keeps its choice. Mono's search finds the blank, which reads "".
+        ''' </summary>
+        Public Overrides Property Text() As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(ByVal value As String)
+                If DropDownStyle = ComboBoxStyle.DropDownList AndAlso value IsNot Nothing AndAlso value = "" AndAlso FindStringExact("") >= 0 _
+                    AndAlso FilterItemOnProperty(Items(FindStringExact("")), DisplayMember) Is Nothing Then Exit Property
+                MyBase.Text = value
+            End Set
+        End Property
+
+        ''' <summary>
         ''' Mono raises no TextChanged when a choice changes the text of a DropDownList; the screens
         ''' load on TextChanged, so a choice that changed the text raises it here.
         ''' </summary>
