@@ -33,6 +33,8 @@ Public Class HospedeiroTests
         ' Preferências lists the machine's printers after the default entry; its "Bancos de Dados"
         ' button opens the local database.
         Dim pref = moPrograma.Menu("mnuAPropriedades")
+        Dim marcas = Function() moPrograma.NaTela(Function() {"chkImpPreview", "chkMenorAreaImp"}.Select(Function(c) CType(Campo(pref, c), CheckBox).Checked).ToArray())
+        Dim escolhas = marcas().Select(Function(m) Not m).ToArray()
         Try
             Dim impressoras = moPrograma.NaTela(Function() CType(Campo(pref, "cboImpPadrao"), NorteNix.Controls.Gerais.prCombo).Items.Cast(Of NorteNix.MDI.Configuracoes.PreferenciasED).Select(Function(i) i.ImpNome).ToArray())
             Assert.Equal({"Usar impressora padrão do Windows"}.Concat(Drawing.Printing.PrinterSettings.InstalledPrinters.Cast(Of String)), impressoras)
@@ -41,6 +43,8 @@ Public Class HospedeiroTests
             moPrograma.Fecha(bancos)
             moPrograma.NaTela(Function()
                                   CType(Campo(pref, "txtQuantHist"), NumericUpDown).Value = 7
+                                  CType(Campo(pref, "chkImpPreview"), CheckBox).Checked = escolhas(0)
+                                  CType(Campo(pref, "chkMenorAreaImp"), CheckBox).Checked = escolhas(1)
                                   Return True
                               End Function)
             Assert.Null(moPrograma.Responde("OK"))
@@ -51,6 +55,7 @@ Public Class HospedeiroTests
         ' OK saved them: Preferências opens with what was saved.
         pref = moPrograma.Menu("mnuAPropriedades")
         Assert.Equal(7D, moPrograma.NaTela(Function() CType(Campo(pref, "txtQuantHist"), NumericUpDown).Value))
+        Assert.Equal(escolhas, marcas())
         moPrograma.Responde("Cancelar")
 
         Dim sobre = moPrograma.Menu("mnuASobre")

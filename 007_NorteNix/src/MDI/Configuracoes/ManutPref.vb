@@ -31,7 +31,8 @@ Namespace MDI.Configuracoes
         Private ReadOnly Property NomeArquivo() As String
             Get
                 ' For system "X" the file is NorteNix.X.Prefs.xml in the program's common folder (TELTALIX\D1\Comum).
-                Return NorteNix.Util.Paths.CaminhoD1("NorteNix." & msSistema & ".Prefs.xml")
+                ' The separators are the system's own, so File.Exists finds it where "\" is not one.
+                Return NorteNix.Util.Paths.CaminhoD1("NorteNix." & msSistema & ".Prefs.xml").Replace("\"c, System.IO.Path.DirectorySeparatorChar)
             End Get
         End Property
         Private Function VerificaExistenciaArquivo() As Boolean
