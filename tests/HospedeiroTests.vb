@@ -74,6 +74,20 @@ Public Class HospedeiroTests
             moPrograma.Fecha(autorizacoes, ajuda)
         End Try
 
+        ' A list's Ajuda › Autorizações lists its menu items with their permissions.
+        Dim grupos = moPrograma.Menu("mnuGrupo")
+        moPrograma.Dispara(Sub() Botao(grupos, "btnAjuda").PerformClick())
+        ajuda = Filha(Of Form)("Ajuda")
+        moPrograma.Dispara(Sub() Botao(ajuda, "btnAutorizacoes").PerformClick())
+        autorizacoes = Filha(Of Form)("Autorizacoes")
+        Try
+            Dim texto = moPrograma.NaTela(Function() Campo(autorizacoes, "txtControleAcesso").Text)
+            Assert.Contains("Novo: CDV/GRUPO(INCLUIR)->Autorizado", texto)
+            Assert.Contains("Editar: CDV/GRUPO(ALTERAR)->Autorizado", texto)
+        Finally
+            moPrograma.Fecha(autorizacoes, ajuda, grupos)
+        End Try
+
         ' Exibir hides and shows the toolbar and the status bar.
         Dim barras = Function() moPrograma.NaTela(Function() {Campo(moPrograma.MDI, "tlbGID").Visible, Campo(moPrograma.MDI, "statusGID").Visible})
         moPrograma.Menu("mnuShowToolBar")

@@ -15,6 +15,7 @@ Namespace Controls.Listas
     ''' </summary>
     <Designer(GetType(prDataGridDesigner))> _
     Partial Public Class prDataGrid
+        Implements IprControleComPermissao
 
 #Region " Enumerações "
         Public Enum OpcoesVisualizacao
@@ -1705,6 +1706,20 @@ Namespace Controls.Listas
                 End If
             Next
         End Sub
+#End Region
+
+#Region " Permissões "
+        ''' <summary>
+        ''' The list's permissions are those of its menu items, which Ajuda › Autorizações lists. A
+        ''' permission refused to the whole list makes it read-only.
+        ''' </summary>
+        Public Sub SetaPermissao(ByVal permissoes As NorteNix.Servidor.Permissoes.Permissao) Implements IprControleComPermissao.SetaPermissao
+            If permissoes IsNot Nothing AndAlso Not permissoes.Autorizado() Then Me.ReadOnly = True
+        End Sub
+
+        Public Function InfoPermissao() As String Implements IprControleComPermissao.InfoPermissao
+            Return moTrataMenu.InfoPermissao()
+        End Function
 #End Region
 
 #Region " Ciclo de vida "
