@@ -343,7 +343,11 @@ Public Class CadastrosTests
             moPrograma.Responde("OK")
             Assert.Contains("MAZDA", Lista(marcas, "dtgFavoritos", "nomeMarca"))
             Assert.DoesNotContain("MAZDA", moPrograma.NaTela(Function() ServidorFixture.Todos(Campo(marcas, "cboNaoFavorita")).OfType(Of ComboBox).First().Items.Cast(Of Object).Select(Function(m) CStr(CType(m, Object).nomeMarca)).ToArray()))
-            Escolhe(marcas, "dtgFavoritos", "nomeMarca", "HONDA")
+            ' Ativar goes to the ticked brands.
+            moPrograma.NaTela(Function()
+                                  Seleciona(Campo(marcas, "dtgFavoritos"), Array.IndexOf(Coluna(Campo(marcas, "dtgFavoritos"), "nomeMarca"), "HONDA")).Cells(0).Value = True
+                                  Return True
+                              End Function)
             Clica(marcas, "mnuPRLObjAtivar")
             moPrograma.Responde("OK")
             Assert.Equal("Ativo", Lista(marcas, "dtgFavoritos", "tpSituacao")(Array.IndexOf(Lista(marcas, "dtgFavoritos", "nomeMarca"), "HONDA")))

@@ -45,6 +45,18 @@ Public Class EstoqueTests
                           End Function)
     End Sub
 
+    ''' <summary>Ticks the rows of those parts as a click on their box does.</summary>
+    Private Sub Marca(ByVal tela As Control, ByVal ParamArray pecas As String())
+        moPrograma.NaTela(Function()
+                              Dim grid = Grade(Campo(tela, "dgvLista"))
+                              For Each p In pecas
+                                  grid.CurrentCell = grid.Rows(Array.IndexOf(Coluna(grid, "nomePeca"), p)).Cells(0)
+                                  GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {New DataGridViewCellEventArgs(0, grid.CurrentCell.RowIndex)})
+                              Next
+                              Return True
+                          End Function)
+    End Sub
+
     Private Function Celula(ByVal tela As Control, ByVal sChave As String, ByVal valor As String, ByVal sColuna As String) As String
         Return moPrograma.NaTela(Function()
                                      Dim grid = Grade(Campo(tela, "dgvLista"))
@@ -250,14 +262,19 @@ Public Class EstoqueTests
         moPrograma.Entra(Operador.Credenciado)
         Dim tela = moPrograma.Menu("mnuInventarioEstoque")
         Try
-            Digita(tela, "txtPeca", "PORTA")
             Assert.Null(Clica(tela, "btnLocalizar"))
-            EscolheLinha(tela, "nomePeca", "PORTA DE")
+            ' The ticked parts take the note, not the highlighted row: one ticked offers its own note.
+            Marca(tela, "PORTA DE")
+            EscolheLinha(tela, "nomePeca", "BANCO D")
             Dim obs = Clica(tela, "mnuPRLObjObs")
+            Assert.Equal("PORTA COM AMASSADO LEVE", moPrograma.NaTela(Function() Campo(obs, "txtTextoInformado").Text))
+            Assert.Null(moPrograma.Responde("Não"))
+            Marca(tela, "MOTOR")
+            obs = Clica(tela, "mnuPRLObjObs")
             Digita(obs, "txtTextoInformado", "CONFERIDA NA PRATELEIRA B")
             Assert.Contains("Alteração realizada com sucesso.", ServidorFixture.Mensagem(moPrograma.Responde("Salvar")))
             Assert.Null(moPrograma.Responde("OK"))
-            Assert.Equal("CONFERIDA NA PRATELEIRA B", Celula(tela, "nomePeca", "PORTA DE", "txtObs"))
+            Assert.Equal({"CONFERIDA NA PRATELEIRA B", "CONFERIDA NA PRATELEIRA B", ""}, {"MOTOR", "PORTA DE", "BANCO D"}.Select(Function(p) Celula(tela, "nomePeca", p, "txtObs")))
         Finally
             moPrograma.Fecha(tela)
         End Try

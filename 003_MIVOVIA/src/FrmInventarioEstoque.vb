@@ -136,8 +136,10 @@ Public Class FrmInventarioEstoque
     End Sub
 
     Private Sub HabilitaMenus() Handles dtgInventario.HabilitaItensMenuLista, dtgInventario.ItemCheckBoxChanged, dtgInventario.SelectionChanged
+        Dim iLinhas(-1) As Integer
         dtgInventario.getItemMenu("mnuPRLObjDetalhes").Enabled = (dtgInventario.ContaItensSelecionados = 1)
-        dtgInventario.getItemMenu("mnuPRLObjObs").Enabled = (dtgInventario.ContaItensSelecionados > 0)
+        ' Observações goes to the ticked parts.
+        dtgInventario.getItemMenu("mnuPRLObjObs").Enabled = dtgInventario.RetornaIndicesSelecionados(iLinhas)
     End Sub
 
 #End Region

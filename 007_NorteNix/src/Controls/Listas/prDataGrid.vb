@@ -1275,11 +1275,12 @@ Namespace Controls.Listas
 
         ''' <summary>
         ''' Fills aIndices with the numbers of the selected rows, in row order; True when any is.
+        ''' With CheckBoxes the rows chosen are the ticked ones.
         ''' </summary>
         Public Function RetornaIndicesSelecionados(ByRef aIndices() As Integer) As Boolean
             Dim oIndices As New List(Of Integer)
             For Each oLinha As DataGridViewRow In dgvLista.Rows
-                If oLinha.Selected Then oIndices.Add(oLinha.Index + Base)
+                If If(mbCheckBoxes, CBool(If(oLinha.Cells(0).Value, False)), oLinha.Selected) Then oIndices.Add(oLinha.Index + Base)
             Next
             aIndices = oIndices.ToArray
             Return aIndices.Length > 0
@@ -1334,6 +1335,11 @@ Namespace Controls.Listas
             If dgvLista.IsCurrentCellDirty AndAlso TypeOf dgvLista.CurrentCell Is DataGridViewCheckBoxCell Then
                 dgvLista.CommitEdit(DataGridViewDataErrorContexts.Commit)
             End If
+        End Sub
+
+        Private Sub dgvLista_CellContentClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles dgvLista.CellContentClick
+            ' Mono's check box cell takes the click without marking itself dirty: its tick is committed here.
+            If mbCheckBoxes AndAlso e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 Then dgvLista.CommitEdit(DataGridViewDataErrorContexts.Commit)
         End Sub
 
         Private Sub dgvLista_UserDeletingRow(ByVal sender As Object, ByVal e As DataGridViewRowCancelEventArgs) Handles dgvLista.UserDeletingRow
