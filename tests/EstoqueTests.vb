@@ -240,10 +240,12 @@ Public Class EstoqueTests
     Public Sub ExportarEstoque_ArquivoTrazAAvaliacaoDoRTEOPatio()
         moPrograma.Entra(Operador.Credenciado)
         Dim tela = moPrograma.Menu("mnuExportarEstoque")
-        Dim arquivo = IO.Path.GetFullPath("POSICAOESTOQUE.CSV")
+        ' The folder keeps the case it is typed in.
+        Dim pasta = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "posicao" & Guid.NewGuid.ToString("N"))).FullName
+        Dim arquivo = IO.Path.Combine(pasta, "POSICAOESTOQUE.CSV")
         Try
             Assert.Contains("PÁTIO PRINCIPAL", moPrograma.NaTela(Function() ServidorFixture.Todos(Campo(tela, "cbPatio")).OfType(Of ComboBox).Single().Items.Cast(Of Object).Select(Function(i) i.ToString()).ToArray()))
-            Digita(tela, "prLocalArquivo", ".")
+            Digita(tela, "prLocalArquivo", pasta)
             Digita(tela, "prNomeArquivo", "POSICAOESTOQUE")
             Assert.Contains("Arquivo gerado com sucesso!", ServidorFixture.Mensagem(Clica(tela, "btnOK")))
             Assert.Null(moPrograma.Responde("OK"))
@@ -253,7 +255,7 @@ Public Class EstoqueTests
             Assert.EndsWith("PRINCIPAL;", linha)
         Finally
             moPrograma.Fecha(tela)
-            IO.File.Delete(arquivo)
+            IO.Directory.Delete(pasta, True)
         End Try
     End Sub
 

@@ -267,7 +267,7 @@ Partial Class FrmExportarEstoque
         Me.prLocalArquivo.ScrollBars = System.Windows.Forms.ScrollBars.None
         Me.prLocalArquivo.SelTextNoFoco = False
         Me.prLocalArquivo.Size = New System.Drawing.Size(403, 20)
-        Me.prLocalArquivo.SomenteMaiusculas = True
+        Me.prLocalArquivo.SomenteMaiusculas = False
         Me.prLocalArquivo.TabelaCaracteres = NorteNix.Controls.prBaseText.UsoTabelaCaracteres.Alfabetica
         Me.prLocalArquivo.TabIndex = 0
         Me.prLocalArquivo.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
