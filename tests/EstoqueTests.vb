@@ -252,7 +252,8 @@ Public Class EstoqueTests
             ' Item 1, the chassis the technician evaluated on 08/03/2024, in the main yard.
             Dim linha = IO.File.ReadAllLines(arquivo, Text.Encoding.Default).Single(Function(l) l.Contains(";1;06/03/2024;"))
             Assert.StartsWith("CONJ. CHASSI/MONOBLOCO;FIAT;UNO MILLE FIRE;2010;IAB1C23/9BD15822AB1234567;ACEITO;N;N;1;06/03/2024;1001/1;S;SIM;08/03/2024;", linha)
-            Assert.EndsWith("PRINCIPAL;", linha)
+            ' Its accents as written (the pt-BR locale makes the default encoding UTF-8).
+            Assert.EndsWith(";PÁTIO PRINCIPAL;", linha)
         Finally
             moPrograma.Fecha(tela)
             IO.Directory.Delete(pasta, True)
