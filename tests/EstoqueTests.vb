@@ -45,6 +45,18 @@ Public Class EstoqueTests
                           End Function)
     End Sub
 
+    ''' <summary>Ticks the rows of those parts as a click on their box does.</summary>
+    Private Sub Marca(ByVal tela As Control, ByVal ParamArray pecas As String())
+        moPrograma.NaTela(Function()
+                              Dim grid = Grade(Campo(tela, "dgvLista"))
+                              For Each p In pecas
+                                  grid.CurrentCell = grid.Rows(Array.IndexOf(Coluna(grid, "nomePeca"), p)).Cells(0)
+                                  GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {New DataGridViewCellEventArgs(0, grid.CurrentCell.RowIndex)})
+                              Next
+                              Return True
+                          End Function)
+    End Sub
+
     Private Function Celula(ByVal tela As Control, ByVal sChave As String, ByVal valor As String, ByVal sColuna As String) As String
         Return moPrograma.NaTela(Function()
                                      Dim grid = Grade(Campo(tela, "dgvLista"))
@@ -230,20 +242,23 @@ Public Class EstoqueTests
     Public Sub ExportarEstoque_ArquivoTrazAAvaliacaoDoRTEOPatio()
         moPrograma.Entra(Operador.Credenciado)
         Dim tela = moPrograma.Menu("mnuExportarEstoque")
-        Dim arquivo = IO.Path.GetFullPath("POSICAOESTOQUE.CSV")
+        ' The folder keeps the case it is typed in.
+        Dim pasta = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "posicao" & Guid.NewGuid.ToString("N"))).FullName
+        Dim arquivo = IO.Path.Combine(pasta, "POSICAOESTOQUE.CSV")
         Try
             Assert.Contains("PÁTIO PRINCIPAL", moPrograma.NaTela(Function() ServidorFixture.Todos(Campo(tela, "cbPatio")).OfType(Of ComboBox).Single().Items.Cast(Of Object).Select(Function(i) i.ToString()).ToArray()))
-            Digita(tela, "prLocalArquivo", ".")
+            Digita(tela, "prLocalArquivo", pasta)
             Digita(tela, "prNomeArquivo", "POSICAOESTOQUE")
             Assert.Contains("Arquivo gerado com sucesso!", ServidorFixture.Mensagem(Clica(tela, "btnOK")))
             Assert.Null(moPrograma.Responde("OK"))
             ' Item 1, the chassis the technician evaluated on 08/03/2024, in the main yard.
             Dim linha = IO.File.ReadAllLines(arquivo, Text.Encoding.Default).Single(Function(l) l.Contains(";1;06/03/2024;"))
             Assert.StartsWith("CONJ. CHASSI/MONOBLOCO;FIAT;UNO MILLE FIRE;2010;IAB1C23/9BD15822AB1234567;ACEITO;N;N;1;06/03/2024;1001/1;S;SIM;08/03/2024;", linha)
-            Assert.EndsWith("PRINCIPAL;", linha)
+            ' Its accents as written (the pt-BR locale makes the default encoding UTF-8).
+            Assert.EndsWith(";PÁTIO PRINCIPAL;", linha)
         Finally
             moPrograma.Fecha(tela)
-            IO.File.Delete(arquivo)
+            IO.Directory.Delete(pasta, True)
         End Try
     End Sub
 
@@ -252,14 +267,19 @@ Public Class EstoqueTests
         moPrograma.Entra(Operador.Credenciado)
         Dim tela = moPrograma.Menu("mnuInventarioEstoque")
         Try
-            Digita(tela, "txtPeca", "PORTA")
             Assert.Null(Clica(tela, "btnLocalizar"))
-            EscolheLinha(tela, "nomePeca", "PORTA DE")
+            ' The ticked parts take the note, not the highlighted row: one ticked offers its own note.
+            Marca(tela, "PORTA DE")
+            EscolheLinha(tela, "nomePeca", "BANCO D")
             Dim obs = Clica(tela, "mnuPRLObjObs")
+            Assert.Equal("PORTA COM AMASSADO LEVE", moPrograma.NaTela(Function() Campo(obs, "txtTextoInformado").Text))
+            Assert.Null(moPrograma.Responde("Não"))
+            Marca(tela, "MOTOR")
+            obs = Clica(tela, "mnuPRLObjObs")
             Digita(obs, "txtTextoInformado", "CONFERIDA NA PRATELEIRA B")
             Assert.Contains("Alteração realizada com sucesso.", ServidorFixture.Mensagem(moPrograma.Responde("Salvar")))
             Assert.Null(moPrograma.Responde("OK"))
-            Assert.Equal("CONFERIDA NA PRATELEIRA B", Celula(tela, "nomePeca", "PORTA DE", "txtObs"))
+            Assert.Equal({"CONFERIDA NA PRATELEIRA B", "CONFERIDA NA PRATELEIRA B", ""}, {"MOTOR", "PORTA DE", "BANCO D"}.Select(Function(p) Celula(tela, "nomePeca", p, "txtObs")))
         Finally
             moPrograma.Fecha(tela)
         End Try

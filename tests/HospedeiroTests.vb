@@ -33,6 +33,8 @@ Public Class HospedeiroTests
         ' Preferências lists the machine's printers after the default entry; its "Bancos de Dados"
         ' button opens the local database.
         Dim pref = moPrograma.Menu("mnuAPropriedades")
+        Dim marcas = Function() moPrograma.NaTela(Function() {"chkImpPreview", "chkMenorAreaImp"}.Select(Function(c) CType(Campo(pref, c), CheckBox).Checked).ToArray())
+        Dim escolhas = marcas().Select(Function(m) Not m).ToArray()
         Try
             Dim impressoras = moPrograma.NaTela(Function() CType(Campo(pref, "cboImpPadrao"), NorteNix.Controls.Gerais.prCombo).Items.Cast(Of NorteNix.MDI.Configuracoes.PreferenciasED).Select(Function(i) i.ImpNome).ToArray())
             Assert.Equal({"Usar impressora padrão do Windows"}.Concat(Drawing.Printing.PrinterSettings.InstalledPrinters.Cast(Of String)), impressoras)
@@ -41,6 +43,8 @@ Public Class HospedeiroTests
             moPrograma.Fecha(bancos)
             moPrograma.NaTela(Function()
                                   CType(Campo(pref, "txtQuantHist"), NumericUpDown).Value = 7
+                                  CType(Campo(pref, "chkImpPreview"), CheckBox).Checked = escolhas(0)
+                                  CType(Campo(pref, "chkMenorAreaImp"), CheckBox).Checked = escolhas(1)
                                   Return True
                               End Function)
             Assert.Null(moPrograma.Responde("OK"))
@@ -51,6 +55,7 @@ Public Class HospedeiroTests
         ' OK saved them: Preferências opens with what was saved.
         pref = moPrograma.Menu("mnuAPropriedades")
         Assert.Equal(7D, moPrograma.NaTela(Function() CType(Campo(pref, "txtQuantHist"), NumericUpDown).Value))
+        Assert.Equal(escolhas, marcas())
         moPrograma.Responde("Cancelar")
 
         Dim sobre = moPrograma.Menu("mnuASobre")
@@ -67,6 +72,20 @@ Public Class HospedeiroTests
             Assert.Contains("Fornecedor", moPrograma.NaTela(Function() Campo(autorizacoes, "txtControleAcesso").Text))
         Finally
             moPrograma.Fecha(autorizacoes, ajuda)
+        End Try
+
+        ' A list's Ajuda › Autorizações lists its menu items with their permissions.
+        Dim grupos = moPrograma.Menu("mnuGrupo")
+        moPrograma.Dispara(Sub() Botao(grupos, "btnAjuda").PerformClick())
+        ajuda = Filha(Of Form)("Ajuda")
+        moPrograma.Dispara(Sub() Botao(ajuda, "btnAutorizacoes").PerformClick())
+        autorizacoes = Filha(Of Form)("Autorizacoes")
+        Try
+            Dim texto = moPrograma.NaTela(Function() Campo(autorizacoes, "txtControleAcesso").Text)
+            Assert.Contains("Novo: CDV/GRUPO(INCLUIR)->Autorizado", texto)
+            Assert.Contains("Editar: CDV/GRUPO(ALTERAR)->Autorizado", texto)
+        Finally
+            moPrograma.Fecha(autorizacoes, ajuda, grupos)
         End Try
 
         ' Exibir hides and shows the toolbar and the status bar.
