@@ -337,7 +337,8 @@ Public Class EstoqueTests
         Dim tela = moPrograma.Menu("mnuLaudoAvalicao")
         Dim folhas As Form() = {}
         Try
-            Escolhe(tela, "cbCredenciado", ServidorFixture.CREDENCIADO)
+            ' The laudo is of the logged dealer's stock: the screen holds that dealer, unchangeable.
+            Assert.Equal({ServidorFixture.CREDENCIADO, "False"}, moPrograma.NaTela(Function() {Campo(tela, "cbCredenciado").Text, CType(Campo(tela, "cbCredenciado"), Object).Enabled.ToString}))
             moPrograma.NaTela(Function()
                                   CType(Campo(tela, "rbSucata"), RadioButton).Checked = True
                                   Return True
@@ -349,6 +350,7 @@ Public Class EstoqueTests
             Dim laudo = folhas.Single()
             Dim chassi = Array.IndexOf(Dados(laudo, "NomeComponente"), "Conj. Chassi/Monobloco")
             Assert.Equal({"0000100000000001", "S", "1001"}, {"CodEstoque", "TpValidacaoRT", "MatriculaAprovador"}.Select(Function(c) Dados(laudo, c)(chassi)))
+            Assert.Equal(ServidorFixture.CREDENCIADO, Parametro(laudo, "codCredenciado"))
         Finally
             moPrograma.Fecha(folhas.Concat({tela}).ToArray())
         End Try

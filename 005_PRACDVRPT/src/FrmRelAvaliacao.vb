@@ -12,7 +12,9 @@ Public Class FrmRelAvaliacao
         InitializeComponent()
 
         Try
-            CCdvGen.montaComboCredenciado(cbCredenciado, True, tpSituacao.NaoDefinido)
+            ' RelAvaliacaoED takes a logged dealer's own stock, so the laudo is of that dealer.
+            CCdvGen.montaComboCredenciado(cbCredenciado, Not CCdvGen.CDVLogado, tpSituacao.NaoDefinido)
+            If CCdvGen.CDVLogado Then cbCredenciado.Value = NorteNix.Servidor.FunServ.getMTM.Cliente : cbCredenciado.Enabled = False
         Catch ex As Exception
             TrataErro(ex)
         End Try
