@@ -289,6 +289,18 @@ Public Class CadastrosTests
         Dim tela = moPrograma.Menu("mnuJanela")
         Dim nova As Form = Nothing
         Try
+            ' Filtered by its occurrence date, 7001 edited in its description keeps its times.
+            Preenche(tela, "txtDtOcorrencia", "20/04/2024")
+            Assert.Null(Clica(tela, "btnLocalizar"))
+            Escolhe(tela, "dtgJanelaIncidente", "nroIncidente", "7001")
+            Assert.Null(Clica(tela, "mnuPRLObjEditar"))
+            nova = Aberta(Of MIVOVIA.FrmJanelaIncidente)()
+            Preenche(nova, "txtDescricao", "INDISPONIBILIDADE DO SERVIÇO DE NF-e E NFC-e")
+            Assert.Contains("Janela de Incidente salva com sucesso.", ServidorFixture.Mensagem(Clica(nova, "btnOK")))
+            moPrograma.Responde("OK")
+            Assert.Equal({"7001", "20/04/2024 08:00", "20/04/2024 12:30"}, {"nroIncidente", "dataInicial", "dataFinal"}.Select(Function(c) Lista(tela, "dtgJanelaIncidente", c).Single()))
+            Preenche(tela, "txtDtOcorrencia", "")
+
             Assert.Null(Clica(tela, "mnuPRLObjNovo"))
             nova = Aberta(Of MIVOVIA.FrmJanelaIncidente)()
             Preenche(nova, "txtNroIncidente", "7003")

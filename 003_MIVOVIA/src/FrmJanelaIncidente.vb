@@ -91,9 +91,9 @@ Public Class FrmJanelaIncidente
             mJanelaED.descricao = txtDescricao.Text.Trim
             mJanelaED.dtOcorrencia = CDate(dtOcorrencia.TextMask)
             mJanelaED.dtOcorrenciaSpecified = True
-            mJanelaED.dthInicial = CDate(dthInicial.TextMask)
+            mJanelaED.dthInicial = CDate(dthInicial.TextMask).Add(mJanelaED.dthInicial.TimeOfDay)
             mJanelaED.dthInicialSpecified = True
-            mJanelaED.dthFinal = CDate(dthFinal.TextMask)
+            mJanelaED.dthFinal = CDate(dthFinal.TextMask).Add(mJanelaED.dthFinal.TimeOfDay)
             mJanelaED.dthFinalSpecified = True
 
             If mTpTela = tpAcaoTela.modInclusao Then

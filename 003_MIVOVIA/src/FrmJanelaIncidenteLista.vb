@@ -85,14 +85,14 @@ Public Class FrmJanelaIncidenteLista
 
             If Not String.IsNullOrEmpty(txtDtOcorrencia.Text) Then
                 vED.dtOcorrenciaSpecified = True
-                vED.dtOcorrencia = CDate(txtDtOcorrencia.Text)
+                vED.dtOcorrencia = CDate(txtDtOcorrencia.TextMask)
                 sTxtCriterios.Append("Data da Ocorrência: " + txtDtOcorrencia.Text)
                 sTxtCriterios.AppendLine()
             End If
 
             If Not String.IsNullOrEmpty(txtDtInicio.Text) Then
                 vED.dthInicialSpecified = True
-                vED.dthInicial = CDate(txtDtInicio.Text)
+                vED.dthInicial = CDate(txtDtInicio.TextMask)
                 sTxtCriterios.Append("Data Início: " + txtDtInicio.Text)
                 sTxtCriterios.AppendLine()
             End If
