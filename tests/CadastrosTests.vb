@@ -169,6 +169,13 @@ Public Class CadastrosTests
         Dim tela = moPrograma.Menu("mnuModeloGenerico")
         Dim editar As Form = Nothing
         Try
+            ' A model still awaiting its generic model opens for the association.
+            Assert.Null(Clica(tela, "btnLocalizar"))
+            moPrograma.NaTela(Function() Seleciona(Campo(tela, "dtgModeloGenerico"), 0))
+            editar = Clica(tela, "mnuPRLObjEditar")
+            Assert.True(TypeOf editar Is MIVOVIA.FrmModeloGenericoEditar, ServidorFixture.Mensagem(editar))
+            moPrograma.Fecha(editar)
+
             Preenche(tela, "rbTodos", True)
             Preenche(tela, "txtModelo", "MAZDA3")
             Assert.Null(Clica(tela, "btnLocalizar"))

@@ -24,7 +24,7 @@ Public Class FrmModeloGenericoEditar
             txtModelo.Text = mModeloED.nomeModelo
             If mModeloED.tipoVeiculoED IsNot Nothing Then txtTipoVeiculo.Text = CCdvGen.descricaoTipoVeiculo(CInt(mModeloED.tipoVeiculoED.codTipoVeiculo))
 
-            MontaComboGenerico(IIf(mModeloED.modeloGenericoED Is Nothing, 0, mModeloED.modeloGenericoED.nroIntModeloGenerico))
+            MontaComboGenerico(If(mModeloED.modeloGenericoED Is Nothing, 0, mModeloED.modeloGenericoED.nroIntModeloGenerico))
         Catch ex As Exception
             FunGen.TrataErro(ex)
         End Try
