@@ -343,6 +343,8 @@ Public Module Loja
     ''' <summary>Fills each nested ED that carries only its key with the stored record (two levels).</summary>
     Public Function Completa(o As Object, Optional nivel As Integer = 2) As Object
         If o Is Nothing Then Return Nothing
+        ' An ED that carries its audit block gets it from its own audit fields (ctrDthInc, ctrDthAtu, ...).
+        If Campos(o.GetType()).ContainsKey("controlePropriedades") Then Define(o, "controlePropriedades", o)
         For Each c In Campos(o.GetType()).Values
             Dim ent = Entidade(c.Tipo)
             If ent Is Nothing OrElse c.Tipo.IsArray OrElse Chave(ent) Is Nothing Then Continue For
