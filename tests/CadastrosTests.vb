@@ -138,6 +138,8 @@ Public Class CadastrosTests
             Assert.Null(Clica(tela, "btnLocalizar"))
             Escolhe(tela, "dtgMarcaModeloRenavam", "codMarcaRenavam", "106010")
             editar = Clica(tela, "mnuPRLObjEditar")
+            ' The record's inclusion shows; it was never updated.
+            Assert.Equal({"02/04/2024 - 00:00:00", ""}, moPrograma.NaTela(Function() Textos(editar, "txtDataHoraInc", "txtDataHoraAtu")))
             Opcao(editar, "cboMarca", "FIAT")
             Dim novo = Clica(editar, "btnNovoModelo")
             Preenche(novo, "prMarcaModelo", "ONIX 1.4")

@@ -382,6 +382,7 @@ Public Class FrmMarcaModeloRenavam
                     cboTipoVeiculo.Value = m_iTipoVeiculo
                 End If
 
+                DadosControle = m_marcaModeloRenavamED.controlePropriedades
             End If
 
         Catch ex As Exception

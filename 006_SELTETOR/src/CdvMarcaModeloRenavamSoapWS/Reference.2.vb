@@ -57,6 +57,8 @@ Namespace CdvMarcaModeloRenavamSoapWS
 
         Private propListaField As propLista
 
+        Private controlePropriedadesField As controlePropriedadesOrg
+
         ''' <summary>
         ''' Once any serialized member of a type has an Order, every serialized member of that type
         ''' needs one. Otherwise XmlSerializer throws when it builds the serializer. The numbers fix
@@ -255,6 +257,20 @@ Namespace CdvMarcaModeloRenavamSoapWS
             Set
                 Me.propListaField = value
                 Me.RaisePropertyChanged("propLista")
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' The audit block of the record, as the base forms show it (inclusion and last update).
+        ''' </summary>
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=11)>  _
+        Public Property controlePropriedades() As controlePropriedadesOrg
+            Get
+                Return Me.controlePropriedadesField
+            End Get
+            Set
+                Me.controlePropriedadesField = value
+                Me.RaisePropertyChanged("controlePropriedades")
             End Set
         End Property
 
@@ -915,5 +931,115 @@ Namespace CdvMarcaModeloRenavamSoapWS
                 Me.RaisePropertyChanged("tpSituacao")
             End Set
         End Property
+    End Class
+
+    ''' <summary>
+    ''' Audit data of a record: when, by which organization and by which operator it was included
+    ''' and last updated. ctrDthAtu is sent only while its Specified flag is True.
+    ''' </summary>
+    <System.SerializableAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.4161.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://remote.cdv.teltalix.com/")>  _
+    Public Class controlePropriedadesOrg
+        Implements System.ComponentModel.INotifyPropertyChanged
+
+        Private ctrDthAtuField As Date
+
+        Private ctrDthAtuSpecifiedField As Boolean
+
+        Private ctrDthIncField As Date
+
+        Private ctrOrgAtuField As String
+
+        Private ctrOrgIncField As String
+
+        Private ctrUsuAtuField As Long
+
+        Private ctrUsuIncField As Long
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=0)>  _
+        Public Property ctrDthAtu() As Date
+            Get
+                Return Me.ctrDthAtuField
+            End Get
+            Set
+                Me.ctrDthAtuField = value
+                Me.RaisePropertyChanged("ctrDthAtu")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+        Public Property ctrDthAtuSpecified() As Boolean
+            Get
+                Return Me.ctrDthAtuSpecifiedField
+            End Get
+            Set
+                Me.ctrDthAtuSpecifiedField = value
+                Me.RaisePropertyChanged("ctrDthAtuSpecified")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=1)>  _
+        Public Property ctrDthInc() As Date
+            Get
+                Return Me.ctrDthIncField
+            End Get
+            Set
+                Me.ctrDthIncField = value
+                Me.RaisePropertyChanged("ctrDthInc")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=2)>  _
+        Public Property ctrOrgAtu() As String
+            Get
+                Return Me.ctrOrgAtuField
+            End Get
+            Set
+                Me.ctrOrgAtuField = value
+                Me.RaisePropertyChanged("ctrOrgAtu")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=3)>  _
+        Public Property ctrOrgInc() As String
+            Get
+                Return Me.ctrOrgIncField
+            End Get
+            Set
+                Me.ctrOrgIncField = value
+                Me.RaisePropertyChanged("ctrOrgInc")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=4)>  _
+        Public Property ctrUsuAtu() As Long
+            Get
+                Return Me.ctrUsuAtuField
+            End Get
+            Set
+                Me.ctrUsuAtuField = value
+                Me.RaisePropertyChanged("ctrUsuAtu")
+            End Set
+        End Property
+
+        <System.Xml.Serialization.XmlElementAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, Order:=5)>  _
+        Public Property ctrUsuInc() As Long
+            Get
+                Return Me.ctrUsuIncField
+            End Get
+            Set
+                Me.ctrUsuIncField = value
+                Me.RaisePropertyChanged("ctrUsuInc")
+            End Set
+        End Property
+
+        Public Event PropertyChanged As System.ComponentModel.PropertyChangedEventHandler Implements System.ComponentModel.INotifyPropertyChanged.PropertyChanged
+
+        Protected Sub RaisePropertyChanged(ByVal propertyName As String)
+            RaiseEvent PropertyChanged(Me, New System.ComponentModel.PropertyChangedEventArgs(propertyName))
+        End Sub
     End Class
 End Namespace
