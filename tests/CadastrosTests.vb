@@ -138,6 +138,8 @@ Public Class CadastrosTests
             Assert.Null(Clica(tela, "btnLocalizar"))
             Escolhe(tela, "dtgMarcaModeloRenavam", "codMarcaRenavam", "106010")
             editar = Clica(tela, "mnuPRLObjEditar")
+            ' The record's inclusion shows; it was never updated.
+            Assert.Equal({"02/04/2024 - 00:00:00", ""}, moPrograma.NaTela(Function() Textos(editar, "txtDataHoraInc", "txtDataHoraAtu")))
             Opcao(editar, "cboMarca", "FIAT")
             Dim novo = Clica(editar, "btnNovoModelo")
             Preenche(novo, "prMarcaModelo", "ONIX 1.4")
@@ -169,6 +171,13 @@ Public Class CadastrosTests
         Dim tela = moPrograma.Menu("mnuModeloGenerico")
         Dim editar As Form = Nothing
         Try
+            ' A model still awaiting its generic model opens for the association.
+            Assert.Null(Clica(tela, "btnLocalizar"))
+            moPrograma.NaTela(Function() Seleciona(Campo(tela, "dtgModeloGenerico"), 0))
+            editar = Clica(tela, "mnuPRLObjEditar")
+            Assert.True(TypeOf editar Is MIVOVIA.FrmModeloGenericoEditar, ServidorFixture.Mensagem(editar))
+            moPrograma.Fecha(editar)
+
             Preenche(tela, "rbTodos", True)
             Preenche(tela, "txtModelo", "MAZDA3")
             Assert.Null(Clica(tela, "btnLocalizar"))
@@ -289,6 +298,18 @@ Public Class CadastrosTests
         Dim tela = moPrograma.Menu("mnuJanela")
         Dim nova As Form = Nothing
         Try
+            ' Filtered by its occurrence date, 7001 edited in its description keeps its times.
+            Preenche(tela, "txtDtOcorrencia", "20/04/2024")
+            Assert.Null(Clica(tela, "btnLocalizar"))
+            Escolhe(tela, "dtgJanelaIncidente", "nroIncidente", "7001")
+            Assert.Null(Clica(tela, "mnuPRLObjEditar"))
+            nova = Aberta(Of MIVOVIA.FrmJanelaIncidente)()
+            Preenche(nova, "txtDescricao", "INDISPONIBILIDADE DO SERVIÇO DE NF-e E NFC-e")
+            Assert.Contains("Janela de Incidente salva com sucesso.", ServidorFixture.Mensagem(Clica(nova, "btnOK")))
+            moPrograma.Responde("OK")
+            Assert.Equal({"7001", "20/04/2024 08:00", "20/04/2024 12:30"}, {"nroIncidente", "dataInicial", "dataFinal"}.Select(Function(c) Lista(tela, "dtgJanelaIncidente", c).Single()))
+            Preenche(tela, "txtDtOcorrencia", "")
+
             Assert.Null(Clica(tela, "mnuPRLObjNovo"))
             nova = Aberta(Of MIVOVIA.FrmJanelaIncidente)()
             Preenche(nova, "txtNroIncidente", "7003")
