@@ -95,9 +95,9 @@ Partial Public Class CdvTVGComponentePassivo
                         MyBase.MaxLength = 21
                         MyBase.TipoTexto = NorteNix.Controls.TipoDigitacao.TextoSemEspaço
                         MyBase.AutoSize = False
-                        ' Dock Fill overrides the earlier size settings from here on, so the box
-                        ' follows the cell's size.
-                        MyBase.Dock = System.Windows.Forms.DockStyle.Fill
+                        ' Dock Top overrides the Top, Left and Width set above; the box keeps its
+                        ' own height (docked to fill, its resize to the cell's height looped).
+                        MyBase.Dock = System.Windows.Forms.DockStyle.Top
                         AddHandler MyBase.TextChanged, AddressOf Me.PlacaChanged
 
                         controleInterno = Me
