@@ -216,6 +216,8 @@ Public Class FrmEstoqueEntradaPorSucata
                         prValidacoes.SetError(cboPlacas, "Informar o número da Certidão de Baixa")
                         Return False
                     End If
+                Else
+                    CCdvGen.CreateWS(GetType(CdvVeiculoSoapWS.VeiculoSoapClient)).altera(frmCertBaixa.veiculoED)
                 End If
                 m_veiVeiculoED = frmCertBaixa.veiculoED
                 Return True

@@ -346,6 +346,8 @@ Partial Public Class CdvTVGComponentePassivo
                             ErroAdicionar("Informar o número da Certidão de Baixa", 3)
                             DesabilitaComponente()
                         End If
+                    Else
+                        CCdvGen.CreateWS(GetType(CdvVeiculoSoapWS.VeiculoSoapClient)).altera(frmCertidao.veiculoED)
                     End If
                     ' The form's vehicle is returned even when no certificate was entered. Nothing
                     ' is returned when the form was already disposed or an error occurred.
