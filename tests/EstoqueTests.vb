@@ -146,7 +146,9 @@ Public Class EstoqueTests
             .veiculoED = New CdvEstoqueSoapWS.veiculoED With {.nroIntVeiculo = 1, .nroIntVeiculoSpecified = True},
             .componenteED = New CdvEstoqueSoapWS.componenteED With {.nroIntComponente = 9, .nroIntComponenteSpecified = True}})
         Dim novo = bancos.OrderBy(Function(b) b.nroSequencialCdv).Last()
-        Assert.Equal({"2", "BANCO DIANTEIRO", "N", "1", "1001/1"}, {CStr(bancos.Length), novo.componenteED.nomeComponente, novo.indAcoplado, CStr(novo.codSitPecaEstoque), novo.notaFiscalEntradaED.nroNumeroInformadoCdv})
+        ' The certificate given in the dialog is the scrap's own from then on.
+        Dim veiculo = CType(CCdvGen.CreateWS(GetType(CdvVeiculoSoapWS.VeiculoSoapClient)), CdvVeiculoSoapWS.VeiculoSoapClient).lista(New CdvVeiculoSoapWS.veiculoED With {.nroIntVeiculo = 1, .nroIntVeiculoSpecified = True}).Single()
+        Assert.Equal({"2", "BANCO DIANTEIRO", "N", "1", "1001/1", "55501"}, {CStr(bancos.Length), novo.componenteED.nomeComponente, novo.indAcoplado, CStr(novo.codSitPecaEstoque), novo.notaFiscalEntradaED.nroNumeroInformadoCdv, veiculo.txtCertidaoBaixa})
     End Sub
 
     <Fact>

@@ -72,7 +72,7 @@ Public Class ProgramaCodigoTests
     ' Job 23: the dealer types the purchase invoice's code and the vehicle's plate into the
     ' component grid (giving the write-off certificate it asks for), picks a component, marks one
     ' accepted loose unit and saves (attaching the invoice's origin document when asked for it): the
-    ' stock gets the item.
+    ' stock gets the item. Then a second round on the same screen.
     <Fact>
     Public Sub EntradaPorComponente_NotaPlacaEComponenteGravamOItem()
         moPrograma.Entra(Operador.Credenciado)
@@ -128,6 +128,23 @@ Public Class ProgramaCodigoTests
             Loop
             Assert.Contains("incluído(s) com sucesso", aviso)
             Assert.Contains(componente, doVeiculo())
+
+            ' A second round: after rows copied and added and then taken away by Limpar, the fresh
+            ' row asks for IMT3K21's certificate once; stored, a new row of it asks no more.
+            For Each sBotao In {"btnCopiar", "btnAdicionar", "btnCopiar", "btnAdicionar", "btnLimpar", "btnOK"}
+                Assert.Null(Clica(tela, sBotao))
+            Next
+            Dim placa = Function() moPrograma.Dispara(Sub()
+                                                         Dim nova = ServidorFixture.Todos(tela).OfType(Of CdvTVGComponentePassivo.TVGRow).Last()
+                                                         nova.Controls(2).Controls(0).Text = "1002/1"
+                                                         nova.Controls(3).Controls(0).Text = "IMT3K21"
+                                                     End Sub)
+            certidao = placa()
+            Assert.IsType(Of FrmCertidaoBaixa)(certidao)
+            moPrograma.Age(Sub() Campo(certidao, "txtCertidao").Text = "CB2024000456")
+            Assert.Null(moPrograma.Responde("Salvar"))
+            Assert.Null(Clica(tela, "btnAdicionar"))
+            Assert.Null(placa())
         Finally
             moPrograma.Fecha(telas.ToArray())
         End Try
