@@ -109,6 +109,7 @@ Public Class CadastrosTests
             Assert.Null(Clica(tela, "mnuPRLObjNovo"))
             Dim nova = moPrograma.NaTela(Function() moPrograma.MDI.MdiChildren.OfType(Of MIVOVIA.FrmMarca).Single())
             Preenche(nova, "txtMarca", "CHERY")
+            Opcao(nova, "cboAgrupador", "FIAT")
             Assert.Contains("Marca salva com sucesso.", ServidorFixture.Mensagem(Clica(nova, "btnOK")))
             moPrograma.Responde("OK")
 
@@ -122,6 +123,15 @@ Public Class CadastrosTests
             Clica(tela, "mnuPRLObjAtivar")
             moPrograma.Responde("OK")
             Assert.Equal({"Ativo"}, Lista(tela, "dtgMarca", "tpSituacao"))
+
+            ' Its site grouper shows in the list, kept through the situation changes; "A MESMA" makes it its own.
+            Assert.Equal({"FIAT"}, Lista(tela, "dtgMarca", "nomeMarcaAgrupadorSite"))
+            Escolhe(tela, "dtgMarca", "nomeMarca", "CHERY")
+            Dim edita = Clica(tela, "mnuPRLObjEditar")
+            Opcao(edita, "cboAgrupador", "A MESMA")
+            Assert.Contains("Marca salva com sucesso.", ServidorFixture.Mensagem(Clica(edita, "btnOK")))
+            moPrograma.Responde("OK")
+            Assert.Equal({"CHERY"}, Lista(tela, "dtgMarca", "nomeMarcaAgrupadorSite"))
         Finally
             moPrograma.Fecha(tela)
         End Try

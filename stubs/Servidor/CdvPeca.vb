@@ -106,6 +106,20 @@ Public Class CdvMarcaSoap
         Return MyBase.inclui(obj)
     End Function
 
+    ''' <summary>A grouper sent unflagged ("A MESMA", FrmMarca) leaves the brand as its own site grouper.</summary>
+    Public Overrides Function altera(obj As Object) As Object
+        If Not Preenchido(obj, "nroIntMarcaAgrupadorSite") Then Define(Guardado(Ent, obj), "nroIntMarcaAgrupadorSite", Nothing)
+        Return MyBase.altera(obj)
+    End Function
+
+    ''' <summary>The brands with the name of their site grouper: their own where they group as themselves.</summary>
+    Public Overrides Function lista(criterio As Object) As Object
+        Return CType(MyBase.lista(criterio), List(Of Object)).Select(Function(m)
+                                                                       Define(m, "nomeMarcaAgrupadorSite", Le(If(PorChave(Ent, Le(m, "nroIntMarcaAgrupadorSite")), m), "nomeMarca"))
+                                                                       Return m
+                                                                   End Function).ToArray()
+    End Function
+
     ''' <summary>The brands of the criterion: a vehicle type that carries only the dealer's code filters none.</summary>
     Public Function listaReduzida(criterio As Object, codCredenciado As String) As Object
         If Not Preenchido(Le(criterio, "tipoVeiculoED"), "codTipoVeiculo") Then Define(criterio, "tipoVeiculoED", Nothing)
