@@ -228,14 +228,20 @@ Public Class CadastrosTests
         moPrograma.Entra(Operador.Administracao)
         Dim tela = moPrograma.Menu("mnuComponenteAdicional")
         Try
+            ' Peça Origem offers the parts others come from; left blank, the type's chassis is the origin.
+            Assert.Contains("MOTOR", moPrograma.NaTela(Function() ServidorFixture.Todos(Campo(tela, "cboOriginaria")).OfType(Of ComboBox).Single().Items.Cast(Of Object).Select(Function(p) CStr(CType(p, Object).nomeReduzido)).ToArray()))
             Opcao(tela, "cboPeca", "ANTENA")
             Assert.DoesNotContain("AUTO", Tipos(tela, "lstTiposVeiculoComponentizado"))
             EscolheTipo(tela, "lstTiposVeiculoNaoComponentizado", "AUTO")
             Assert.Null(Clica(tela, "btnAdicionar"))
             Dim conferencia = Clica(tela, "btnOK")
-            Assert.Equal("AUTO", moPrograma.NaTela(Function() CStr(Grade(Campo(conferencia, "dtgConfere")).Rows(0).Cells(0).Value).Trim()))
+            Assert.Equal({"AUTO", "CONJUNTO CHASSI/MONOBLOCO"}, moPrograma.NaTela(Function() {0, 2}.Select(Function(i) CStr(Grade(Campo(conferencia, "dtgConfere")).Rows(0).Cells(i).Value).Trim()).ToArray()))
             Assert.Contains("Registro(s) atualizado(s) com sucesso.", ServidorFixture.Mensagem(moPrograma.Responde("Salvar")))
             moPrograma.Responde("OK")
+            Dim componentes As SELTETOR.CdvComponenteSoapWS.ComponenteSoapClient = SELTETOR.CCdvGen.CreateWS(GetType(SELTETOR.CdvComponenteSoapWS.ComponenteSoapClient))
+            Assert.Equal("Conj. Chassi/Monobloco", componentes.consulta(New SELTETOR.CdvComponenteSoapWS.componenteED With {
+                .pecaED = New SELTETOR.CdvComponenteSoapWS.pecaED With {.nroIntPeca = 12, .nroIntPecaSpecified = True},
+                .tipoVeiculoED = New SELTETOR.CdvComponenteSoapWS.tipoVeiculoED With {.codTipoVeiculo = 6, .codTipoVeiculoSpecified = True}}).componenteED1.nomeReduzido)
 
             Opcao(tela, "cboPeca", "CALOTA")
             Opcao(tela, "cboPeca", "ANTENA")

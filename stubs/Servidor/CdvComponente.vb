@@ -19,10 +19,10 @@ Public Class CdvComponenteSoap
         Return c
     End Function
 
-    ''' <summary>The matching components at the top of the tree (or all when the criterion names a parent), each with its children.</summary>
+    ''' <summary>The matching components at the top of the tree (or all when the criterion names a component or part), each with its children.</summary>
     Private Function Hierarquia(criterio As Object) As Object()
         Dim todos = Loja.Lista(Ent, Nothing)
-        Dim raizes = Loja.Lista(Ent, criterio, "componenteED1").Where(Function(c) Pai(c) Is Nothing OrElse CLng(Pai(c)) = 0 OrElse Preenchido(criterio, "nroIntComponente"))
+        Dim raizes = Loja.Lista(Ent, criterio, "componenteED1").Where(Function(c) Pai(c) Is Nothing OrElse CLng(Pai(c)) = 0 OrElse Preenchido(criterio, "nroIntComponente") OrElse Preenchido(Le(criterio, "pecaED"), "nroIntPeca"))
         Return raizes.Select(Function(c) Arvore(c, todos)).ToArray()
     End Function
 
@@ -79,7 +79,8 @@ Public Class CdvComponenteSoap
     End Function
 
     ''' <summary>One component of the part per vehicle type it has none for yet, hanging from the
-    ''' component of its origin part (nroIntPecaOrigem) on that type when there is one.</summary>
+    ''' component of its origin part (nroIntPecaOrigem) on that type, else from the type's chassis
+    ''' (FrmComponenteAdicaoConferencia.buscaChassi shows it as the origin).</summary>
     Public Function incluiComponente(peca As Object, tipos As Object) As Object
         Dim p = Guardado("peca", peca)
         Dim l As New List(Of Object)
@@ -88,7 +89,8 @@ Public Class CdvComponenteSoap
             Dim noTipo = Function(c As Object, k As Object) Object.Equals(Le(Le(c, "pecaED"), "nroIntPeca"), k) AndAlso Object.Equals(Le(Le(c, "tipoVeiculoED"), "codTipoVeiculo"), cod)
             If Registros(Ent).Any(Function(c) noTipo(c, Le(p, "nroIntPeca"))) Then Continue For
             l.Add(Loja.Inclui(Ent, New Dictionary(Of String, Object) From {
-                {"pecaED", p}, {"tipoVeiculoED", t}, {"componenteED1", Registros(Ent).FirstOrDefault(Function(c) noTipo(c, Le(peca, "nroIntPecaOrigem")))},
+                {"pecaED", p}, {"tipoVeiculoED", t}, {"componenteED1", If(Registros(Ent).FirstOrDefault(Function(c) noTipo(c, Le(peca, "nroIntPecaOrigem"))), Loja.Primeiro(Ent, New Dictionary(Of String, Object) From {
+                    {"pecaED", New Dictionary(Of String, Object) From {{"nomeReduzido", "Chassi"}}}, {"tipoVeiculoED", t}}))},
                 {"nomeComponente", Le(p, "nomeCompleto")}, {"nomeReduzido", Le(p, "nomeReduzido")}, {"tpSituacao", "A"},
                 {"indDesmonteObrigatorio", "N"}, {"indExigeRT", "N"}, {"indRespeitaBloqueio", "N"}, {"qtdMaxPermitida", 1L}}))
         Next

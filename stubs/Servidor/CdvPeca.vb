@@ -16,10 +16,11 @@ Public Class CdvPecaSoap
         Return MyBase.inclui(obj)
     End Function
 
-    ''' <summary>Parts that other parts came from (nroIntPecaOrigem points at them).</summary>
+    ''' <summary>Parts other parts can come from: the assemblies (indConjunto) and those nroIntPecaOrigem
+    ''' points at, whatever the "diversa" filter of the part combo that montaComboPeca passes on.</summary>
     Public Function listaOriginarias(criterio As Object) As Object
         Dim origens = Registros(Ent).Select(Function(r) Le(r, "nroIntPecaOrigem")).Where(Function(v) v IsNot Nothing AndAlso CLng(v) <> 0).ToList()
-        Return Loja.Lista(Ent, criterio).Where(Function(p) origens.Contains(Le(p, "nroIntPeca"))).ToArray()
+        Return Loja.Lista(Ent, criterio, "indDiversa").Where(Function(p) CStr(Le(p, "indConjunto")) = "S" OrElse origens.Contains(Le(p, "nroIntPeca"))).ToArray()
     End Function
 
     ''' <summary>Marks each listed part apt ("S") or not ("N") for replacement.</summary>
