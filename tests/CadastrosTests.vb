@@ -321,6 +321,11 @@ Public Class CadastrosTests
             Clica(tela, "mnuPRLObjInativar")
             moPrograma.Responde("OK")
             Assert.Equal("Inativo", Situacao())
+
+            ' A date-only Data Início finds the windows that start that day, whatever the hour (7002 at 14:00).
+            Preenche(tela, "txtDtInicio", "13/05/2024")
+            Assert.Null(Clica(tela, "btnLocalizar"))
+            Assert.Equal({"7002"}, Lista(tela, "dtgJanelaIncidente", "nroIncidente"))
         Finally
             moPrograma.Fecha(nova, tela)
         End Try

@@ -311,7 +311,8 @@ Public Module Loja
                 End If
             ElseIf Not c.Tipo.IsValueType Then
                 If Not Vazio(v) AndAlso (rv Is Nothing OrElse Not Casa(v, rv)) Then Return False
-            ElseIf Not v.Equals(Para(rv, c.Tipo)) Then
+            ' A date without time of day (a date-only field of a search) takes the whole day.
+            ElseIf Not v.Equals(If(TypeOf v Is Date AndAlso CDate(v).TimeOfDay = TimeSpan.Zero, CDate(Para(rv, c.Tipo)).Date, Para(rv, c.Tipo))) Then
                 Return False
             End If
         Next
