@@ -128,6 +128,27 @@ Public Class NotasTests
             Assert.Equal({"IAB1C23", "certidao_IAB1C23.pdf"}, moPrograma.NaTela(Function() {Campo(anexos, "lblItensNf").Text, CType(Campo(anexos, "ListViewAnexos"), ListView).Items(0).SubItems(1).Text}))
             Nenhuma(moPrograma.Responde("Fechar"))
 
+            ' 3001/1 asks for its origin document before Vincular › Sucatas; attached, it lists under the
+            ' invoice (no plate) and Vincular goes on to its scraps.
+            iLinha = LinhaCom(grade, "codNotaFiscal", "3001/1")
+            moPrograma.NaTela(Function() Seleciona(grade, iLinha))
+            Assert.Contains("Anexe o documento de origem da NF", ServidorFixture.Mensagem(Acao(grade, "mnuPRLObjVincularItemNotaFiscal")))
+            Nenhuma(moPrograma.Responde("OK"))
+            anexos = Acao(grade, "mnuPRLObjDocOrigem")
+            moPrograma.Espera(Function() CType(Campo(anexos, "btnAnexar"), Button).Enabled)
+            Dim anexar = Clica(anexos, "btnAnexar")
+            Dim arquivo = IO.Path.Combine(IO.Path.GetTempPath(), "origem_nf_3001.pdf")
+            IO.File.WriteAllText(arquivo, "%PDF-1.4")
+            moPrograma.Age(Sub() Campo(anexar, "txtArquivo").Text = arquivo)
+            Nenhuma(moPrograma.Responde("Anexar"))
+            moPrograma.Espera(Function() CType(Campo(anexos, "ListViewAnexos"), ListView).Items.Count > 0)
+            Assert.Equal({"Doc. de origem", "origem_nf_3001.pdf", ""}, moPrograma.NaTela(Function() CType(Campo(anexos, "ListViewAnexos"), ListView).Items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem).Where(Function(x, i) {0, 1, 3}.Contains(i)).Select(Function(x) x.Text).ToArray()))
+            Nenhuma(moPrograma.Responde("Fechar"))
+            moPrograma.NaTela(Function() Seleciona(grade, iLinha))
+            Dim sucatas = Acao(grade, "mnuPRLObjVincularItemNotaFiscal")
+            Assert.IsType(Of MIVOVIA.FrmItensNotaFiscalCompra)(sucatas)
+            Fecha(sucatas)
+
             ' Excluir takes the new invoice off the list.
             iLinha = LinhaCom(grade, "codNotaFiscal", "4321")
             moPrograma.NaTela(Function() Seleciona(grade, iLinha))

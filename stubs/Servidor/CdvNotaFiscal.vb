@@ -81,7 +81,10 @@ Public Class CdvNotaFiscalSoap
         Dim salvo = If(Preenchido(item, "nroIntNotaFiscalItem"), Loja.Altera("notaFiscalItem", item), Loja.Inclui("notaFiscalItem", item))
         For Each vpd In If(CType(nroIntVpdList, IEnumerable), New Object() {})
             Dim d = PorChave("documentoOrigem", vpd)
-            If d IsNot Nothing Then Define(d, "nroIntNotaFiscalItem", Le(salvo, "nroIntNotaFiscalItem"))
+            If d Is Nothing Then Continue For
+            ' Attached before the item was saved (FrmDocOrigemSucatas), in the invoice's slot: now the item's, with its plate.
+            Define(d, "nroIntNotaFiscalItem", Le(salvo, "nroIntNotaFiscalItem"))
+            Define(d, "txtPlaca", Le(Le(salvo, "veiculo"), "txtPlaca")) : Define(d, "txtChassi", Le(Le(salvo, "veiculo"), "txtChassi"))
         Next
         Return Loja.Lista("notaFiscalItem", Nothing).Where(Nf(kNf)).ToArray()
     End Function
@@ -93,13 +96,18 @@ Public Class CdvNotaFiscalSoap
         Registros("notaFiscalItem").Remove(r)
     End Sub
 
+    ' The invoice's own document (FrmDocOrigemAnexar, ORIGEM_NF) carries the invoice in the item slot.
+    Private Shared Function DaPropriaNota(d As Object) As Boolean
+        Return CLng(If(Le(d, "tipoOrigem"), 0)) = SELTETOR.moduloVpdEnum.ORIGEM_NF
+    End Function
+
     Private Function DocumentosDaNota(nroIntNotaFiscal As Long) As List(Of Object)
         Dim itens = Registros("notaFiscalItem").Where(Nf(nroIntNotaFiscal)).Select(Function(i) Le(i, "nroIntNotaFiscalItem")).ToList()
-        Return Loja.Lista("documentoOrigem", Nothing).Where(Function(d) itens.Contains(Le(d, "nroIntNotaFiscalItem"))).ToList()
+        Return Loja.Lista("documentoOrigem", Nothing).Where(Function(d) If(DaPropriaNota(d), CLng(Le(d, "nroIntNotaFiscalItem")) = nroIntNotaFiscal, itens.Contains(Le(d, "nroIntNotaFiscalItem")))).ToList()
     End Function
 
     Public Function adicionaDocumento(conteudoBase64 As String, nomeArquivo As String, observacao As String, nroIntNfItem As Long, tipoOrigem As Long) As Long
-        Dim item = PorChave("notaFiscalItem", nroIntNfItem)
+        Dim item = If(tipoOrigem = SELTETOR.moduloVpdEnum.ORIGEM_NF, Nothing, PorChave("notaFiscalItem", nroIntNfItem))
         Dim vei = Le(Completa(Clona(If(item, New Object()))), "veiculo")
         Dim d = Loja.Inclui("documentoOrigem", New Dictionary(Of String, Object) From {{"nomeArquivo", nomeArquivo}, {"historicoObservacao", observacao},
             {"nroIntNotaFiscalItem", nroIntNfItem}, {"tipoOrigem", tipoOrigem}, {"txtPlaca", Le(vei, "txtPlaca")}, {"txtChassi", Le(vei, "txtChassi")}})
@@ -127,12 +135,11 @@ Public Class CdvNotaFiscalSoap
         Return DocumentosDaNota(nroIntNotaFiscal).Where(Function(d) (String.IsNullOrEmpty(txtPlaca) OrElse CStr(Le(d, "txtPlaca")) = txtPlaca) AndAlso (String.IsNullOrEmpty(txtChassi) OrElse CStr(Le(d, "txtChassi")) = txtChassi)).Count()
     End Function
 
-    ''' <summary>Documents are required while the invoice has scrapped vehicles without one.</summary>
+    ''' <summary>The invoice's origin document is required while it has none (its callers then attach one to the invoice).</summary>
     Public Function exigirDocumentoOrigem(nroIntNf As Long) As Boolean
         ' Scrap of an invoice issued before 3 Nov 2021 needs no document (FrmItensNotaFiscalCompra saves it without).
         If CDate(Le(PorChave(Ent, nroIntNf), "dthEmissao")) < #11/3/2021# Then Return False
-        Dim docs = DocumentosDaNota(nroIntNf).Select(Function(d) Le(d, "nroIntNotaFiscalItem")).ToList()
-        Return Registros("notaFiscalItem").Where(Nf(nroIntNf)).Any(Function(i) CLng(If(Le(i, "codTipoItem"), 0L)) = 1 AndAlso Not docs.Contains(Le(i, "nroIntNotaFiscalItem")))
+        Return Not DocumentosDaNota(nroIntNf).Any(Function(d) DaPropriaNota(d))
     End Function
 
     Public Function listaPlacaChassisNotaFiscal(nroIntNotaFiscal As Long) As Object
