@@ -219,6 +219,19 @@ Public Class EstoqueTests
             Assert.Contains("O item de estoque selecionado foi validado.", ServidorFixture.Mensagem(Clica(avaliacao, "btnConfirmar")))
             Assert.Null(moPrograma.Responde("OK"))
             Assert.Equal({"1001", "Passível de Reutilização"}, {Celula(tela, "colCodEstoque", "7", "colRgRt"), Celula(tela, "colCodEstoque", "7", "colValidacaoRT")})
+
+            ' Validado RT: Sim lists the items a technician validated (7 now among them), Não the others.
+            For Each sValidado In {"Sim", "Não"}
+                moPrograma.NaTela(Function()
+                                      Dim cb = ServidorFixture.Todos(Campo(tela, "cbValidadoRT")).OfType(Of ComboBox).Single()
+                                      cb.SelectedIndex = cb.FindStringExact(sValidado)
+                                      Return cb.SelectedIndex
+                                  End Function)
+                Assert.Null(Clica(tela, "btnLocalizar"))
+                Dim colunas = moPrograma.NaTela(Function() {"colCodEstoque", "colRgRt"}.Select(Function(c) Coluna(Grade(Campo(tela, "dgvLista")), c)).ToArray())
+                Assert.Equal(sValidado = "Sim", colunas(0).Contains("7"))
+                Assert.All(colunas(1), Sub(rg) Assert.Equal(sValidado = "Sim", rg <> ""))
+            Next
         Finally
             moPrograma.Fecha(tela)
         End Try

@@ -33,6 +33,7 @@ Public Class CdvEstoqueSoap
         Return Loja.Lista(Ent, criterio).Where(Function(e) Faixa(e, criterio, "nroSequencialCdv", "nroSequencialCdvIni", "nroSequencialCdvFim") AndAlso
             Faixa(e, criterio, "dtEntrada", "dtEntradaIni", "dtEntradaFim") AndAlso Faixa(e, criterio, "ctrDthInc", "dtDigitacaoIni", "dtDigitacaoFim") AndAlso
             Faixa(e, criterio, "dthValidacaoRT", "dtValidacaoRTIni", "dtValidacaoRTFim") AndAlso
+            (Not Preenchido(criterio, "indResponsavelTecnico") OrElse Preenchido(e, "nroRgRT") = (CStr(Le(criterio, "indResponsavelTecnico")) = "S")) AndAlso
             (Preenchido(criterio, "notaFiscalSaidaED") OrElse Baixados(Le(criterio, "indBuscaBaixados"), Le(e, "notaFiscalSaidaED") IsNot Nothing)) AndAlso
             (Not Preenchido(criterio, "nroIntCredenciadoPatio") OrElse Object.Equals(Le(Le(e, "credenciadoPatioED"), "nroIntCredenciadoPatio"), Le(criterio, "nroIntCredenciadoPatio")))).ToArray()
     End Function
