@@ -232,6 +232,15 @@ Public Class NotasTests
             nota = moPrograma.NaTela(Function() moPrograma.MDI.MdiChildren.OfType(Of MIVOVIA.FrmNotaFiscalSaida).Single())
 
             ' Pesquisar opens the stock picker: the motor (code 6) is chosen.
+            ' The customer by CPF: JOÃO DA SILVA, registered by the dealer, is found, not registered again.
+            moPrograma.NaTela(Function()
+                                  CType(Campo(nota, "rbTpDocumento_CPF"), RadioButton).Checked = True
+                                  Campo(nota, "txtClienteCPFCNPJ").Text = "12345678909"
+                                  GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Campo(nota, "txtClienteCPFCNPJ"), {New KeyEventArgs(Keys.D9)})
+                                  Return True
+                              End Function)
+            Assert.Equal("JOÃO DA SILVA", moPrograma.NaTela(Function() Campo(nota, "txtClienteNome").Text))
+
             Dim seletor = Clica(nota, "btnPesquisar")
             ' (Clicked within the picker's own modal loop, so that OK answers the Pesquisar still pending.)
             Dim estoque = moPrograma.NaTela(Function()
@@ -258,6 +267,7 @@ Public Class NotasTests
             ' saves again as it is.
             Dim iLinha = LinhaCom(grade, "colNumeroSerie", "777/1")
             Assert.True(iLinha >= 0)
+            Assert.Equal("JOÃO DA SILVA", moPrograma.NaTela(Function() Coluna(grade, "colNome")(iLinha)))
             moPrograma.NaTela(Function() Seleciona(grade, iLinha))
             Assert.Null(Acao(grade, "mnuPRLObjEditar"))
             nota = moPrograma.NaTela(Function() moPrograma.MDI.MdiChildren.OfType(Of MIVOVIA.FrmNotaFiscalSaida).Single())

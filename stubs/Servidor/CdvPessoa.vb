@@ -13,6 +13,17 @@ Public Class CdvPessoaSoap
         Return CStr(Le(p, campo)) = "S"
     End Function
 
+    ''' <summary>A lookup by document finds the person in any situation: the screens look up with one
+    ''' they do not save (FrmNotaFiscalSaida "I" and saves "A", FrmFornecedor and frmRemetente the reverse).</summary>
+    Private Shared Function PorDocumento(criterio As Object) As Object
+        If Preenchido(criterio, "nroCnpjcpf") Then Define(criterio, "tpSituacao", "T")
+        Return criterio
+    End Function
+
+    Public Overrides Function lista(criterio As Object) As Object
+        Return MyBase.lista(PorDocumento(criterio))
+    End Function
+
     Public Overrides Function inclui(obj As Object) As Object
         If Preenchido(obj, "nroCnpjcpf") AndAlso Registros(Ent).Any(Function(p) CStr(Le(p, "nroCnpjcpf")) = CStr(Le(obj, "nroCnpjcpf")) AndAlso
                                                                         Object.Equals(Le(p, "codCredenciadoCadastro"), Le(obj, "codCredenciadoCadastro"))) Then
@@ -65,7 +76,7 @@ Public Class CdvPessoaSoap
     End Function
 
     Public Function pesquisaCredenciado(criterio As Object) As Object
-        Return Loja.Lista(Ent, criterio).Where(Function(p) Sim(p, "indCredenciado")).ToArray()
+        Return Loja.Lista(Ent, PorDocumento(criterio)).Where(Function(p) Sim(p, "indCredenciado")).ToArray()
     End Function
 
     ''' <summary>Suppliers; a dealer's are its own record and those it registered (codCredenciadoCadastro).</summary>
@@ -82,7 +93,7 @@ Public Class CdvPessoaSoap
 
     ''' <summary>Suppliers the dealer registered itself (codCredenciadoCadastro) that are no dealers.</summary>
     Public Function listaFornecedoresNaoCredenciados(criterio As Object) As Object
-        Return Loja.Lista(Ent, criterio).Where(Function(p) Sim(p, "indFornecedor") AndAlso Not Sim(p, "indCredenciado")).ToArray()
+        Return Loja.Lista(Ent, PorDocumento(criterio)).Where(Function(p) Sim(p, "indFornecedor") AndAlso Not Sim(p, "indCredenciado")).ToArray()
     End Function
 
     Public Function listaFornecedores(criterio As Object) As Object
