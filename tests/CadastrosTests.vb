@@ -109,6 +109,7 @@ Public Class CadastrosTests
             Assert.Null(Clica(tela, "mnuPRLObjNovo"))
             Dim nova = moPrograma.NaTela(Function() moPrograma.MDI.MdiChildren.OfType(Of MIVOVIA.FrmMarca).Single())
             Preenche(nova, "txtMarca", "CHERY")
+            Opcao(nova, "cboAgrupador", "FIAT")
             Assert.Contains("Marca salva com sucesso.", ServidorFixture.Mensagem(Clica(nova, "btnOK")))
             moPrograma.Responde("OK")
 
@@ -122,6 +123,15 @@ Public Class CadastrosTests
             Clica(tela, "mnuPRLObjAtivar")
             moPrograma.Responde("OK")
             Assert.Equal({"Ativo"}, Lista(tela, "dtgMarca", "tpSituacao"))
+
+            ' Its site grouper shows in the list, kept through the situation changes; "A MESMA" makes it its own.
+            Assert.Equal({"FIAT"}, Lista(tela, "dtgMarca", "nomeMarcaAgrupadorSite"))
+            Escolhe(tela, "dtgMarca", "nomeMarca", "CHERY")
+            Dim edita = Clica(tela, "mnuPRLObjEditar")
+            Opcao(edita, "cboAgrupador", "A MESMA")
+            Assert.Contains("Marca salva com sucesso.", ServidorFixture.Mensagem(Clica(edita, "btnOK")))
+            moPrograma.Responde("OK")
+            Assert.Equal({"CHERY"}, Lista(tela, "dtgMarca", "nomeMarcaAgrupadorSite"))
         Finally
             moPrograma.Fecha(tela)
         End Try
@@ -227,14 +237,20 @@ Public Class CadastrosTests
         moPrograma.Entra(Operador.Administracao)
         Dim tela = moPrograma.Menu("mnuComponenteAdicional")
         Try
+            ' Peça Origem offers the parts others come from; left blank, the type's chassis is the origin.
+            Assert.Contains("MOTOR", moPrograma.NaTela(Function() ServidorFixture.Todos(Campo(tela, "cboOriginaria")).OfType(Of ComboBox).Single().Items.Cast(Of Object).Select(Function(p) CStr(CType(p, Object).nomeReduzido)).ToArray()))
             Opcao(tela, "cboPeca", "ANTENA")
             Assert.DoesNotContain("AUTO", Tipos(tela, "lstTiposVeiculoComponentizado"))
             EscolheTipo(tela, "lstTiposVeiculoNaoComponentizado", "AUTO")
             Assert.Null(Clica(tela, "btnAdicionar"))
             Dim conferencia = Clica(tela, "btnOK")
-            Assert.Equal("AUTO", moPrograma.NaTela(Function() CStr(Grade(Campo(conferencia, "dtgConfere")).Rows(0).Cells(0).Value).Trim()))
+            Assert.Equal({"AUTO", "CONJUNTO CHASSI/MONOBLOCO"}, moPrograma.NaTela(Function() {0, 2}.Select(Function(i) CStr(Grade(Campo(conferencia, "dtgConfere")).Rows(0).Cells(i).Value).Trim()).ToArray()))
             Assert.Contains("Registro(s) atualizado(s) com sucesso.", ServidorFixture.Mensagem(moPrograma.Responde("Salvar")))
             moPrograma.Responde("OK")
+            Dim componentes As SELTETOR.CdvComponenteSoapWS.ComponenteSoapClient = SELTETOR.CCdvGen.CreateWS(GetType(SELTETOR.CdvComponenteSoapWS.ComponenteSoapClient))
+            Assert.Equal("Conj. Chassi/Monobloco", componentes.consulta(New SELTETOR.CdvComponenteSoapWS.componenteED With {
+                .pecaED = New SELTETOR.CdvComponenteSoapWS.pecaED With {.nroIntPeca = 12, .nroIntPecaSpecified = True},
+                .tipoVeiculoED = New SELTETOR.CdvComponenteSoapWS.tipoVeiculoED With {.codTipoVeiculo = 6, .codTipoVeiculoSpecified = True}}).componenteED1.nomeReduzido)
 
             Opcao(tela, "cboPeca", "CALOTA")
             Opcao(tela, "cboPeca", "ANTENA")
@@ -326,6 +342,11 @@ Public Class CadastrosTests
             Clica(tela, "mnuPRLObjInativar")
             moPrograma.Responde("OK")
             Assert.Equal("Inativo", Situacao())
+
+            ' A date-only Data Início finds the windows that start that day, whatever the hour (7002 at 14:00).
+            Preenche(tela, "txtDtInicio", "13/05/2024")
+            Assert.Null(Clica(tela, "btnLocalizar"))
+            Assert.Equal({"7002"}, Lista(tela, "dtgJanelaIncidente", "nroIncidente"))
         Finally
             moPrograma.Fecha(nova, tela)
         End Try

@@ -16,10 +16,11 @@ Public Class CdvPecaSoap
         Return MyBase.inclui(obj)
     End Function
 
-    ''' <summary>Parts that other parts came from (nroIntPecaOrigem points at them).</summary>
+    ''' <summary>Parts other parts can come from: the assemblies (indConjunto) and those nroIntPecaOrigem
+    ''' points at, whatever the "diversa" filter of the part combo that montaComboPeca passes on.</summary>
     Public Function listaOriginarias(criterio As Object) As Object
         Dim origens = Registros(Ent).Select(Function(r) Le(r, "nroIntPecaOrigem")).Where(Function(v) v IsNot Nothing AndAlso CLng(v) <> 0).ToList()
-        Return Loja.Lista(Ent, criterio).Where(Function(p) origens.Contains(Le(p, "nroIntPeca"))).ToArray()
+        Return Loja.Lista(Ent, criterio, "indDiversa").Where(Function(p) CStr(Le(p, "indConjunto")) = "S" OrElse origens.Contains(Le(p, "nroIntPeca"))).ToArray()
     End Function
 
     ''' <summary>Marks each listed part apt ("S") or not ("N") for replacement.</summary>
@@ -104,6 +105,20 @@ Public Class CdvMarcaSoap
     Public Overrides Function inclui(obj As Object) As Object
         If Not Preenchido(obj, "tpSituacao") Then Define(obj, "tpSituacao", "A")
         Return MyBase.inclui(obj)
+    End Function
+
+    ''' <summary>A grouper sent unflagged ("A MESMA", FrmMarca) leaves the brand as its own site grouper.</summary>
+    Public Overrides Function altera(obj As Object) As Object
+        If Not Preenchido(obj, "nroIntMarcaAgrupadorSite") Then Define(Guardado(Ent, obj), "nroIntMarcaAgrupadorSite", Nothing)
+        Return MyBase.altera(obj)
+    End Function
+
+    ''' <summary>The brands with the name of their site grouper: their own where they group as themselves.</summary>
+    Public Overrides Function lista(criterio As Object) As Object
+        Return CType(MyBase.lista(criterio), List(Of Object)).Select(Function(m)
+                                                                       Define(m, "nomeMarcaAgrupadorSite", Le(If(PorChave(Ent, Le(m, "nroIntMarcaAgrupadorSite")), m), "nomeMarca"))
+                                                                       Return m
+                                                                   End Function).ToArray()
     End Function
 
     ''' <summary>The brands of the criterion: a vehicle type that carries only the dealer's code filters none.</summary>
