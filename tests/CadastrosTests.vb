@@ -148,10 +148,20 @@ Public Class CadastrosTests
             Assert.Null(Clica(editar, "btnOK"))
             Assert.Equal({"FIAT", "ONIX 1.4", "UNO", "Validado"}, {"nomeMarca", "nomeModelo", "modeloGenerico", "registroValidado"}.Select(Function(c) Lista(tela, "dtgMarcaModeloRenavam", c).Single()))
 
-            ' A link whose model vehicles already use is not moved to another model.
+            ' The other link awaiting validation, to a model already registered.
             Preenche(tela, "txtCodigo", "105002")
             Assert.Null(Clica(tela, "btnLocalizar"))
             Escolhe(tela, "dtgMarcaModeloRenavam", "codMarcaRenavam", "105002")
+            editar = Clica(tela, "mnuPRLObjEditar")
+            Opcao(editar, "cboMarca", "VOLKSWAGEN")
+            Opcao(editar, "cboModelo", "GOL 1.6")
+            Assert.Null(Clica(editar, "btnOK"))
+            Assert.Equal({"VOLKSWAGEN", "GOL 1.6", "Validado"}, {"nomeMarca", "nomeModelo", "registroValidado"}.Select(Function(c) Lista(tela, "dtgMarcaModeloRenavam", c).Single()))
+
+            ' A link whose model vehicles already use is not moved to another model.
+            Preenche(tela, "txtCodigo", "105001")
+            Assert.Null(Clica(tela, "btnLocalizar"))
+            Escolhe(tela, "dtgMarcaModeloRenavam", "codMarcaRenavam", "105001")
             editar = Clica(tela, "mnuPRLObjEditar")
             Opcao(editar, "cboMarca", "FIAT")
             Opcao(editar, "cboModelo", "UNO MILLE FIRE")
@@ -169,6 +179,11 @@ Public Class CadastrosTests
         Dim tela = moPrograma.Menu("mnuModeloGenerico")
         Dim editar As Form = Nothing
         Try
+            ' The default search: the models awaiting their generic model.
+            Assert.Null(Clica(tela, "btnLocalizar"))
+            Assert.Contains("GOL 1.6", Lista(tela, "dtgModeloGenerico", "nomeModelo"))
+            Assert.All(Lista(tela, "dtgModeloGenerico", "modeloGenerico"), Sub(g) Assert.Equal("", g))
+
             Preenche(tela, "rbTodos", True)
             Preenche(tela, "txtModelo", "MAZDA3")
             Assert.Null(Clica(tela, "btnLocalizar"))
