@@ -114,39 +114,72 @@ Public Class EstoqueTests
 
     ' --- the jobs ---
 
+    ''' <summary>Opens the scrap of the invoice in the entry by scrap, giving the write-off certificate when asked.</summary>
+    Private Function AbreSucata(ByVal sNota As String, ByVal sPlaca As String) As Form
+        Dim tela = moPrograma.Menu("mnuEstoqueEntradaPorSucata")
+        EscolheNota(tela, sNota)
+        Escolhe(tela, "cboPlacas", sPlaca)
+        Dim certidao = Clica(tela, "btnOK")
+        If certidao IsNot Nothing Then
+            Janela(Of FrmCertidaoBaixa)(certidao)
+            Digita(certidao, "txtCertidao", "55501")
+            Assert.Null(moPrograma.Responde("Salvar"))
+        End If
+        Return tela
+    End Function
+
+    ''' <summary>Saves the entry through its conference; gives the components it listed.</summary>
+    Private Function SalvaSucata(ByVal tela As Form) As String()
+        Dim conferencia = Janela(Of FrmEstoqueEntradaConferencia)(Clica(tela, "btnSalvar"))
+        Dim nomes = moPrograma.NaTela(Function() Coluna(conferencia, "colNomeEstoque").Select(Function(n) n.Trim()).ToArray())
+        Assert.Contains("Componente(s) incluído(s) com sucesso.", ServidorFixture.Mensagem(moPrograma.Responde("Salvar")))
+        Assert.Null(moPrograma.Responde("OK"))
+        Return nomes
+    End Function
+
+    Private Shared Function DoVeiculo(ByVal nroIntVeiculo As Long) As CdvEstoqueSoapWS.estoqueED()
+        Return Estoque().lista(New CdvEstoqueSoapWS.estoquePesqED With {.codCredenciado = ServidorFixture.CREDENCIADO,
+            .veiculoED = New CdvEstoqueSoapWS.veiculoED With {.nroIntVeiculo = nroIntVeiculo, .nroIntVeiculoSpecified = True}})
+    End Function
+
     <Fact>
     Public Sub EntradaPorSucata_ComponenteMarcadoEntraNoEstoqueDaSucata()
         moPrograma.Entra(Operador.Credenciado)
-        Dim tela = moPrograma.Menu("mnuEstoqueEntradaPorSucata")
+        ' The scrap IAB1C23, whose parts came in on invoice 1001/1, gets three wheel covers: two
+        ' accepted and coupled to its saved chassis, one accepted and loose (its row's first two boxes).
+        Dim tela = AbreSucata("1001/1", "IAB1C23")
         Try
-            ' The scrap IAB1C23, whose chassis came in on invoice 1001/1, gets its second front seat.
-            EscolheNota(tela, "1001/1")
-            Escolhe(tela, "cboPlacas", "IAB1C23")
-            Dim certidao = Clica(tela, "btnOK")
-            ' A written-off vehicle without its certificate asks for it once.
-            If certidao IsNot Nothing Then
-                Janela(Of FrmCertidaoBaixa)(certidao)
-                Digita(certidao, "txtCertidao", "55501")
-                Assert.Null(moPrograma.Responde("Salvar"))
-            End If
-            ' BANCO D (two per vehicle): one, accepted and loose (the second box of its row).
             moPrograma.NaTela(Function()
-                                  Dim caixas = ServidorFixture.Todos(Campo(tela, "C_9")).OfType(Of TextBox).OrderBy(Function(c) c.Parent.Left).ToArray()
+                                  Dim caixas = ServidorFixture.Todos(Campo(tela, "C_14")).OfType(Of TextBox).OrderBy(Function(c) c.Parent.Left).ToArray()
+                                  caixas(0).Text = "2"
                                   caixas(1).Text = "1"
                                   Return True
                               End Function)
-            Dim conferencia = Janela(Of FrmEstoqueEntradaConferencia)(Clica(tela, "btnSalvar"))
-            Assert.Equal({"BANCO DIANTEIRO"}, moPrograma.NaTela(Function() Coluna(conferencia, "colNomeEstoque")))
-            Assert.Contains("Componente(s) incluído(s) com sucesso.", ServidorFixture.Mensagem(moPrograma.Responde("Salvar")))
-            Assert.Null(moPrograma.Responde("OK"))
+            Assert.Equal({"CALOTA DE RODA", "CALOTA DE RODA"}, SalvaSucata(tela))
         Finally
             moPrograma.Fecha(tela)
         End Try
-        Dim bancos = Estoque().lista(New CdvEstoqueSoapWS.estoquePesqED With {.codCredenciado = ServidorFixture.CREDENCIADO,
-            .veiculoED = New CdvEstoqueSoapWS.veiculoED With {.nroIntVeiculo = 1, .nroIntVeiculoSpecified = True},
-            .componenteED = New CdvEstoqueSoapWS.componenteED With {.nroIntComponente = 9, .nroIntComponenteSpecified = True}})
-        Dim novo = bancos.OrderBy(Function(b) b.nroSequencialCdv).Last()
-        Assert.Equal({"2", "BANCO DIANTEIRO", "N", "1", "1001/1"}, {CStr(bancos.Length), novo.componenteED.nomeComponente, novo.indAcoplado, CStr(novo.codSitPecaEstoque), novo.notaFiscalEntradaED.nroNumeroInformadoCdv})
+        Dim calotas = DoVeiculo(1).Where(Function(e) e.componenteED.nroIntComponente = 14).ToArray()
+        Assert.Equal({"1|N", "1|S", "1|S"}, calotas.Select(Function(e) e.estoqueOrigem?.nroIntEstoque & "|" & e.indAcoplado).OrderBy(Function(x) x))
+        Assert.All(calotas, Sub(e) Assert.Equal("1001/1|1", e.notaFiscalEntradaED.nroNumeroInformadoCdv & "|" & e.codSitPecaEstoque))
+
+        ' A new scrap with its components: the motorcycle IMT3K21 of invoice 1002/1, its motor (the
+        ' principal component) and its tank accepted and coupled to the chassis.
+        tela = AbreSucata("1002/1", "IMT3K21")
+        Try
+            moPrograma.NaTela(Function()
+                                  For Each linha In {"C_7", "C_8"}
+                                      ServidorFixture.Todos(Campo(tela, linha)).OfType(Of CheckBox).OrderBy(Function(c) c.Parent.Left).First().CheckState = CheckState.Checked
+                                  Next
+                                  Return True
+                              End Function)
+            Assert.Equal({"CONJUNTO CHASSI", "MOTOR COMPLETO", "TANQUE DE COMBUSTÍVEL"}, SalvaSucata(tela))
+        Finally
+            moPrograma.Fecha(tela)
+        End Try
+        Dim moto = DoVeiculo(5)
+        Dim chassi = moto.Single(Function(e) e.componenteED.nroIntComponente = 10).nroIntEstoque
+        Assert.Equal({"MOTOR COMPLETO|S", "TANQUE DE COMBUSTÍVEL|S"}, moto.Where(Function(e) If(e.estoqueOrigem?.nroIntEstoque, 0) = chassi).Select(Function(e) e.componenteED.nomeComponente & "|" & e.indAcoplado).OrderBy(Function(x) x))
     End Sub
 
     <Fact>

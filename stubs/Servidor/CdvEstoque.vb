@@ -291,10 +291,13 @@ Public Class CdvEstoqueSoap
     End Function
 
     Private Function Entra(e As Object, codCredenciado As String, pai As Object) As Integer
+        ' An entry added to a saved one comes at the top, naming the saved entry (CdvTVGSucata.copiaLinhaParaEstoque).
+        If pai Is Nothing AndAlso Preenchido(Le(e, "estoqueEntradaOrigem"), "nroIntEstoqueEntrada") Then pai = Le(e, "estoqueEntradaOrigem")
         If Not Preenchido(e, "codCredenciado") Then Define(e, "codCredenciado", codCredenciado)
         Define(e, "dthInclusao", Date.Now)
         If Not Preenchido(e, "tpSituacao") Then Define(e, "tpSituacao", "A")
-        If pai IsNot Nothing Then Define(e, "estoqueEntradaOrigem", pai)
+        ' The origin by its key only: the parent sent holds this entry among its children.
+        If pai IsNot Nothing Then Define(e, "estoqueEntradaOrigem", New Dictionary(Of String, Object) From {{"nroIntEstoqueEntrada", Le(pai, "nroIntEstoqueEntrada")}})
         ' A component enters a vehicle at most qtdMaxPermitida times.
         Dim comp = PorChave("componente", If(Le(Le(e, "componente"), "nroIntComponente"), 0L))
         Dim max = CLng(If(Le(comp, "qtdMaxPermitida"), 0L)), kVei = Le(Le(e, "veiculo"), "nroIntVeiculo")
