@@ -196,8 +196,9 @@ Public Class EstoqueTests
             Assert.Null(moPrograma.Responde("OK"))
             Assert.Equal("BANCO COM RASGO NO ENCOSTO", Celula(tela, "colCodEstoque", "5", "Observacoes"))
 
-            ' Item 2 is reserved for the NF-e of the seed, and came in on invoice 1001/1.
+            ' Item 2 is reserved for the NF-e of the seed (neither edited, written off nor noted), and came in on invoice 1001/1.
             EscolheLinha(tela, "colCodEstoque", "2")
+            Assert.Equal({False, False, False}, {"mnuPRLObjEditar", "mnuPRLObjBaixar", "mnuPRLObjObs"}.Select(Function(n) moPrograma.NaTela(Function() Campo(tela, n).Enabled)))
             Assert.Null(Clica(tela, "mnuPRLObjDetalhes"))
             detalhes = moPrograma.NaTela(Function() moPrograma.MDI.MdiChildren.OfType(Of MIVOVIA.FrmEstoque).Single())
             Assert.Equal("43240511222333000181550010000005011000005010", moPrograma.NaTela(Function() Campo(detalhes, "txtChaveAcessoNfe").Text))
@@ -226,6 +227,19 @@ Public Class EstoqueTests
             Assert.Contains("Desacoplamento realizado com sucesso.", ServidorFixture.Mensagem(Sim()))
             Assert.Null(moPrograma.Responde("OK"))
             Assert.Equal("Não", Celula(tela, "colCodEstoque", "3", "Acoplado"))
+
+            ' Montagem couples it to the chassis again, picked in the stock the screen offers.
+            EscolheLinha(tela, "colCodEstoque", "1")
+            Dim montagem = Clica(tela, "mnuPRLObjMontagem")
+            Dim selecao = Clica(montagem, "brtAdicionar")
+            Assert.Null(Clica(selecao, "btnLocalizar"))
+            EscolheLinha(selecao, "colCodEstoque", "3")
+            Assert.Null(Clica(selecao, "btnOk"))
+            Dim confirmaMontagem = Clica(montagem, "btnOK")
+            Assert.Equal("Confirmar Montagem", moPrograma.NaTela(Function() confirmaMontagem.Text))
+            Assert.Contains("Montagem realizado com sucesso.", ServidorFixture.Mensagem(Sim()))
+            Assert.Null(moPrograma.Responde("OK"))
+            Assert.Equal("Sim", Celula(tela, "colCodEstoque", "3", "Acoplado"))
 
             ' The seat (a part not fit for replacement) keeps the situation chosen.
             EscolheLinha(tela, "colCodEstoque", "5")

@@ -131,19 +131,18 @@ Public Class CdvEstoqueSoap
         Return True
     End Function
 
-    ''' <summary>Attaches the items to the assembled one.</summary>
+    ''' <summary>Attaches the items to the assembled one; no answer is success (CdvTVGMontagem reads each item
+    ''' answered as a message for its row).</summary>
     Public Function montaEstoque(principal As Object, itens As Object) As Object
         Dim p = Guardado(Ent, principal)
         Define(p, "indMontado", "S")
-        Dim l As New List(Of Object)
         For Each i In If(itens, New Object() {})
             Dim r = Guardado(Ent, i)
             If r Is p Then Continue For
             Define(r, "estoqueOrigem", New Dictionary(Of String, Object) From {{"nroIntEstoque", K(p)}})
             Define(r, "indAcoplado", "S")
-            l.Add(Completa(Clona(r)))
         Next
-        Return l.ToArray()
+        Return Nothing
     End Function
 
     Public Function isAceitoComDerivadosNaoAceito(item As Object) As Boolean
