@@ -305,6 +305,15 @@ Public Class EstoqueTests
             Assert.Contains("Alteração realizada com sucesso.", ServidorFixture.Mensagem(moPrograma.Responde("Salvar")))
             Assert.Null(moPrograma.Responde("OK"))
             Assert.Equal("CONFERIDA NA PRATELEIRA B", Celula(tela, "nomePeca", "PORTA DE", "txtObs"))
+
+            ' A part in stock that has no inventory record yet takes its note as well.
+            Digita(tela, "txtPeca", "FAROL")
+            Assert.Null(Clica(tela, "btnLocalizar"))
+            EscolheLinha(tela, "nomePeca", "FAROL DD")
+            Digita(Clica(tela, "mnuPRLObjObs"), "txtTextoInformado", "FAROL SEM LENTE")
+            Assert.Contains("Alteração realizada com sucesso.", ServidorFixture.Mensagem(moPrograma.Responde("Salvar")))
+            Assert.Null(moPrograma.Responde("OK"))
+            Assert.Equal("FAROL SEM LENTE", Celula(tela, "nomePeca", "FAROL DD", "txtObs"))
         Finally
             moPrograma.Fecha(tela)
         End Try

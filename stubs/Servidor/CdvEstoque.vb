@@ -379,7 +379,8 @@ Public Class CdvEstoqueSoap
     ' --- inventory ---
 
     ''' <summary>The dealer's active stock counted per part (loose, attached, total), with the part's
-    ''' last inventory record, for the parts whose name holds the text searched.</summary>
+    ''' last inventory record, for the parts whose name holds the text searched; a part listed without one
+    ''' gets an empty record, which its notes go to (alteraObservacoesInventario takes only the key).</summary>
     Public Function listaEstoqueInventario(codCredenciado As String, pesquisaPeca As String) As Object
         Dim ativos = Loja.Lista(Ent, Nothing).Where(Function(e) CStr(Le(e, "codCredenciado")) = codCredenciado AndAlso CStr(Le(e, "tpSituacao")) = "A" AndAlso Le(e, "notaFiscalSaidaED") Is Nothing)
         Dim peca = Function(e As Object) Le(Le(e, "componenteED"), "pecaED")
@@ -388,10 +389,11 @@ Public Class CdvEstoqueSoap
                        Dim k = g.Key
                        Dim inv = Registros("estoqueInventario").Where(Function(r) Object.Equals(Le(r, "nroIntPeca"), k) AndAlso (Not Preenchido(r, "codCredenciado") OrElse CStr(Le(r, "codCredenciado")) = codCredenciado)).
                            OrderBy(Function(r) CDate(Le(r, "dthInventario"))).LastOrDefault()
+                       If inv Is Nothing Then inv = Loja.Inclui("estoqueInventario", New Dictionary(Of String, Object) From {{"nroIntPeca", k}, {"nomePeca", Le(peca(g.First()), "nomeReduzido")}, {"tpSituacao", "A"}})
                        Dim soltos = g.LongCount(Function(e) CStr(Le(e, "indAcoplado")) <> "S")
                        Dim v As New Dictionary(Of String, Object) From {{"nroIntPeca", k}, {"nomePeca", Le(peca(g.First()), "nomeReduzido")}, {"qtdAvulsas", soltos}, {"qtdAcopladas", g.LongCount() - soltos}, {"qtdTotal", g.LongCount()}}
                        For Each c In {"nroIntEstoqueInventario", "dthInventario", "qtdAvulsaRevisao", "qtdAcopladaRevisao", "ctrUsu", "txtObs", "tpSituacao"}
-                           v(c) = Le(inv, c)
+                           v(c) = If(Preenchido(inv, c), Le(inv, c), Nothing)
                        Next
                        Return v
                    End Function).OrderBy(Function(v) CStr(v("nomePeca"))).ToArray()
