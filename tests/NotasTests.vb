@@ -164,6 +164,13 @@ Public Class NotasTests
                                                                                   Return {Coluna(grade, "Observacao")(i), Coluna(grade, "NotaFiscalSaida")(i)}
                                                                               End Function))
 
+            ' Editar 2001/1 (a devolution): its sender is one the sender box offers.
+            iLinha = LinhaCom(grade, "codNotaFiscal", "2001/1")
+            moPrograma.NaTela(Function() Seleciona(grade, iLinha))
+            nota = Acao(grade, "mnuPRLObjEditar")
+            Assert.Contains("alterada com sucesso", ServidorFixture.Mensagem(Clica(nota, "btnOK")))
+            Assert.Null(moPrograma.Responde("OK"))
+
             ' Excluir takes 2002/1 (a refusal not yet finalized) off the list.
             iLinha = LinhaCom(grade, "codNotaFiscal", "2002/1")
             moPrograma.NaTela(Function() Seleciona(grade, iLinha))
@@ -303,8 +310,8 @@ Public Class NotasTests
             moPrograma.NaTela(Function() Seleciona(lista, 0))
             Assert.Null(Acao(lista, "mnuPRLObjDetalhes"))
             detalhes = moPrograma.NaTela(Function() moPrograma.MDI.MdiChildren.OfType(Of PRACDVRPT.FrmNotaFiscalDetalhes).Single())
-            Assert.Equal({"501", "1", "V", "24001", "02/05/2024", "02/05/2024"},
-                         moPrograma.NaTela(Function() Textos(detalhes, "txtNotaNumero", "txtNotaSerie", "txtTipoOperacao", "codCredenciado").Concat(
+            Assert.Equal({"501", "1", "V", "24001", "0960123456", "02/05/2024", "02/05/2024"},
+                         moPrograma.NaTela(Function() Textos(detalhes, "txtNotaNumero", "txtNotaSerie", "txtTipoOperacao", "codCredenciado", "txtInscEstadual").Concat(
                              {"txtNotaDataEmissao", "txtNotaDataAquisicao"}.Select(Function(n) CType(Campo(detalhes, n), NorteNix.Controls.Gerais.prDataHora).TextMask))))
 
             sucatas = moPrograma.Menu("mnuRelSucatasEstrangeiras")
