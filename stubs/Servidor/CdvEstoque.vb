@@ -132,19 +132,18 @@ Public Class CdvEstoqueSoap
         Return True
     End Function
 
-    ''' <summary>Attaches the items to the assembled one.</summary>
+    ''' <summary>Attaches the items to the assembled one; no answer is success (CdvTVGMontagem reads each item
+    ''' answered as a message for its row).</summary>
     Public Function montaEstoque(principal As Object, itens As Object) As Object
         Dim p = Guardado(Ent, principal)
         Define(p, "indMontado", "S")
-        Dim l As New List(Of Object)
         For Each i In If(itens, New Object() {})
             Dim r = Guardado(Ent, i)
             If r Is p Then Continue For
             Define(r, "estoqueOrigem", New Dictionary(Of String, Object) From {{"nroIntEstoque", K(p)}})
             Define(r, "indAcoplado", "S")
-            l.Add(Completa(Clona(r)))
         Next
-        Return l.ToArray()
+        Return Nothing
     End Function
 
     Public Function isAceitoComDerivadosNaoAceito(item As Object) As Boolean
@@ -292,10 +291,13 @@ Public Class CdvEstoqueSoap
     End Function
 
     Private Function Entra(e As Object, codCredenciado As String, pai As Object) As Integer
+        ' An entry added to a saved one comes at the top, naming the saved entry (CdvTVGSucata.copiaLinhaParaEstoque).
+        If pai Is Nothing AndAlso Preenchido(Le(e, "estoqueEntradaOrigem"), "nroIntEstoqueEntrada") Then pai = Le(e, "estoqueEntradaOrigem")
         If Not Preenchido(e, "codCredenciado") Then Define(e, "codCredenciado", codCredenciado)
         Define(e, "dthInclusao", Date.Now)
         If Not Preenchido(e, "tpSituacao") Then Define(e, "tpSituacao", "A")
-        If pai IsNot Nothing Then Define(e, "estoqueEntradaOrigem", pai)
+        ' The origin by its key only: the parent sent holds this entry among its children.
+        If pai IsNot Nothing Then Define(e, "estoqueEntradaOrigem", New Dictionary(Of String, Object) From {{"nroIntEstoqueEntrada", Le(pai, "nroIntEstoqueEntrada")}})
         ' A component enters a vehicle at most qtdMaxPermitida times.
         Dim comp = PorChave("componente", If(Le(Le(e, "componente"), "nroIntComponente"), 0L))
         Dim max = CLng(If(Le(comp, "qtdMaxPermitida"), 0L)), kVei = Le(Le(e, "veiculo"), "nroIntVeiculo")
@@ -378,7 +380,8 @@ Public Class CdvEstoqueSoap
     ' --- inventory ---
 
     ''' <summary>The dealer's active stock counted per part (loose, attached, total), with the part's
-    ''' last inventory record, for the parts whose name holds the text searched.</summary>
+    ''' last inventory record, for the parts whose name holds the text searched; a part listed without one
+    ''' gets an empty record, which its notes go to (alteraObservacoesInventario takes only the key).</summary>
     Public Function listaEstoqueInventario(codCredenciado As String, pesquisaPeca As String) As Object
         Dim ativos = Loja.Lista(Ent, Nothing).Where(Function(e) CStr(Le(e, "codCredenciado")) = codCredenciado AndAlso CStr(Le(e, "tpSituacao")) = "A" AndAlso Le(e, "notaFiscalSaidaED") Is Nothing)
         Dim peca = Function(e As Object) Le(Le(e, "componenteED"), "pecaED")
@@ -387,10 +390,11 @@ Public Class CdvEstoqueSoap
                        Dim k = g.Key
                        Dim inv = Registros("estoqueInventario").Where(Function(r) Object.Equals(Le(r, "nroIntPeca"), k) AndAlso (Not Preenchido(r, "codCredenciado") OrElse CStr(Le(r, "codCredenciado")) = codCredenciado)).
                            OrderBy(Function(r) CDate(Le(r, "dthInventario"))).LastOrDefault()
+                       If inv Is Nothing Then inv = Loja.Inclui("estoqueInventario", New Dictionary(Of String, Object) From {{"nroIntPeca", k}, {"nomePeca", Le(peca(g.First()), "nomeReduzido")}, {"tpSituacao", "A"}})
                        Dim soltos = g.LongCount(Function(e) CStr(Le(e, "indAcoplado")) <> "S")
                        Dim v As New Dictionary(Of String, Object) From {{"nroIntPeca", k}, {"nomePeca", Le(peca(g.First()), "nomeReduzido")}, {"qtdAvulsas", soltos}, {"qtdAcopladas", g.LongCount() - soltos}, {"qtdTotal", g.LongCount()}}
                        For Each c In {"nroIntEstoqueInventario", "dthInventario", "qtdAvulsaRevisao", "qtdAcopladaRevisao", "ctrUsu", "txtObs", "tpSituacao"}
-                           v(c) = Le(inv, c)
+                           v(c) = If(Preenchido(inv, c), Le(inv, c), Nothing)
                        Next
                        Return v
                    End Function).OrderBy(Function(v) CStr(v("nomePeca"))).ToArray()
