@@ -157,7 +157,10 @@ Public Class EstoqueTests
                               End Function)
             Assert.Equal({"CALOTA DE RODA", "CALOTA DE RODA"}, SalvaSucata(tela))
         Finally
+            ' Closed, the modal screen is disposed here: left to Mono's finalizer, its drawing buffers are
+            ' freed off the UI thread, which can hang the paints of screens opened later.
             moPrograma.Fecha(tela)
+            moPrograma.Age(Sub() tela.Dispose())
         End Try
         Dim calotas = DoVeiculo(1).Where(Function(e) e.componenteED.nroIntComponente = 14).ToArray()
         Assert.Equal({"1|N", "1|S", "1|S"}, calotas.Select(Function(e) e.estoqueOrigem?.nroIntEstoque & "|" & e.indAcoplado).OrderBy(Function(x) x))
@@ -176,6 +179,7 @@ Public Class EstoqueTests
             Assert.Equal({"CONJUNTO CHASSI", "MOTOR COMPLETO", "TANQUE DE COMBUSTÍVEL"}, SalvaSucata(tela))
         Finally
             moPrograma.Fecha(tela)
+            moPrograma.Age(Sub() tela.Dispose())
         End Try
         Dim moto = DoVeiculo(5)
         Dim chassi = moto.Single(Function(e) e.componenteED.nroIntComponente = 10).nroIntEstoque
@@ -235,6 +239,8 @@ Public Class EstoqueTests
             Assert.Null(Clica(selecao, "btnLocalizar"))
             EscolheLinha(selecao, "colCodEstoque", "3")
             Assert.Null(Clica(selecao, "btnOk"))
+            ' Adicionar goes on after the picker closes: the part added enables OK.
+            moPrograma.Espera(Function() Botao(montagem, "btnOK").Enabled)
             Dim confirmaMontagem = Clica(montagem, "btnOK")
             Assert.Equal("Confirmar Montagem", moPrograma.NaTela(Function() confirmaMontagem.Text))
             Assert.Contains("Montagem realizado com sucesso.", ServidorFixture.Mensagem(Sim()))
