@@ -105,8 +105,8 @@ Public Class prBaseCombo
                 Return MyBase.Text
             End Get
             Set(ByVal value As String)
-                If DropDownStyle = ComboBoxStyle.DropDownList AndAlso value IsNot Nothing AndAlso value = "" AndAlso FindStringExact("") >= 0 _
-                    AndAlso FilterItemOnProperty(Items(FindStringExact("")), DisplayMember) Is Nothing Then Exit Property
+                Dim iBranco As Integer = If(DropDownStyle = ComboBoxStyle.DropDownList AndAlso value IsNot Nothing AndAlso value = "", FindStringExact(""), -1)
+                If iBranco >= 0 AndAlso FilterItemOnProperty(Items(iBranco), DisplayMember) Is Nothing Then Exit Property
                 MyBase.Text = value
             End Set
         End Property
