@@ -159,6 +159,11 @@ Public Class CadastrosTests
 
             Assert.Null(Clica(editar, "btnOK"))
             Assert.Equal({"FIAT", "ONIX 1.4", "UNO", "Validado"}, {"nomeMarca", "nomeModelo", "modeloGenerico", "registroValidado"}.Select(Function(c) Lista(tela, "dtgMarcaModeloRenavam", c).Single()))
+            ' The validation's last change names the operator with his organization.
+            Escolhe(tela, "dtgMarcaModeloRenavam", "codMarcaRenavam", "106010")
+            editar = Clica(tela, "mnuPRLObjEditar")
+            Assert.Equal("CALMETEC/2001", moPrograma.NaTela(Function() Textos(editar, "txtCliOperAtu").Single()))
+            moPrograma.Fecha(editar)
 
             ' The other link awaiting validation, to a model already registered.
             Preenche(tela, "txtCodigo", "105002")

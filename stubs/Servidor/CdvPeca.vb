@@ -238,6 +238,7 @@ Public Class CdvMarcaModeloRenavamSoap
     ''' <summary>Links the Renavam brand/model to a model of the program: the link is validated by the operator.</summary>
     Public Function associaMarcaModelo(obj As Object) As Object
         Define(obj, "registroValidado", "S")
+        Define(obj, "ctrOrgAtu", Organizacao())
         Define(obj, "ctrUsuAtu", Matricula())
         Return altera(obj)
     End Function

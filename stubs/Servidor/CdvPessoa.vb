@@ -176,4 +176,9 @@ Public Module Operadores
     Public Function Matricula() As Long
         Return CLng(Val(Sessao.Operador.Split("/"c).Last()))
     End Function
+
+    ''' <summary>The organization of the operator the program logged on (a dealer's code, CALMETEC, TELTALIX).</summary>
+    Public Function Organizacao() As String
+        Return Sessao.Operador.Split("/"c).First()
+    End Function
 End Module
