@@ -153,9 +153,13 @@ Public Class TrabalhosTests
             Assert.All(componentes, Sub(c) Assert.EndsWith(" | AUTOMÓVEL | S", c))
 
             telas.Add(moPrograma.Menu("mnuRelatorioDesmonteEstoque"))
+            ' A dealer the box doesn't know sends none: the session's dealer sees only its own items.
+            moPrograma.Age(Sub() Campo(telas(2), "cbCredenciado").Controls.OfType(Of ComboBox).Single().Text = "99999")
+            telas.Add(Ok(telas(2)))
+            Assert.Equal({"6 | MOTOR"}, moPrograma.NaTela(Function() Linhas(telas(3))))
             moPrograma.Age(Sub() Escolhe(Campo(telas(2), "cbCredenciado"), "24002"))
             telas.Add(Ok(telas(2)))
-            Assert.Equal({"4 | MOTOR"}, moPrograma.NaTela(Function() Linhas(telas(3))))
+            Assert.Equal({"4 | MOTOR"}, moPrograma.NaTela(Function() Linhas(telas(4))))
         Finally
             moPrograma.Fecha(telas.ToArray())
         End Try
