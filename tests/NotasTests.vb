@@ -62,6 +62,22 @@ Public Class NotasTests
                           End Function)
     End Sub
 
+    ''' <summary>Fills the new purchase invoice of that number (from SEGURADORA PAMPA S.A., issued before
+    ''' origin documents were required) and saves it: gives the question that follows its message.</summary>
+    Private Function Inclui(ByVal nota As Form, ByVal sNumero As String) As Form
+        moPrograma.NaTela(Function()
+                              Escolhe(Campo(nota, "txtRemetenteNomeRazaoSocial"), "SEGURADORA PAMPA S.A.")
+                              Campo(nota, "txtNotaNumero").Text = sNumero
+                              Campo(nota, "txtNotaCodigo").Text = sNumero
+                              Campo(nota, "txtNotaSerie").Text = "1"
+                              Campo(nota, "txtNotaDataEmissao").Text = "01/06/2020"
+                              Escolhe(Campo(nota, "cbTipoNota"), "Entrada")
+                              Return True
+                          End Function)
+        Assert.Contains("incluída com sucesso", ServidorFixture.Mensagem(Clica(nota, "btnOK")))
+        Return moPrograma.Responde("OK")
+    End Function
+
     <Fact>
     Public Sub NotaCompra_NovaEditadaComAnexosEExcluida()
         moPrograma.Entra(Operador.Credenciado)
@@ -69,17 +85,7 @@ Public Class NotasTests
         Try
             Dim grade = moPrograma.NaTela(Function() CType(Campo(lista, "dtgNotaFiscalEntrada"), prDataGrid))
             Dim nota = Acao(grade, "mnuPRLObjNovo")
-            moPrograma.NaTela(Function()
-                                  Escolhe(Campo(nota, "txtRemetenteNomeRazaoSocial"), "SEGURADORA PAMPA S.A.")
-                                  Campo(nota, "txtNotaNumero").Text = "4321"
-                                  Campo(nota, "txtNotaCodigo").Text = "4321"
-                                  Campo(nota, "txtNotaSerie").Text = "1"
-                                  Campo(nota, "txtNotaDataEmissao").Text = "01/06/2020"
-                                  Escolhe(Campo(nota, "cbTipoNota"), "Entrada")
-                                  Return True
-                              End Function)
-            Assert.Contains("incluída com sucesso", ServidorFixture.Mensagem(Clica(nota, "btnOK")))
-            Dim itens = moPrograma.Responde("OK")
+            Dim itens = Inclui(nota, "4321")
             Assert.Contains("incluir itens", ServidorFixture.Mensagem(itens))
             ' Its scrap: the plate fills type, brand, model and year from the vehicle base (no write-off
             ' certificate asked before CdvDataExigeCertidao); saved, its documents are shown and the screen closes.
@@ -149,13 +155,31 @@ Public Class NotasTests
             Assert.IsType(Of MIVOVIA.FrmItensNotaFiscalCompra)(sucatas)
             Fecha(sucatas)
 
-            ' Excluir takes the new invoice off the list.
+            ' Excluir takes the new invoice, its origin document attached, off the list; the next new
+            ' invoice lists none of that document.
             iLinha = LinhaCom(grade, "codNotaFiscal", "4321")
+            moPrograma.NaTela(Function() Seleciona(grade, iLinha))
+            anexos = Acao(grade, "mnuPRLObjDocOrigem")
+            moPrograma.Espera(Function() CType(Campo(anexos, "btnAnexar"), Button).Enabled)
+            anexar = Clica(anexos, "btnAnexar")
+            moPrograma.Espera(Function() CType(Campo(anexar, "btnAnexar"), Button).Enabled)
+            moPrograma.Age(Sub() Campo(anexar, "txtArquivo").Text = arquivo)
+            Nenhuma(moPrograma.Responde("Anexar"))
+            Nenhuma(moPrograma.Responde("Fechar"))
             moPrograma.NaTela(Function() Seleciona(grade, iLinha))
             confirma = Acao(grade, "mnuPRLObjExcluir")
             Assert.Contains("Exclusão efetuada", ServidorFixture.Mensagem(moPrograma.Responde(Botao(confirma, "Sim", "Yes"))))
             Nenhuma(moPrograma.Responde("OK"))
             Assert.Equal(-1, LinhaCom(grade, "codNotaFiscal", "4321"))
+            nota = Acao(grade, "mnuPRLObjNovo")
+            Nenhuma(moPrograma.Responde(Botao(Inclui(nota, "4322"), "Não", "No")))
+            moPrograma.Espera(Function() Not nota.Visible)
+            iLinha = LinhaCom(grade, "codNotaFiscal", "4322")
+            moPrograma.NaTela(Function() Seleciona(grade, iLinha))
+            anexos = Acao(grade, "mnuPRLObjDocOrigem")
+            moPrograma.Espera(Function() CType(Campo(anexos, "btnAnexar"), Button).Enabled)
+            Assert.Equal(0, moPrograma.NaTela(Function() CType(Campo(anexos, "ListViewAnexos"), ListView).Items.Count))
+            Nenhuma(moPrograma.Responde("Fechar"))
         Finally
             Fecha(lista)
         End Try

@@ -183,6 +183,7 @@ Public Module Loja
             moChaves(nome) = e.Attribute("chave")?.Value
             moEntPorTipo(t.Name) = nome
             moDados(nome) = e.Elements().Select(Function(x) LeXml(x, t)).ToList()
+            If moChaves(nome) IsNot Nothing Then moMaiorChave(nome) = Proxima(nome) - 1
         Next
     End Sub
 
@@ -251,9 +252,15 @@ Public Module Loja
         Return r
     End Function
 
+    ' The highest key each entity has held: a deleted record's key is not given again, as what still
+    ' names it (an invoice's documents and evaluation, an item's documents) would pass to the new record.
+    Private ReadOnly moMaiorChave As New Dictionary(Of String, Long)(StringComparer.OrdinalIgnoreCase)
+
     Public Function Proxima(ent As String) As Long
-        Dim k = Chave(ent)
-        Return Registros(ent).Select(Function(r) CLng(Para(Le(r, k), GetType(Long)))).DefaultIfEmpty(0).Max() + 1
+        Dim k = Chave(ent), maior As Long
+        moMaiorChave.TryGetValue(ent, maior)
+        moMaiorChave(ent) = Math.Max(maior, Registros(ent).Select(Function(r) CLng(Para(Le(r, k), GetType(Long)))).DefaultIfEmpty(0).Max()) + 1
+        Return moMaiorChave(ent)
     End Function
 
     Public Function Inclui(ent As String, obj As Object) As Object
