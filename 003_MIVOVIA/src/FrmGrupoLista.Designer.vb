@@ -46,6 +46,7 @@ Partial Class FrmGrupoLista
         '
         'dtgGrupos
         '
+        Me.dtgGrupos.AutoSize = True
         Me.dtgGrupos.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.dtgGrupos.BarraCriteriosAltura = 105
         Me.dtgGrupos.BarraCriteriosAtiva = True
