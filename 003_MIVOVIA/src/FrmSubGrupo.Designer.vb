@@ -80,6 +80,7 @@ Partial Class FrmSubGrupo
         Me.PrOkCancelarAjuda.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.PrOkCancelarAjuda.Location = New System.Drawing.Point(314, 115)
         Me.PrOkCancelarAjuda.Name = "PrOkCancelarAjuda"
+        Me.PrOkCancelarAjuda.Orientacao = NorteNix.Controls.Gerais.prOkCancelarAjuda.OpcoesDeOrientacaoDosBotoes.Horizontal
         Me.PrOkCancelarAjuda.Size = New System.Drawing.Size(238, 23)
         Me.PrOkCancelarAjuda.TabIndex = 1
         '
