@@ -132,6 +132,23 @@ Public Class CadastrosTests
             Assert.Contains("Marca salva com sucesso.", ServidorFixture.Mensagem(Clica(edita, "btnOK")))
             moPrograma.Responde("OK")
             Assert.Equal({"CHERY"}, Lista(tela, "dtgMarca", "nomeMarcaAgrupadorSite"))
+
+            ' A brand renamed while its grouper is inactive keeps that grouper.
+            Clica(tela, "mnuPRLObjNovo")
+            nova = Aberta(Of MIVOVIA.FrmMarca)()
+            Preenche(nova, "txtMarca", "CHERY TIGGO")
+            Opcao(nova, "cboAgrupador", "CHERY")
+            Clica(nova, "btnOK")
+            moPrograma.Responde("OK")
+            Escolhe(tela, "dtgMarca", "nomeMarca", "CHERY")
+            Clica(tela, "mnuPRLObjInativar")
+            moPrograma.Responde("OK")
+            Escolhe(tela, "dtgMarca", "nomeMarca", "CHERY TIGGO")
+            edita = Clica(tela, "mnuPRLObjEditar")
+            Preenche(edita, "txtMarca", "CHERY TIGGO 7")
+            Clica(edita, "btnOK")
+            moPrograma.Responde("OK")
+            Assert.Equal({"CHERY", "CHERY"}, Lista(tela, "dtgMarca", "nomeMarcaAgrupadorSite"))
         Finally
             moPrograma.Fecha(tela)
         End Try

@@ -27,6 +27,11 @@ Public Class FrmMarca
                 mMarcaED = mMarcaRN.consulta(New CdvMarcaSoapWS.marcaED With {.nroIntMarca = nroIntMarca, .nroIntMarcaSpecified = True})
                 txtCodigo.Text = mMarcaED.nroIntMarca.ToString
                 txtMarca.Text = mMarcaED.nomeMarca
+                ' The grouper combo holds only active brands, so an inactive stored grouper is
+                ' appended; otherwise setting cboAgrupador.Value could not select it.
+                If Not (From marca In cboAgrupador.Items Where marca.nroIntMarca = mMarcaED.nroIntMarcaAgrupadorSite).Any() Then
+                    cboAgrupador.AddItem(New CdvMarcaSoapWS.marcaVO With {.nroIntMarca = mMarcaED.nroIntMarcaAgrupadorSite, .nomeMarca = mMarcaED.nomeMarcaAgrupadorSite}, -1)
+                End If
                 cboAgrupador.Value = mMarcaED.nroIntMarcaAgrupadorSite
                 txtSituacao.Text = CCdvGen.BuscaDescricaoSituacao(mMarcaED.tpSituacao)
 
