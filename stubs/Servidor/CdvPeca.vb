@@ -115,10 +115,17 @@ Public Class CdvMarcaSoap
 
     ''' <summary>The brands with the name of their site grouper: their own where they group as themselves.</summary>
     Public Overrides Function lista(criterio As Object) As Object
-        Return CType(MyBase.lista(criterio), List(Of Object)).Select(Function(m)
-                                                                       Define(m, "nomeMarcaAgrupadorSite", Le(If(PorChave(Ent, Le(m, "nroIntMarcaAgrupadorSite")), m), "nomeMarca"))
-                                                                       Return m
-                                                                   End Function).ToArray()
+        Return CType(MyBase.lista(criterio), List(Of Object)).Select(AddressOf ComAgrupador).ToArray()
+    End Function
+
+    ''' <summary>The brand with the name of its site grouper, as the list gives it (FrmMarca shows an inactive one).</summary>
+    Public Overrides Function consulta(criterio As Object) As Object
+        Return ComAgrupador(MyBase.consulta(criterio))
+    End Function
+
+    Private Function ComAgrupador(m As Object) As Object
+        Define(m, "nomeMarcaAgrupadorSite", Le(If(PorChave(Ent, Le(m, "nroIntMarcaAgrupadorSite")), m), "nomeMarca"))
+        Return m
     End Function
 
     ''' <summary>The brands of the criterion: a vehicle type that carries only the dealer's code filters none.</summary>
