@@ -1456,14 +1456,13 @@ Namespace Controls.Listas
         End Sub
 
         ''' <summary>
-        ''' Collapses the criteria bar to a strip showing BarraCriteriosInfoMsg, or opens it again.
+        ''' Collapses the criteria bar to a strip showing BarraCriteriosInfoMsg over the criteria, or opens it
+        ''' again. The criteria keep their own Visible, which the screens read when they search.
         ''' </summary>
         Private Sub btnRecolher_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnRecolher.Click
             Try
                 mbRecolhido = Not mbRecolhido
-                For Each oControle As Control In pnlCriterios.Controls
-                    oControle.Visible = (oControle Is lblInfoMsg) = mbRecolhido
-                Next
+                lblInfoMsg.Visible = mbRecolhido
                 pnlCriterios.Height = If(mbRecolhido, btnRecolher.Height + 2 * miMargemVertical + 4, miAlturaCriterios)
                 btnRecolher.Text = If(mbRecolhido, "Expandir", "Recolher")
             Catch ex As Exception
