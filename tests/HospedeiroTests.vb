@@ -45,6 +45,7 @@ Public Class HospedeiroTests
                                   CType(Campo(pref, "txtQuantHist"), NumericUpDown).Value = 7
                                   CType(Campo(pref, "chkImpPreview"), CheckBox).Checked = escolhas(0)
                                   CType(Campo(pref, "chkMenorAreaImp"), CheckBox).Checked = escolhas(1)
+                                  CType(Campo(pref, "chkNaoOcultarCriterios"), CheckBox).Checked = True
                                   Return True
                               End Function)
             Assert.Null(moPrograma.Responde("OK"))
@@ -52,11 +53,22 @@ Public Class HospedeiroTests
             moPrograma.Responde("Cancelar")
             Throw
         End Try
+        ' Localizar collapses a list's criteria (Expandir opens them) unless Preferências keeps them open.
+        Dim fornecedores = moPrograma.Menu("mnuFornecedor")
+        Dim recolhidos = Function() moPrograma.NaTela(Function() Campo(fornecedores, "lblInfoMsg").Visible)
+        Assert.Null(moPrograma.Dispara(Sub() Botao(fornecedores, "btnLocalizar").PerformClick()))
+        Assert.False(recolhidos())
         ' OK saved them: Preferências opens with what was saved.
         pref = moPrograma.Menu("mnuAPropriedades")
         Assert.Equal(7D, moPrograma.NaTela(Function() CType(Campo(pref, "txtQuantHist"), NumericUpDown).Value))
         Assert.Equal(escolhas, marcas())
-        moPrograma.Responde("Cancelar")
+        moPrograma.Age(Sub() CType(Campo(pref, "chkNaoOcultarCriterios"), CheckBox).Checked = False)
+        Assert.Null(moPrograma.Responde("OK"))
+        Assert.Null(moPrograma.Dispara(Sub() Botao(fornecedores, "btnLocalizar").PerformClick()))
+        Assert.True(recolhidos())
+        moPrograma.Dispara(Sub() Botao(fornecedores, "btnRecolher").PerformClick())
+        Assert.False(recolhidos())
+        moPrograma.Fecha(fornecedores)
 
         Dim sobre = moPrograma.Menu("mnuASobre")
         Dim requisitos = moPrograma.Dispara(Sub() Botao(sobre, "cmdConfiguracao").PerformClick())

@@ -1426,13 +1426,14 @@ Namespace Controls.Listas
 
         ''' <summary>
         ''' Runs the Localizar button: BotaoLocalizarValida, then, unless it set bCancelaEnvio,
-        ''' BotaoLocalizarEnvia.
+        ''' BotaoLocalizarEnvia; then the criteria bar collapses, unless the user's preference keeps it open.
         ''' </summary>
         Public Sub ExecutaBotaoLocalizar()
             Dim oArgs As New BotaoLocalizarValidaEventArgs
             RaiseEvent BotaoLocalizarValida(Me, oArgs)
             If oArgs.bCancelaEnvio Then Exit Sub
             RaiseEvent BotaoLocalizarEnvia(Me, EventArgs.Empty)
+            If Not mbRecolhido AndAlso FunGen.getMDI IsNot Nothing AndAlso Not FunGen.getMDI.objPref.getConfig.NaoAutoOcultarPainelCriterios Then btnRecolher_Click(btnRecolher, EventArgs.Empty)
         End Sub
 
         Private Sub btnLocalizar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnLocalizar.Click
