@@ -1426,13 +1426,14 @@ Namespace Controls.Listas
 
         ''' <summary>
         ''' Runs the Localizar button: BotaoLocalizarValida, then, unless it set bCancelaEnvio,
-        ''' BotaoLocalizarEnvia.
+        ''' BotaoLocalizarEnvia; then the criteria bar collapses, unless the user's preference keeps it open.
         ''' </summary>
         Public Sub ExecutaBotaoLocalizar()
             Dim oArgs As New BotaoLocalizarValidaEventArgs
             RaiseEvent BotaoLocalizarValida(Me, oArgs)
             If oArgs.bCancelaEnvio Then Exit Sub
             RaiseEvent BotaoLocalizarEnvia(Me, EventArgs.Empty)
+            If Not mbRecolhido AndAlso FunGen.getMDI IsNot Nothing AndAlso Not FunGen.getMDI.objPref.getConfig.NaoAutoOcultarPainelCriterios Then btnRecolher_Click(btnRecolher, EventArgs.Empty)
         End Sub
 
         Private Sub btnLocalizar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnLocalizar.Click
@@ -1456,14 +1457,13 @@ Namespace Controls.Listas
         End Sub
 
         ''' <summary>
-        ''' Collapses the criteria bar to a strip showing BarraCriteriosInfoMsg, or opens it again.
+        ''' Collapses the criteria bar to a strip showing BarraCriteriosInfoMsg over the criteria, or opens it
+        ''' again. The criteria keep their own Visible, which the screens read when they search.
         ''' </summary>
         Private Sub btnRecolher_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnRecolher.Click
             Try
                 mbRecolhido = Not mbRecolhido
-                For Each oControle As Control In pnlCriterios.Controls
-                    oControle.Visible = (oControle Is lblInfoMsg) = mbRecolhido
-                Next
+                lblInfoMsg.Visible = mbRecolhido
                 pnlCriterios.Height = If(mbRecolhido, btnRecolher.Height + 2 * miMargemVertical + 4, miAlturaCriterios)
                 btnRecolher.Text = If(mbRecolhido, "Expandir", "Recolher")
             Catch ex As Exception
