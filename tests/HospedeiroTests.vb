@@ -110,7 +110,7 @@ Public Class HospedeiroTests
         Assert.Equal({True, True}, barras())
 
         ' Janela: two screens, one over the other, cascade; then all close.
-        For Each item In {"mnuFornecedor", "mnuGrupo"}
+        For Each item In {"mnuFornecedor", "mnuSubGrupo"}
             Dim tela = moPrograma.Menu(item)
             moPrograma.NaTela(Function()
                                   tela.Location = New Point(0, 0)
