@@ -249,20 +249,40 @@ Public Class EstoqueTests
             Assert.Null(moPrograma.Responde("OK"))
             Assert.Equal("Não", Celula(tela, "colCodEstoque", "3", "Acoplado"))
 
-            ' Montagem couples it to the chassis again, picked in the stock the screen offers.
-            EscolheLinha(tela, "colCodEstoque", "1")
-            Dim montagem = Clica(tela, "mnuPRLObjMontagem")
-            Dim selecao = Clica(montagem, "brtAdicionar")
-            Assert.Null(Clica(selecao, "btnLocalizar"))
-            EscolheLinha(selecao, "colCodEstoque", "3")
-            Assert.Null(Clica(selecao, "btnOk"))
-            ' Adicionar goes on after the picker closes: the part added enables OK.
-            moPrograma.Espera(Function() Botao(montagem, "btnOK").Enabled)
-            Dim confirmaMontagem = Clica(montagem, "btnOK")
-            Assert.Equal("Confirmar Montagem", moPrograma.NaTela(Function() confirmaMontagem.Text))
-            Assert.Contains("Montagem realizado com sucesso.", ServidorFixture.Mensagem(Sim()))
+            ' Desmonte takes the head off the motor: the head is no principal component, so the motor is not
+            ' dismantled (it is still edited, written off and noted).
+            EscolheLinha(tela, "colCodEstoque", "6")
+            Dim desmonte = Clica(tela, "mnuPRLObjDesmonte")
+            moPrograma.Age(Sub()
+                               Dim cabecote = ServidorFixture.Todos(Campo(desmonte, "CdvTVGDesmonte")).OfType(Of CheckBox).Single(Function(c) c.Visible)
+                               GetType(CheckBox).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(cabecote, {EventArgs.Empty})
+                           End Sub)
+            Dim confirmaDesmonte = Clica(desmonte, "btnOK")
+            Assert.Equal("Confirmar Desmonte", moPrograma.NaTela(Function() confirmaDesmonte.Text))
+            Assert.Contains("Desmonte realizado com sucesso.", ServidorFixture.Mensagem(Sim()))
             Assert.Null(moPrograma.Responde("OK"))
-            Assert.Equal("Sim", Celula(tela, "colCodEstoque", "3", "Acoplado"))
+            moPrograma.Age(Sub() desmonte.Dispose())
+            Assert.Equal("Não", Celula(tela, "colCodEstoque", "7", "Acoplado"))
+            EscolheLinha(tela, "colCodEstoque", "6")
+            Assert.Equal({True, True, True}, {"mnuPRLObjEditar", "mnuPRLObjBaixar", "mnuPRLObjObs"}.Select(Function(n) moPrograma.NaTela(Function() Campo(tela, n).Enabled)))
+
+            ' Montagem couples each to its origin again (the headlight to the chassis, the head to the motor),
+            ' picked in the stock the screen offers.
+            For Each par In {New String() {"1", "3"}, New String() {"6", "7"}}
+                EscolheLinha(tela, "colCodEstoque", par(0))
+                Dim montagem = Clica(tela, "mnuPRLObjMontagem")
+                Dim selecao = Clica(montagem, "brtAdicionar")
+                Assert.Null(Clica(selecao, "btnLocalizar"))
+                EscolheLinha(selecao, "colCodEstoque", par(1))
+                Assert.Null(Clica(selecao, "btnOk"))
+                ' Adicionar goes on after the picker closes: the part added enables OK.
+                moPrograma.Espera(Function() Botao(montagem, "btnOK").Enabled)
+                Dim confirmaMontagem = Clica(montagem, "btnOK")
+                Assert.Equal("Confirmar Montagem", moPrograma.NaTela(Function() confirmaMontagem.Text))
+                Assert.Contains("Montagem realizado com sucesso.", ServidorFixture.Mensagem(Sim()))
+                Assert.Null(moPrograma.Responde("OK"))
+                Assert.Equal("Sim", Celula(tela, "colCodEstoque", par(1), "Acoplado"))
+            Next
 
             ' The seat (a part not fit for replacement) keeps the situation chosen.
             EscolheLinha(tela, "colCodEstoque", "5")

@@ -121,13 +121,26 @@ Public Class CdvEstoqueSoap
         Return CType(If(itens, New Object() {}), IEnumerable).Cast(Of Object).Select(Function(i) Arvore(consulta(i))).ToArray()
     End Function
 
-    ''' <summary>Detaches each listed item from the item it was attached to, which counts as dismantled.</summary>
+    Private Shared Function Componente(e As Object) As Object
+        Return PorChave("componente", If(Le(Le(e, "componenteED"), "nroIntComponente"), 0L))
+    End Function
+
+    ''' <summary>Only a principal component (indComponentePrincipal) taken off its origin dismantles the origin totally.</summary>
+    Private Shared Function Principal(e As Object) As Boolean
+        Return CStr(Le(Componente(e), "indComponentePrincipal")) = "S"
+    End Function
+
+    Private Sub Desacopla(r As Object)
+        Define(r, "indAcoplado", "N")
+        If Principal(r) Then Define(Guardado(Ent, Le(r, "estoqueOrigem")), "indDesmontado", "S")
+    End Sub
+
+    ''' <summary>Detaches each listed item from the item it was attached to (the origins the screen lists with them stay as they are).</summary>
     Public Function desmontaEstoque(itens As Object) As Boolean
         For Each i In If(itens, New Object() {})
             Dim r = Guardado(Ent, i)
             If CStr(Le(r, "indAcoplado")) <> "S" Then Continue For
-            Define(r, "indAcoplado", "N")
-            Define(Guardado(Ent, Le(r, "estoqueOrigem")), "indDesmontado", "S")
+            Desacopla(r)
         Next
         Return True
     End Function
