@@ -248,15 +248,21 @@ Public Class NotasTests
                               End Function)
             Assert.Equal("JOÃO DA SILVA", moPrograma.NaTela(Function() Campo(nota, "txtClienteNome").Text))
 
-            Dim seletor = Clica(nota, "btnPesquisar")
-            ' (Clicked within the picker's own modal loop, so that OK answers the Pesquisar still pending.)
-            Dim estoque = moPrograma.NaTela(Function()
-                                                CType(Campo(seletor, "btnLocalizar"), Button).PerformClick()
-                                                Return Campo(seletor, "dtgEstoque")
-                                            End Function)
-            moPrograma.NaTela(Function() Seleciona(estoque, Array.IndexOf(Coluna(estoque, "colCodEstoque"), "6")))
-            Assert.Null(moPrograma.Responde("OK"))
-            Assert.Equal({"6"}, moPrograma.NaTela(Function() Coluna(Campo(nota, "dtgNotaFiscal"), "colNroIntEstoque")))
+            ' Then the front seat 8, coupled to the chassis 1: its row tells how its coupling changes (formatting
+            ' the row's Mensagem puts that in the tooltip beside).
+            For Each sCodigo In {"6", "8"}
+                Dim seletor = Clica(nota, "btnPesquisar")
+                ' (Clicked within the picker's own modal loop, so that OK answers the Pesquisar still pending.)
+                Dim estoque = moPrograma.NaTela(Function()
+                                                    CType(Campo(seletor, "btnLocalizar"), Button).PerformClick()
+                                                    Return Campo(seletor, "dtgEstoque")
+                                                End Function)
+                moPrograma.NaTela(Function() Seleciona(estoque, Array.IndexOf(Coluna(estoque, "colCodEstoque"), sCodigo)))
+                Assert.Null(moPrograma.Responde("OK"))
+            Next
+            Dim g = moPrograma.NaTela(Function() CType(Campo(nota, "dtgNotaFiscal"), DataGridView))
+            Assert.Equal({"6", "8"}, moPrograma.NaTela(Function() Coluna(g, "colNroIntEstoque")))
+            Assert.Equal("O item 8 (BANCO D) será desacoplado do item 1 (Conj. Chassi/Monobloco).", moPrograma.NaTela(Function() {g.Rows(1).Cells(7).FormattedValue, g.Rows(1).Cells(6).ToolTipText}.Last()))
 
             moPrograma.NaTela(Function()
                                   Campo(nota, "txtNotaNumero").Text = "777"
@@ -265,10 +271,15 @@ Public Class NotasTests
                                   Escolhe(Campo(nota, "cbTipoOperacao"), "Venda")
                                   Return True
                               End Function)
-            Dim aviso = Clica(nota, "btnSalvar")
+            ' Saving asks first; saved, the seat is no longer coupled.
+            Dim pergunta = Clica(nota, "btnSalvar")
+            Assert.Equal("Confirmar Baixa", moPrograma.NaTela(Function() pergunta.Text))
+            Dim aviso = moPrograma.Responde(Botao(pergunta, "Sim", "Yes"))
             Assert.Contains("Baixa realizada com sucesso", ServidorFixture.Mensagem(aviso))
             Dim etiquetas = moPrograma.Responde("OK")
             Fecha(etiquetas)
+            Dim wsEstoque = CType(SELTETOR.CCdvGen.CreateWS(GetType(SELTETOR.CdvEstoqueSoapWS.EstoqueSoapClient)), SELTETOR.CdvEstoqueSoapWS.EstoqueSoapClient)
+            Assert.Equal("N", wsEstoque.consulta(New SELTETOR.CdvEstoqueSoapWS.estoqueED With {.nroIntEstoque = 13, .nroIntEstoqueSpecified = True}).indAcoplado)
 
             ' Saved, the list searches again and shows it; Editar opens it with its item, and it
             ' saves again as it is.

@@ -117,8 +117,26 @@ Public Class CdvEstoqueSoap
         Return Arvore(consulta(item))
     End Function
 
+    ''' <summary>The items as stored, each attached one with what taking it off (a dismantling, a sale)
+    ''' makes of its coupling: the write-off's messages (txtMensagemBaixa and its short form) and, for a
+    ''' principal component, the dismantling of its origin (txtMensagemDesmonte).</summary>
     Public Function preparaDesmonte(itens As Object) As Object
-        Return CType(If(itens, New Object() {}), IEnumerable).Cast(Of Object).Select(Function(i) Arvore(consulta(i))).ToArray()
+        Return CType(If(itens, New Object() {}), IEnumerable).Cast(Of Object).Select(Function(i) Mensagens(Arvore(consulta(i)))).ToArray()
+    End Function
+
+    Private Function Mensagens(e As Object) As Object
+        If CStr(Le(e, "indAcoplado")) <> "S" OrElse Origem(e) Is Nothing Then Return e
+        Dim o = Guardado(Ent, Le(e, "estoqueOrigem"))
+        Dim desmonte = If(Principal(e), "O item " & Descricao(o) & " ficará desmontado totalmente.", Nothing)
+        Define(e, "txtMensagemBaixa", "O item " & Descricao(e) & " será desacoplado do item " & Descricao(o) & "." & If(desmonte Is Nothing, "", " " & desmonte))
+        Define(e, "txtMensagemBaixaReduzida", "Desacoplado do item " & CStr(Le(o, "nroSequencialCdv")))
+        Define(e, "txtMensagemDesmonte", desmonte)
+        Return e
+    End Function
+
+    ''' <summary>The item's number and part, as the messages name it: "7 (CABEÇOTE)".</summary>
+    Private Shared Function Descricao(e As Object) As String
+        Return CStr(Le(e, "nroSequencialCdv")) & " (" & CStr(Le(Componente(e), "nomeReduzido")) & ")"
     End Function
 
     Private Shared Function Componente(e As Object) As Object
@@ -207,14 +225,20 @@ Public Class CdvEstoqueSoap
     End Function
 
     ''' <summary>A sale invoice with its items (FrmNotaFiscalSaida): the header stored, the items
-    ''' taken off it released, the ones listed written off on it.</summary>
+    ''' taken off it released, the ones listed written off on it; an attached one sold leaves the item
+    ''' it was attached to, as preparaDesmonte told the screen.</summary>
     Public Function baixarEstoque(itens As Object, nota As Object, confirma As Boolean) As Object
         Dim kNf = Cabecalho(nota)
         Dim ficam = CType(If(itens, New Object() {}), IEnumerable).Cast(Of Object).Select(Function(i) Le(i, "nroIntEstoque")).ToList()
         For Each e In Registros(Ent).Where(Function(x) Object.Equals(Saida(x), kNf) AndAlso Not ficam.Contains(K(x)))
             Define(e, "notaFiscalSaidaED", Nothing)
         Next
-        Return Baixa(itens, kNf)
+        Dim saem = CType(Baixa(itens, kNf), Object())
+        For Each e In saem.Where(Function(x) CStr(Le(x, "indAcoplado")) = "S")
+            Desacopla(Guardado(Ent, e))
+            Define(e, "indAcoplado", "N")
+        Next
+        Return saem
     End Function
 
     Public Sub excluirEstoqueLista(itens As Object, observacao As String)
