@@ -272,8 +272,7 @@ Public Class NotasTests
                               End Function)
             Assert.Equal("JOÃO DA SILVA", moPrograma.NaTela(Function() Campo(nota, "txtClienteNome").Text))
 
-            ' Then the front seat 8, coupled to the chassis 1: its row tells how its coupling changes (formatting
-            ' the row's Mensagem puts that in the tooltip beside).
+            ' Then the front seat 8, coupled to the chassis 1: its row's Mensagem tells how its coupling changes.
             For Each sCodigo In {"6", "8"}
                 Dim seletor = Clica(nota, "btnPesquisar")
                 ' (Clicked within the picker's own modal loop, so that OK answers the Pesquisar still pending.)
@@ -286,7 +285,7 @@ Public Class NotasTests
             Next
             Dim g = moPrograma.NaTela(Function() CType(Campo(nota, "dtgNotaFiscal"), DataGridView))
             Assert.Equal({"6", "8"}, moPrograma.NaTela(Function() Coluna(g, "colNroIntEstoque")))
-            Assert.Equal("O item 8 (BANCO D) será desacoplado do item 1 (Conj. Chassi/Monobloco).", moPrograma.NaTela(Function() {g.Rows(1).Cells(7).FormattedValue, g.Rows(1).Cells(6).ToolTipText}.Last()))
+            Assert.Equal("O item 8 (BANCO D) será desacoplado do item 1 (Conj. Chassi/Monobloco).", moPrograma.NaTela(Function() {g.Rows(1).Cells(7).FormattedValue, g.Rows(1).Cells(7).ToolTipText}.Last()))
 
             moPrograma.NaTela(Function()
                                   Campo(nota, "txtNotaNumero").Text = "777"

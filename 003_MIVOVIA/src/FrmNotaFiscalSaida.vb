@@ -1096,9 +1096,8 @@ Public Class FrmNotaFiscalSaida
                                         For Each estoque As estoqueED In mListaPreparaDesmonte
                                             If (estoque.nroIntEstoque = estoqueED.nroIntEstoque) Then
                                                 ' The baixa message from the last preparaDesmonte
-                                                ' goes into the tooltip of this row's Derivados cell
-                                                ' (column 6), not the Mensagem cell.
-                                                Me.dtgNotaFiscal.Rows(e.RowIndex).Cells(6).ToolTipText = estoque.txtMensagemBaixa
+                                                ' goes into the tooltip of this row's Mensagem cell.
+                                                Me.dtgNotaFiscal.Rows(e.RowIndex).Cells(7).ToolTipText = estoque.txtMensagemBaixa
                                                 Exit For
                                             End If
                                         Next
