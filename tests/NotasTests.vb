@@ -128,6 +128,13 @@ Public Class NotasTests
             Assert.Equal({"IAB1C23", "certidao_IAB1C23.pdf"}, moPrograma.NaTela(Function() {Campo(anexos, "lblItensNf").Text, CType(Campo(anexos, "ListViewAnexos"), ListView).Items(0).SubItems(1).Text}))
             Nenhuma(moPrograma.Responde("Fechar"))
 
+            ' Vincular › Sucatas of 1001/1, its scraps saved: closed, the list goes on and Novo opens.
+            moPrograma.NaTela(Function() Seleciona(grade, iLinha))
+            Assert.IsType(Of MIVOVIA.FrmItensNotaFiscalCompra)(Acao(grade, "mnuPRLObjVincularItemNotaFiscal"))
+            Nenhuma(moPrograma.Responde("Fechar"))
+            Assert.IsType(Of MIVOVIA.frmNotaFiscalEntrada)(Acao(grade, "mnuPRLObjNovo"))
+            Fecha()
+
             ' 3001/1 asks for its origin document before Vincular › Sucatas; attached, it lists under the
             ' invoice (no plate) and Vincular goes on to its scraps.
             iLinha = LinhaCom(grade, "codNotaFiscal", "3001/1")

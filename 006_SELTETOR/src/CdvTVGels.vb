@@ -257,9 +257,9 @@ Public Class PlacaTextCell
                 MyBase.MaxLength = 21
                 MyBase.TipoTexto = TipoDigitacao.AlphaNumeric
                 MyBase.AutoSize = False
-                ' Dock Fill takes over from the Top, Left, Height and Width set above once the
-                ' control has a parent.
-                MyBase.Dock = DockStyle.Fill
+                ' Dock Top takes over from the Top, Left and Width set above once the control has
+                ' a parent; the box keeps its own height (docked to fill, its resize looped).
+                MyBase.Dock = DockStyle.Top
                 AddHandler Me.TextChanged, AddressOf Me.PlacaChanged
                 ' The parent is set last, so from here on sender.Parent is this cell in
                 ' PlacaChanged.
