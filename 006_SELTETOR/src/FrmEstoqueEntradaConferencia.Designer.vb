@@ -72,7 +72,7 @@ Partial Class FrmEstoqueEntradaConferencia
         Me.dtgConfere.Name = "dtgConfere"
         Me.dtgConfere.ReadOnly = True
         Me.dtgConfere.RowHeadersWidth = 15
-        Me.dtgConfere.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.dtgConfere.ScrollBars = System.Windows.Forms.ScrollBars.Both
         Me.dtgConfere.Size = New System.Drawing.Size(913, 519)
         Me.dtgConfere.TabIndex = 5
         '
