@@ -185,7 +185,7 @@ Public Class CdvEstoqueSoap
     ''' <summary>Items not dismantled that still hold coupled parts; a dealer's session whose criteria name no dealer sees its own.</summary>
     Public Function gerarRelatorioItensEstoqueDesmontar(criterio As Object) As Object
         Dim org = Organizacao()
-        If Not Preenchido(criterio, "codCredenciado") AndAlso Registros("pessoa").Any(Function(p) CStr(Le(p, "indCredenciado")) = "S" AndAlso CStr(Le(p, "codCredenciado")) = org) Then Define(criterio, "codCredenciado", org)
+        If Not Preenchido(criterio, "codCredenciado") AndAlso Credenciado(org) IsNot Nothing Then Define(criterio, "codCredenciado", org)
         Return CType(lista(criterio), Object()).Where(Function(e) CStr(Le(e, "indDesmontado")) <> "S" AndAlso contaFilhosAcoplados(e) > 0).ToArray()
     End Function
 

@@ -241,10 +241,6 @@ Public Class CdvNotaFiscalSoap
 
     ' --- NF-e: the authorized XML of an invoice and the reports built on invoices ---
 
-    Private Shared Function Credenciado(cod As Object) As Object
-        Return Loja.Lista("pessoa", Nothing).FirstOrDefault(Function(p) CStr(Le(p, "indCredenciado")) = "S" AndAlso CStr(Le(p, "codCredenciado")) = CStr(cod))
-    End Function
-
     Private Shared Function Digitos(s As String) As String
         Return New String(If(s, "").Where(AddressOf Char.IsDigit).ToArray())
     End Function

@@ -181,4 +181,9 @@ Public Module Operadores
     Public Function Organizacao() As String
         Return Sessao.Operador.Split("/"c).First()
     End Function
+
+    ''' <summary>The accredited dealer (a person with indCredenciado S) of that code, else Nothing.</summary>
+    Public Function Credenciado(cod As Object) As Object
+        Return Loja.Lista("pessoa", Nothing).FirstOrDefault(Function(p) CStr(Le(p, "indCredenciado")) = "S" AndAlso CStr(Le(p, "codCredenciado")) = CStr(cod))
+    End Function
 End Module
