@@ -86,7 +86,7 @@ Public Class ServidorFixture
         Loop
         ' The logon goes on to the dealer's system messages (a modal window, closed as the user would)
         ' and ends giving back the arrow cursor; any other window open on the way is an error.
-        Do Until CBool(MDI.Invoke(Function() FechaAvisos() AndAlso MDI.Cursor Is Cursors.Arrow))
+        Do Until NaTela(Function() FechaAvisos() AndAlso MDI.Cursor Is Cursors.Arrow)
             If Now > limite Then Throw New Exception("Logon não concluído.")
             Thread.Sleep(100)
         Loop
@@ -241,9 +241,12 @@ Public Class ServidorFixture
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        MDI.Invoke(Sub() NorteNix.Servidor.FunServ.getMTM.EfetuaLogoff())
-        If Not moServidor.HasExited Then moServidor.Kill()
-        moServidor.Dispose()
+        Try
+            Age(Sub() NorteNix.Servidor.FunServ.getMTM.EfetuaLogoff())
+        Finally
+            If Not moServidor.HasExited Then moServidor.Kill()
+            moServidor.Dispose()
+        End Try
     End Sub
 End Class
 
