@@ -33,6 +33,7 @@ Public Class ServidorFixture
     Private ReadOnly miPorta As Integer
     Private moOperador As Operador = Operador.Credenciado
     Private moPendente As IAsyncResult
+    Private ReadOnly moUI As Thread
     Public MDI As PRPCDV.mdiPRP
     Private moUltima As Form
 
@@ -58,12 +59,12 @@ Public Class ServidorFixture
         Try
             ' The program itself on a thread of its own that runs its message loop: mdiPRP logs on from
             ' its timer (session, automodules, menus).
-            Dim ui As New Thread(Sub()
-                                     MDI = New PRPCDV.mdiPRP()
-                                     Application.Run(MDI)
-                                 End Sub) With {.IsBackground = True}
-            ui.SetApartmentState(ApartmentState.STA)
-            ui.Start()
+            moUI = New Thread(Sub()
+                                  MDI = New PRPCDV.mdiPRP()
+                                  Application.Run(MDI)
+                              End Sub) With {.IsBackground = True}
+            moUI.SetApartmentState(ApartmentState.STA)
+            moUI.Start()
             AguardaLogon()
         Catch
             ' A logon that fails leaves no server behind.
@@ -243,6 +244,10 @@ Public Class ServidorFixture
     Public Sub Dispose() Implements IDisposable.Dispose
         Try
             Age(Sub() NorteNix.Servidor.FunServ.getMTM.EfetuaLogoff())
+            ' The program's message loop ends with the tests: left running into the test domain's unload,
+            ' Mono aborted its thread inside a drawing call, and the test host never exited.
+            MDI.BeginInvoke(New MethodInvoker(AddressOf Application.ExitThread))
+            moUI.Join(TimeSpan.FromSeconds(60))
         Finally
             If Not moServidor.HasExited Then moServidor.Kill()
             moServidor.Dispose()
