@@ -1173,6 +1173,34 @@ Public Class FrmNotaFiscalSaida
         End If
     End Sub
 
+    Private Sub dtgNotaFiscal_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgNotaFiscal.CellEnter
+        ' Entering the blank row adds its item here, with the blank row put back below it, so that
+        ' Mono's own new-row handling (which adds items and moves the current cell) never runs.
+        ' Only a user's click or key counts, not the grid's own moves while it is built.
+        If e.RowIndex = dtgNotaFiscal.NewRowIndex AndAlso e.RowIndex = mBindingSource.Count AndAlso (dtgNotaFiscal.Focused OrElse Control.MouseButtons = MouseButtons.Left) Then
+            dtgNotaFiscal.AllowUserToAddRows = False
+            mBindingSource.AddNew()
+            dtgNotaFiscal.AllowUserToAddRows = True
+            dtgNotaFiscal.CurrentCell = dtgNotaFiscal.Rows(e.RowIndex).Cells(e.ColumnIndex)
+        End If
+    End Sub
+
+    Private Sub dtgNotaFiscal_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgNotaFiscal.CellEndEdit
+        ' Mono raises CellValidated before the typed value reaches the item, and this event while it
+        ' still uses the current cell; so a code is checked here, and a row left at 0 (whose new item
+        ' is cancelled) only once the grid is done, with no current cell to move onto the blank row.
+        ' A row given a code keeps its new item (EndEdit), so a later CancelEdit (Adicionar) leaves it.
+        If e.ColumnIndex = 1 AndAlso e.RowIndex < mBindingSource.Count AndAlso CType(mBindingSource(e.RowIndex), estoqueED).nroSequencialCdv = 0 Then
+            BeginInvoke(New MethodInvoker(Sub()
+                                              dtgNotaFiscal.CurrentCell = Nothing
+                                              dtgNotaFiscal_RowValidating(sender, e)
+                                          End Sub))
+        Else
+            dtgNotaFiscal_RowValidating(sender, e)
+            mBindingSource.EndEdit()
+        End If
+    End Sub
+
     Private Sub dtgNotaFiscal_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dtgNotaFiscal.DataError
         ' Handling DataError keeps the grid from showing its default error dialog.
         e.Cancel = False
@@ -1199,7 +1227,7 @@ Public Class FrmNotaFiscalSaida
     ''' The failure stays as the cell's ErrorText, which ValidaItens later counts as a pending
     ''' error.
     ''' </summary>
-    Private Sub dtgNotaFiscal_RowValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgNotaFiscal.CellValidated
+    Private Sub dtgNotaFiscal_RowValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
         Trace.TraceInformation("RowValidating e.ColumnIndex={0} e.RowIndex={1}", e.ColumnIndex, e.RowIndex)
         Try
             If e.RowIndex < Me.mBindingSource.List.Count Then
