@@ -279,18 +279,24 @@ Public Class NotasTests
                               End Function)
             Assert.Equal("JOÃO DA SILVA", moPrograma.NaTela(Function() Campo(nota, "txtClienteNome").Text))
 
-            ' Then the front seat 8, coupled to the chassis 1: its row's Mensagem tells how its coupling changes.
-            For Each sCodigo In {"6", "8"}
-                Dim seletor = Clica(nota, "btnPesquisar")
-                ' (Clicked within the picker's own modal loop, so that OK answers the Pesquisar still pending.)
-                Dim estoque = moPrograma.NaTela(Function()
-                                                    CType(Campo(seletor, "btnLocalizar"), Button).PerformClick()
-                                                    Return Campo(seletor, "dtgEstoque")
-                                                End Function)
-                moPrograma.NaTela(Function() Seleciona(estoque, Array.IndexOf(Coluna(estoque, "colCodEstoque"), sCodigo)))
-                Assert.Null(moPrograma.Responde("OK"))
-            Next
+            ' The motor's code 6, typed into the grid's blank row and left with Tab, brings the item in.
             Dim g = moPrograma.NaTela(Function() CType(Campo(nota, "dtgNotaFiscal"), DataGridView))
+            moPrograma.NaTela(Function()
+                                  g.Focus()
+                                  g.CurrentCell = g.Rows(g.NewRowIndex).Cells(1)
+                                  g.EditingControl.Text = "6"
+                                  Return GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {Keys.Tab})
+                              End Function)
+            Assert.Equal({"6", "MOTOR COMPLETO"}, moPrograma.NaTela(Function() {g.Rows(0).Cells(1).FormattedValue, g.Rows(0).Cells(2).FormattedValue}))
+            ' Then Pesquisar brings the front seat 8, coupled to the chassis 1: its row's Mensagem tells how its coupling changes.
+            Dim seletor = Clica(nota, "btnPesquisar")
+            ' (Clicked within the picker's own modal loop, so that OK answers the Pesquisar still pending.)
+            Dim estoque = moPrograma.NaTela(Function()
+                                                CType(Campo(seletor, "btnLocalizar"), Button).PerformClick()
+                                                Return Campo(seletor, "dtgEstoque")
+                                            End Function)
+            moPrograma.NaTela(Function() Seleciona(estoque, Array.IndexOf(Coluna(estoque, "colCodEstoque"), "8")))
+            Assert.Null(moPrograma.Responde("OK"))
             Assert.Equal({"6", "8"}, moPrograma.NaTela(Function() Coluna(g, "colNroIntEstoque")))
             Assert.Equal("O item 8 (BANCO D) será desacoplado do item 1 (Conj. Chassi/Monobloco).", moPrograma.NaTela(Function() {g.Rows(1).Cells(7).FormattedValue, g.Rows(1).Cells(7).ToolTipText}.Last()))
 

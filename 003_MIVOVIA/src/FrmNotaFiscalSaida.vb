@@ -1222,10 +1222,10 @@ Public Class FrmNotaFiscalSaida
     End Sub
 
     ''' <summary>
-    ''' Despite its name this handles CellValidated, and it only acts on column 1 (Código). A typed
-    ''' code is resolved to its stock item, checked, and put in the row even when the checks fail.
-    ''' The failure stays as the cell's ErrorText, which ValidaItens later counts as a pending
-    ''' error.
+    ''' Despite its name this runs when a cell's edit ends (called from CellEndEdit), and it only
+    ''' acts on column 1 (Código). A typed code is resolved to its stock item, checked, and put in
+    ''' the row even when the checks fail. The failure stays as the cell's ErrorText, which
+    ''' ValidaItens later counts as a pending error.
     ''' </summary>
     Private Sub dtgNotaFiscal_RowValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
         Trace.TraceInformation("RowValidating e.ColumnIndex={0} e.RowIndex={1}", e.ColumnIndex, e.RowIndex)
