@@ -1177,11 +1177,11 @@ Public Class FrmNotaFiscalSaida
         ' Entering the blank row adds its item here, with the blank row put back below it, so that
         ' Mono's own new-row handling (which adds items and moves the current cell) never runs.
         ' Only a user's click or key counts, not the grid's own moves while it is built.
-        If e.RowIndex = dtgNotaFiscal.NewRowIndex AndAlso e.RowIndex = mBindingSource.Count AndAlso (dtgNotaFiscal.Focused OrElse Control.MouseButtons = MouseButtons.Left) Then
-            dtgNotaFiscal.AllowUserToAddRows = False
-            mBindingSource.AddNew()
-            dtgNotaFiscal.AllowUserToAddRows = True
-            dtgNotaFiscal.CurrentCell = dtgNotaFiscal.Rows(e.RowIndex).Cells(e.ColumnIndex)
+        If e.RowIndex = Me.dtgNotaFiscal.NewRowIndex AndAlso e.RowIndex = Me.mBindingSource.Count AndAlso (Me.dtgNotaFiscal.Focused OrElse Control.MouseButtons = MouseButtons.Left) Then
+            Me.dtgNotaFiscal.AllowUserToAddRows = False
+            Me.mBindingSource.AddNew()
+            Me.dtgNotaFiscal.AllowUserToAddRows = True
+            Me.dtgNotaFiscal.CurrentCell = Me.dtgNotaFiscal.Rows(e.RowIndex).Cells(e.ColumnIndex)
         End If
     End Sub
 
@@ -1190,14 +1190,14 @@ Public Class FrmNotaFiscalSaida
         ' still uses the current cell; so a code is checked here, and a row left at 0 (whose new item
         ' is cancelled) only once the grid is done, with no current cell to move onto the blank row.
         ' A row given a code keeps its new item (EndEdit), so a later CancelEdit (Adicionar) leaves it.
-        If e.ColumnIndex = 1 AndAlso e.RowIndex < mBindingSource.Count AndAlso CType(mBindingSource(e.RowIndex), estoqueED).nroSequencialCdv = 0 Then
-            BeginInvoke(New MethodInvoker(Sub()
-                                              dtgNotaFiscal.CurrentCell = Nothing
-                                              dtgNotaFiscal_RowValidating(sender, e)
-                                          End Sub))
+        If e.ColumnIndex = 1 AndAlso e.RowIndex < Me.mBindingSource.Count AndAlso CType(Me.mBindingSource(e.RowIndex), estoqueED).nroSequencialCdv = 0 Then
+            Me.BeginInvoke(New MethodInvoker(Sub()
+                                                 Me.dtgNotaFiscal.CurrentCell = Nothing
+                                                 dtgNotaFiscal_RowValidating(sender, e)
+                                             End Sub))
         Else
             dtgNotaFiscal_RowValidating(sender, e)
-            mBindingSource.EndEdit()
+            Me.mBindingSource.EndEdit()
         End If
     End Sub
 
