@@ -712,6 +712,10 @@ Public Class FrmNotaFiscalSaida
             ListaSelecionados = GeraListaEstoqueSelecionados()
 
             If ListaSelecionados.Count > 0 Then
+                ' As in Adicionar, the blank row is left out meanwhile: under Mono, removing the last
+                ' item moves the current cell onto that row, which adds an empty item.
+                Dim bLinhaNova As Boolean = Me.dtgNotaFiscal.AllowUserToAddRows
+                Me.dtgNotaFiscal.AllowUserToAddRows = False
                 For Each estoqueED As estoqueED In ListaSelecionados
                     ' Selected rows are collected first and removed afterwards, so the grid
                     ' indexes read during the scan do not shift. Each item also leaves the
@@ -722,6 +726,7 @@ Public Class FrmNotaFiscalSaida
                     'remoção de itens para validação
                     mListaEstoque.Remove(estoqueED)
                 Next
+                Me.dtgNotaFiscal.AllowUserToAddRows = bLinhaNova
             End If
 
 
