@@ -288,6 +288,19 @@ Public Class NotasTests
                                   Return GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {Keys.Tab})
                               End Function)
             Assert.Equal({"6", "MOTOR COMPLETO"}, moPrograma.NaTela(Function() {g.Rows(0).Cells(1).FormattedValue, g.Rows(0).Cells(2).FormattedValue}))
+            ' The seat 5 typed below it, ticked and removed as the last item, leaves the motor alone with the blank row.
+            moPrograma.NaTela(Function()
+                                  g.CurrentCell = g.Rows(g.NewRowIndex).Cells(1)
+                                  g.EditingControl.Text = "5"
+                                  GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {Keys.Tab})
+                                  g.Rows(1).Cells(0).Value = True
+                                  g.CurrentCell = g.Rows(1).Cells(0)
+                                  Return True
+                              End Function)
+            Assert.Equal({"6", "5"}, moPrograma.NaTela(Function() Coluna(g, "colNroIntEstoque")))
+            Assert.Null(Clica(nota, "btnRemover"))
+            Assert.Equal({"6"}, moPrograma.NaTela(Function() Coluna(g, "colNroIntEstoque")))
+            Assert.Equal({2, 1}, moPrograma.NaTela(Function() {g.Rows.Count, CType(g.DataSource, BindingSource).Count}))
             ' Then Pesquisar brings the front seat 8, coupled to the chassis 1: its row's Mensagem tells how its coupling changes.
             Dim seletor = Clica(nota, "btnPesquisar")
             ' (Clicked within the picker's own modal loop, so that OK answers the Pesquisar still pending.)
