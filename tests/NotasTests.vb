@@ -281,18 +281,20 @@ Public Class NotasTests
 
             ' The motor's code 6, typed into the grid's blank row and left with Tab, brings the item in.
             Dim g = moPrograma.NaTela(Function() CType(Campo(nota, "dtgNotaFiscal"), DataGridView))
+            Dim digita = Sub(sCodigo As String)
+                             g.CurrentCell = g.Rows(g.NewRowIndex).Cells(1)
+                             g.EditingControl.Text = sCodigo
+                             GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {Keys.Tab})
+                         End Sub
             moPrograma.NaTela(Function()
                                   g.Focus()
-                                  g.CurrentCell = g.Rows(g.NewRowIndex).Cells(1)
-                                  g.EditingControl.Text = "6"
-                                  Return GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {Keys.Tab})
+                                  digita("6")
+                                  Return True
                               End Function)
             Assert.Equal({"6", "MOTOR COMPLETO"}, moPrograma.NaTela(Function() {g.Rows(0).Cells(1).FormattedValue, g.Rows(0).Cells(2).FormattedValue}))
             ' The seat 5 typed below it, ticked and removed as the last item, leaves the motor alone with the blank row.
             moPrograma.NaTela(Function()
-                                  g.CurrentCell = g.Rows(g.NewRowIndex).Cells(1)
-                                  g.EditingControl.Text = "5"
-                                  GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {Keys.Tab})
+                                  digita("5")
                                   g.Rows(1).Cells(0).Value = True
                                   g.CurrentCell = g.Rows(1).Cells(0)
                                   Return True
