@@ -34,6 +34,7 @@ Public Class FrmXML
         Dim reader As New XmlTextReader(FileName)
         reader.XmlResolver = Nothing
         doc.Load(reader)
+        reader.Close()
         Dim lSignedXml As New SignedXml(doc)
         lSignedXml.SigningKey = Key
 
@@ -98,8 +99,8 @@ Public Class FrmXML
         Dim caminhoCert As String = "NFe_Integracao_CALMETEC.pfx"
 
         Try
-            ' A new RSA key is generated on every click.
-            Dim Key As New RSACryptoServiceProvider()
+            ' The signing key is the private key of the certificate that is embedded in KeyInfo.
+            Dim Key As RSA = CType(New X509Certificate2(caminhoCert, "CERTIFICATE_PASSWORD").PrivateKey, RSA)
 
             SignXmlFile("test.xml", "SignedExample.xml", Key, caminhoCert)
             MsgBox("XML file signed.")
@@ -110,6 +111,7 @@ Public Class FrmXML
             ' Only CryptographicException is caught, so file and XML errors propagate out of the
             ' handler.
             Console.WriteLine(e.Message)
+            MsgBox("XML file signing failed: " & e.Message)
 
         End Try
     End Sub
