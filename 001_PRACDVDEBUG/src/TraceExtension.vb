@@ -65,13 +65,14 @@ Public Class TraceExtension
             Case SoapMessageStage.AfterSerialize
                 ' Signing happens only after serialization is complete, so the signature covers
                 ' the final envelope. Any later change would break it.
-                RequestXml = GetSoapEnvelope(newStream)
-                RequestXml = XmlSigner.SignXml(RequestXml, IdAssinada, TagAssinada)
+                Dim signedXml As XmlDocument = GetSoapEnvelope(newStream)
+                signedXml = XmlSigner.SignXml(signedXml, IdAssinada, TagAssinada)
+                RequestXml = signedXml
 
                 'Após ler o Stream, devemos voltar o ponteiro para o inicio, para que seja enviado para o webService
                 Dim requestStream As New MemoryStream()
                 Dim writer As XmlWriter = XmlWriter.Create(requestStream)
-                RequestXml.WriteTo(writer)
+                signedXml.WriteTo(writer)
                 writer.Flush()
                 requestStream.Position = 0
 
