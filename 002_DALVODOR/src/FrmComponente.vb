@@ -143,7 +143,9 @@ Public Class FrmComponente
                 End If
                 If Not m_ComponenteED.componenteED1 Is Nothing Then
                     miComponenteOrig = m_ComponenteED.componenteED1.nroIntComponente
-                    txtComponenteOrig.Text = m_ComponenteED.componenteED1.pecaED.nomeReduzido
+                    If Not m_ComponenteED.componenteED1.pecaED Is Nothing Then
+                        txtComponenteOrig.Text = m_ComponenteED.componenteED1.pecaED.nomeReduzido
+                    End If
                     btnSoldarenOriginario.Enabled = True
                 End If
                 txtMonitorado.Text = SELTETOR.CCdvGen.BuscaDescricaoSimNao(m_ComponenteED.indMonitoria)
