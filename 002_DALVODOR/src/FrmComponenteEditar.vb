@@ -59,7 +59,9 @@ Public Class FrmComponenteEditar
 
                 If Not m_ComponenteED.componenteED1 Is Nothing Then
                     miComponenteOrig = m_ComponenteED.componenteED1.nroIntComponente
-                    txtComponenteOrig.Text = m_ComponenteED.componenteED1.pecaED.nomeReduzido
+                    If Not m_ComponenteED.componenteED1.pecaED Is Nothing Then
+                        txtComponenteOrig.Text = m_ComponenteED.componenteED1.pecaED.nomeReduzido
+                    End If
                 End If
 
                 If m_ComponenteED.nroOrdenacaoComponenteSpecified Then
