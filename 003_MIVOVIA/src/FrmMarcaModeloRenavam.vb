@@ -298,8 +298,8 @@ Public Class FrmMarcaModeloRenavam
     Private Function ValidaDados() As Boolean
         ValidaDados = False
         Try
-            ' Zero means the RENAVAM record had no vehicle type code.
-            If m_iTipoVeiculo = 0 Then
+            ' Zero means the RENAVAM record had no vehicle type code, or no vehicle type is chosen.
+            If m_iTipoVeiculo = 0 OrElse cboTipoVeiculo.Value = 0 Then
                 NorteNix.Util.FunGen.Aviso("Tipo Veículo Inválido.", Nothing)
                 Exit Function
             ElseIf cboMarca.Value = 0 Then
