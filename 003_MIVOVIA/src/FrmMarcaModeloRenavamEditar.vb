@@ -140,7 +140,7 @@ Public Class FrmMarcaModeloRenavamEditar
 
             ' In model mode a generic model must be chosen; clearing the combo makes saving fail.
             If Not m_itemModelo Is Nothing And String.IsNullOrEmpty(cbModeloGenerico.Text.Trim) Then
-                prValidacao.SetError(prMarcaModelo, "Campo Modelo Genérico é obrigatório.")
+                prValidacao.SetError(cbModeloGenerico, "Campo Modelo Genérico é obrigatório.")
             End If
 
             ' If an exception is caught, the function returns the Boolean default False, so Salvar
@@ -189,10 +189,10 @@ Public Class FrmMarcaModeloRenavamEditar
             ' listed.
             SELTETOR.CCdvGen.montaComboModeloGenerico(cbModeloGenerico, True, SELTETOR.tpSituacao.Ativo)
 
-            If Not m_itemModelo.modeloGenericoED Is Nothing Then
+            If bSomenteAtualizar OrElse Not m_itemModelo.modeloGenericoED Is Nothing Then
                 ' After a refresh, the number returned by the generic-model form is selected
                 ' instead of the stored one.
-                cbModeloGenerico.Value = IIf(bSomenteAtualizar, iNroIntModeloGenerico, m_itemModelo.modeloGenericoED.nroIntModeloGenerico)
+                cbModeloGenerico.Value = If(bSomenteAtualizar, iNroIntModeloGenerico, m_itemModelo.modeloGenericoED.nroIntModeloGenerico)
             End If
 
             ' Only the first call shows the panel and grows the form; a refresh must pass True, or
