@@ -276,7 +276,7 @@ Public Class FrmPecaLista
 
 #Region " cboNome "
 
-    Private Sub cboNome_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboNome.TextChanged
+    Private Sub cboNome_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboNome.TextChanged, txtCodigo.TextChanged
         Try
             ' Changing any filter clears the results, so rows never stay on screen under criteria
             ' they were not searched with.
