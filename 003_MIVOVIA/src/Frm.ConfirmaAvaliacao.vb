@@ -81,10 +81,12 @@ Public Class FrmConfirmaAvaliacao
                         ' eligible item sets itensNaoAceitos for the message shown when nothing is
                         ' sent.
                         If itemED.codSitPecaEstoque = 1 Then
-                            If listaAlteracoes Is Nothing Then
-                                ReDim listaAlteracoes(0)
-                            Else
-                                ReDim Preserve listaAlteracoes(UBound(listaAlteracoes) + 1)
+                            If mTpTela = tpAvaliacaoEstoque.AvaliacaoRT OrElse (mTpTela = tpAvaliacaoEstoque.Recondicionar AndAlso itemED.indAptaReposicao = "N") Then
+                                If listaAlteracoes Is Nothing Then
+                                    ReDim listaAlteracoes(0)
+                                Else
+                                    ReDim Preserve listaAlteracoes(UBound(listaAlteracoes) + 1)
+                                End If
                             End If
                             With itemED
                                 If mTpTela = tpAvaliacaoEstoque.AvaliacaoRT Then
@@ -109,6 +111,8 @@ Public Class FrmConfirmaAvaliacao
                         Else
                             itensNaoAceitos = True
                         End If
+                    Else
+                        itensJaAvaliados = True
                     End If
                 Next
 
