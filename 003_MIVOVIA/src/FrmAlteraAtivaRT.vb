@@ -25,7 +25,7 @@ Public Class FrmAlteraAtivaRT
             ' change is offered; with several, both stay enabled.
             If listaCredenciados.Count = 1 Then
                 ' Any indExigeRT other than the Sim description counts as not required.
-                If listaCredenciados(0).indExigeRT.Equals(CCdvGen.EnumDescription(tpIndSimNao.Sim)) Then
+                If CCdvGen.EnumDescription(tpIndSimNao.Sim).Equals(listaCredenciados(0).indExigeRT) Then
                     btnAtivar.Enabled = False
                 Else
                     btnInativar.Enabled = False
