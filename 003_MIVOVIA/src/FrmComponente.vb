@@ -125,7 +125,6 @@ Public Class FrmComponente
             ' the request.
             Dim view As CdvComponenteSoapWS.componenteED() = mComponenteRN.listaExcludente(New CdvComponenteSoapWS.componenteED With {.nroIntComponenteSpecified = True, .nroIntComponente = m_ComponenteED.nroIntComponente})
             If Not view Is Nothing Then
-                btnSoldarenExcludente.Enabled = True
                 For Each item As SELTETOR.CdvComponenteSoapWS.componenteED In view
                     If Not item.pecaED Is Nothing Then
                         ' nroIntPeca is overwritten with the component number because the
@@ -137,7 +136,10 @@ Public Class FrmComponente
                     End If
                 Next
                 ' Selecting the first entry gives the detail button a target without a click.
-                lstExcludentes.SelectedIndex = 0
+                If lstExcludentes.Items.Count > 0 Then
+                    btnSoldarenExcludente.Enabled = True
+                    lstExcludentes.SelectedIndex = 0
+                End If
             End If
 
         Catch ex As Exception
