@@ -95,12 +95,14 @@ Public Class FrmComponenteAdicionalLista
         ' This relies on late binding. Every item must be a tipoVeiculoED exposing txtAbreviatura.
         Dim valor As String = sender.Items(e.Index).txtAbreviatura
         Dim tipoVeiculo As SELTETOR.CdvTipoVeiculoSoapWS.tipoVeiculoED = sender.Items(e.Index)
+        Dim fonteNegrito As Font = Nothing
         Try
             e.DrawBackground()
             Dim b As Brush
             Dim fonte As Font
             b = Brushes.Black
-            fonte = New Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
+            fonteNegrito = New Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
+            fonte = fonteNegrito
             If Not m_listaTipoVeiculoComponentizado Is Nothing AndAlso m_listaTipoVeiculoComponentizado.Length > 0 Then
 
                 For Each tipoVeiculoNaoComponentizado As SELTETOR.CdvTipoVeiculoSoapWS.tipoVeiculoED In m_listaTipoVeiculoComponentizado
@@ -117,6 +119,8 @@ Public Class FrmComponenteAdicionalLista
             e.Graphics.DrawString(valor, fonte, b, e.Bounds.X, e.Bounds.Y)
 
         Catch
+        Finally
+            If fonteNegrito IsNot Nothing Then fonteNegrito.Dispose()
         End Try
     End Sub
 
@@ -180,7 +184,7 @@ Public Class FrmComponenteAdicionalLista
                 frmConferencia.ShowDialog(Me)
 
                 ' The service is called only when the confirmation dialog sets Prosseguir.
-                ' Otherwise the changes stay pending and OK is enabled again.
+                ' Otherwise the changes stay pending.
                 If frmConferencia.Prosseguir Then
                     componenteSERVER.incluiComponente(pPecaED, arrPecaED)
                     Call SELTETOR.CCdvGen.Aviso("Registro(s) atualizado(s) com sucesso.", "Componentes Adicionais", MsgBoxStyle.Information)
@@ -199,14 +203,14 @@ Public Class FrmComponenteAdicionalLista
                     ' The flag is cleared only after a confirmed save, so a cancelled review still
                     ' triggers the save prompt when the part changes.
                     m_bHasChange = False
-                Else
-                    PrOkCancelarAjuda.OKEnabled = True
                 End If
-                'OG 437
-                PrOkCancelarAjuda.OKText = "OK"
             End If
         Catch ex As Exception
             Call NorteNix.Util.FunGen.TrataErro(ex)
+        Finally
+            'OG 437
+            PrOkCancelarAjuda.OKEnabled = True
+            PrOkCancelarAjuda.OKText = "OK"
         End Try
     End Sub
 
