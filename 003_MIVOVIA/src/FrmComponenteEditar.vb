@@ -33,7 +33,7 @@ Public Class FrmComponenteEditar
                 If (m_ComponenteED.pecaED IsNot Nothing) Then
                     txtComponente.Text = m_ComponenteED.pecaED.nomeReduzido
                 End If
-                If (m_ComponenteED.componenteED1 IsNot Nothing) Then
+                If (m_ComponenteED.componenteED1 IsNot Nothing AndAlso m_ComponenteED.componenteED1.pecaED IsNot Nothing) Then
                     txtComponenteOrig.Text = m_ComponenteED.componenteED1.pecaED.nomeReduzido
                 End If
                 If (m_ComponenteED.nroOrdenacaoComponenteSpecified) Then
@@ -43,7 +43,7 @@ Public Class FrmComponenteEditar
                     txtQtdMaxima.Text = CStr(m_ComponenteED.qtdMaxPermitida)
                 End If
                 ' A piece marked "S" in indDiversa locks the maximum quantity.
-                If (m_ComponenteED.pecaED.indDiversa.Equals("S")) Then
+                If (m_ComponenteED.pecaED IsNot Nothing AndAlso "S".Equals(m_ComponenteED.pecaED.indDiversa)) Then
                     txtQtdMaxima.ReadOnly = True
                 End If
                 ' Any value other than "S", including Nothing or empty, shows as Não.
