@@ -181,9 +181,11 @@ Public Class FrmComponenteExcludente
 
     Private Sub PrOkCancelarAjuda_OKClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrOkCancelarAjuda.OKClick
         Try
-            ' salvar handles its own exceptions, so the event is raised and the form closes even
-            ' when the save fails or nothing was changed.
+            ' salvar handles its own exceptions. The change flag stays set when the save fails,
+            ' so the form stays open; otherwise the event is raised and the form closes.
             salvar()
+
+            If m_bHasChange Then Exit Sub
 
             RaiseEvent excludenteAtualizado()
 
