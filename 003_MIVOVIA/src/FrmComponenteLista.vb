@@ -236,6 +236,7 @@ Public Class FrmComponenteLista
         Try
             If Me.dtgComponentes.ItemEDSelecionado() IsNot Nothing Then
                 form = New MIVOVIA.FrmComponente(Converter(Me.dtgComponentes.ItemEDSelecionado), SELTETOR.tpAcaoTela.Editar)
+                AddHandler form.componenteAtualizado, AddressOf componenteAtualizado
                 NorteNix.Util.FunGen.ShowForm(form, False)
             End If
         Catch ex As Exception
