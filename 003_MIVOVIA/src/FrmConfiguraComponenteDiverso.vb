@@ -273,7 +273,7 @@ Public Class FrmConfiguraComponenteDiverso
             End If
 
         Catch ex As Exception
-            FunGen.TrataErro(ex)
+            Throw
         End Try
     End Sub
 
@@ -459,8 +459,8 @@ Public Class FrmConfiguraComponenteDiverso
     Private Sub prOkCancelarAjuda_OKClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrOkCancelarAjuda.OKClick
         Try
 
-            ' salvarFavoritos does nothing unless there is a change, a part and a credenciado. The
-            ' form closes either way.
+            ' salvarFavoritos does nothing unless there is a change, a part and a credenciado. A
+            ' failed save throws, so the form stays open with the edits.
             salvarFavoritos()
             Me.Close()
 
@@ -470,6 +470,10 @@ Public Class FrmConfiguraComponenteDiverso
     End Sub
 
     Private Sub btnSalvar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSalvar.Click
-        salvarFavoritos()
+        Try
+            salvarFavoritos()
+        Catch ex As Exception
+            FunGen.TrataErro(ex)
+        End Try
     End Sub
 End Class
