@@ -52,9 +52,13 @@ Public Class FrmConfirmaDesmonte
             Dim mVeioDeBarramento As Boolean
             Dim mTemFilhoAcoplado As Boolean
 
-            ' If the query fails this is Nothing, and the With block throws. The outer handler
-            ' then reports that error too.
+            ' If the query fails this is Nothing; the error was already reported, so the form is
+            ' disposed and not shown.
             m_EstoqueED = consultaEstoqueED(estoqueReduzED)
+            If m_EstoqueED Is Nothing Then
+                Me.Dispose()
+                Return
+            End If
             With m_EstoqueED
                 mTemCompAcopl = (.notaFiscalSaidaED IsNot Nothing)
                 mVeioDeBarramento = String.Equals(.indAcoplado, "S", StringComparison.OrdinalIgnoreCase)
@@ -108,8 +112,8 @@ Public Class FrmConfirmaDesmonte
     Private Sub btnDesacoplar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDesacoplar.Click
         Try
             Dim texto As String = "Confirma execução do desacoplamento?"
-            ' The list is never cleared, so answering No and clicking again sends the same item
-            ' twice.
+            ' The list is cleared first, so answering No and clicking again sends the item once.
+            Me.mListaEstoque.Clear()
             Me.mListaEstoque.Add(Me.m_EstoqueED)
             Me.mListaPreparaDesmonte = Me.mEstoqueRN.preparaDesmonte((Me.mListaEstoque.ToArray))
             For Each i As estoqueED In mListaPreparaDesmonte
