@@ -66,7 +66,7 @@ Public Class FrmCredenciado
                     ElseIf (mCredenciadoED.tpIntegrado.Equals("N")) Then
                         rbBloqueado.Checked = True
                     End If
-                    If (mCredenciadoED.indExigeRT.Equals("S")) Then
+                    If (Not mCredenciadoED.indExigeRT Is Nothing) AndAlso (mCredenciadoED.indExigeRT.Equals("S")) Then
                         rbRtSim.Checked = True
                     Else
                         rbRtNao.Checked = True
@@ -218,7 +218,7 @@ Public Class FrmCredenciado
 
             End If
         Catch ex As Exception
-
+            TrataErro(ex)
         End Try
     End Sub
 
