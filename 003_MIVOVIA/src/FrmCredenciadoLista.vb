@@ -282,8 +282,8 @@ Public Class FrmCredenciadoLista
 
     Private Sub dtgCredenciados_CellAddValue(ByVal sender As Object, ByVal e As NorteNix.Controls.Listas.prDataGrid.CellAddValueEventArgs) Handles dtgCredenciados.CellAddValue
         Try
-            ' The cursor is reset to Arrow only at the end of the Try, so it stays a wait cursor
-            ' if a cell throws.
+            ' The cursor is reset to Arrow at the end of the Try, and also in the Catch if a cell
+            ' throws.
             Me.Cursor = Cursors.WaitCursor
             Dim oCredenciadoED As SELTETOR.CdvPessoaSoapWS.pessoaED = CType(e.ObjetoED, SELTETOR.CdvPessoaSoapWS.pessoaED)
             Select Case e.ColunaED.Name
@@ -355,6 +355,7 @@ Public Class FrmCredenciadoLista
             oCredenciadoED = Nothing
             Me.Cursor = Cursors.Arrow
         Catch ex As Exception
+            Me.Cursor = Cursors.Arrow
             TrataErro(ex)
         End Try
 
