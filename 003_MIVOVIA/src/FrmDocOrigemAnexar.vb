@@ -83,6 +83,9 @@ Public Class FrmDocOrigemAnexar
     ''' </summary>
     Private Sub BackgroundWorkerSucatas_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorkerSucatas.RunWorkerCompleted
         Try
+            If e.Error IsNot Nothing Then
+                CCdvGen.Aviso("Falha ao carregar a lista de placas/chassis: " & e.Error.Message, "Aviso", MsgBoxStyle.OkOnly)
+            End If
             cbPlacaChassi.Items.Clear()
             cbPlacaChassi.DisplayMember = "placaChassi"
             cbPlacaChassi.ValueMember = "nroIntNotaFiscalItem"
@@ -221,7 +224,6 @@ Public Class FrmDocOrigemAnexar
         If VerificarArquivo(txtArquivo.Text) = False Then
             Exit Sub
         End If
-        btnAnexar.Enabled = False
 
         caminhoArquivo = txtArquivo.Text
 
@@ -253,7 +255,8 @@ Public Class FrmDocOrigemAnexar
             End If
         End If
 
-        BackgroundWorker.RunWorkerAsync()
+        btnAnexar.Enabled = False
+        BackgroundWorker.RunWorkerAsync(txtDescricao.Text)
     End Sub
 
     Private Sub BackgroundWorker_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker.DoWork
@@ -264,7 +267,7 @@ Public Class FrmDocOrigemAnexar
         Dim arquivo64base As String = Convert.ToBase64String(bytes)
 
         Dim PS As CdvNotaFiscalSoapWS.NotaFiscalSoapClient = CCdvGen.CreateWS(GetType(CdvNotaFiscalSoapWS.NotaFiscalSoapClient))
-        nroIntVpd = PS.adicionaDocumento(arquivo64base, IO.Path.GetFileName(txtArquivo.Text), txtDescricao.Text, nroIntNotaFiscalItem, tipoOrigem)
+        nroIntVpd = PS.adicionaDocumento(arquivo64base, IO.Path.GetFileName(caminhoArquivo), CStr(e.Argument), nroIntNotaFiscalItem, tipoOrigem)
     End Sub
 
     ''' <summary>
