@@ -420,6 +420,7 @@ Public Class FrmDocOrigemLista
                     ' The row is removed only after the service call returns. If the call throws,
                     ' the row stays and the message is shown.
                     ListViewAnexos.SelectedItems(0).Remove()
+                    ListarArquivos()
                 End If
             End If
         Catch ex As Exception
