@@ -79,6 +79,7 @@ Public Class FrmDocOrigemSucatas
     Private Sub ListViewSucatas_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListViewSucatas.SelectedIndexChanged
         If ListViewSucatas.SelectedItems.Count > 0 Then
             btnAnexar.Enabled = True
+            btnLimpar.Enabled = True
         Else
             btnAnexar.Enabled = False
             btnLimpar.Enabled = False
