@@ -66,6 +66,7 @@ Public Class FrmEstoqueBaixa
 
         Catch ex As System.Exception
             Util.FunGen.TrataErro(ex)
+            Me.Dispose()
         End Try
     End Sub
 #End Region
@@ -78,9 +79,14 @@ Public Class FrmEstoqueBaixa
                 CCdvGen.CreateWS(GetType(SELTETOR.CdvNotaFiscalSoapWS.NotaFiscalSoapClient))
             Dim nfED As New SELTETOR.CdvNotaFiscalSoapWS.notaFiscalPesqED
             nfED.codCredenciado = FunServ.getMTM.Cliente
-            ' Integer.Parse throws on text that is not an Integer, for example anything above
-            ' 2147483647. CarregaNFS has no handler of its own.
-            nfED.nroNumero = Integer.Parse(Me.txtNFSNumero.Text)
+            ' Text that is not an Integer, for example anything above 2147483647, is marked as
+            ' invalid and no search is made.
+            Dim numero As Integer
+            If Not Integer.TryParse(Me.txtNFSNumero.Text, numero) Then
+                Me.prValidacao.SetError(Me.txtNFSNumero, "Campo 'Número' inválido.")
+                Exit Sub
+            End If
+            nfED.nroNumero = numero
             nfED.nroNumeroSpecified = True
 
             If (comSerie) Then
