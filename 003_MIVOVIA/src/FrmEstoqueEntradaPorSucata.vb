@@ -314,8 +314,8 @@ Public Class FrmEstoqueEntradaPorSucata
                 ' Car types, with or without engine, use the chassis/monocoque set. Any other type
                 ' counts as motorcycle scrap, which decides the tab built in
                 ' reinicializarComponentes. This must run before MontaAbas.
-                If Constantes.TiposVeiculoSucata.IsSucataAutosComMotor(CInt(componenteED.tipoVeiculoED.codTipoVeiculo)) Or _
-                    Constantes.TiposVeiculoSucata.IsSucataAutosSemMotor(CInt(componenteED.tipoVeiculoED.codTipoVeiculo)) Then
+                If Not componenteED.tipoVeiculoED Is Nothing AndAlso (Constantes.TiposVeiculoSucata.IsSucataAutosComMotor(CInt(componenteED.tipoVeiculoED.codTipoVeiculo)) Or _
+                    Constantes.TiposVeiculoSucata.IsSucataAutosSemMotor(CInt(componenteED.tipoVeiculoED.codTipoVeiculo))) Then
                     componenteED.pecaED.nomeReduzido = "Conj. Chassi/Monobloco"
                     m_TipoSucataMoto = False
                 Else
@@ -385,7 +385,7 @@ Public Class FrmEstoqueEntradaPorSucata
             If Not Me.m_veiVeiculoED Is Nothing Then
 
                 If Not m_veiVeiculoED.modelo Is Nothing Then
-                    Me.txtMarcaModeloAno.Text = m_veiVeiculoED.modelo.marcaED.nomeMarca
+                    Me.txtMarcaModeloAno.Text = If(m_veiVeiculoED.modelo.marcaED Is Nothing, "", m_veiVeiculoED.modelo.marcaED.nomeMarca)
                     If Not m_veiVeiculoED.modelo.marcaED Is Nothing Then
                         ' The "/" is added only when text is already present. "FIAT" plus "UNO"
                         ' gives "FIAT/UNO", and with the year below it becomes "FIAT/UNO/1998".
@@ -619,6 +619,7 @@ Public Class FrmEstoqueEntradaPorSucata
             ' m_TipoSucataMoto. The new control is sized from the tab page.
             Me.tabEstoqueEntrada.TabPages.Clear()
             Me.CdvTVGChassi.Clear()
+            Me.CdvTVGChassi.Dispose()
             Me.CdvTVGChassi = Nothing
             GC.Collect()
 
@@ -875,7 +876,7 @@ Public Class FrmEstoqueEntradaPorSucata
 
             End If
         Catch ex As Exception
-
+            Util.FunGen.TrataErro(ex)
         End Try
     End Sub
 
