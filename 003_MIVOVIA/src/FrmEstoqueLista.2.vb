@@ -176,8 +176,9 @@ Partial Public Class FrmEstoqueLista
                 m_codVeiculo = estoquePesqED.componenteED.tipoVeiculoED.codTipoVeiculo
             End If
 
-            ' This block reads the field mEstoquePesqED, not the estoquePesqED parameter. It only
+            ' This block reads the field mEstoquePesqED, taken from the estoquePesqED parameter. It only
             ' fills the filters when that field names a stock item (nroIntEstoque > 0).
+            mEstoquePesqED = estoquePesqED
             If mEstoquePesqED IsNot Nothing AndAlso mEstoquePesqED.nroIntEstoque > 0 Then
                 'Acoplado.
                 cbAcoplado.Text = BuscaDescricaoSimNao(mEstoquePesqED.indAcoplado)
@@ -197,7 +198,7 @@ Partial Public Class FrmEstoqueLista
                 End If
                 'Nota Fiscal de baixa
                 If mEstoquePesqED.notaFiscalSaidaED Is Nothing Then
-                    Me.cbNFVBaixado.FindStringExact("Não")
+                    Me.cbNFVBaixado.SelectedIndex = Me.cbNFVBaixado.FindStringExact("Não")
                 Else
                     cbNFVBaixado.SelectedIndex = 0
                     Me.txtNumeroNfeVenda.Text = mEstoquePesqED.notaFiscalSaidaED.nroNumero.ToString
