@@ -326,9 +326,11 @@ Partial Public Class FrmEstoqueLista
             If iLinhas IsNot Nothing AndAlso iLinhas.Length > 0 Then
 
                 For i As Integer = 0 To iLinhas.Length - 1
-                    ' Rows are reloaded one call each. A failed lookup adds Nothing to the list
+                    ' Rows are reloaded one call each. A failed lookup stops the write-off
                     ' after the error has been shown.
-                    lstEstoque.Add(consultaEstoqueED(TryCast(dtgEstoque.ItemED(iLinhas(i)), CdvEstoqueSoapWS.estoqueVO)))
+                    Dim estoqueConsultado As CdvEstoqueSoapWS.estoqueED = consultaEstoqueED(TryCast(dtgEstoque.ItemED(iLinhas(i)), CdvEstoqueSoapWS.estoqueVO))
+                    If estoqueConsultado Is Nothing Then Exit Sub
+                    lstEstoque.Add(estoqueConsultado)
                 Next
 
                 If lstEstoque IsNot Nothing AndAlso lstEstoque.Count > 0 Then
