@@ -171,7 +171,7 @@ Partial Public Class FrmEstoqueListaRT
                     If Not cbEstoqueComponente.SelectedItem Is Nothing Then
                         objEstoqueED.componenteED.nroIntComponente = TryCast(cbEstoqueComponente.SelectedItem, CdvComponenteSoapWS.componenteVO).nroIntComponente
                         objEstoqueED.componenteED.nroIntComponenteSpecified = True
-                        objEstoqueED.componenteED.pecaED = New pecaED
+                        If objEstoqueED.componenteED.pecaED Is Nothing Then objEstoqueED.componenteED.pecaED = New pecaED
                         strCriterios.Append("Nome Componente: ")
                         strCriterios.Append(TryCast(cbEstoqueComponente.SelectedItem, CdvComponenteSoapWS.componenteVO).nomeReduzido)
                         strCriterios.AppendLine()
@@ -320,14 +320,22 @@ Partial Public Class FrmEstoqueListaRT
 
             'Tag Fornecedor de Entrada da Nota Fiscal
             If Not String.IsNullOrEmpty(CdvFornecedor.Numero_Documento.Trim) Then
-                objEstoqueED.notaFiscalEntradaED.nroCnpjcpf = CdvFornecedor.Numero_Documento.Trim
+                If CdvNotaFiscalCompra.TipoEntrada = CCdvGen.EnumDescription(tpEntradaNotaFiscal.NOTAFISCALCOMPRA) Then
+                    objEstoqueED.notaFiscalEntradaED.nroCnpjcpf = CdvFornecedor.Numero_Documento.Trim
+                Else
+                    objEstoqueED.notaFiscalRetornoED.nroCnpjcpf = CdvFornecedor.Numero_Documento.Trim
+                End If
                 strCriterios.Append("CNPJ/CPF: ")
                 strCriterios.Append(CdvFornecedor.Numero_Documento.Trim)
                 strCriterios.AppendLine()
             End If
 
             If Not String.IsNullOrEmpty(CdvFornecedor.Nome_Fornecedor.Trim) Then
-                objEstoqueED.notaFiscalEntradaED.nomePessoa = CdvFornecedor.Nome_Fornecedor.Trim
+                If CdvNotaFiscalCompra.TipoEntrada = CCdvGen.EnumDescription(tpEntradaNotaFiscal.NOTAFISCALCOMPRA) Then
+                    objEstoqueED.notaFiscalEntradaED.nomePessoa = CdvFornecedor.Nome_Fornecedor.Trim
+                Else
+                    objEstoqueED.notaFiscalRetornoED.nomePessoa = CdvFornecedor.Nome_Fornecedor.Trim
+                End If
                 strCriterios.Append("Nome / Razão Social: ")
                 strCriterios.Append(CdvFornecedor.Nome_Fornecedor.Trim)
                 strCriterios.AppendLine()
