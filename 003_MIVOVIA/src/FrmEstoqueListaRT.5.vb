@@ -136,7 +136,7 @@ Partial Public Class FrmEstoqueListaRT
         End Try
     End Sub
 
-    Private Sub cbEstoqueSequencial_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtRgRT.KeyUp
+    Private Sub cbEstoqueSequencial_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cbEstoqueSequencial.KeyUp
         Try
             If e.KeyCode = Keys.Enter Then
                 cbEstoqueSequencial.SelectionStart = 0
