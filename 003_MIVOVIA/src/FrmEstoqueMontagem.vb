@@ -190,6 +190,7 @@ Public Class FrmEstoqueMontagem
             prOk.OKEnabled = m_novosComponentes > 0
 
         Catch ex As Exception
+            Me.Cursor = Windows.Forms.Cursors.Arrow
             NorteNix.Util.FunGen.TrataErro(ex)
         End Try
     End Sub
