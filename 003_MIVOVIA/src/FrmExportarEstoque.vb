@@ -125,8 +125,6 @@ Public Class FrmExportarEstoque
 
             ' The count also drives how many pages are requested in the loop below.
             Dim totalPeca As Integer = m_EstoqueRN.contaEstoque(New estoquePesqED With {.codCredenciado = BuscaED.codCredenciado, _
-                                                                                        .indDesmontado = "N", _
-                                                                                        .tpSituacao = "A", _
                                                                                         .nroIntCredenciadoPatio = idCredenciadoPatio})
 
             Dim sb As New StringBuilder()
