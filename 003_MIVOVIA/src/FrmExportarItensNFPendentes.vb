@@ -75,9 +75,11 @@ Public Class FrmExportarItensNFPendentes
                     output.AppendLine()
                 End If
             Else
-                ' A Nothing result from the service makes ToList throw here, and the catch below
-                ' rethrows it.
-                m_Lista = m_NotaFiscalRN.listaCredenciadoControladoPendente(cbCredenciado.Text).ToList
+                ' A Nothing result from the service leaves m_Lista as Nothing, so the no-data
+                ' notice below is shown.
+                Dim resumo() As String = m_NotaFiscalRN.listaCredenciadoControladoPendente(cbCredenciado.Text)
+                m_Lista = Nothing
+                If (resumo IsNot Nothing) Then m_Lista = resumo.ToList
                 output.Append("[CREDENCIADO];")
                 output.Append("[ITENS EM ATRASO];")
                 output.AppendLine()
