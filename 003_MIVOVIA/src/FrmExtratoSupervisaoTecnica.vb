@@ -105,9 +105,10 @@ Public Class FrmExtratoSupervisaoTecnica
             End If
 
             ' False overwrites any existing file; Encoding.Default is the system ANSI code page.
-            Dim extrato As New IO.StreamWriter(m_iLocalArquivo, False, System.Text.Encoding.Default)
-            extrato.Write(str.ToString)
-            extrato.Close()
+            Using extrato As New IO.StreamWriter(m_iLocalArquivo, False, System.Text.Encoding.Default)
+                extrato.Write(str.ToString)
+                extrato.Close()
+            End Using
 
             SELTETOR.CCdvGen.Aviso("Arquivo gerado com sucesso!", Text, MsgBoxStyle.OkOnly)
         Catch ex As Exception
