@@ -145,7 +145,7 @@ Public Class FrmFornecedor
             m_FornecedorED.codMunicipioSpecified = (m_FornecedorED.codMunicipio > 0)
             m_FornecedorED.tpIntegrado = CCdvGen.EnumDescription(tpIntegrado.Manual)
         Catch ex As Exception
-            FunGen.TrataErro(ex)
+            Throw
         End Try
     End Sub
 
