@@ -36,7 +36,7 @@ Public Class FrmFornecedorLista
     Private m_Localizando As Boolean = False
     Private Sub Localizar(ByVal bMais As Boolean)
         Try
-            Dim oPropListaED As New propLista
+            Static oPropListaED As New propLista
             Dim oOrdemED As New ordem
             With oOrdemED
                 ' Results come back ordered by name, ascending.
