@@ -180,8 +180,9 @@ Public Class FrmFornecedorSimplificado
             End If
 
             Return True
-        Catch
+        Catch ex As Exception
             ' Any failure of the service calls rejects the tax ID.
+            mensagem = ex.Message
             Return False
         End Try
 
