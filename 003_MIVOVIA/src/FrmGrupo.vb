@@ -344,7 +344,7 @@ Public Class FrmGrupo
                         If m_listaComponentesGrupo.Count > 0 Then
                             For Each componenteGrupoED As SELTETOR.CdvGrupoSoapWS.componenteED In m_listaComponentesGrupo
                                 If componenteED.nroIntComponente = componenteGrupoED.nroIntComponente Then
-                                    lstComponentesDisponiveis.Items.Remove(componenteGrupoED)
+                                    lstComponentesDisponiveis.Items.Remove(componenteED)
                                     lstComponentesGrupo.Items.Add(componenteGrupoED)
                                     Exit For
                                 End If
