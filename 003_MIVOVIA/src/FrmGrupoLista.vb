@@ -193,6 +193,7 @@ Public Class FrmGrupoLista
             If Not itemSelecionado Is Nothing Then
                 mGrupoRN.exclui(itemSelecionado)
                 SELTETOR.CCdvGen.Aviso("Grupo excluído com sucesso.", "Grupos", MsgBoxStyle.Information)
+                Localizar(False)
             End If
         Catch ex As Exception
             FunGen.TrataErro(ex)
