@@ -11,7 +11,8 @@ Public Class FrmItensNotaFiscalCompra
     Private bDataBloqueio As Boolean
     Private notaFiscalED As SELTETOR.CdvNotaFiscalSoapWS.notaFiscalED
     ''' <summary>
-    ''' Filled by FrmDocOrigemSucatas and kept across dialog openings until a save-and-new.
+    ''' Filled by FrmDocOrigemSucatas and kept across dialog openings until the invoice is cleared
+    ''' or changed, or a save-and-new.
     ''' </summary>
     Private documentosAnexados As Dictionary(Of String, List(Of Long))
 
@@ -53,7 +54,7 @@ Public Class FrmItensNotaFiscalCompra
                 If m_NotaFiscalED.nroIntNotaFiscal > 0 Then
                     Me.CdvNotaFiscalPesquisa.CarregaNF(CInt(m_NotaFiscalED.nroIntNotaFiscal))
                     Me.ValidaNF()
-                    ' notaFiscalED is only assigned here, and only for a positive invoice number.
+                    ' For a positive invoice number, notaFiscalED takes the caller's invoice here.
                     ' FrmDocOrigemSucatas receives it as is.
                     notaFiscalED = m_NotaFiscalED
                 End If
@@ -86,6 +87,7 @@ Public Class FrmItensNotaFiscalCompra
     Private Sub CdvNFSearch_NFChange() Handles CdvNotaFiscalPesquisa.NFChange
         Try
             PrOkCancelarAjuda.OKEnabled = CdvNotaFiscalPesquisa.NotaFiscalLocalizada
+            documentosAnexados = Nothing
             Me.CdvTVGNFItens.Clear()
             btnAdicionar.Enabled = False
             btnAdicionarEstrangeiro.Enabled = False
@@ -112,6 +114,7 @@ Public Class FrmItensNotaFiscalCompra
                 Me.CdvNotaFiscalPesquisa.LockSearch(False)
 
                 Me.CdvTVGNFItens.Inicializar(CdvNotaFiscalPesquisa.NotaFiscalED)
+                notaFiscalED = CdvNotaFiscalPesquisa.NotaFiscalED
                 PrOkCancelarAjuda.OKEnabled = False
                 btnAdicionar.Enabled = True
                 ' Adding foreign scrap requires the NOTAFISCALENTRADA / ADCSUCATESTRANGEIRAS
@@ -131,6 +134,7 @@ Public Class FrmItensNotaFiscalCompra
 
             Else
                 Me.CdvNotaFiscalPesquisa.LockSearch(True)
+                notaFiscalED = Nothing
                 PrOkCancelarAjuda.OKEnabled = True
                 btnAdicionar.Enabled = False
                 btnAdicionarEstrangeiro.Enabled = False
@@ -225,6 +229,7 @@ Public Class FrmItensNotaFiscalCompra
 
             Me.CdvTVGNFItens.Clear()
             CdvNotaFiscalPesquisa.LimpaDados()
+            documentosAnexados = Nothing
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
         End Try
