@@ -216,7 +216,7 @@ Partial Class FrmItensNotaFiscalRetorno
         Me.txtOperacaoNfRetorno.TabIndex = 0
         Me.txtOperacaoNfRetorno.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.txtOperacaoNfRetorno.TextMask = ""
-        Me.txtOperacaoNfRetorno.Tipo = NorteNix.Controls.TipoDigitacao.Data
+        Me.txtOperacaoNfRetorno.Tipo = NorteNix.Controls.TipoDigitacao.Alfanumerico
         Me.txtOperacaoNfRetorno.ToolTipText = ""
         '
         'txtTipoNfRetorno
@@ -412,7 +412,7 @@ Partial Class FrmItensNotaFiscalRetorno
         Me.txtOperacaoNfSaida.TabIndex = 0
         Me.txtOperacaoNfSaida.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.txtOperacaoNfSaida.TextMask = ""
-        Me.txtOperacaoNfSaida.Tipo = NorteNix.Controls.TipoDigitacao.Data
+        Me.txtOperacaoNfSaida.Tipo = NorteNix.Controls.TipoDigitacao.Alfanumerico
         Me.txtOperacaoNfSaida.ToolTipText = ""
         '
         'txtChaveNfSaida
@@ -427,7 +427,7 @@ Partial Class FrmItensNotaFiscalRetorno
         Me.txtChaveNfSaida.LeftControl = 85
         Me.txtChaveNfSaida.Location = New System.Drawing.Point(6, 71)
         Me.txtChaveNfSaida.Mask = ""
-        Me.txtChaveNfSaida.MaxLength = 10
+        Me.txtChaveNfSaida.MaxLength = 44
         Me.txtChaveNfSaida.MinimumSize = New System.Drawing.Size(5, 20)
         Me.txtChaveNfSaida.Multiline = False
         Me.txtChaveNfSaida.Name = "txtChaveNfSaida"
