@@ -196,7 +196,7 @@ Partial Class FrmItensNotaFiscalVinculada
         Me.txtOperacaoNfCompra.TabIndex = 0
         Me.txtOperacaoNfCompra.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.txtOperacaoNfCompra.TextMask = ""
-        Me.txtOperacaoNfCompra.Tipo = NorteNix.Controls.TipoDigitacao.Data
+        Me.txtOperacaoNfCompra.Tipo = NorteNix.Controls.TipoDigitacao.Alpha
         Me.txtOperacaoNfCompra.ToolTipText = ""
         '
         'txtTipoNfCompra
@@ -241,7 +241,7 @@ Partial Class FrmItensNotaFiscalVinculada
         Me.txtChaveNfCompra.LeftControl = 85
         Me.txtChaveNfCompra.Location = New System.Drawing.Point(6, 71)
         Me.txtChaveNfCompra.Mask = ""
-        Me.txtChaveNfCompra.MaxLength = 10
+        Me.txtChaveNfCompra.MaxLength = 44
         Me.txtChaveNfCompra.MinimumSize = New System.Drawing.Size(5, 20)
         Me.txtChaveNfCompra.Multiline = False
         Me.txtChaveNfCompra.Name = "txtChaveNfCompra"
@@ -419,7 +419,7 @@ Partial Class FrmItensNotaFiscalVinculada
         Me.txtOperacaoNfSaida.TabIndex = 0
         Me.txtOperacaoNfSaida.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.txtOperacaoNfSaida.TextMask = ""
-        Me.txtOperacaoNfSaida.Tipo = NorteNix.Controls.TipoDigitacao.Data
+        Me.txtOperacaoNfSaida.Tipo = NorteNix.Controls.TipoDigitacao.Alpha
         Me.txtOperacaoNfSaida.ToolTipText = ""
         '
         'txtChaveNfSaida
@@ -434,7 +434,7 @@ Partial Class FrmItensNotaFiscalVinculada
         Me.txtChaveNfSaida.LeftControl = 85
         Me.txtChaveNfSaida.Location = New System.Drawing.Point(6, 45)
         Me.txtChaveNfSaida.Mask = ""
-        Me.txtChaveNfSaida.MaxLength = 10
+        Me.txtChaveNfSaida.MaxLength = 44
         Me.txtChaveNfSaida.MinimumSize = New System.Drawing.Size(5, 20)
         Me.txtChaveNfSaida.Multiline = False
         Me.txtChaveNfSaida.Name = "txtChaveNfSaida"
