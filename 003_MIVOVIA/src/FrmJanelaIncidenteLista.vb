@@ -223,7 +223,7 @@ Public Class FrmJanelaIncidenteLista
     ''' <summary>
     ''' With exactly one item selected, Detalhes is always enabled. Editar and Inativar are enabled
     ''' only for an active item ("A"), and Ativar only for an inactive one. A multi-selection
-    ''' disables all four. No selection leaves them as they were.
+    ''' or no selection disables all four.
     ''' </summary>
     Private Sub HabilitaMenus() Handles dtgJanelaIncidente.HabilitaItensMenuLista, dtgJanelaIncidente.ItemCheckBoxChanged, dtgJanelaIncidente.SelectionChanged
 
@@ -236,7 +236,7 @@ Public Class FrmJanelaIncidenteLista
             Me.dtgJanelaIncidente.getItemMenu("mnuPRLObjEditar").Enabled = bAtivo
             Me.dtgJanelaIncidente.getItemMenu("mnuPRLObjAtivar").Enabled = Not bAtivo
             Me.dtgJanelaIncidente.getItemMenu("mnuPRLObjInativar").Enabled = bAtivo
-        ElseIf dtgJanelaIncidente.ContaItensSelecionados > 1 Then
+        Else
             Me.dtgJanelaIncidente.getItemMenu("mnuPRLObjDetalhes").Enabled = False
             Me.dtgJanelaIncidente.getItemMenu("mnuPRLObjEditar").Enabled = False
             Me.dtgJanelaIncidente.getItemMenu("mnuPRLObjAtivar").Enabled = False
