@@ -176,12 +176,12 @@ Public Class FrmLiberacaoSelecionaPlacas
     ''' <param name="placa">String com a placa</param>
     ''' <returns>Booleana</returns>
     Public Function validaPlaca(ByVal placa As String) As Boolean
-        ' Only 6 or 7 characters are tested. The pattern is not anchored, so it only has to match
-        ' somewhere in the text. Example: "ABC1D23" is OK.
+        ' Only 6 or 7 characters are tested. The pattern is anchored, so the whole text must
+        ' match it. Example: "ABC1D23" is OK.
         If placa IsNot Nothing AndAlso placa.Length > 5 AndAlso placa.Length < 8 Then
             Dim regex = CreateObject("VBScript.RegExp")
 
-            regex.Pattern = "[A-Z]?[A-Z][A-Z][0-9]\w[0-9][0-9]"
+            regex.Pattern = "^[A-Z]?[A-Z][A-Z][0-9]\w[0-9][0-9]$"
             regex.Global = True
 
             Return regex.Test(placa)
