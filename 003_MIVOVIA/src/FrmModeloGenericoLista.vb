@@ -265,7 +265,7 @@ Public Class FrmModeloGenericoLista
    End Sub
 #End Region
 #Region "CONTROLES - FILTROS"
-   Private Sub cboTipoVeiculo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboTipoVeiculo.TextChanged
+   Private Sub cboTipoVeiculo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboTipoVeiculo.TextChanged, cboMarca.TextChanged
       Try
          ' Any filter change empties the grid, so the rows shown always belong to the current
          ' filters.
