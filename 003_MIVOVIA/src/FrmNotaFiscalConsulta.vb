@@ -88,8 +88,8 @@ Partial Public Class FrmNotaFiscalConsulta
         Me.txtTranspPesoBruto.Text = objeto.TranspPesoBruto
         Me.txtTranspPesoLiquido.Text = objeto.TranspPesoLiquido
 
-        ' Rows are added to whatever lvItens already holds. The list is not cleared here, so
-        ' loading another invoice keeps the earlier rows.
+        ' The list is cleared first, so loading another invoice shows only its own rows.
+        lvItens.Items.Clear()
         For Each soldaren As nfeProcItem In objeto.Itens
             Dim item As ListViewItem
             ' Sub-items are added in column order. Reordering these lines or the ListView columns
