@@ -448,7 +448,7 @@ Partial Class FrmNotaFiscalSaida
         Me.txtChaveNfe.LeftControl = 85
         Me.txtChaveNfe.Location = New System.Drawing.Point(6, 73)
         Me.txtChaveNfe.Mask = ""
-        Me.txtChaveNfe.MaxLength = 10
+        Me.txtChaveNfe.MaxLength = 44
         Me.txtChaveNfe.MinimumSize = New System.Drawing.Size(5, 20)
         Me.txtChaveNfe.Multiline = False
         Me.txtChaveNfe.Name = "txtChaveNfe"
