@@ -647,7 +647,9 @@ Public Class FrmNotaFiscalSaida
 
                     ' The customer may be created or altered through the pessoa service here.
                     ' Nothing in this method undoes that if baixarEstoque then fails.
-                    AtribuiPessoa(mNotaFiscalED)
+                    If Not AtribuiPessoa(mNotaFiscalED) AndAlso mNotaFiscalED.pessoa IsNot Nothing Then
+                        Exit Sub
+                    End If
 
                     ' Must follow AtribuiPessoa and the header assignments above, since it copies
                     ' the current header fields.
@@ -1478,6 +1480,8 @@ Public Class FrmNotaFiscalSaida
             SELTETOR.CCdvGen.ResetaCamposPesquisa(Me.Controls)
 
             Me.mBindingSource.Clear()
+            mListaEstoque.Clear()
+            mlistaDesmonteEstoqueED.Clear()
 
         Catch ex As Exception
             FunGen.TrataErro(ex)
