@@ -133,6 +133,8 @@ Public Class FrmPeca
                     mPecaED = mPecaRN.inclui(mPecaED)
 
                     CCdvGen.Aviso("Peça incluída com sucesso!", Me.Text, MsgBoxStyle.OkOnly)
+                Else
+                    Exit Sub
                 End If
             Else
 
@@ -207,6 +209,8 @@ Public Class FrmPeca
             Else
                 Return True 'nao existe similar
             End If
+        Else
+            CCdvGen.Aviso("Informe o nome reduzido.", Me.Text, MsgBoxStyle.OkOnly)
         End If
 
         Return False
