@@ -362,7 +362,7 @@ Partial Class FrmSubGrupoLista
         Me.cboNomeSubGrupo.SomenteMaiusculas = False
         Me.cboNomeSubGrupo.Sorted = False
         Me.cboNomeSubGrupo.TabIndex = 1109
-        Me.cboNomeSubGrupo.Tipo = NorteNix.Controls.TipoDigitacao.Numerico
+        Me.cboNomeSubGrupo.Tipo = NorteNix.Controls.TipoDigitacao.String
         Me.cboNomeSubGrupo.ToolTipText = ""
         Me.cboNomeSubGrupo.UsarHistorico = False
         Me.cboNomeSubGrupo.ValueCol = 0
