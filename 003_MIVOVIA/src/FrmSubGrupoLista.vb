@@ -186,6 +186,7 @@ Public Class FrmSubGrupoLista
             If itemSelecionado IsNot Nothing Then
                 mSubGrupoRN.excluiSubgrupo(itemSelecionado)
                 SELTETOR.CCdvGen.Aviso("Grupo excluído com sucesso.", "Subrupos", MsgBoxStyle.Information)
+                Localizar(False)
 
 
             End If
@@ -315,7 +316,7 @@ Public Class FrmSubGrupoLista
             dtgSubGrupos.getItemMenu("mnuPRLObjExcluir").Enabled = True
             dtgSubGrupos.getItemMenu("mnuPRLObjAtivar").Enabled = Not blnAtivo
             dtgSubGrupos.getItemMenu("mnuPRLObjInativar").Enabled = blnAtivo
-        ElseIf (dtgSubGrupos.ContaItensSelecionados() > 1) Then
+        ElseIf (dtgSubGrupos.ContaItensSelecionados() > 1) OrElse SELTETOR.CCdvGen.CDVLogado Then
             dtgSubGrupos.getItemMenu("mnuPRLObjDetalhes").Enabled = False
             dtgSubGrupos.getItemMenu("mnuPRLObjEditar").Enabled = False
             dtgSubGrupos.getItemMenu("mnuPRLObjExcluir").Enabled = False
