@@ -13,8 +13,7 @@ Public Class FrmTeste
             veic.txtPlaca = TextBox1.Text
             Dim serr As New StringBuilder
             Dim veiculo As veiculoED = registraVeiculo(veic)
-            ' If registraVeiculo returns Nothing, no message is written and TextBox2 keeps its
-            ' previous text.
+            ' If registraVeiculo returns Nothing, the not-found message is written to TextBox2.
             If veiculo IsNot Nothing Then
                 Dim aRestr As tipoRestricoes() = verificaRestricoesVeiculo(veiculo, serr)
                 If veiculo Is Nothing Then
@@ -24,9 +23,11 @@ Public Class FrmTeste
                 ElseIf veiculo.modelo.marcaED Is Nothing Then
                     TextBox2.Text = "Veículo Não Encontrado (3)."
                 Else
-                    TextBox2.Text = aRestr.ToString & Environment.NewLine & serr.ToString
+                    TextBox2.Text = String.Join(Environment.NewLine, aRestr) & Environment.NewLine & serr.ToString
                 End If
 
+            Else
+                TextBox2.Text = "Veículo Não Encontrado (1)."
             End If
         Catch ex As Exception
             TextBox2.Text = ex.Message
