@@ -234,15 +234,16 @@ Public Class FrmVeiculoCertidaoLista
     End Sub
     Private Sub dtgVeiculos_HabilitaItensMenuLista(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtgVeiculos.HabilitaItensMenuLista
         Try
-            ' Linking is offered only when exactly one row is selected and that vehicle has no
-            ' write-off certificate number yet.
+            ' mnuVincular is offered only when exactly one row is selected and that vehicle has no
+            ' write-off certificate number yet; mnuCertidao, which also corrects a number already
+            ' linked, needs exactly one selected row.
             If (dtgVeiculos.ContaItensSelecionados = 1 AndAlso dtgVeiculos.ItemEDSelecionado IsNot Nothing AndAlso String.IsNullOrEmpty(CType(dtgVeiculos.ItemEDSelecionado, CdvVeiculoSoapWS.veiculoCertidaoVO).txtCertidaoBaixa)) Then
                 dtgVeiculos.getItemMenu("mnuVincular").Enabled = True
                 dtgVeiculos.getItemMenu("mnuCertidao").Enabled = True
 
             Else
                 dtgVeiculos.getItemMenu("mnuVincular").Enabled = False
-                dtgVeiculos.getItemMenu("mnuCertidao").Enabled = True
+                dtgVeiculos.getItemMenu("mnuCertidao").Enabled = dtgVeiculos.ContaItensSelecionados = 1 AndAlso dtgVeiculos.ItemEDSelecionado IsNot Nothing
 
             End If
         Catch ex As Exception
