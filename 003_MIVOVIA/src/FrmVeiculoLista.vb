@@ -211,7 +211,7 @@ Public Class FrmVeiculoLista
             ' Details and editing need exactly one selected row, since MultiSelect is on and only
             ' one selected item is passed to the form.
             dtgVeiculos.getItemMenu("mnuPRLObjDetalhes").Enabled = dtgVeiculos.ContaItensSelecionados = 1 AndAlso (Not dtgVeiculos.ItemEDSelecionado Is Nothing)
-            dtgVeiculos.getItemMenu("mnuPRLObjEditar").Enabled = dtgVeiculos.ContaItensSelecionados = 1 AndAlso (Not dtgVeiculos.ItemEDSelecionado Is Nothing)
+            dtgVeiculos.getItemMenu("mnuPRLObjEditar").Enabled = dtgVeiculos.ContaItensSelecionados = 1 AndAlso (Not dtgVeiculos.ItemEDSelecionado Is Nothing) AndAlso mPermEditar.Autorizado
         Catch UEx As Exception
             NorteNix.Util.FunGen.TrataErro(UEx)
         End Try
@@ -229,7 +229,9 @@ Public Class FrmVeiculoLista
                         Novo()
                     End If
                 Case "mnuPRLObjEditar"
-                    Editar()
+                    If mPermEditar.Autorizado Then
+                        Editar()
+                    End If
             End Select
         Catch UEx As Exception
             NorteNix.Util.FunGen.TrataErro(UEx)
