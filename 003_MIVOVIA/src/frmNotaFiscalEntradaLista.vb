@@ -904,9 +904,9 @@ Public Class frmNotaFiscalEntradaLista
         CdvNotaFiscalCompra.MinLarguraGB = iLargura - 2
 
         Dim iAltura As Integer
-        ' The centre panel's height is counted only when no CDV is logged in. The result is 333 +
-        ' 30 = 363 when logged in, or 401 otherwise.
-        If Not SELTETOR.CCdvGen.CDVLogado Then
+        ' The centre panel's height is counted when no CDV is logged in or the service is local.
+        ' The result is 333 + 30 = 363 when logged in without a local service, or 401 otherwise.
+        If Not SELTETOR.CCdvGen.CDVLogado OrElse SELTETOR.CCdvGen.bServicoLocal Then
             iAltura += pnCredenciado.Height + 10
         End If
 
