@@ -236,6 +236,13 @@ Public Class FrmEstoqueEntradaPorSucata
                 dadosRN = CType(CreateObjWebService(GetType(SELTETOR.CdvComponenteWS.CdvComponenteRNImplClient)), SELTETOR.CdvComponenteWS.CdvComponenteRNImplClient)
                 componenteED.pecaED = New SELTETOR.CdvComponenteWS.pecaED
 
+                If componenteED.tipoVeiculoED Is Nothing Then
+                    sMensagemRetorno = "Sucata não pode ser cadastrada para o tipo de veículo informado."
+                    Call FunGen.Aviso(sMensagemRetorno)
+                    Me.txtTPVeiculo.Focus()
+                    Return False
+                End If
+
                 'CONJUNTO CHASSI/MONOBLOCO
                 If Constantes.TiposVeiculoSucata.IsSucataAutosComMotor(componenteED.tipoVeiculoED.codTipoVeiculo) Or Constantes.TiposVeiculoSucata.IsSucataAutosSemMotor(componenteED.tipoVeiculoED.codTipoVeiculo) Then
                     componenteED.pecaED.nomeReduzido = "Conj. Chassi/Monobloco"
@@ -326,7 +333,7 @@ Public Class FrmEstoqueEntradaPorSucata
         Try
             If Not (Me.m_veiVeiculoED Is Nothing) Then
                 If Not Me.m_veiVeiculoED.modelo Is Nothing Then
-                    Me.txtMarcaModeloAno.Text = Me.m_veiVeiculoED.modelo.marcaED.nomeMarca
+                    Me.txtMarcaModeloAno.Text = If(Me.m_veiVeiculoED.modelo.marcaED Is Nothing, "", Me.m_veiVeiculoED.modelo.marcaED.nomeMarca)
                     If Not Me.m_veiVeiculoED.modelo.marcaED Is Nothing Then
                         Me.txtMarcaModeloAno.Text += IIf(String.IsNullOrEmpty(Me.txtMarcaModeloAno.Text.Trim), "", "/") & Me.m_veiVeiculoED.modelo.nomeModelo
                     End If
@@ -638,6 +645,7 @@ Public Class FrmEstoqueEntradaPorSucata
             'LIMPA COMPONENTES ANTIGOS
             '************************************************************************************
             CdvTVGChassi.Clear()
+            CdvTVGChassi.Dispose()
             ' The old tree is dropped and a new one is built, because its contents come from
             ' templates loaded per vehicle type.
             CdvTVGChassi = Nothing
