@@ -583,6 +583,7 @@ Public Class frmNotaFiscalEntrada
                 validaRemetente()
             End If
         Catch ex As Exception
+            bComboRemetenteSelecionado = False
             TrataErro(ex)
         End Try
     End Sub
