@@ -366,6 +366,7 @@ Public Class frmNotaFiscalEntradaLista
     ''' </summary>
     Private Sub cbRemetente_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbRemetente.SelectedIndexChanged
         Try
+            Me.bComboRemetenteSelecionado = True
             Me.txtCPFCNPJ.Text = String.Empty
             If (Me.cbRemetente.Value > 0) Then
                 Dim mPessoaRN As SELTETOR.CdvPessoaWS.CdvPessoaRNImplClient = CType(Servidor.FunServ.CreateObjWebService(GetType(SELTETOR.CdvPessoaWS.CdvPessoaRNImplClient)), SELTETOR.CdvPessoaWS.CdvPessoaRNImplClient)
@@ -393,6 +394,8 @@ Public Class frmNotaFiscalEntradaLista
             End If
         Catch ex As Exception
             Util.FunGen.TrataErro(ex)
+        Finally
+            Me.bComboRemetenteSelecionado = False
         End Try
     End Sub
 
