@@ -200,11 +200,15 @@ Public Class Geral
 
             Barcode.LabelPosition = BarcodeLib.LabelPositions.BOTTOMCENTER
 
-            Barcode.LabelFont = New System.Drawing.Font("Arial", iTamFonte)
+            Using oFonteEtiqueta As New System.Drawing.Font("Arial", iTamFonte)
 
-            Barcode.Encode(Type, sCodigo.Trim)
+                Barcode.LabelFont = oFonteEtiqueta
 
-            Barcode.SaveImage(MyStream, BarcodeLib.SaveTypes.JPG)
+                Barcode.Encode(Type, sCodigo.Trim)
+
+                Barcode.SaveImage(MyStream, BarcodeLib.SaveTypes.JPG)
+
+            End Using
 
             BarcodeImageBytes = MyStream.ToArray
 
