@@ -13,10 +13,9 @@ Public MustInherit Class BaseComboCell
     Inherits Panel
 
     ''' <summary>
-    ''' Shared by every cell: it holds the row of the most recently constructed cell. ParentRow,
-    ''' Lock and BaseComboCtrl all read that row, not necessarily this cell's own row.
+    ''' Holds this cell's own row. ParentRow, Lock and BaseComboCtrl all read that row.
     ''' </summary>
-    Private Shared m_ParentRow As CdvTVGRow
+    Private m_ParentRow As CdvTVGRow
     Private m_ParentCol As CdvTVGColumn
     Private m_bLocked As Boolean
     ''' <summary>
@@ -167,11 +166,11 @@ Public MustInherit Class BaseComboCell
                 ' height (docked to fill, its resize to that height looped).
                 Me.Dock = DockStyle.Top
 
-                ' Reads the shared row assigned just before this constructor runs. Grids other
+                ' Reads the cell's row assigned just before this constructor runs. Grids other
                 ' than "CdvTVGNFItens" keep the prCombo defaults and get no handlers.
-                If Not (m_ParentRow Is Nothing) Then
+                If Not (ParentCell.m_ParentRow Is Nothing) Then
 
-                    Select Case m_ParentRow.CdvTVGOriginario
+                    Select Case ParentCell.m_ParentRow.CdvTVGOriginario
                         Case "CdvTVGNFItens"
 
                             If sColIndex <> 6 Then
@@ -295,7 +294,7 @@ Public MustInherit Class BaseComboCell
     End Sub
 
     ''' <summary>
-    ''' Enabled is only toggled while the shared row is building details. ReadOnly is always set.
+    ''' Enabled is only toggled while the cell's row is building details. ReadOnly is always set.
     ''' </summary>
     Private Sub Lock(ByVal valor As Boolean)
 
