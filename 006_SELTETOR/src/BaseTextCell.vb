@@ -21,7 +21,7 @@ Public MustInherit Class BaseTextCell
         End Try
     End Sub
 
-    Private Sub HandleKeyPress(ByVal sender As Object, ByVal e As EventArgs) Handles m_Control.TextChanged
+    Private Sub HandleKeyPress(ByVal sender As Object, ByVal e As EventArgs) Handles m_Control.KeyPress
         Try
             RaiseEvent KeyPress(sender, e)
         Catch ex As Exception
@@ -117,12 +117,12 @@ Public MustInherit Class BaseTextCell
                 .Left = ParentCol.Left
                 .Height = ParentRow.Height
                 .Width = ParentCol.Width
+                .Parent = ParentRow
                 ' Height and Width are set first because the text box copies them when it is
                 ' built.
                 m_Control = New BaseTextCtrl(Me, ParentRow.Index, "")
                 m_ParentCol = ParentCol
                 m_ParentRow = ParentRow
-                .Parent = ParentRow
             End With
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
