@@ -336,10 +336,9 @@ Partial Public Class CCdvGen
         Try
             objCombo.Clear()
             If bAdicionaBranco Then objCombo.AddItem(New CdvComponenteSoapWS.componenteVO, -1)
-            ' The third argument is False, so the list always comes from listaReduzida. This
-            ' method's bComponentesAdicionais lands in bIgnoraRestricaoMotor, which that path does
-            ' not read.
-            objCombo.AddItem(montaListaComponente(tipoVeiculoED, tpSituacao, False, bComponentesAdicionais))
+            ' This method's bComponentesAdicionais selects the business-specific list, and
+            ' bOcultaControlados is passed through; motor restrictions are not ignored.
+            objCombo.AddItem(montaListaComponente(tipoVeiculoED, tpSituacao, bComponentesAdicionais, False, False, bOcultaControlados))
 
             'ANTES 'nomeComponente'
             objCombo.DisplayMember = IIf(bComponentePaiNaFrente, "nomeReduzido", "nomeComponente")
@@ -564,9 +563,9 @@ Partial Public Class CCdvGen
 
                 'pesquisa no array de marcas carregado na pesquisa inicial
                 Dim marcas = (From _marcas In x3 _
-                Select New With {.nroIntMarca = _marcas.nroIntMarca, _
-                                 .nomeMarca = _marcas.nomeMarca, _
-                                 .codTipoVeiculo = _marcas.codTipoVeiculo}).Where(Function(e) e.codTipoVeiculo = m_codTipoVeiculo) _
+                Select New With {Key .nroIntMarca = _marcas.nroIntMarca, _
+                                 Key .nomeMarca = _marcas.nomeMarca, _
+                                 Key .codTipoVeiculo = _marcas.codTipoVeiculo}).Where(Function(e) e.codTipoVeiculo = m_codTipoVeiculo) _
                                  .OrderBy(Function(e) e.nomeMarca).Distinct.ToArray()
 
                 objCombo.Clear()
@@ -587,15 +586,16 @@ Partial Public Class CCdvGen
 
                 'pesquisa no array de marcas carregado na pesquisa inicial
                 Dim x4 = (From _marcas In x3 _
-                        Select New With {.nroIntMarca = _marcas.nroIntMarca, _
-                                         .nomeMarca = _marcas.nomeMarca, _
-                                         .codTipoVeiculo = _marcas.codTipoVeiculo}).Where(Function(e) e.codTipoVeiculo = m_codTipoVeiculo) _
+                        Select New With {Key .nroIntMarca = _marcas.nroIntMarca, _
+                                         Key .nomeMarca = _marcas.nomeMarca, _
+                                         Key .codTipoVeiculo = _marcas.codTipoVeiculo}).Where(Function(e) e.codTipoVeiculo = m_codTipoVeiculo) _
                                          .OrderBy(Function(e) e.nomeMarca)
-                ' x4 is a deferred query, so Count and ToArray each re-run the filter over
+                ' x4 is a deferred query, so it is run once over
                 ' ListasEstaticas.ListaModelos. If no row matches the vehicle type, Nothing is
                 ' returned instead of an empty array, and callers must test for it.
-                If x4.Distinct.Count > 0 Then
-                    Return x4.Distinct().ToArray()
+                Dim marcas = x4.Distinct().ToArray()
+                If marcas.Length > 0 Then
+                    Return marcas
                 Else
                     Return Nothing
                 End If
