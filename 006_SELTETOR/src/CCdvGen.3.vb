@@ -335,7 +335,7 @@ Partial Public Class CCdvGen
                 Dim nomeMarca = veiResposta.descMarca.Substring(0, veiResposta.descMarca.IndexOf("/"))
                 Dim nomeModelo = veiResposta.descMarca.Substring(veiResposta.descMarca.IndexOf("/") + 1)
                 Dim nroIntMarca = salvarMarca(New SELTETOR.CdvMarcaSoapWS.marcaED With {.nomeMarca = nomeMarca, .tpSituacao = "A"}).nroIntMarca
-                Dim nroIntModelo = salvarModelo(New SELTETOR.CdvNotaFiscalSoapWS.modeloED() With {.marcaED = New SELTETOR.CdvNotaFiscalSoapWS.marcaED With {.nomeMarca = nomeMarca}, _
+                Dim nroIntModelo = salvarModelo(New SELTETOR.CdvNotaFiscalSoapWS.modeloED() With {.marcaED = New SELTETOR.CdvNotaFiscalSoapWS.marcaED With {.nomeMarca = nomeMarca, .nroIntMarcaSpecified = True, .nroIntMarca = nroIntMarca}, _
                                                 .nomeModelo = nomeModelo, _
                                                 .tipoVeiculoED = New SELTETOR.CdvNotaFiscalSoapWS.tipoVeiculoED With {.codTipoVeiculo = veiResposta.codTipo, .codTipoVeiculoSpecified = True}})
                 Dim nroIntModeloAno = salvarModeloAno(nroIntModelo, veiResposta.anoModelo)
