@@ -294,7 +294,7 @@ Partial Public Class CCdvGen
     Public Shared Function verificaRestricoesVeiculo(ByVal VeiculoED As CdvVeiculoSoapWS.veiculoED, ByRef sMsgAlertaRestricao As Text.StringBuilder) As tipoRestricoes()
 
         Try
-            If VeiculoED.codSituacao = 3 Then   '<- Para Vistoria, não devemos tratar essa condição
+            If Not VeiculoED Is Nothing AndAlso VeiculoED.codSituacao = 3 Then   '<- Para Vistoria, não devemos tratar essa condição
                 Return Nothing
             End If
 
