@@ -70,6 +70,7 @@ Partial Public Class CCdvGen
     ''' </summary>
     Public Shared Function EnumDescription(ByVal EnumConstant As [Enum]) As String
         Dim fi As FieldInfo = EnumConstant.GetType().GetField(EnumConstant.ToString())
+        If fi Is Nothing Then Return EnumConstant.ToString()
         Dim aattr() As System.ComponentModel.DescriptionAttribute = DirectCast(fi.GetCustomAttributes(GetType(System.ComponentModel.DescriptionAttribute), False), System.ComponentModel.DescriptionAttribute())
         If (aattr.Length > 0) Then
             Return aattr(0).Description
@@ -505,8 +506,8 @@ Partial Public Class CCdvGen
                 ' Preenchendo objeto Modelo
                 DestinoED.modelo = New SELTETOR.CdvEstoqueSoapWS.modeloED
                 ' Nested objects are created empty before copying, so a missing source part still
-                ' leaves a non-null destination part. The model's own tipoVeiculoED is only set
-                ' inside the marcaED branch, so a source without marcaED leaves it Nothing.
+                ' leaves a non-null destination part. The model's own tipoVeiculoED is copied
+                ' whether or not the source has marcaED.
                 If OrigemED.modelo IsNot Nothing Then
                     DestinoED.modelo.nomeModelo = OrigemED.modelo.nomeModelo
                     DestinoED.modelo.nroIntModelo = OrigemED.modelo.nroIntModelo
@@ -530,16 +531,16 @@ Partial Public Class CCdvGen
                             DestinoED.modelo.marcaED.tipoVeiculoED.txtAbreviatura = OrigemED.modelo.marcaED.tipoVeiculoED.txtAbreviatura
                             DestinoED.modelo.marcaED.tipoVeiculoED.txtDescricao = OrigemED.modelo.marcaED.tipoVeiculoED.txtDescricao
                         End If
+                    End If
 
-                        ' Preenchendo objeto Tipo Veículo Modelo
-                        DestinoED.modelo.tipoVeiculoED = New SELTETOR.CdvEstoqueSoapWS.tipoVeiculoED
-                        If OrigemED.modelo.tipoVeiculoED IsNot Nothing Then
-                            DestinoED.modelo.tipoVeiculoED.codTipoVeiculo = OrigemED.modelo.tipoVeiculoED.codTipoVeiculo
-                            DestinoED.modelo.tipoVeiculoED.codTipoVeiculoSpecified = OrigemED.modelo.tipoVeiculoED.codTipoVeiculoSpecified
-                            DestinoED.modelo.tipoVeiculoED.tpSituacao = OrigemED.modelo.tipoVeiculoED.tpSituacao
-                            DestinoED.modelo.tipoVeiculoED.txtAbreviatura = OrigemED.modelo.tipoVeiculoED.txtAbreviatura
-                            DestinoED.modelo.tipoVeiculoED.txtDescricao = OrigemED.modelo.tipoVeiculoED.txtDescricao
-                        End If
+                    ' Preenchendo objeto Tipo Veículo Modelo
+                    DestinoED.modelo.tipoVeiculoED = New SELTETOR.CdvEstoqueSoapWS.tipoVeiculoED
+                    If OrigemED.modelo.tipoVeiculoED IsNot Nothing Then
+                        DestinoED.modelo.tipoVeiculoED.codTipoVeiculo = OrigemED.modelo.tipoVeiculoED.codTipoVeiculo
+                        DestinoED.modelo.tipoVeiculoED.codTipoVeiculoSpecified = OrigemED.modelo.tipoVeiculoED.codTipoVeiculoSpecified
+                        DestinoED.modelo.tipoVeiculoED.tpSituacao = OrigemED.modelo.tipoVeiculoED.tpSituacao
+                        DestinoED.modelo.tipoVeiculoED.txtAbreviatura = OrigemED.modelo.tipoVeiculoED.txtAbreviatura
+                        DestinoED.modelo.tipoVeiculoED.txtDescricao = OrigemED.modelo.tipoVeiculoED.txtDescricao
                     End If
                 End If
             End If
@@ -585,10 +586,11 @@ Partial Public Class CCdvGen
                 Date.TryParse(str(2), dtDataExtendida)
 
                 If CDate(dthEmissao) < dtDataSimples Then
-                    Return tpColunasEstoqueInicial.Simples
+                    VerificaColuna = tpColunasEstoqueInicial.Simples
                 Else
-                    Return tpColunasEstoqueInicial.Extendida
+                    VerificaColuna = tpColunasEstoqueInicial.Extendida
                 End If
+                Exit While
             End If
         End While
 
