@@ -60,7 +60,7 @@ Partial Public Class CCdvGen
     Public Shared Function RelApoioLeCodBarras(ByVal codigo As String, ByRef tipoRelatorioApoio As tpRelatorioApoio, ByRef nroIntNotaFiscalItem As Int32, ByRef nroIntComponente As Int32) As Boolean
 
         Try
-            If Not String.IsNullOrEmpty(codigo) AndAlso codigo.Length > 18 Then
+            If Not String.IsNullOrEmpty(codigo) AndAlso codigo.Length > 19 Then
                 ' Fields are read from the right end, so characters before the last 20 are
                 ' ignored. The 15-digit and 4-digit substrings reach the Int32 ByRef
                 ' parameters by implicit conversion, so "0007" becomes 7.
@@ -124,8 +124,8 @@ Partial Public Class CCdvGen
                         Dim drEtiquetaEstoque As DataRow
 
                         ' With a starting label N, N - 1 empty rows are queued first, so a
-                        ' start of 4 adds 3 blank rows. Those blanks count toward the row
-                        ' total checked after the loop.
+                        ' start of 4 adds 3 blank rows. The check after the loop leaves
+                        ' those blanks out of the row total.
                         If pnumEtiquetaInicial > 1 Then
                             For IdRegEtiqueta As Integer = 1 To (pnumEtiquetaInicial - 1)
                                 'Adiciona os registro necessários para poder pular as etiqueta que já foram impressos
@@ -193,7 +193,7 @@ Partial Public Class CCdvGen
 
                         Next
 
-                        If odsEtiquetaEstoque.EtiquetaDS.Rows.Count > 0 Then
+                        If odsEtiquetaEstoque.EtiquetaDS.Rows.Count > pnumEtiquetaInicial - 1 Then
                             If pformatoEtiqueta = "A" Then
                                 ResultHelper.PreviewEtiquetas(odsEtiquetaEstoque)
                             Else
@@ -385,9 +385,11 @@ Partial Public Class CCdvGen
                         Aviso("Não existem componentes para ordenar.", "Relatório de Ordenação por Componente", MsgBoxStyle.OkOnly)
                     End If
                 End With
-            End If
 
-            ResultHelper.PreviewRelOrdenacaoComponente(m_ComponentesOrdenacao, sTipoVeiculo)
+                ResultHelper.PreviewRelOrdenacaoComponente(m_ComponentesOrdenacao, sTipoVeiculo)
+            Else
+                Aviso("Erro carregando módulo de relatórios", "Relatório de Ordenação por Componente", MsgBoxStyle.OkOnly)
+            End If
 
         Catch ex As Exception
             TrataErro(ex)
