@@ -298,7 +298,9 @@ Partial Public Class CCdvGen
             logs = integlog.listaLogs(regras)
 
             If logs IsNot Nothing Then
+                Dim vistos As New HashSet(Of String)
                 For Each rr As CdvLogSoapWS.logED In logs
+                    If Not vistos.Add(rr.nomeMetodo) Then Continue For
                     Select Case rr.nomeMetodo
                         Case "pesquisarEstoqueGid"
                             cont = cont + 1
@@ -316,7 +318,7 @@ Partial Public Class CCdvGen
                 Next
             End If
 
-            ' cont counts every matching log entry, not distinct method names. The result is True
+            ' cont counts distinct matching method names. The result is True
             ' only when the total is exactly 6.
             If cont = 6 Then
                 Return True
@@ -484,7 +486,7 @@ Partial Public Class CCdvGen
             Dim nI As Integer
             ' Focuses the first control that still has an error and returns False. True means no
             ' error is left on any control found in the form.
-            For nI = 0 To prValidacao.Count - 1
+            Do While nI < prValidacao.Count
                 Dim readFocused As System.Windows.Forms.Control = buscaControle(prValidacao.ControlName(nI), form)
 
                 ' Error entries whose control is not in this form are skipped.
@@ -494,13 +496,14 @@ Partial Public Class CCdvGen
                     If limpaErrosCamposEmpty Then
                         If String.IsNullOrEmpty(readFocused.Text) Then
                             prValidacao.RemoveError(prValidacao.ControlName(nI))
-                            Continue For
+                            Continue Do
                         End If
                     End If
                     readFocused.Focus()
                     Return False
                 End If
-            Next
+                nI += 1
+            Loop
         End If
         Return True
     End Function
