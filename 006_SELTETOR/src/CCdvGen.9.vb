@@ -156,9 +156,9 @@ Partial Public Class CCdvGen
                                 xIntRetorno = wsEstoque.buscaMaxGrupo(ts) + 1
                             End With
 
-                            ' The limit is exclusive. With qtdMaxPermitida 5, a first group of 4
-                            ' passes and 5 throws.
-                            If Not xIntRetorno < ts.componente.componenteED1.qtdMaxPermitida Then
+                            ' The limit is inclusive. With qtdMaxPermitida 5, a first group of 5
+                            ' passes and 6 throws.
+                            If Not xIntRetorno <= ts.componente.componenteED1.qtdMaxPermitida Then
                                 Throw New Exception(String.Format("Quantidade informada excede o limite máximo. ({0})", ts.componente.nroIntComponente.ToString()))
                             End If
 
@@ -234,7 +234,7 @@ Partial Public Class CCdvGen
                         returnValue = True
                     End If
                 Next
-                If Not returnValue AndAlso Not oLinhaAlterada.ErroExiste Then oLinhaAlterada.ErroRemover(0)
+                If Not returnValue AndAlso oLinhaAlterada.ErroExiste Then oLinhaAlterada.ErroRemover(0)
             End If
 
             Return returnValue
