@@ -471,11 +471,13 @@ Partial Public Class CCdvGen
                     Dim oPessoaCDV As CdvPessoaSoapWS.pessoaED = buscaPessoaCDVLogada(sCodCredenciado)
                     ' The logged-in person is dropped by comparing nomePessoa, so any other
                     ' supplier with the same name is dropped as well. When buscaPessoaCDVLogada
-                    ' returns Nothing, no supplier is added at all.
+                    ' returns Nothing, every supplier is added.
                     If oPessoaCDV IsNot Nothing Then
                         Dim aPessoas = (From obj In x
                                Where obj.nomePessoa <> oPessoaCDV.nomePessoa).ToArray
                         objCombo.AddItem(aPessoas)
+                    Else
+                        objCombo.AddItem(x)
                     End If
 
                 End If
