@@ -41,11 +41,10 @@ Partial Public Class CcdvValidadorEntrada
             ' An empty value or the untouched mask "__.__" counts as not filled in and is not
             ' range-checked.
             If Not (.Valor = String.Empty Or .Valor = "__.__") Then
-                ' The Double is stored in an Integer, so it is rounded before the range check:
-                ' 45.4 passes as 45, 45.6 fails as 46.
+                ' The range check uses the unrounded Double value, so 45.4 fails as well.
                 icmsrem = Convert.ToDouble(.Valor)
 
-                If icmsrem < 0 Or icmsrem > 45 Then
+                If Convert.ToDouble(.Valor) < 0 Or Convert.ToDouble(.Valor) > 45 Then
                     sErroIcms = "Valor Alíquota de ICMS da REMESSA deve ser maior ou igual a zero e menor ou igual a 45 !"
                 End If
             End If
@@ -126,7 +125,7 @@ Partial Public Class CcdvValidadorEntrada
             End With
 
             With icmsStripEstorno
-                If .Valor <> String.Empty Then
+                If Not (.Valor = String.Empty Or .Valor = "__.__") Then
                     ' icmsret now holds the ESTORNO rate, so the test below compares REMESSA
                     ' 18 with ESTORNO 0.
                     icmsret = Convert.ToDouble(.Valor)
