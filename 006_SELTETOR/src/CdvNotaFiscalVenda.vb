@@ -96,9 +96,10 @@ Public Class CdvNotaFiscalVenda
     ''' <remarks></remarks>
     Public WriteOnly Property MinLarguraGB() As Integer
         Set(ByVal value As Integer)
-            ' This also resets the minimum height to 60, so set MinAlturaGB after MinLarguraGB or
-            ' its value is lost.
-            Me.gbNotaFiscalVenda.MinimumSize = New Size(value, 60)
+            ' The minimum height set through MinAlturaGB is kept; when none is set yet, 60 is used.
+            Dim auxMinAltura As Integer = Me.gbNotaFiscalVenda.MinimumSize.Height
+            If auxMinAltura = 0 Then auxMinAltura = 60
+            Me.gbNotaFiscalVenda.MinimumSize = New Size(value, auxMinAltura)
         End Set
     End Property
 
@@ -274,12 +275,9 @@ Public Class CdvNotaFiscalVenda
     Private Sub DesabilitarCampos(ByVal bEnabled As Boolean)
         Try
             For i As Integer = 0 To Me.gbNotaFiscalVenda.Controls.Count - 1
-                ' Only visible fields are switched. A field hidden at this moment keeps its old
-                ' Enabled state, so showing it later can bring back an editable field inside a
-                ' locked panel.
-                If Me.gbNotaFiscalVenda.Controls(i).Visible Then
-                    Me.gbNotaFiscalVenda.Controls(i).Enabled = bEnabled
-                End If
+                ' Every field is switched, including those hidden at this moment, so a field shown
+                ' later keeps the same state as the rest of the panel.
+                Me.gbNotaFiscalVenda.Controls(i).Enabled = bEnabled
             Next
 
         Catch ex As Exception
