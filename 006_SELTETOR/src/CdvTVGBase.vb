@@ -237,6 +237,7 @@ Public Class CdvTVGBase
             g_SizingRight = Nothing
             g_IsSizingColumn = False
             If m_bCtrlLoaded Then If Not g_IsSizingRows Then RefreshControls()
+            If m_bCtrlLoaded Then If Not g_IsSizingRows Then ResizeControls()
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
         End Try
@@ -284,7 +285,12 @@ Public Class CdvTVGBase
     End Sub
     Public Sub ClearRows()
         Try
+            Dim oldRows(Me.panTVGRows.Controls.Count - 1) As Control
+            Me.panTVGRows.Controls.CopyTo(oldRows, 0)
             Me.panTVGRows.Controls.Clear()
+            For Each oldRow As Control In oldRows
+                oldRow.Dispose()
+            Next
             ' Returns the rows panel to its unscrolled size and hides the scroll bar. Rows, not
             ' columns, are removed.
             Me.panTVGRows.Height = Me.Height - panTVGColumns.Height
@@ -292,6 +298,7 @@ Public Class CdvTVGBase
             Me.vsbTVG.Value = Me.vsbTVG.Minimum
             g_Rows = Nothing
             g_Rows = New List(Of CdvTVGRow)
+            m_iRowCount = 0
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
         End Try
@@ -301,6 +308,8 @@ Public Class CdvTVGBase
             g_Columns = Nothing
             g_Columns = New List(Of CdvTVGColumn)
             Me.panTVGColumns.Controls.Clear()
+            m_iColCount = 0
+            m_iCtrlWidth = 0
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
         End Try
@@ -445,6 +454,7 @@ Public Class CdvTVGBase
                     If Rows(0).Placa.Placa = "" Then
                         Rows.RemoveAt(0)
                         panTVGRows.Controls.RemoveAt(0)
+                        m_iRowCount -= 1
                     End If
                 End If
             End If
