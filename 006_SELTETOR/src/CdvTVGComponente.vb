@@ -604,6 +604,7 @@ Public Class CdvTVGComponente
                         linhasFilhasRemover(tvgLinhaCorrente)
                         panTVGRows.Controls.Remove(tvgLinhaCorrente)
                         g_Rows.Remove(tvgLinhaCorrente)
+                        tvgLinhaCorrente.Dispose()
                         bRemover = True
                     Else
                         If oNextRow Is Nothing Or Not bRemover Then
@@ -973,6 +974,7 @@ Public Class CdvTVGComponente
             For Each filha As TVGRow In itemRow.LinhasFilhas()
                 linhasFilhasRemover(filha)
                 panTVGRows.Controls.Remove(filha)
+                filha.Dispose()
             Next
         End If
     End Sub
@@ -984,6 +986,9 @@ Public Class CdvTVGComponente
     Private Sub clearRows()
         Try
             g_LoadedRows = False
+            For i As Integer = panTVGRows.Controls.Count - 1 To 0 Step -1
+                panTVGRows.Controls(i).Dispose()
+            Next
             panTVGRows.Controls.Clear()
             panTVGRows.Height = Me.Height - panTVGColumns.Height
             vsbTVG.Visible = False
@@ -1585,6 +1590,7 @@ Public Class CdvTVGComponente
                 m_componenteED = newComponente
                 m_Owner = Owner
                 m_linhaPai = Parent
+                m_nroIntGrupoEstoque = grupoEstoque
                 ' A component with children is entered as a single unit with checkboxes; otherwise
                 ' its own limit applies. A childless top-level component counts as loose and
                 ' always gets quantity boxes.
@@ -1873,6 +1879,7 @@ Public Class CdvTVGComponente
 
                 bDuplicandoInfoUltimaLinha = False
             Catch ex As Exception
+                bDuplicandoInfoUltimaLinha = False
                 Throw New Exception(ex.Message(), ex)
             End Try
         End Sub
@@ -2263,7 +2270,7 @@ Public Class CdvTVGComponente
                         ' row.
                         If TryCast(sender, PlacaCell).isValid And TryCast(sender, PlacaCell).Placa.Length > 0 Then
                             Me.m_VeiculoEDPlaca = CCdvGen.registraVeiculo(New CdvVeiculoSoapWS.veiculoED With {.txtPlaca = TryCast(sender, PlacaCell).Placa})
-                            If m_VeiculoEDPlaca IsNot Nothing Then
+                            If m_VeiculoEDPlaca IsNot Nothing AndAlso m_VeiculoEDPlaca.modelo IsNot Nothing Then
                                 If m_VeiculoEDPlaca.modelo.tipoVeiculoED.codTipoVeiculo = m_Owner.m_codTipoVeiculo Then
                                     If m_VeiculoEDPlaca.codSituacao = 3 Or m_VeiculoEDPlaca.codSituacao = 2 Then
                                         If placaInformar(m_VeiculoEDPlaca) Then
