@@ -574,8 +574,8 @@ Partial Public Class CdvTVGComponentePassivo
 
                                     ' Suppresses NFEditado while SetaNF writes the invoice field,
                                     ' so the lookup and clearing there do not undo this fill. The
-                                    ' flag is reset only at the end of this branch and only if
-                                    ' nothing throws.
+                                    ' flag is reset at the end of this branch, or in the Catch
+                                    ' when something throws.
                                     m_MontandoDetalhes = True
 
                                     If lNota.notaFiscalCompra IsNot Nothing Then
@@ -663,7 +663,7 @@ Partial Public Class CdvTVGComponentePassivo
                         ' Keyed by this row's index and accessed through the class, so the list is
                         ' shared by every grid. The entry is dropped in the Else branch when the
                         ' field stops holding 20 characters.
-                        CdvTVGComponentePassivo.m_ListaCodBarras.Add(m_iIndex, campoCodBarras.Valor)
+                        CdvTVGComponentePassivo.m_ListaCodBarras(m_iIndex) = campoCodBarras.Valor
                         m_Owner.AddRow(False)
 
                     Else
@@ -677,6 +677,7 @@ Partial Public Class CdvTVGComponentePassivo
 
                 End If
             Catch ex As Exception
+                m_MontandoDetalhes = False
                 Throw New Exception(ex.Message, ex)
             End Try
         End Sub
