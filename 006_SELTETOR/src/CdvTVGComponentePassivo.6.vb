@@ -188,9 +188,9 @@ Partial Public Class CdvTVGComponentePassivo
                             If oVeiculoRetED IsNot Nothing Then
                                 ' Engine restrictions are ignored unless the vehicle is flagged
                                 ' "S". The plate release comes from the service for the accredited
-                                ' code and the plate sent.
+                                ' code and the plate of the vehicle found.
                                 m_IgnoraRestMotor = IIf(oVeiculoRetED.indRestricaoMotor = "S", False, True)
-                                m_IgnoraRestPlaca = mPessoaRN.possuiLiberacaoRestricaoPlaca(m_CodCredenciado, oVeiculoED.txtPlaca)
+                                m_IgnoraRestPlaca = mPessoaRN.possuiLiberacaoRestricaoPlaca(m_CodCredenciado, oVeiculoRetED.txtPlaca)
                                 PreencheVeiculoED(oVeiculoRetED, m_VeiculoEDPlaca)
                                 ' m_VeiculoEDPlaca is checked right after the fill, so a fill that
                                 ' leaves it empty is reported as vehicle not found.
@@ -258,7 +258,7 @@ Partial Public Class CdvTVGComponentePassivo
                             placaLimpar(True)
                         Else
                             ' Empty input clears the row without locking the type.
-                            placaLimpar(CType(sender, TVGRow.PlacaTextCell).PlacaChassi.Length > 0)
+                            placaLimpar(Not String.IsNullOrEmpty(CType(sender, TVGRow.PlacaTextCell).PlacaChassi))
                         End If
                     End If
                 Else
@@ -430,7 +430,7 @@ Partial Public Class CdvTVGComponentePassivo
                 ' affected, and it defaults to the component column.
                 For Each lFilha As TVGRow In Rows
                     If Not lFilha.LinhasFilhas Is Nothing AndAlso lFilha.LinhasFilhas.Count > 0 Then
-                        linhasFilhasErroLimpar(lFilha.LinhasFilhas)
+                        linhasFilhasErroLimpar(lFilha.LinhasFilhas, iColuna)
                     End If
                     lFilha.ErroRemover(iColuna)
                 Next
