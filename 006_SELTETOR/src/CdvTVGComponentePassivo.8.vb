@@ -449,10 +449,11 @@ Partial Public Class CdvTVGComponentePassivo
                 Get
                     If Me.Controls IsNot Nothing Then
                         Dim tc As ValueCtrl = DirectCast(Me.Controls(0), ValueCtrl)
-                        If Not String.IsNullOrEmpty(tc.Text) Then
-                            ' Empty text reads as 0. Typed input is digits only and at most 4
+                        Dim iValor As Integer
+                        If Not String.IsNullOrEmpty(tc.Text) AndAlso Integer.TryParse(tc.Text, iValor) Then
+                            ' Empty or non-integer text reads as 0. Typed input is digits only and at most 4
                             ' characters (MaxLength), so typed values range from 0 to 9999.
-                            Return CInt(tc.Text)
+                            Return iValor
                         Else
                             Return 0
                         End If
