@@ -125,9 +125,9 @@ Partial Public Class TVGRow
                 Me.Parent = Parent
                 Me.Top = 0
                 Me.Height = Parent.Height
-                Me.Left = Parent.m_Owner.g_Columns(tpColuna.Placa).Left
-                ' The cell sits over the Placa column and is narrowed by c_ErrorTab.
-                Me.Width = Parent.m_Owner.g_Columns(tpColuna.Placa).Width - c_ErrorTab
+                Me.Left = Parent.m_Owner.g_Columns(tpColuna.PesquisaModelo).Left
+                ' The cell sits over the PesquisaModelo column, at its full width.
+                Me.Width = Parent.m_Owner.g_Columns(tpColuna.PesquisaModelo).Width
                 ' ContaLinhas is appended so each row's panel gets its own name.
                 Me.Name = "BTNPESQUISA" & Parent.m_Owner.ContaLinhas
                 Me.BackColor = System.Drawing.SystemColors.Control
