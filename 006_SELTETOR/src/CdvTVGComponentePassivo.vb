@@ -289,11 +289,26 @@ Partial Public Class CdvTVGComponentePassivo
     End Sub
 
     ''' <summary>
-    ''' tvgScroll is Shared and set by each constructor, so the wheel moves the scroll bar of the
-    ''' most recently created control.
+    ''' Returns the scroll bar of the control that contains the sender, or the shared one when the
+    ''' sender is not inside such a control.
+    ''' </summary>
+    Private Shared Function scrollDoSender(ByVal sender As Object) As ScrollBar
+        Dim ctl As Control = TryCast(sender, Control)
+        While ctl IsNot Nothing
+            Dim tvg As CdvTVGComponentePassivo = TryCast(ctl, CdvTVGComponentePassivo)
+            If tvg IsNot Nothing Then Return tvg.vsbTVG
+            ctl = ctl.Parent
+        End While
+        Return tvgScroll
+    End Function
+
+    ''' <summary>
+    ''' Moves the scroll bar of the control that contains the sender. tvgScroll, set by each
+    ''' constructor, is used only when the sender is not inside such a control.
     ''' </summary>
     Private Shared Sub doScrollMouseWheel(ByVal sender As Object, ByVal e As MouseEventArgs)
         Try
+            Dim tvgScroll As ScrollBar = scrollDoSender(sender)
 
             If tvgScroll IsNot Nothing And tvgScroll.Visible Then
 
@@ -485,8 +500,8 @@ Partial Public Class CdvTVGComponentePassivo
 
     Private Sub panTVGRows_Resize(ByVal sender As Object, ByVal e As EventArgs) Handles panTVGRows.Resize
         Try
-            ' The scroll range is the control height less the header height.
-            vsbTVG.Maximum = Height - panTVGColumns.Height
+            ' The scroll range is the part of the rows panel that does not fit below the header.
+            vsbTVG.Maximum = Math.Max(0, panTVGRows.Height - (Height - panTVGColumns.Height)) + vsbTVG.LargeChange - 1
 
             If Not g_IsSizingRows Then
                 atualizaLayout(True)
