@@ -348,9 +348,9 @@ Public Class CdvTVGDesmonte
                         For Each Aux In Row.ChildRows
                             DesmonteTotal(Aux, bChecked, bEnabled, bFilha)
                         Next
-                        bAchouItemDesmonte = False
                     End If
                 End If
+                bAchouItemDesmonte = False
             End If
 
         Catch ex As Exception
