@@ -119,7 +119,7 @@ Public Class CdvTVGItensNF
         For Each itemRow In lista
             ' Items whose model-year id is already set are skipped. MontaLista leaves that id
             ' unset for foreign rows.
-            If Not itemRow.modeloAno.nroIntModeloAnoSpecified Then
+            If itemRow.modeloAno IsNot Nothing AndAlso Not itemRow.modeloAno.nroIntModeloAnoSpecified Then
                 If itemRow.modelo.nroIntModeloSpecified Then
                     ' anoMod holds a model id (nroIntModelo), not a year. The model must exist
                     ' before the model year and the vehicle, which both refer to it.
@@ -279,19 +279,21 @@ Public Class CdvTVGItensNF
         Dim ws As CdvModeloSoapWS.ModeloSoapClient = CCdvGen.CreateWS(GetType(CdvModeloSoapWS.ModeloSoapClient))
 
         For Each noteAfiscalitem In listaItens
-            If noteAfiscalitem.veiculo.nroIntVeiculoSpecified Then
-                ' Each item adds "#<placa or chassi> - <marca>/<modelo>". Salvar turns each "#"
-                ' into a line break.
+            If noteAfiscalitem.veiculo Is Nothing Then
+                sDadosSucata += "#"
+            ElseIf noteAfiscalitem.veiculo.nroIntVeiculoSpecified Then
+                ' Each item adds "#<placa or chassi> - <marca>/<modelo>", each part when known.
+                ' Salvar turns each "#" into a line break.
                 sDadosSucata += "#" & noteAfiscalitem.veiculo.txtPlaca
             Else
                 sDadosSucata += "#" & noteAfiscalitem.veiculo.txtChassi
             End If
 
-            If noteAfiscalitem.modelo.nroIntModelo > 0 Then
+            If noteAfiscalitem.modelo IsNot Nothing AndAlso noteAfiscalitem.modelo.nroIntModelo > 0 Then
                 Dim modeloED As New CdvModeloSoapWS.modeloED() With {.nroIntModelo = noteAfiscalitem.modelo.nroIntModelo, .nroIntModeloSpecified = True}
                 modeloED = ws.consulta(modeloED)
                 sDadosSucata += " - " & modeloED.marcaED.nomeMarca & "/" & modeloED.nomeModelo
-            Else
+            ElseIf noteAfiscalitem.modelo IsNot Nothing Then
                 sDadosSucata += " - " & noteAfiscalitem.modelo.marcaED.nomeMarca & "/" & noteAfiscalitem.modelo.nomeModelo
             End If
         Next
