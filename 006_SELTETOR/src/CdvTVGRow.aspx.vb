@@ -226,7 +226,7 @@ Public Class CdvTVGRow
     Public ReadOnly Property ErrorDescription(Optional ByVal errorCol As Integer = 0) As String
         Get
             If m_bHasError Then
-                Return m_prValRowEditing.GetError(Controls.Item(IIf(errorCol > 0, errorCol, Owner.ErrorCol)))
+                Return m_prValRowEditing.GetError(Controls.Item(IIf(errorCol > 0, errorCol, Owner.ErrorCol) - 1))
             Else
                 Return String.Empty
             End If
@@ -679,7 +679,7 @@ Public Class CdvTVGRow
                         ' grids get a checkbox quantity that serves as the row's check column.
                         If m_CdvTVGOriginario = "CdvTVGNFItens" Then
                             oCtrl = New QuantidadeCell(Me, oCol, TVGTipoQuantidade.TextBox)
-                            QuantidadeValue = 1
+                            oCtrl.Value = 1
                         Else
                             oCtrl = New QuantidadeCell(Me, oCol, TVGTipoQuantidade.CheckBox)
 
@@ -1032,6 +1032,8 @@ Public Class CdvTVGRow
 
         Catch pc_ex As Exception
             Throw New Exception(pc_ex.Message, pc_ex)
+        Finally
+            m_bPesquisandoPlaca = False
         End Try
     End Sub
 
@@ -1273,6 +1275,7 @@ Public Class CdvTVGRow
             m_iQtdMaxima = 0
 
             If Controls.Count > 7 Then
+                Dim bMontandoAnterior As Boolean = m_MontandoDetalhes
                 m_MontandoDetalhes = True
                 m_nroIntComponente = CType(sender, ComponenteCell).Value
 
@@ -1280,7 +1283,7 @@ Public Class CdvTVGRow
                     m_iQtdMaxima = CType(DirectCast(sender, ComponenteCell).SelectedItem, SELTETOR.CdvComponenteSoapWS.componenteVO).qtdMaxPermitida
                 End If
 
-                m_MontandoDetalhes = False
+                m_MontandoDetalhes = bMontandoAnterior
             End If
 
             ' ValidarQtdMaxima also checks m_MontandoDetalhes, so a caller that set the flag
