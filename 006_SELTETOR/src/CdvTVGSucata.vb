@@ -60,8 +60,7 @@ Public Class CdvTVGSucata
     Private m_listComponentes() As CdvComponenteSoapWS.componenteHierarquicoVO
     Private m_listEstoqueEntrada() As CdvEstoqueSoapWS.estoqueEntradaED    'objeto que armazena valores das linhas selecionadas - Salvar
     ''' <summary>
-    ''' Shared by every instance and not emptied by Clear, so entries loaded in one instance stay in
-    ''' the list for later loads.
+    ''' Shared by every instance and emptied by Clear on any instance.
     ''' </summary>
     Private Shared m_listEstoqueIndisponivel() As CdvEstoqueSoapWS.estoqueEntradaVO
     'objeto que armazena valores das linhas salvas
@@ -422,7 +421,7 @@ Public Class CdvTVGSucata
     End Sub
 
     ''' <summary>
-    ''' Leaves m_listEstoqueIndisponivel as it is. Also empties the Shared dictionaries for every
+    ''' Also empties m_listEstoqueIndisponivel and the Shared dictionaries for every
     ''' instance.
     ''' </summary>
     Public Sub Clear()
@@ -434,6 +433,7 @@ Public Class CdvTVGSucata
             limpaColunas()
             c_ExcludentesLista.Clear()
             c_ExcludencesErros.Clear()
+            m_listEstoqueIndisponivel = Nothing
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
         End Try
@@ -536,7 +536,7 @@ Public Class CdvTVGSucata
 
             Return False
         Catch ex As Exception
-            Return CBool(sMensagem)
+            Throw New Exception(ex.Message, ex)
         End Try
 
     End Function
@@ -900,7 +900,7 @@ Public Class CdvTVGSucata
                 ' On a plain resize the old position is restored instead of jumping back to the
                 ' top.
                 If bSomenteScroll Then
-                    vsbTVG.Value = iOldPos
+                    vsbTVG.Value = Math.Max(vsbTVG.Minimum, Math.Min(iOldPos, vsbTVG.Maximum))
                 End If
                 g_IsSizingRows = False
             End If
@@ -2215,13 +2215,13 @@ Public Class CdvTVGSucata
                         Row.Toggle()
 
                         postRow = Row.Parent
-                        diffHeights = Row.LinhasFilhas.Count * Row.Height
+                        diffHeights = Row.m_Owner.linhasContar(Row.LinhasFilhas) * Row.Height
 
                         ' Rows are placed at absolute positions, so expanding or collapsing moves
                         ' every row that comes after the clicked one in panTVGRows.Controls. This
                         ' relies on that collection being in creation order: a parent, then its
-                        ' subtree. The shift is the number of direct children times the row
-                        ' height. Example: 3 children of 20 px move later rows by 60.
+                        ' subtree. The shift is the number of visible descendants times the row
+                        ' height. Example: 3 visible descendants of 20 px move later rows by 60.
                         For Each oControl As TVGRow In postRow.Controls
                             If bAhead Then
                                 If Row.Colapsada Then
@@ -2561,17 +2561,24 @@ Public Class CdvTVGSucata
 
         Friend Sub Toggle()
             For Each tRow As TVGRow In LinhasFilhas
-                ' Hides or shows each child and toggles it too, so the whole subtree follows this
-                ' row.
+                ' Hides or shows each child and its subtree; a collapsed child keeps its own
+                ' children hidden.
                 If m_bColapsada Then
                     tRow.Show()
-                    tRow.Toggle()
+                    If Not tRow.m_bColapsada Then tRow.filhasExibir(True)
                 Else
                     tRow.Hide()
-                    tRow.Toggle()
+                    tRow.filhasExibir(False)
                 End If
             Next
             m_bColapsada = Not m_bColapsada
+        End Sub
+
+        Private Sub filhasExibir(ByVal bExibir As Boolean)
+            For Each tRow As TVGRow In LinhasFilhas
+                tRow.Visible = bExibir
+                If Not bExibir OrElse Not tRow.m_bColapsada Then tRow.filhasExibir(bExibir)
+            Next
         End Sub
 
     End Class
