@@ -183,10 +183,13 @@ Public Class CdvVeiculo
                 End If
                 cbVeiculoTipo.Value = veiculoED.modelo.tipoVeiculoED.codTipoVeiculo
                 If Not veiculoED.modelo.marcaED Is Nothing Then
-                    ' The record's make is appended so the Value assignment below can find it in
-                    ' the list.
-                    cbVeiculoMarca.Items.Add(veiculoED.modelo.marcaED)
+                    ' The record's make is appended only when the list lacks it, so the second
+                    ' Value assignment can find it.
                     cbVeiculoMarca.Value = veiculoED.modelo.marcaED.nroIntMarca
+                    If cbVeiculoMarca.SelectedIndex = -1 Then
+                        cbVeiculoMarca.Items.Add(veiculoED.modelo.marcaED)
+                        cbVeiculoMarca.Value = veiculoED.modelo.marcaED.nroIntMarca
+                    End If
                 End If
                 cbVeiculoModelo.Value = veiculoED.modelo.nroIntModelo
             End If
@@ -276,7 +279,7 @@ Public Class CdvVeiculo
                 If cbVeiculoPlaca.Text.Trim.Length = 7 Or CCdvGen.VerificaFormatoPlacaAntiga(cbVeiculoPlaca.Text.Trim) Then
                     ' TextChanged and SelectedIndexChanged both land here. Skipping when the plate
                     ' equals the loaded record avoids repeating the same lookup.
-                    If Not mVeiculoED Is Nothing AndAlso cbVeiculoPlaca.Text.Trim = mVeiculoED.txtPlaca.Trim Then Return
+                    If Not mVeiculoED Is Nothing AndAlso Not mVeiculoED.txtPlaca Is Nothing AndAlso cbVeiculoPlaca.Text.Trim = mVeiculoED.txtPlaca.Trim Then Return
                     pesquisaVeiculo()
                 ElseIf Contem_Veiculo Then
                     limparDados()
