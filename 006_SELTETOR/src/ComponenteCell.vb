@@ -30,11 +30,13 @@ Public Class ComponenteCell
             ' The empty first entry gives the list a blank choice ahead of the components.
             Me.AddItem(New SELTETOR.CdvComponenteSoapWS.componenteVO)
 
-            ' If the service returns Nothing, this loop throws and the list keeps only the blank
+            ' If the service returns Nothing, the list keeps only the blank
             ' entry.
-            For Each item As SELTETOR.CdvComponenteSoapWS.componenteVO In array
-                Me.AddItem(item)
-            Next
+            If Not array Is Nothing Then
+                For Each item As SELTETOR.CdvComponenteSoapWS.componenteVO In array
+                    Me.AddItem(item)
+                Next
+            End If
 
             Dim oTpVeiculo As New SELTETOR.CdvTipoVeiculoSoapWS.tipoVeiculoED
             oTpVeiculo.codTipoVeiculoSpecified = True
