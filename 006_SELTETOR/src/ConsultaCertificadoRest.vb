@@ -51,7 +51,7 @@ Friend Class ConsultaCertificadoRest
 
                     ' The array is split on "}" and only the first non-empty piece is deserialized
                     ' and returned. If no piece is non-empty, the result is an empty string.
-                    Dim retornoArray = resultado.Substring(0, resultado.Length() - 1).Split("}"c)
+                    Dim retornoArray = resultado.Substring(1, resultado.Length() - 2).Split("}"c)
                     For Each retorno In retornoArray
                         If Not String.IsNullOrEmpty(retorno) Then
 

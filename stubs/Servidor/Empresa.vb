@@ -10,13 +10,13 @@ Public Class Certificado
 End Class
 
 Public Module Empresa
-    ''' <summary>The certificate of the accredited dealer with that code as a JSON object
+    ''' <summary>The certificate of the accredited dealer with that code as a JSON list of one object
     ''' (credenciado, certificadoGerado); an empty list when the code is no accredited dealer or it has none.</summary>
     Public Function CertificadoEmpresa(codCliente As String) As String
         Dim credenciado = Registros("pessoa").Any(Function(p) CStr(Le(p, "codCredenciado")) = codCliente AndAlso CStr(Le(p, "indCredenciado")) = "S")
         Dim c = Registros("certificado").Cast(Of Certificado)().FirstOrDefault(Function(x) credenciado AndAlso x.codCredenciado = codCliente)
         If c Is Nothing Then Return "[]"
-        Return Json({New XElement("credenciado", c.codCredenciado), New XElement("certificadoGerado", c.certificadoGerado)})
+        Return "[" & Json({New XElement("credenciado", c.codCredenciado), New XElement("certificadoGerado", c.certificadoGerado)}) & "]"
     End Function
 
     ''' <summary>A JSON object of those fields.</summary>
