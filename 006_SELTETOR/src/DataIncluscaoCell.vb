@@ -33,7 +33,7 @@ Public Class DataIncluscaoCell
                     .Dock = DockStyle.Fill
                     ' MaxLength limits typing only. The 10-character date set in code below is not
                     ' cut.
-                    Me.MaxLength = 4
+                    Me.MaxLength = 10
                     .Text = Date.Now.ToString("dd/MM/yyyy")
                     .BackColor = ParentCell.BackColor
                     ' Starts locked with the cell's back color. Lock(False) enables editing and
