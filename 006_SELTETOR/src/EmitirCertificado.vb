@@ -24,10 +24,11 @@ Public Class EmitirCertificado
             imageBytes = Convert.FromBase64String(Base64)
 
             ' File.Create overwrites any existing file at this path.
-            Dim fs As FileStream = File.Create(sCaminhoArquivo)
-            fs.Write(imageBytes, 0, imageBytes.Length)
-            fs.Flush()
-            fs.Close()
+            Using fs As FileStream = File.Create(sCaminhoArquivo)
+                fs.Write(imageBytes, 0, imageBytes.Length)
+                fs.Flush()
+                fs.Close()
+            End Using
 
             Return True
         Catch ex As Exception
