@@ -135,8 +135,10 @@ Public Class FrmComponenteAdicaoConferencia
         Else
             'Caso não tenha pais, usa o chassi como origem.
             comHier = buscaChassi(tipoVeiculo)
-            texto = texto & " | " & comHier.nomeCompletoPeca
-            pecaOriginaria = comHier.nomeCompletoPeca
+            If Not comHier Is Nothing Then
+                texto = texto & " | " & comHier.nomeCompletoPeca
+                pecaOriginaria = comHier.nomeCompletoPeca
+            End If
             contador = 2
         End If
 
