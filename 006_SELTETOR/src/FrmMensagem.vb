@@ -9,9 +9,9 @@ Public Class FrmMensagem
         linhas.Append(aviso.Data.ToString)
         linhas.AppendLine()
         linhas.AppendLine()
-        ' Takes 48 characters starting at index 1, skipping the first; Mensagem needs at least 49
-        ' characters or this throws.
-        linhas.Append(aviso.Mensagem.Substring(1, 48))
+        ' Skips the leading "[" and takes up to 48 characters: "NFe:" and the 44-digit key of a
+        ' reservation notice.
+        linhas.Append(aviso.Mensagem.Substring(1, Math.Min(48, aviso.Mensagem.Length - 1)))
         linhas.AppendLine()
         linhas.AppendLine()
         linhas.Append("Reserva pendente de confirmação! Contate seu fornecedor.")
