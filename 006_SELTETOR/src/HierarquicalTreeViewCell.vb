@@ -45,6 +45,29 @@ Public Class HierarquicalTreeViewCell
         End Try
     End Function
 
+    Private Shared Function SwapIconType(ByVal iIconType As TVGIconType) As TVGIconType
+        Select Case iIconType
+            Case TVGIconType.Plus
+                Return TVGIconType.Minus
+            Case TVGIconType.Minus
+                Return TVGIconType.Plus
+            Case TVGIconType.PlusBottom
+                Return TVGIconType.MinusBottom
+            Case TVGIconType.MinusBottom
+                Return TVGIconType.PlusBottom
+            Case TVGIconType.PlusBranch
+                Return TVGIconType.MinusBranch
+            Case TVGIconType.MinusBranch
+                Return TVGIconType.PlusBranch
+            Case TVGIconType.PlusTop
+                Return TVGIconType.MinusTop
+            Case TVGIconType.MinusTop
+                Return TVGIconType.PlusTop
+            Case Else
+                Return TVGIconType.None
+        End Select
+    End Function
+
     Private Function SetIcon(ByVal iIconType As TVGIconType, ByVal iLeft As Integer, ByVal iRowIndex As Integer) As TreeViewIcon
         Try
             m_iIconType = iIconType
@@ -91,8 +114,8 @@ Public Class HierarquicalTreeViewCell
         Inherits Panel
 
         ''' <summary>
-        ''' The alternate image. It starts as Plus and trades places with BackgroundImage on every
-        ''' click, whatever icon was shown first.
+        ''' The alternate image: the other state of a plus/minus icon, or Nothing for line icons.
+        ''' It trades places with BackgroundImage on every click.
         ''' </summary>
         Private imgTrocaIcon As System.Drawing.Image
 
@@ -106,7 +129,7 @@ Public Class HierarquicalTreeViewCell
                     .Height = 20
                     .Width = 20
                     .BackgroundImage = imgIcon
-                    imgTrocaIcon = SelectImg(TVGIconType.Plus)
+                    imgTrocaIcon = Nothing
                     .Parent = ParentCell
                 End With
             Catch ex As Exception
@@ -114,6 +137,10 @@ Public Class HierarquicalTreeViewCell
             End Try
         End Sub
 
+
+        Public Sub SetSwapIcon(ByVal iIconType As TVGIconType)
+            imgTrocaIcon = SelectImg(SwapIconType(iIconType))
+        End Sub
 
         Protected Overrides Sub OnClick(ByVal e As System.EventArgs)
             MyBase.OnClick(e)
@@ -272,12 +299,14 @@ Public Class HierarquicalTreeViewCell
                     m_LabelControl.Left += iLeft
                     ' Add new icon
                     m_IconControl = New TreeViewIcon(Me, iRowIndex, m_LabelControl.Left - 20, SelectImg(iIconType))
+                    m_IconControl.SetSwapIcon(iIconType)
                     m_iTreeViewIconTab = m_IconControl.Left + m_IconControl.Width
                 End If
             Else
                 If m_IconControl IsNot Nothing Then
                     ' Change icon
                     m_IconControl.BackgroundImage = SelectImg(iIconType)
+                    m_IconControl.SetSwapIcon(iIconType)
 
                     If (iLeft > 0) Then
                         ' Each later call moves the icon and label further by iLeft, so the shifts
