@@ -60,7 +60,10 @@ Public Class QuantidadeCell
                     Return 0
                 End If
             ElseIf Not m_ControlTextValue Is Nothing Then
-                Return CInt(m_ControlTextValue.Text)
+                If IsNumeric(m_ControlTextValue.Text) Then
+                    Return CInt(m_ControlTextValue.Text)
+                End If
+                Return 0
             Else
                 Return 0
             End If
