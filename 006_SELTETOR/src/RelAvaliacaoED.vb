@@ -357,15 +357,17 @@ Public Class RelAvaliacaoED
                     VeiculoED.propLista = propLista
                     Dim list() As CdvVeiculoSoapWS.veiculoED = mVeiculoRN.lista(VeiculoED)
 
-                    objRelAvaliacaoED.Renavam = list(0).txtRenavam
-                    objRelAvaliacaoED.Cor = list(0).txtCor
+                    If list IsNot Nothing AndAlso list.Length > 0 Then
+                        objRelAvaliacaoED.Renavam = list(0).txtRenavam
+                        objRelAvaliacaoED.Cor = list(0).txtCor
 
-                    If Not String.IsNullOrEmpty(list(0).txtCertidaoBaixa) Then
-                        objRelAvaliacaoED.Certidao = list(0).txtCertidaoBaixa
-                    Else
-                        ' "N/C" stands in the report when the vehicle has no write-off
-                        ' certificate.
-                        objRelAvaliacaoED.Certidao = "N/C"
+                        If Not String.IsNullOrEmpty(list(0).txtCertidaoBaixa) Then
+                            objRelAvaliacaoED.Certidao = list(0).txtCertidaoBaixa
+                        Else
+                            ' "N/C" stands in the report when the vehicle has no write-off
+                            ' certificate.
+                            objRelAvaliacaoED.Certidao = "N/C"
+                        End If
                     End If
 
                 End If
