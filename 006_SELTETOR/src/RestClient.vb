@@ -184,6 +184,7 @@ Friend Class RestClient
             If TypeOf ex.Response Is HttpWebResponse Then
                 m_StatusCode = DirectCast(ex.Response, HttpWebResponse).StatusCode
             End If
+            If ex.Response IsNot Nothing Then ex.Response.Close()
             ' A bare Throw keeps the original stack trace.
             Throw
         End Try
