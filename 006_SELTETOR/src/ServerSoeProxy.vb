@@ -55,6 +55,7 @@ Friend Class ServerSoeProxy
             Case System.Net.HttpStatusCode.OK
                 ' An empty JSON array means the user has no permissions. This is raised as an
                 ' exception, not returned as an empty dictionary.
+                returnContent = returnContent.Trim()
                 If Not returnContent = "[]" Then
                     Dim permissions As Dictionary(Of String, String) = New Dictionary(Of String, String)
                     ' Example: [{A},{B}] loses its final "]" and is split on "}" into "[{A", ",{B"
@@ -63,8 +64,9 @@ Friend Class ServerSoeProxy
                     Dim response() As String = returnContent.Substring(0, returnContent.Length - 1).Split(New String() {"}"}, StringSplitOptions.None)
 
                     For Each loopList As String In response
-                        If Not String.IsNullOrEmpty(loopList) Then
-                            Dim item As PermissaoContract = JsonUtil.Deserializar(Of PermissaoContract)(loopList.Substring(1) & "}", "iso-8859-1")
+                        Dim trecho As String = loopList.Trim()
+                        If Not String.IsNullOrEmpty(trecho) Then
+                            Dim item As PermissaoContract = JsonUtil.Deserializar(Of PermissaoContract)(trecho.Substring(1).Trim() & "}", "iso-8859-1")
                             ' objeto is the key, so a repeated objeto in the response throws
                             ' ArgumentException.
                             permissions.Add(item.objeto, item.acao)
