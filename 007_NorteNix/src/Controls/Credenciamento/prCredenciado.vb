@@ -23,7 +23,7 @@ Public Class prCredenciado
     ''' ufDocIdent. Clear only drops the selection; the cache keeps its entries for the life of the
     ''' control.
     ''' </summary>
-    Dim moLstCreden As New Hashtable
+    Dim moLstCreden As New Hashtable(StringComparer.OrdinalIgnoreCase)
 
     ''' <summary>
     ''' The current selection: a credenciadoArq3ED, a SoldarenProfissionalWS.profissionalED, or Nothing
@@ -267,7 +267,7 @@ Public Class prCredenciado
                     Throw New Exception("A propriedade 'DocIdent' não deve usada quando a propriedade 'TipoCredenciado' for 'Empresa'.")
                 End If
 
-                If Not (Me.DocIdent.Equals(value) Or Me.UfDocIdent.Equals(value)) Then
+                If Not (Me.DocIdent.Equals(value) AndAlso Me.UfDocIdent.Equals(sUF)) Then
                     AtualizaProfissional(value, sUF)
                 End If
             Catch ex As Exception
@@ -395,7 +395,7 @@ Public Class prCredenciado
                         AtualizaControles()
                     End If
                 Else
-                    If Not Me.cboCredenciado.LeftControl.Equals(value) Then
+                    If Not Me.txtCredenciado.LeftControl.Equals(value) Then
                         Me.txtCredenciado.LeftControl = value
                     End If
                 End If
@@ -516,7 +516,7 @@ Public Class prCredenciado
                         If Not moCredenPesquisado Is Nothing Then
                             ' moCredenPesquisado is declared As Object, so codCliente is resolved
                             ' at run time. The cache key is the code returned by the service, not
-                            ' the text as typed. Hashtable keys are case-sensitive.
+                            ' the text as typed. Keys are compared ignoring case.
                             moLstCreden.Add(moCredenPesquisado.codCliente, moCredenPesquisado)
                         End If
                     End With
@@ -587,9 +587,8 @@ Public Class prCredenciado
     Private Sub AtualizaDigitacao()
         Dim llTemTempo As Long
         Try
-            ' The stamp is the digits of year, month, day, hour, minute, second and millisecond
-            ' joined as text, with no padding, then read as a Long.
-            llTemTempo = CLng(Date.Now.Year.ToString() & Date.Now.Month.ToString() & Date.Now.Day.ToString() & Date.Now.Hour.ToString() & Date.Now.Minute.ToString() & Date.Now.Second.ToString() & Date.Now.Millisecond.ToString())
+            ' The stamp is the current time in whole milliseconds, read as a Long.
+            llTemTempo = Date.Now.Ticks \ TimeSpan.TicksPerMillisecond
             If Not llTemTempo - mlTempoDigitacao <= 100 Then
                 ' Only an editable Empresa control looks up from the combo text. Otherwise the
                 ' timer just stops.
@@ -667,7 +666,7 @@ Public Class prCredenciado
             ' uses.
             Me.tmrPesquisa.Enabled = True
             With Date.Now
-                Me.mlTempoDigitacao = CLng(.Year.ToString() & .Month.ToString() & .Day.ToString() & .Hour.ToString() & .Minute.ToString() & .Second.ToString() & .Millisecond.ToString())
+                Me.mlTempoDigitacao = .Ticks \ TimeSpan.TicksPerMillisecond
             End With
         Catch ex As Exception
             FunGen.TrataErro(ex)
