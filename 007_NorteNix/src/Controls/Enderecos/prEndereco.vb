@@ -470,13 +470,14 @@ TrataErro:
 
             ' In municipality or address-only capture, a result outside the current UF is
             ' discarded. With a blank UF, only RS results are kept.
-            If (Not rstAux Is Nothing) AndAlso ((miTpCaptura = TiposDeCapturaDeEndereco.MunicipioEndereco Or miTpCaptura = TiposDeCapturaDeEndereco.SomenteEndereco) And (rstAux.Municipio.UF <> moPEnd.UF Or (moPEnd.UF.Trim.Equals("") And rstAux.Municipio.UF.ToUpper <> "RS"))) Then
+            If (Not rstAux Is Nothing) AndAlso ((miTpCaptura = TiposDeCapturaDeEndereco.MunicipioEndereco Or miTpCaptura = TiposDeCapturaDeEndereco.SomenteEndereco) And ((Not moPEnd.UF.Trim.Equals("") And rstAux.Municipio.UF <> moPEnd.UF) Or (moPEnd.UF.Trim.Equals("") And rstAux.Municipio.UF.ToUpper <> "RS"))) Then
                 rstAux = Nothing
             End If
 
             If Not rstAux Is Nothing Then
                 moPEnd.CEP = txtCEP.Text
                 moPEnd.CodMunicipio = rstAux.Municipio.CodigoMunicipio
+                moPEnd.Municipio = rstAux.Municipio.NomeMunicipio
                 moPEnd.UF = rstAux.Municipio.UF
                 moPEnd.CodLogradouro = rstAux.CodigoLogradouro
                 moPEnd.Logradouro = rstAux.NomeLogradouro
