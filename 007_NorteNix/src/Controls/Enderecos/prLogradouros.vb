@@ -413,7 +413,7 @@ Trata_Erro:
                mbAdicionando = False
             End If
 
-            If bContinua = True Then
+            If mvarAreaCont <> "" Then
                Call MontaStatusBar(1)
             Else
                Call MontaStatusBar(0)
