@@ -182,7 +182,10 @@ Public Class FunCtrl
         If .SomenteMaiusculas Then .Caracter = .Caracter.ToUpper
 
         'permite que certos caracteres de controle que são tratados pela aplicação
-        If .Caracter = vbBack Or .Caracter = "." Then
+        ' A dot in a decimal field with no decimal count given (a text set in code or pasted, or
+        ' a field with no decimals) is the grouping separator of a formatted value, as in
+        ' "1.234,56", and is kept. A typed dot in a field with decimals becomes the comma below.
+        If .Caracter = vbBack Or (.Caracter = "." And .Tipo = TipoDigitacao.NumericoComDecimais And .VlrMaxDecimais = 0) Then
           Return .Caracter
         End If
 
