@@ -79,6 +79,7 @@ Namespace Controls.Gerais
             Enabled = Me.cmd.Enabled
         End Get
         Set(ByVal Value As Boolean)
+            If Value AndAlso moPermissoes IsNot Nothing AndAlso Not moPermissoes.Autorizado() Then Value = False
             Me.cmd.Enabled = Value
         End Set
     End Property
