@@ -300,10 +300,14 @@ Public Class prDataHora
                 End If
             End If
 
-            ' Limits are applied only to text that parses as a date. A negative difference means
+            ' Year style compares the year number with the limits. Other styles apply limits only
+            ' to text that parses as a date. A negative difference means
             ' the entry is before the minimum, and a positive one means it is after the maximum.
             If bRet Then
-                If IsDate(TextMask) Then
+                If giEstilo = TipoEstilo.EstiloAno And Trim(Text) <> "" Then
+                    If msDataMinima <> "" AndAlso Val(Text) < Val(msDataMinima) Then bRet = False
+                    If msDataMaxima <> "" AndAlso Val(Text) > Val(msDataMaxima) Then bRet = False
+                ElseIf IsDate(TextMask) Then
                     If msDataMinima <> "" Then
                         If DateDiff("s", msDataMinima, TextMask) < 0 Then
                             bRet = False
@@ -418,7 +422,7 @@ Public Class prDataHora
 
             If bValidar Then
                 Dim sData As String
-                Dim DataValue As Date = CDate(TextMask)
+                Dim DataValue As Date = If(giEstilo = TipoEstilo.EstiloAno, Date.MinValue, CDate(TextMask))
                 Select Case giEstilo
                     Case TipoEstilo.EstiloDiaMesAno
                         sData = DataValue.ToString("yyyyMMdd")
@@ -431,7 +435,7 @@ Public Class prDataHora
                         sData = DataValue.ToString("MMdd")
                         Return sData
                     Case TipoEstilo.EstiloAno
-                        sData = DataValue.ToString("0000") & "0000"
+                        sData = Val(TextMask).ToString("0000") & "0000"
                         Return sData
                     Case Else
                         Return "00000000"
@@ -458,7 +462,7 @@ Public Class prDataHora
                         Value = Value.Substring(4, 2) & "/" & Value.Substring(0, 4)
 
                     Case TipoEstilo.EstiloDiaMes
-                        Value = Value.Substring(0, 2) & "/" & Value.Substring(2, 2)
+                        Value = Value.Substring(2, 2) & "/" & Value.Substring(0, 2)
 
                     Case TipoEstilo.EstiloAno
                         Value = Value.Substring(0, 4)
