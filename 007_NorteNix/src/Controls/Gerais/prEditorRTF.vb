@@ -327,7 +327,7 @@ Public Class prEditorRTF
                 ' Reads the number back from the footer text and converts it under Option Strict
                 ' Off. When no total is set the label holds no "%", so Substring gets a negative
                 ' length and the wrapped exception is thrown.
-                PercentualUsado = lblPercentual.Text.Substring(0, lblPercentual.Text.IndexOf("%") - 1)
+                PercentualUsado = lblPercentual.Text.Substring(0, lblPercentual.Text.IndexOf("%"))
             Catch exp As Exception
                 Throw New Exception(exp.Message, exp)
             End Try
@@ -649,8 +649,16 @@ Public Class prEditorRTF
         If mbAtualizando Then Exit Sub
 
 
-        ' Needs a number in the size box. An empty one makes CSng throw.
-        AtualizaFont(cboFontCombo.Text.ToString, CSng(cboSizeCombo.Text), getCurrentFont.Style)
+        ' Uses the number in the size box. An empty one falls back to the current font's size.
+        Dim lsSize As Single
+        If cboSizeCombo.Text.Trim = "" Then
+            lsSize = getCurrentFont.SizeInPoints
+        Else
+            lsSize = CSng(cboSizeCombo.Text)
+        End If
+        AtualizaFont(cboFontCombo.Text.ToString, lsSize, getCurrentFont.Style)
+        msFontName = getCurrentFont.Name
+        mdFontSize = getCurrentFont.SizeInPoints
     End Sub
 
 
@@ -659,6 +667,7 @@ Public Class prEditorRTF
         If mbAtualizando Then Exit Sub
 
         AtualizaFont(CSng(cboSizeCombo.Text))
+        mdFontSize = getCurrentFont.SizeInPoints
 
     End Sub
 
