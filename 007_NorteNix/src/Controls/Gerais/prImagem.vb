@@ -20,6 +20,7 @@ Partial Public Class prImagem
     Private mbStretch As Boolean
     Private m_sNomeArq As String
     Private imgOriginal As Bitmap
+    Private mImgEscalada As Bitmap
     Private miFatorZoomIn As Byte = 10
     Private miFatorZoomOut As Byte = 10
     Private miZoomCorrente As Int16 = 100
@@ -216,9 +217,13 @@ Partial Public Class prImagem
 
     Private Function LoadFile(ByVal sFile As String) As Boolean
 
+        If imgOriginal IsNot Nothing Then
+            imgFoto.Image = Nothing
+            imgOriginal.Dispose()
+        End If
         imgOriginal = Nothing
 
-        imgOriginal = Image.FromFile(sFile)
+        imgOriginal = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(sFile)))
 
         miPagina = 0
         SetaPagina(miPagina)
@@ -591,7 +596,8 @@ Partial Public Class prImagem
         If imgOriginal Is Nothing Then Exit Sub
 
         'Barbado por conta da guia!!!
-        If gr Is Nothing Then gr = Me.picArea.CreateGraphics()
+        Dim bCriouGr As Boolean = gr Is Nothing
+        If bCriouGr Then gr = Me.picArea.CreateGraphics()
 
         Dim siz As System.Drawing.Size
 
@@ -608,9 +614,12 @@ Partial Public Class prImagem
             Dim newimage As New Bitmap(imgOriginal, CType(imgOriginal.Width * miZoomCorrente / 100, Integer), CType(imgOriginal.Height * miZoomCorrente / 100, Integer))
             Dim imgGraph As Graphics = Graphics.FromImage(newimage)
             imgGraph.InterpolationMode = InterpolationMode.HighQualityBicubic
+            imgGraph.Dispose()
 
             imgFoto.Image = Nothing
             imgFoto.Image = newimage
+            If mImgEscalada IsNot Nothing Then mImgEscalada.Dispose()
+            mImgEscalada = newimage
             siz = New System.Drawing.Size(imgFoto.Image.Size.Width, imgFoto.Image.Size.Height)
 
         End If
@@ -626,6 +635,8 @@ Partial Public Class prImagem
         End If
 
         Me.AjustaScroll()
+
+        If bCriouGr Then gr.Dispose()
 
     End Sub
 
