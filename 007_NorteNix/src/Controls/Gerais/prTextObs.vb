@@ -13,7 +13,7 @@ Public Class prTextObs
     Private mbSemLabel As Boolean = False
     Private mfLeftControl As Integer
     Private mbContadorVisivel As Boolean = True
-    Private bCausaChange As Boolean
+    Private bCausaChange As Boolean = True
 
     Private moPermissoes As NorteNix.Servidor.Permissoes.Permissao = Nothing
 
@@ -184,6 +184,9 @@ Public Class prTextObs
     Private Sub txtObservacao_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtObservacao.TextChanged
         Try
             RefreshContador()
+            If bCausaChange Then
+                RaiseEvent TextChanged(Me, eventArgs)
+            End If
         Catch excep As Exception
             FunGen.TrataErro(excep)
         End Try
