@@ -92,7 +92,7 @@ Public Class prValor
             End If
             Value = Value.Replace(",", ".")
             If IsNumeric(Value) Then
-                Valor = CDbl(Value)
+                Valor = Val(Value)
             Else
                 Valor = 0
             End If
@@ -110,7 +110,7 @@ Public Class prValor
             ' Val always reads "." as the decimal point and stops at the first invalid character.
             ' "1.234,56" gives 1234.56, and empty gives 0.
             sTexto = MyBase.Text
-            If sTexto.Contains(".") And sTexto.Contains(",") Then
+            If sTexto.Contains(".") Then
                 sTexto = sTexto.Replace(".", "")
             End If
             sTexto = sTexto.Replace(",", ".")
@@ -145,9 +145,8 @@ Public Class prValor
 
     Protected Overrides Sub OnTextChanged(ByVal e As System.EventArgs)
         MyBase.OnTextChanged(e)
-        ' Text returns the formatted value, so the length compared includes separators, not just
-        ' the typed characters.
-        If mbAutoTab AndAlso Text.Length = MaxLength Then
+        ' The raw text in the box is compared, so the length is that of the typed characters.
+        If mbAutoTab AndAlso MyBase.Text.Length = MaxLength Then
             SendKeys.Send(Chr(9))
         End If
     End Sub
