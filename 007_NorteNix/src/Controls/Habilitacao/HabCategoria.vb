@@ -564,7 +564,7 @@ Public Class HabCategoria
 
    Private Sub cboCategoria_KeyPress(ByVal eventSender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cboCategoria.KeyPress
       e.KeyChar = UCase(e.KeyChar)
-      e.Handled = True
+      e.Handled = False
    End Sub
 
    ''' <summary>
