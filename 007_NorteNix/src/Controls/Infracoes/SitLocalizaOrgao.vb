@@ -224,7 +224,9 @@ Trata_Erro:
                     ' The caption is measured in the combo's font, with a 5 px gap kept. For
                     ' example, a 40 px caption with LeftControl 30 gives 40 > 25, so LeftControl
                     ' becomes 45. A shorter caption never shrinks the offset.
-                    lTamCrtlSemLabelAdcional = Me.CreateGraphics.MeasureString(Value, cboOrgao.Font).Width
+                    Using g As System.Drawing.Graphics = Me.CreateGraphics()
+                        lTamCrtlSemLabelAdcional = g.MeasureString(Value, cboOrgao.Font).Width
+                    End Using
                     If lTamCrtlSemLabelAdcional > cboOrgao.LeftControl - 5 Then
                         LeftControl = lTamCrtlSemLabelAdcional + 5
                     End If
