@@ -390,7 +390,7 @@ Namespace Controls.Listas
             Next
 
             If Not oItemDefault Is Nothing Then
-                If oItemDefault.DefaultDblClick And oItemDefault.Enabled And oItemDefault.Visible And oItemDefault.PossuiPermissao Then
+                If oItemDefault.Enabled And oItemDefault.Visible And oItemDefault.PossuiPermissao Then
                     ProcessaItemMenuClick(oItemDefault.Nome)
                 End If
             End If
@@ -531,7 +531,7 @@ Namespace Controls.Listas
         Private Sub RemoveHandlerMenuAcoes()
             Try
                 If mbAddHandlerMenuAcoes Then
-                    If Not moFormLista Is Nothing AndAlso Not moFormMDI Is Nothing Then
+                    If Not moFormMDI Is Nothing Then
                         ' Items that are still inside the Actions drop-down are moved back before
                         ' the handlers are detached. Otherwise they would stay in the main
                         ' window's menu once this list no longer listens to it.
@@ -899,7 +899,7 @@ Namespace Controls.Listas
                         ' In a submenu, a group separator is added only if some visible item
                         ' already sits in the drop-down.
                         Dim IDItensVisiveis As Int16 = 0
-                        Dim historico As ToolStripMenuItem
+                        Dim historico As ToolStripItem
                         For Each historico In oCollDropDownItem
                             If historico.Visible Then
                                 IDItensVisiveis = IDItensVisiveis + 1
@@ -992,10 +992,10 @@ Namespace Controls.Listas
                     RaiseEvent AntesAbrirSubMenu(sNovoNome)
 
                     menuBotao.Show(CType(sender, System.Windows.Forms.Control), New Point(x, y))
-                    sNomePrincipal = CStr(sender.name)
+                    sNomePrincipal = sNovoNome
                 End If
 
-                ' Returns "" when the item has no sub items. Otherwise it returns the sender's own
+                ' Returns "" when the item has no sub items. Otherwise it returns the mapped menu
                 ' name, which is passed to ResetaSubMenuBotao after the menu closes. Until then
                 ' the sub items live in menuBotao.
                 Return sNomePrincipal
@@ -1008,9 +1008,9 @@ Namespace Controls.Listas
             Try
                 Dim iCont As Integer
                 ' Moves every item back from menuBotao. Each Add empties menuBotao by one, so
-                ' index 0 is always the next.
+                ' index 0 is always the next. A footer toolbar name is mapped to its menu name.
                 For iCont = 0 To menuBotao.Items.Count - 1
-                    CType(menuContexto.Items.Item(sNomeMenu), System.Windows.Forms.ToolStripMenuItem).DropDownItems.Add(menuBotao.Items(0))
+                    CType(menuContexto.Items.Item(NomeEquivalente(sNomeMenu)), System.Windows.Forms.ToolStripMenuItem).DropDownItems.Add(menuBotao.Items(0))
                 Next
             Catch ex As Exception
                 Throw New Exception(ex.Message, ex)
@@ -1100,7 +1100,7 @@ Namespace Controls.Listas
         End Sub
         ''' <summary>
         ''' A parent with sub items is enabled only if at least one leaf below it is both enabled
-        ''' and visible. The function returns whether any leaf at this level qualifies. Example:
+        ''' and visible. The function returns whether any leaf at or below this level qualifies. Example:
         ''' children that are (disabled) and (enabled but hidden) leave the parent disabled.
         ''' </summary>
         Private Function HabilitaMenusComSubMenus(ByVal lista As ToolStripItemCollection) As Boolean
@@ -1111,6 +1111,7 @@ Namespace Controls.Listas
                     Dim oItem As ToolStripMenuItem = DirectCast(lista.Item(iCont), ToolStripMenuItem)
                     If oItem.DropDownItems.Count > 0 Then
                         oItem.Enabled = HabilitaMenusComSubMenus(oItem.DropDownItems)
+                        fRetorno = fRetorno Or oItem.Enabled
                     Else
                         fRetorno = fRetorno Or (oItem.Enabled And oItem.Visible)
                     End If
