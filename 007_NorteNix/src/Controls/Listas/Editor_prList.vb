@@ -14,10 +14,9 @@ Friend Class Editor_prList
         Dim oListaItem As Object
 
         Try
-            ' Two separate copies: the dialog edits oListaItem, while oClone stays untouched and
-            ' is returned on cancel, so the property only takes the edits when Altera returns
+            ' The dialog edits the copy oListaItem, while the original value is
+            ' returned on cancel, so the property only takes the edits when Altera returns
             ' True.
-            Dim oClone As Object = value.Clone
             oListaItem = value.Clone
 
             Dim frmColuns As New prDataGridConfiguracao
@@ -26,12 +25,12 @@ Friend Class Editor_prList
                 Return oListaItem
             Else
                 'Retorna o objeto original
-                Return oClone
+                Return value
             End If
         Catch ex As Exception
             TrataErro(ex)
-            ' Any failure, such as a Nothing value, is reported and the editor returns Nothing.
-            Return Nothing
+            ' Any failure, such as a Nothing value, is reported and the editor returns the original value.
+            Return value
         End Try
     End Function
 
