@@ -25,9 +25,9 @@ Public Class prDataGridConfiguracao
     Public Function Altera(ByVal oObjs) As Boolean
         Try
             Dim oObj As Object
-            Dim sColunaPai As String
+            Dim sColunaPai As New List(Of String)
 
-            sColunaPai = ""
+            Dim oSemPai As New List(Of Object)
 
             moObjs = oObjs
 
@@ -35,18 +35,16 @@ Public Class prDataGridConfiguracao
                 If oObjs.Count > 0 Then
                     For Each oObj In oObjs
                         If gTipoEdicaoPrList = enTipoEdicaoPrList.Colunas Then
-                            ' Names of auxiliary parent columns are concatenated with no
-                            ' separator, so this is a substring match. Only auxiliary columns
-                            ' appearing earlier in the collection are matched. The blanking
-                            ' happens on the caller's objects even if the dialog is later
-                            ' cancelled.
+                            ' Names of auxiliary parent columns are kept in a list and matched
+                            ' exactly. Only auxiliary columns appearing earlier in the collection
+                            ' are matched. The blanking happens only when the dialog is confirmed.
                             If sColunaPai.Contains(oObj.ColunaPai) Then
-                                oObj.ColunaPai = ""
+                                oSemPai.Add(oObj)
                             End If
                             ' Auxiliary parent columns are never listed, so confirming drops them
                             ' from the collection when it is rebuilt.
                             If oObj.Type = BaseColunaED.enTypeColunm.ColunaPaiAuxiliar Then
-                                sColunaPai += oObj.Name
+                                sColunaPai.Add(oObj.Name)
                             Else
                                 lstObjetos.Items.Add(oObj)
                             End If
@@ -94,6 +92,9 @@ Public Class prDataGridConfiguracao
                 oObjs.Clear()
                 For Each oItem As Object In lstObjetos.Items
                     If gTipoEdicaoPrList = enTipoEdicaoPrList.Colunas Then
+                        If oSemPai.Contains(oItem) AndAlso sColunaPai.Contains(oItem.ColunaPai) Then
+                            oItem.ColunaPai = ""
+                        End If
                         If oItem.ColunaPai <> "" Then
                             oObjs.CabecalhoMultiLinha = True
                         End If
