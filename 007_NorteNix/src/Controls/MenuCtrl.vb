@@ -207,13 +207,22 @@ Namespace Controls
                     If textoColar <> vbNullString Then
                         ' The filtered text is pasted by swapping the clipboard. The filtered text
                         ' goes on the clipboard, WM_PASTE makes the edit window paste it, and then
-                        ' textoOriginal is put back. With SomenteMaiusculas set, textoOriginal is
-                        ' the uppercased copy.
+                        ' the previous clipboard contents, in all their formats, are put back.
+                        Dim dadosOriginais As System.Windows.Forms.IDataObject = Clipboard.GetDataObject()
+                        Dim copiaOriginal As New System.Windows.Forms.DataObject
+                        If dadosOriginais IsNot Nothing Then
+                            For Each formato As String In dadosOriginais.GetFormats(False)
+                                Try
+                                    copiaOriginal.SetData(formato, False, dadosOriginais.GetData(formato, False))
+                                Catch
+                                End Try
+                            Next
+                        End If
                         Clipboard.Clear()
                         Clipboard.SetText(textoColar)
                         SendMessage(CType(controle, IprBaseText).HandleTextBox, WM_PASTE, 0, vbNullString)
                         Clipboard.Clear()
-                        Clipboard.SetText(textoOriginal)
+                        Clipboard.SetDataObject(copiaOriginal, True)
                     End If
                 End If
             Catch ex As Exception
