@@ -53,7 +53,7 @@ Public Class BaseVei
         ' The list is cached after the first load. It stays Nothing if the database or the domain
         ' name is unavailable, so the next call tries again.
         If moLista Is Nothing AndAlso FunVei.getTrataBD() IsNot Nothing Then
-            Dim sNomeDominio As String = FunVei.getNomeDominio(NorteNix.Util.Veiculos.VeiDominios.Tipo)
+            Dim sNomeDominio As String = FunVei.getNomeDominio(Me.Tipo)
             If Not sNomeDominio = "" Then
                 moLista = FunVei.getTrataBD().RetornaListaDominio(sNomeDominio)
             End If
