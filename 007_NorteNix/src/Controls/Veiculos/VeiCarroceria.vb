@@ -24,6 +24,7 @@ Public Class VeiCarroceria
                 sSql &= "FROM VEICarrocerias ORDER BY CodCarr"
 
                 Dim oBanco = FunVei.getTrataBD().AbrePRBanco()
+                Try
 
                 Dim oRs = oBanco.OpenRecordSet(sSql, 4)
 
@@ -68,7 +69,9 @@ Public Class VeiCarroceria
                 oRs.CloseRSet()
                 oRs = Nothing
 
+                Finally
                 oBanco.CloseDB()
+                End Try
 
             Catch ex As Exception
                 Throw New Exception(ex.Message, ex)
