@@ -377,7 +377,7 @@ Public Class prWizard
                 Case "STATUS"
                     Me.SetaStatusPasso(sender.name)
                 Case "READONLY"
-                    Me.SetaPassoEnabled(sender.name, e.ValorNovo)
+                    Me.SetaPassoEnabled(sender.name, CType(sender, PassoWizardED).Enabled)
             End Select
         Catch ex As Exception
             Util.FunGen.TrataErro(ex)
@@ -463,6 +463,7 @@ Public Class prWizard
                     If Me.PassoAtual Is Nothing Then
                         Me.tvwWizard.SelectedNode = Nothing
                         Me.pnlContainer.Controls.Clear()
+                        Me.msPassoAtual = ""
                     End If
                 ElseIf bEnabled And Me.PassoAtual Is Nothing Then
                     tvwWizard.SelectedNode = Me.tvwWizard.Nodes(sNodeName)
@@ -621,6 +622,7 @@ Public Class prWizard
                     If Value Is Nothing Then
                         Me.tvwWizard.SelectedNode = Nothing
                         Me.pnlContainer.Controls.Clear()
+                        Me.msPassoAtual = ""
                     ElseIf Me.tvwWizard.Nodes.ContainsKey(Value.Name) Then
                         If Not Me.moListaPassosED.Item(Value.Name).Enabled Then
                             Throw (New Exception("O passo informado está desabilitado e não pode ser configurado como o passo atual."))
@@ -743,7 +745,8 @@ Public Class prWizard
                     ' And does not short-circuit, but SalvarControle comes first and runs for
                     ' every enabled, visible step anyway; only a failed required step counts as a
                     ' failure.
-                    If Not SalvarControle(oPasso) And oPasso.PassoObrigatorio Then
+                    If Not (Me.mbReadOnly Or oPasso.ReadOnly) AndAlso Not CType(oPasso.Controle, NorteNix.Controls.Wizards.IprWizard).Carregado Then CType(oPasso.Controle, NorteNix.Controls.Wizards.IprWizard).Carregar()
+                    If Not SalvarControle(oPasso) And oPasso.PassoObrigatorio And Not (Me.mbReadOnly Or oPasso.ReadOnly) Then
                         ' LOGICONAO is True, so one failed required step makes bFalha stay True
                         ' for the rest of the loop; there is no early exit.
                         bFalha = bFalha Or LOGICONAO
