@@ -177,7 +177,10 @@ Namespace Controls.Workflow
                 End If
                 Me.btnEnviar.Text = Value
 
-                Dim prefWidth As Single = Me.CreateGraphics().MeasureString(Value, Me.btnEnviar.Font).Width
+                Dim prefWidth As Single
+                Using g As System.Drawing.Graphics = Me.CreateGraphics()
+                    prefWidth = g.MeasureString(Value, Me.btnEnviar.Font).Width
+                End Using
                 prefWidth = Int(prefWidth) + 2
                 If prefWidth < 75 Then
                     prefWidth = 75
