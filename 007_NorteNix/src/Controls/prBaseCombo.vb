@@ -421,7 +421,7 @@ Public Class prBaseCombo
 
     ''' <summary>
     ''' Values are kept only for indexes moItems already holds. The getter returns 0 past its end.
-    ''' The setter returns silently for a valid item index that moItems does not cover.
+    ''' The setter first extends moItems with zeros to cover a valid item index.
     ''' </summary>
     Protected Overridable Default Property ItemData(ByVal iIndex As Integer) As Integer
         Get
@@ -432,7 +432,9 @@ Public Class prBaseCombo
             End If
         End Get
         Set(ByVal value As Integer)
-            If iIndex < Me.ComboBox1.Items.Count AndAlso iIndex > Me.moItems.Count - 1 Then Return
+            While iIndex < Me.ComboBox1.Items.Count AndAlso iIndex > Me.moItems.Count - 1
+                Me.moItems.Add(0)
+            End While
             moItems(iIndex) = value
         End Set
     End Property
@@ -1457,11 +1459,13 @@ Public Class prBaseCombo
             width = 0
             ' The list is widened to the widest item plus 15 px, e.g. 180 becomes 195. It never
             ' shrinks.
-            For Each obj In ComboBox1.Items
-                Dim declarationSize As SizeF = ComboBox1.CreateGraphics.MeasureString(ComboBox1.GetItemText(obj), ComboBox1.Font)
-                width = declarationSize.Width + 15
-                If width > ComboBox1.DropDownWidth Then ComboBox1.DropDownWidth = width
-            Next
+            Using oGraphics As Graphics = ComboBox1.CreateGraphics()
+                For Each obj In ComboBox1.Items
+                    Dim declarationSize As SizeF = oGraphics.MeasureString(ComboBox1.GetItemText(obj), ComboBox1.Font)
+                    width = declarationSize.Width + 15
+                    If width > ComboBox1.DropDownWidth Then ComboBox1.DropDownWidth = width
+                Next
+            End Using
 
             RaiseEvent DropDown(Me, e)
         Catch ex As Exception
@@ -1492,6 +1496,7 @@ Public Class prBaseCombo
             ' text then causes no nested Click, SelectedIndexChanged or TextChanged.
             mbExecChange = True : RaiseEvent Click(Me, e) : mbExecChange = False
         Catch ex As Exception
+            mbExecChange = False
             FunGen.TrataErro(ex)
         End Try
     End Sub
@@ -1501,6 +1506,7 @@ Public Class prBaseCombo
             If mbExecChange Then Exit Sub
             mbExecChange = True : RaiseEvent SelectedIndexChanged(Me, e) : mbExecChange = False
         Catch ex As Exception
+            mbExecChange = False
             FunGen.TrataErro(ex)
         End Try
     End Sub
@@ -1510,6 +1516,7 @@ Public Class prBaseCombo
             If mbExecChange Then Exit Sub
             mbExecChange = True : RaiseEvent SelectedValueChanged(Me, e) : mbExecChange = False
         Catch ex As Exception
+            mbExecChange = False
             FunGen.TrataErro(ex)
         End Try
     End Sub
@@ -1519,6 +1526,7 @@ Public Class prBaseCombo
             If mbExecChange Then Exit Sub
             mbExecChange = True : RaiseEvent SelectionChangeCommitted(Me, e) : mbExecChange = False
         Catch ex As Exception
+            mbExecChange = False
             FunGen.TrataErro(ex)
         End Try
     End Sub
@@ -1636,14 +1644,20 @@ Public Class prBaseCombo
                 mbExecChange = True
                 Me.ComboBox1.Text = cStEX
                 mbExecChange = False
+                Me.ComboBox1.SelectionStart = Math.Max(0, iletras)
             End If
         Catch ex As Exception
             FunGen.TrataErro(ex)
         Finally
             If Not mbGeraEventoAux Then
                 mbExecChange = True
-                RaiseEvent TextChanged(Me, e)
-                mbExecChange = False
+                Try
+                    RaiseEvent TextChanged(Me, e)
+                Catch exp As Exception
+                    FunGen.TrataErro(exp)
+                Finally
+                    mbExecChange = False
+                End Try
             End If
             ' mbDigitando lasts for one TextChanged only. Every change after it is filtered again
             ' unless a new accepted key press sets it.
