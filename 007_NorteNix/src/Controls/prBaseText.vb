@@ -148,6 +148,7 @@ Public Class prBaseText
           ' The flag stops TextChanged from re-validating this conversion or raising the event for
           ' it. Turning the option off does not lower-case the text.
           Me.TextBoxAtiva.Text = Me.TextBoxAtiva.Text.ToUpper
+          m_text = Me.TextBoxAtiva.Text
           Me.mbTextChangedEvent = False
         End If
       End Set
@@ -703,9 +704,15 @@ Public Class prBaseText
         Me.OnKeyPress(e)
         ' Marks the coming TextChanged as typed input, so it skips the full-text pass.
         mbDigitando = True
+        ' Cleared again once this key has been processed, whether or not it changed the text.
+        Me.BeginInvoke(New MethodInvoker(AddressOf LimpaDigitando))
       Catch err As Exception
         FunGen.TrataErro(err)
       End Try
+    End Sub
+
+    Private Sub LimpaDigitando()
+      mbDigitando = False
     End Sub
 
     Private Sub TextBox1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MaskedTextBox1.KeyUp, TextBox1.KeyUp
@@ -738,6 +745,7 @@ Public Class prBaseText
           Next
           ' Finalmente controle.text = texto validado
           sender.Text = sTextoConv
+          sender.SelectionStart = Math.Max(movLastPos, 0)
         End If
       Catch err As Exception
         FunGen.TrataErro(err)
