@@ -134,6 +134,7 @@ Public MustInherit Class GeralPRA
 
     Public Sub Logoff()
         Try
+            If Me.moTrataBD IsNot Nothing Then Me.moTrataBD.Finaliza()
             Me.moTrataBD = Nothing
             ' Clearing the flag lets the next Logon call LogonConcluido again.
             Me.mbLogonConcluido = False
