@@ -264,8 +264,8 @@ Namespace MDI.Automodulos
         End Function
 
         Public Sub HabilitaItemMenu(ByVal itemMenu As System.Windows.Forms.ToolStripItem, ByVal permissao As Servidor.Permissoes.Permissao)
-            ' This method overwrites an existing entry. HabilitaItensMenu uses Add, which throws
-            ' if the name was already recorded since the last clear.
+            ' This method overwrites an existing entry. HabilitaItensMenu also overwrites an
+            ' entry if the name was already recorded since the last clear.
             If moPermissoesItensMenu.ContainsKey(itemMenu.Name) Then
                 moPermissoesItensMenu(itemMenu.Name) = permissao.ToString
             Else
@@ -308,22 +308,22 @@ Namespace MDI.Automodulos
                     Continue For
                 Else
                     If automodulo Is Nothing Then
-                        moPermissoesItensMenu.Add(itemMenu.Name, "Automódulo " & nomeAutomodulo & " não carregado")
+                        moPermissoesItensMenu(itemMenu.Name) = "Automódulo " & nomeAutomodulo & " não carregado"
                         bHabilitar = False
                     Else
                         If geralPRAAutomodulo Is Nothing Then
                             ' A module that is not GeralPRA, such as COM, is asked late-bound
                             ' through HabilitarItem.
                             bHabilitar = automodulo.HabilitarItem(itemMenu.Name)
-                            moPermissoesItensMenu.Add(itemMenu.Name, IIf(bHabilitar, "Autorizado", "Não autorizado"))
+                            moPermissoesItensMenu(itemMenu.Name) = IIf(bHabilitar, "Autorizado", "Não autorizado")
                         Else
                             Dim oPermissao As Servidor.Permissoes.Permissao = geralPRAAutomodulo.PermissaoItemMenu(itemMenu.Name)
                             ' An item the module does not list is hidden.
                             If oPermissao Is Nothing Then
-                                moPermissoesItensMenu.Add(itemMenu.Name, "Item de menu " & itemMenu.Name & " não previsto no automódulo " & nomeAutomodulo)
+                                moPermissoesItensMenu(itemMenu.Name) = "Item de menu " & itemMenu.Name & " não previsto no automódulo " & nomeAutomodulo
                                 bHabilitar = False
                             Else
-                                moPermissoesItensMenu.Add(itemMenu.Name, oPermissao.ToString)
+                                moPermissoesItensMenu(itemMenu.Name) = oPermissao.ToString
                                 bHabilitar = oPermissao.Autorizado
                             End If
                         End If
