@@ -62,9 +62,9 @@ Namespace MDI.Configuracoes
                 ' is written with its own extra properties.
                 Dim configXmlSerializer As New System.Xml.Serialization.XmlSerializer(Me.moConfigED.GetType)
                 ' The StreamWriter overwrites any existing file.
-                Dim sw As New System.IO.StreamWriter(NomeArquivo)
-                configXmlSerializer.Serialize(sw, Me.moConfigED)
-                sw.Close()
+                Using sw As New System.IO.StreamWriter(NomeArquivo)
+                    configXmlSerializer.Serialize(sw, Me.moConfigED)
+                End Using
 
                 Return True
 
