@@ -298,7 +298,7 @@ Namespace MDI.Configuracoes
                 Return mbMostrarTransacoes
             End Get
             Set(ByVal value As Boolean)
-                mbMostrarTransacoes = True
+                mbMostrarTransacoes = value
             End Set
         End Property
 
