@@ -34,7 +34,7 @@ Friend Class Ajuda
 
     Public Sub Login()
         Dim lsURL As String = "https://wiki.example/index.php?title=Especial:Autenticar-se&action=submitlogin&type=login"
-        Dim lsPostData As String = String.Format("wpName={0}&;;wpPassword={1}&;;wpDomain={2}", "usuario-exemplo", "<password>", "DOMINIO")
+        Dim lsPostData As String = String.Format("wpName={0}&wpPassword={1}&wpDomain={2}", "usuario-exemplo", "<password>", "DOMINIO")
         Dim postDataBytes As Byte() = System.Text.Encoding.Default.GetBytes(lsPostData)
         Dim lsAdditionalHeaders As String = "Content-Type: application/x-www-form-urlencoded" & vbCrLf
         Me.webAjuda.Navigate(lsURL, "", postDataBytes, lsAdditionalHeaders)
