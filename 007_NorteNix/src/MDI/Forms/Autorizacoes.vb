@@ -81,9 +81,9 @@ Friend Class Autorizacoes
                         ' A tab page without its own text still gets a "Guia" header, so its
                         ' children appear grouped under it.
                         If sInfoTab = "" Then
-                            sInfoTab = "Guia " & oTabPage.Text & vbCrLf
+                            sInfoTab = "Guia " & oTabPage.Text
                         End If
-                        sAutorizacoes += sNivel & sInfoTab.Replace(vbCrLf, vbCrLf & sNivel) & InfoPermissoes(oTabPage, sNivel & "  ")
+                        sAutorizacoes += sNivel & sInfoTab.TrimEnd(ControlChars.Cr, ControlChars.Lf).Replace(vbCrLf, vbCrLf & sNivel) & vbCrLf & InfoPermissoes(oTabPage, sNivel & "  ")
                     Next
                 ElseIf TypeOf oControle Is ScrollableControl Then
                     sAutorizacoes += InfoPermissoes(CType(oControle, ScrollableControl), sNivel & "  ")
