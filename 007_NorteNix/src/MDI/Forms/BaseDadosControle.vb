@@ -6,6 +6,8 @@ Public Class BaseDadosControle
 
     Private mbActivate As Boolean = False
     Private moObjRetorno As Object = Nothing
+    Private miReducaoTela As Integer = 0
+    Private miReducaoPnl As Integer = 0
 
     'Pay Attention. Toda alteração que o usuário fizer com nome da tipologia
     '               acarretara em erro de desenvolvimento.
@@ -41,19 +43,32 @@ Public Class BaseDadosControle
             abtmpIncVisivel = txtDataHoraInc.Text <> ""
             abtmpAtuVisivel = txtDataHoraAtu.Text <> ""
 
-            ' The window is shrunk from its current height, so this must run once per form. Both
+            If miReducaoTela <> 0 Then
+                Me.Height = Me.Height + miReducaoTela
+                pnlDadosControle.Height = pnlDadosControle.Height + miReducaoPnl
+                pnlDadosControle.Visible = True
+                txtDataHoraAtu.Visible = True
+                txtCliOperAtu.Visible = True
+                miReducaoTela = 0
+                miReducaoPnl = 0
+            End If
+
+            ' The window is shrunk from its height before any earlier shrink, which is undone first. Both
             ' empty: the panel hides and Height drops by 61. Only the update line empty: panel 61
             ' -> 41 and Height drops by 20. Inclusion empty but update filled hides nothing.
             If (abtmpIncVisivel = False And abtmpAtuVisivel = False) Then
                 pnlDadosControle.Visible = False
                 aiSomaPnlDCnt = pnlDadosControle.Height
                 Me.Height = Me.Height - aiSomaPnlDCnt
+                miReducaoTela = aiSomaPnlDCnt
             ElseIf (abtmpIncVisivel = True And abtmpAtuVisivel = False) Then
                 aiSomaPnlDCnt = txtDataHoraAtu.Height
                 txtDataHoraAtu.Visible = False
                 txtCliOperAtu.Visible = False
                 pnlDadosControle.Height = pnlDadosControle.Height - aiSomaPnlDCnt
                 Me.Height = Me.Height - aiSomaPnlDCnt
+                miReducaoTela = aiSomaPnlDCnt
+                miReducaoPnl = aiSomaPnlDCnt
             End If
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
