@@ -396,6 +396,7 @@ Namespace MDI.Forms
                 g.DrawImage(img, New System.Drawing.Rectangle(0, 0, img.Width, img.Height), 0, 0, img.Width, _
                   img.Height, System.Drawing.GraphicsUnit.Pixel, ia)
                 g.Dispose()
+                ia.Dispose()
                 Return bm
             Else
                 Return Nothing
@@ -457,13 +458,16 @@ Namespace MDI.Forms
                     ' The environment name is the enum name with "cao" shown as "ção". "(offline)"
                     ' is appended when not logged on.
                     sAmbiente = moSysCOM.Ambiente.ToString.Replace("cao", "ção") & IIf(moSysCOM.Logado, "", "(offline)")
-                    Dim rotatedSize = CreateGraphics.MeasureString(sAmbiente, fontt)
+                    Dim gMedida As Graphics = CreateGraphics()
+                    Dim rotatedSize = gMedida.MeasureString(sAmbiente, fontt)
+                    gMedida.Dispose()
                     Dim img As New Bitmap(CInt(rotatedSize.Width) + 1, CInt(rotatedSize.Height) + 1)
                     Dim g As Graphics
                     g = Graphics.FromImage(img)
                     g.DrawString(sAmbiente, fontt, System.Drawing.Brushes.Black, 0, 0)
                     g.Save()
                     g.Dispose()
+                    fontt.Dispose()
 
                     ' This rotates the text by 45°. For text measuring 100 × 20, cos and sin are
                     ' about 0.707, giving depth = oheight ≈ 14.1 and width = height ≈ 70.7, so the
@@ -785,6 +789,7 @@ Namespace MDI.Forms
                     For ii = 1 To msEventosMenus.Count
                         cMenuItemOpt = msEventosMenus(ii)
                         RemoveHandler cMenuItemOpt.Click, AddressOf Me.ItemMenuClick
+                        RemoveHandler cMenuItemOpt.EnabledChanged, AddressOf Me.ItemMenuEnabled
                     Next
                     msEventosMenus.Clear()
                 End If
@@ -955,6 +960,7 @@ Namespace MDI.Forms
             Dim bError As Boolean = False
             Dim bLogoffMTM As Boolean = False
             Dim bContinuRotina As Boolean = True
+            Dim bLogonIniciado As Boolean = False
             EfetuaLogon = False
             Try
 
@@ -966,6 +972,7 @@ Namespace MDI.Forms
                     Exit Function
                 End If
                 bEfetuandoLogon = True
+                bLogonIniciado = True
 
                 'Liga ampulieta para que outros módulos não tentem realizar ações que possam 'obscurecer' o
                 'processo do início
@@ -1079,13 +1086,15 @@ Namespace MDI.Forms
 
                 ' The inner Try makes sure DesligaAmpulieta still runs if resetting the progress
                 ' bar throws.
-                Try
-                    bEfetuandoLogon = False
-                    AtivaProgressBar(enMostrarProgressBar.EsconderImediatamente)
-                Catch ex As Exception
+                If bLogonIniciado Then
+                    Try
+                        bEfetuandoLogon = False
+                        AtivaProgressBar(enMostrarProgressBar.EsconderImediatamente)
+                    Catch ex As Exception
 
-                End Try
-                DesligaAmpulieta(True)
+                    End Try
+                    DesligaAmpulieta(True)
+                End If
             End Try
         End Function
 
