@@ -10,6 +10,7 @@ Namespace System.Management
 
     ''' <summary>A query "SELECT * FROM class": every instance of the class.</summary>
     Public Class ManagementObjectSearcher
+        Implements IDisposable
 
         Private ReadOnly msClasse As String
 
@@ -21,10 +22,14 @@ Namespace System.Management
             Return New ManagementObjectCollection(ManagementObject.Instancias(msClasse))
         End Function
 
+        ''' <summary>Nothing to release: the stand-in holds no handle.</summary>
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
+
     End Class
 
     Public Class ManagementObjectCollection
-        Implements IEnumerable
+        Implements IEnumerable, IDisposable
 
         Private ReadOnly moObjetos As List(Of ManagementObject)
 
@@ -35,6 +40,9 @@ Namespace System.Management
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
             Return moObjetos.GetEnumerator
         End Function
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
 
     End Class
 

@@ -58,8 +58,10 @@ Public Class Preferencias
             Dim objPrinter As Management.ManagementObject
 
             objs = New Management.ManagementObjectSearcher("SELECT * FROM Win32_Printer")
+            Using objs
 
             objQuery = objs.Get()
+            Using objQuery
 
             For Each objPrinter In objQuery
                 objLocal = New PreferenciasED
@@ -80,6 +82,8 @@ Public Class Preferencias
                 End With
                 Me.cboImpPadrao.AddItem(objLocal, -1)
             Next
+            End Using
+            End Using
 
             ' Valor padrão
             If FunGen.getMDI.objPref.getConfig.ImpNome.Equals("") Then
