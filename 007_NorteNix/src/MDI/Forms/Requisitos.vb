@@ -10,6 +10,7 @@ Friend Class Requisitos
         Dim t As New Windows.Forms.PrintPreviewDialog
         t.Document = Me.PrintDocument1
         t.ShowDialog()
+        t.Dispose()
     End Sub
 
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
@@ -18,24 +19,26 @@ Friend Class Requisitos
         Dim nTam As Integer = CInt(Me.lblConfigMin.Font.Size)
         Dim iTop, iLeft As Integer
 
+        Using fNegrito As New Font("verdana", nTam, FontStyle.Bold), fNormal As New Font("verdana", nTam, FontStyle.Regular)
         With e.Graphics
 
             iTop = e.MarginBounds.Top
             iLeft = e.MarginBounds.Left
 
-            .DrawString(Me.Text, New Font("verdana", nTam, FontStyle.Bold), Brushes.Black, iLeft, iTop)
+            .DrawString(Me.Text, fNegrito, Brushes.Black, iLeft, iTop)
             iTop = funNovaLinha(iTop, nTam)
-            .DrawString(tabConfigMin.Text, New Font("verdana", nTam, FontStyle.Bold), Brushes.Black, iLeft, iTop)
+            .DrawString(tabConfigMin.Text, fNegrito, Brushes.Black, iLeft, iTop)
             iTop = funNovaLinha(iTop, nTam)
-            .DrawString(lblConfigMin.Text, New Font("verdana", nTam, FontStyle.Regular), Brushes.Black, iLeft, iTop)
+            .DrawString(lblConfigMin.Text, fNormal, Brushes.Black, iLeft, iTop)
             ' Advances by the label's on-screen height, not the font size, so the recommended
             ' heading starts below the whole multi-line minimum text.
             iTop = funNovaLinha(iTop, lblConfigMin.Height)
-            .DrawString(tabConfigRec.Text, New Font("verdana", nTam, FontStyle.Bold), Brushes.Black, iLeft, iTop)
+            .DrawString(tabConfigRec.Text, fNegrito, Brushes.Black, iLeft, iTop)
             iTop = funNovaLinha(iTop, nTam)
-            .DrawString(lblConfigRec.Text, New Font("verdana", nTam, FontStyle.Regular), Brushes.Black, iLeft, iTop)
+            .DrawString(lblConfigRec.Text, fNormal, Brushes.Black, iLeft, iTop)
 
         End With
+        End Using
 
     End Sub
 
