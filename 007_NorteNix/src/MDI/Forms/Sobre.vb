@@ -15,13 +15,16 @@ Friend NotInheritable Class Sobre
         Try
             moMDI = oMDI
             Me.Text = "Sobre " & oMDI.objPRP.TituloMDI
-            With Me.lblNomeSistema.CreateGraphics
+            Using oGraf As System.Drawing.Graphics = Me.lblNomeSistema.CreateGraphics
                 ' Shrinks the font one point per pass until the measured title fits the label
                 ' width; the new size stays on the label.
-                Do While .MeasureString(oMDI.objPRP.TituloMDI, Me.lblNomeSistema.Font).Width > Me.lblNomeSistema.Width
+                Dim oFonteOriginal As Font = Me.lblNomeSistema.Font
+                Do While oGraf.MeasureString(oMDI.objPRP.AppTitle, Me.lblNomeSistema.Font).Width > Me.lblNomeSistema.Width
+                    Dim oFonteAnterior As Font = Me.lblNomeSistema.Font
                     Me.lblNomeSistema.Font = New Font(Me.lblNomeSistema.Font.FontFamily.Name, Me.lblNomeSistema.Font.Size - 1)
+                    If oFonteAnterior IsNot oFonteOriginal Then oFonteAnterior.Dispose()
                 Loop
-            End With
+            End Using
 
             Me.lblNomeSistema.Text = oMDI.objPRP.AppTitle
             Me.lblDescricaoSistema.Text = oMDI.objPRP.Modulo.FileDescription
@@ -70,8 +73,9 @@ Friend NotInheritable Class Sobre
 
     Private Sub cmdConfiguracao_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdConfiguracao.Click
         Try
-            Dim ofrm As New Requisitos
-            ofrm.ShowDialog()
+            Using ofrm As New Requisitos
+                ofrm.ShowDialog()
+            End Using
         Catch ex As Exception
             Call Util.FunGen.TrataErro(ex)
         End Try
