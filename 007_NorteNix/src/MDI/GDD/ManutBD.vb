@@ -273,22 +273,22 @@ Namespace MDI.GDD
                                            Optional ByVal bLinhaEmBranco As Boolean = True, _
                                            Optional ByVal OrdenarPor As TiposDeOrdenacaoDosDominios = TiposDeOrdenacaoDosDominios.PeloCodigo, _
                                            Optional ByVal ClassificarPor As TiposDeClassificacaoDosDominios = TiposDeClassificacaoDosDominios.SemClassificacao)
+            Dim oRS = Nothing
             Try
                 Dim oPRBanco As PRDataBase
-                Dim oRS
                 Dim sComando As String
                 Dim sLinha As String
                 ' Doubling "]" keeps the name inside the bracketed identifier. For example, "a]b"
                 ' becomes "[a]]b]".
                 sComando = "SELECT Codigo, Abrev, Descricao, IndAtivo FROM [" & Replace(sCodTab, "]", "]]") & "]"
                 ' Only PeloCodigo and PelaDescricao add ORDER BY, and PelaDescricao sorts by the
-                ' Abrev column. Any ClassificarPor other than Crescente, including
-                ' SemClassificacao, sorts descending.
+                ' Abrev column. Any ClassificarPor other than Decrescente, including
+                ' SemClassificacao, sorts ascending.
                 Select Case OrdenarPor
                     Case TiposDeOrdenacaoDosDominios.PeloCodigo
-                        sComando = sComando & " ORDER BY Codigo" & IIf(ClassificarPor = TiposDeClassificacaoDosDominios.Crescente, " ASC", " DESC")
+                        sComando = sComando & " ORDER BY Codigo" & IIf(ClassificarPor = TiposDeClassificacaoDosDominios.Decrescente, " DESC", " ASC")
                     Case TiposDeOrdenacaoDosDominios.PelaDescricao
-                        sComando = sComando & " ORDER BY Abrev" & IIf(ClassificarPor = TiposDeClassificacaoDosDominios.Crescente, " ASC", " DESC")
+                        sComando = sComando & " ORDER BY Abrev" & IIf(ClassificarPor = TiposDeClassificacaoDosDominios.Decrescente, " DESC", " ASC")
                 End Select
                 oPRBanco = AbrePRBanco()
                 oRS = oPRBanco.OpenRecordSet(sComando, 4, 128, 3)
@@ -320,6 +320,8 @@ Namespace MDI.GDD
                 End If
             Catch ex As Exception
                 Throw New Exception(ex.Message, ex)
+            Finally
+                If Not oRS Is Nothing Then oRS.CloseRSet()
             End Try
         End Sub
 
