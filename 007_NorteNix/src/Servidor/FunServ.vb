@@ -387,7 +387,11 @@ Public Class FunServ
             ' Behaviors are cleared before Close, and the table is emptied after the loop, so the
             ' next request builds new clients with the current ticket.
             lws.Endpoint.Behaviors.Clear()
-            lws.Close()
+            Try
+                lws.Close()
+            Catch
+                lws.Abort()
+            End Try
         Next
         moWebServices.Clear()
     End Sub
