@@ -203,7 +203,7 @@ Namespace Servidor.Peso
                     Case "String"
                         ntyp = (CStr(oval) = gsSTRING_NULO)
                         ftyp = "java.lang.String"
-                        fval = XmlEscapa(oval.ToString())
+                        fval = XmlEscapa(CStr(oval))
                     Case "Boolean"
                         ntyp = False
                         ftyp = "java.lang.Boolean"
@@ -425,7 +425,7 @@ Namespace Servidor.Peso
                     ' that XmlSerializer can map it.
                     sexml = sexml.Replace("<exception>", "")
                     sexml = sexml.Replace("</exception>", "")
-                    sexml = "<?xml version=""1.0"" encoding=""ISO-8859-9""?><PesoErr xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xmlns:xsd=""http://www.w3.org/2001/XMLSchema"">" & sexml & "</PesoErr>"
+                    sexml = "<?xml version=""1.0"" encoding=""utf-8""?><PesoErr xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xmlns:xsd=""http://www.w3.org/2001/XMLSchema"">" & sexml & "</PesoErr>"
                     Dim tsx As System.IO.MemoryStream = New System.IO.MemoryStream()
                     Dim sw As New System.IO.StreamWriter(tsx)
                     sw.Write(sexml)
