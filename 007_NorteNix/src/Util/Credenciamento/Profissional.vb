@@ -151,9 +151,9 @@ Namespace Util.Credenciamento
             Dim conseguiu As Boolean
 
             Try
-                ' This throws only when both fields are empty. A number without a UF, or a UF
-                ' without a number, is still sent.
-                If docIdent = "" And ufDocIdent = "" Then
+                ' This throws when either field is empty. Both the number and the UF are
+                ' required.
+                If docIdent = "" Or ufDocIdent = "" Then
                     Throw New Exception("Informe Nro e UF da Identidade.")
                 End If
 
