@@ -151,6 +151,7 @@ Namespace Util.Enderecos
                 Dim oCombo As prCombo = Nothing
                 If TypeOf objCombo Is prCombo Then
                     oCombo = objCombo
+                    If bAdicionarCodigoZERO Then oCombo.AddItem(" " & oCombo.ColDelim & "0", -1)
                 End If
 
                 ' prCombo receives rows directly, and any other combo is bound to the collected
@@ -492,7 +493,7 @@ Namespace Util.Enderecos
 
                 ' Joins type and name with one space, for example "RUA" and "X" give "RUA X". When
                 ' the type is blank the name is left unchanged.
-                If IncluirTipoLogradNaDescr Then
+                If IncluirTipoLogradNaDescr AndAlso oEndE IsNot Nothing Then
                     ' Incluir o Tipo de Logradouro na descrição do mesmo.
                     oEndE.NomeLogradouro = IIf(oEndE.TipoLogradouro <> "", oEndE.TipoLogradouro & " ", "") & oEndE.NomeLogradouro
                 End If
@@ -817,7 +818,7 @@ Namespace Util.Enderecos
                 ' separately.
                 ePext = FunEnd.ConsultaLogradouro(Munic, Lograd, False)    ' NÃO incluir o nome no retorno.
 
-                endDNE.Logradouro = ePext
+                If ePext IsNot Nothing Then endDNE.Logradouro = ePext
                 endDNE.Logradouro.Municipio = FunEnd.ConsultaMunicipioCEP(Munic)
 
                 ' Entrega o CEP informado se estiver preenchido
@@ -926,7 +927,7 @@ Namespace Util.Enderecos
 
             ' CInt fails on anything that is not numeric after the steps above, so callers must
             ' pass digits, optionally with one hyphen.
-            Return CInt(cep).ToString("#####\-###")
+            Return CInt(cep).ToString("00000\-000")
         End Function
 
         '---------------------------------------------------------------------------------
@@ -964,7 +965,7 @@ Namespace Util.Enderecos
                     Case "ES"
                         sFaixa = "29000000 29999999"
                     Case "GO"
-                        sFaixa = "72800000 72999999 73700000 76999999"
+                        sFaixa = "72800000 72999999 73700000 76799999"
                     Case "MA"
                         sFaixa = "65000000 65999999"
                     Case "MG"
@@ -1046,7 +1047,7 @@ Namespace Util.Enderecos
                 strUF = "AC|AL|AM|AP|BA|CE|DF|DN|ES|GO|MA|MG|MS|MT|PA|" & _
                        "PB|PE|PI|PR|RD|RJ|RN|RO|RR|RS|SC|SE|SP|TO|EX"
 
-                If InStr(1, strUF, UCase(sUF)) > 0 Then ValidaUF = True
+                If InStr(1, "|" & strUF & "|", "|" & UCase(sUF) & "|") > 0 Then ValidaUF = True
 
             Catch ex As Exception
                 Throw New Exception(ex.Message, ex)
