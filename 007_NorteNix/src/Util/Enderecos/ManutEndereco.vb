@@ -156,10 +156,12 @@ Public Class ManutEndereco
             ' only the code is stored and name, type and district stay as they were.
             If mvarCodMunicipio <> 0 And mvarCodLogradouro <> 0 Then
                 Dim oLogr As LogradouroED = FunEnd.ConsultaLogradouro(mvarCodMunicipio, mvarCodLogradouro, True)
-                mvarLogradouro = oLogr.NomeLogradouro
-                mvarTipoLogradouro = oLogr.TipoLogradouro
-                mvarCodLogrTeltalix = oLogr.CodigoLogradouroCorreio
-                mvarBairro = oLogr.Bairro
+                If Not oLogr Is Nothing Then
+                    mvarLogradouro = oLogr.NomeLogradouro
+                    mvarTipoLogradouro = oLogr.TipoLogradouro
+                    mvarCodLogrTeltalix = oLogr.CodigoLogradouroCorreio
+                    mvarBairro = oLogr.Bairro
+                End If
             End If
         End Set
     End Property
@@ -216,7 +218,7 @@ Public Class ManutEndereco
             ' Values of one to seven characters get trailing zeros by numeric multiplication, e.g.
             ' "9050" becomes 9050 × 10^4 = "90500000". Such a value must convert to a number or
             ' the conversion throws.
-            If Len(mvarCEP) < 8 And Len(mvarCEP) >= 1 Then mvarCEP = mvarCEP * (10 ^ (8 - Len(mvarCEP)))
+            If Len(mvarCEP) < 8 And Len(mvarCEP) >= 1 Then mvarCEP = Format(mvarCEP * (10 ^ (8 - Len(mvarCEP))), "00000000")
         End Set
     End Property
 
