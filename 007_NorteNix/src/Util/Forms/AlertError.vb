@@ -48,7 +48,7 @@ Friend Class AlertError
     End Sub
 
     Public Sub New(ByVal sTituloJanela As String, ByVal mensagemErro As String, ByVal ex As Exception)
-        Me.New(sTituloJanela, mensagemErro, ex, mensagemErro)
+        Me.New(sTituloJanela, mensagemErro, ex, ex.ToString)
     End Sub
 
     Public Sub New(ByVal sTituloJanela As String, ByVal mensagemErro As String, ByVal ex As Exception, ByVal detalhes As String)
@@ -241,7 +241,7 @@ Friend Class AlertError
             If sTexto <> "" Then
                 ' Trailing spaces and control characters are removed. An empty text is left as it
                 ' is.
-                While Asc(sTexto.Substring(sTexto.Length - 1)) <= 32
+                While sTexto <> "" AndAlso Asc(sTexto.Substring(sTexto.Length - 1)) <= 32
                     sTexto = sTexto.Substring(0, sTexto.Length - 1)
                 End While
             End If
@@ -272,11 +272,14 @@ Friend Class AlertError
             End If
             file = "\\servidor.example\projetos\DTEC\DTS\DTS\IED_Desenvolvimento\Migracao_VBNET\Erros_em_Projetos_Convertidos\" & _
             projeto & "_" & (Format(Today.Date, "yyyyMMdd")) & "_" & _
-             Format(Now, "hhmmss") & "_" & Servidor.FunServ.getMTM.Cliente & "_" & Servidor.FunServ.getMTM.Operador & ".txt"
+             Format(Now, "HHmmss") & "_" & Servidor.FunServ.getMTM.Cliente & "_" & Servidor.FunServ.getMTM.Operador & ".txt"
             ' With append False, an existing file with the same name is overwritten.
             strm = New System.IO.StreamWriter(file, False, System.Text.Encoding.Default)
-            strm.Write(msDetalhes)
-            strm.Close()
+            Try
+                strm.Write(msDetalhes)
+            Finally
+                strm.Close()
+            End Try
             btnSalvar.Text = "Erro salvo!"
             ' Disabling the button allows only one save per dialog.
             btnSalvar.Enabled = False
