@@ -667,7 +667,7 @@ goErr:
                     End If
 
                     If Not IsNumeric(txtCEP.Text) Then
-                        Call FunGen.Aviso("Informe um CEP válido", txtCEP.Text)
+                        Call FunGen.Aviso("Informe um CEP válido", txtCEP)
                         Exit Sub
                     End If
 
@@ -689,7 +689,7 @@ goErr:
 			moEnderecoED.Pais.NomePais = cboPais.Text
 			moEnderecoED.Pais.CodigoPais = CInt(cboPais.Value(1))
             moEnderecoED.Logradouro.Municipio.NomeMunicipio = cboMunicipio.Text
-            moEnderecoED.Logradouro.Municipio.CodigoMunicipio = CInt(cboMunicipio.Value)
+            moEnderecoED.Logradouro.Municipio.CodigoMunicipio = CInt(Val(cboMunicipio.Value))
 			
 			If cboPais.Text.ToUpper = "BRASIL" Then
 				moEnderecoED.Logradouro.Municipio.UF = cboUF.Value
