@@ -56,7 +56,7 @@ Public Class CondutorSelecao
         Try
             ' Criterion values come from the text after '|' in each item, because the combo uses
             ' '|' as its delimiter and ValueCol 1.
-            If cboCriterio.Value = 1 Then
+            If cboCriterio.Value = Habilitacao.TipoDocumento.InfoPessoais Then
 
                 fraDocumento.Visible = False
                 fraIdentificacao.Visible = True
@@ -190,7 +190,7 @@ Public Class CondutorSelecao
                 vCriterio = cboCriterio.Value
             End If
 
-            If cboCriterio.Value = 1 Then
+            If cboCriterio.Value = Habilitacao.TipoDocumento.InfoPessoais Then
                 'O tipo nome não utiliza documento
             Else
                 ' Document criteria need a number, and a blank number stops here before any server
@@ -485,6 +485,7 @@ Public Class CondutorSelecao
 
     Private Sub MostraFrame()
         Dim cod As Integer
+        cod = CInt(Val(Mid(msSequencia, miIndice + 1, 1)))
 
         ' Início is offered only in navigation mode.
         cmdInicio.Enabled = mbComNavegacao
