@@ -425,7 +425,7 @@ Friend Class LocalizaLogradouros
 leRegistro:
         Call FileGet(1, pnAntigo, -1)
         j = j + Len(pnAntigo)
-        FunGen.getMDI.MsgEnviaRecebe(CStr(CInt(j / Len(pnAntigo)) * 100) & "% atualizado")
+        FunGen.getMDI.MsgEnviaRecebe(CStr(Math.Min(100, CInt(100 * (j / Len(pnAntigo)) * (Len(pnAntigo) + 2) / Math.Max(LOF(1), 1)))) & "% atualizado")
         ' EOF is tested after the read, so the last read, which finds no full record, is never
         ' inserted.
         If EOF(1) Then GoTo fimArquivo
@@ -541,8 +541,8 @@ verificaDuplicado:
     End Function
 
     ''' <summary>
-    ''' Returns the part of sDirMDB before its last backslash, e.g. "C:\Dados\base.mdb" gives
-    ''' "C:\Dados" with no trailing backslash. With no backslash it returns the application folder
+    ''' Returns the part of sDirMDB up to its last backslash, e.g. "C:\Dados\base.mdb" gives
+    ''' "C:\Dados\" with the trailing backslash. With no backslash it returns the application folder
     ''' followed by one.
     ''' </summary>
     Private Function DirAppPai(sDirMDB As String) As String
@@ -552,7 +552,7 @@ verificaDuplicado:
         DirAppPai = My.Application.Info.DirectoryPath & "\"
         For Y = Len(Msg) - 1 To 0 Step -1
             If Msg.Substring(Y, 1) = "\" Then
-                DirAppPai = Msg.Substring(0, Y)
+                DirAppPai = Msg.Substring(0, Y + 1)
                 Exit For
             End If
         Next
