@@ -127,7 +127,7 @@ Friend Class LocalizaOatOtr
         End Try
     End Sub
 
-    Private Sub sstDados_TabIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles sstDados.TabIndexChanged
+    Private Sub sstDados_TabIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles sstDados.SelectedIndexChanged
         Try
             '-> Sempre limpa o grid de respostas quando muda a parte do filtro de pesquisa.
             LimpaPesquisa()
