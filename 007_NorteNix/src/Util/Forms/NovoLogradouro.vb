@@ -214,7 +214,7 @@ Friend Class NovoLogradouro
                     FunGen.Aviso("Nome inválido", txtNome)
                 End If
                 Exit Sub
-            ElseIf cboTipo.Value = "ROD" And Val(txtBairro.Text) = 0 Then
+            ElseIf ((cboTipo.Value = "ROD" And (cboTipoPrinc.Value = "OT" Or cboTipoPrinc.Value = "")) Or cboTipoPrinc.Value = "ROD") And Val(txtBairro.Text) = 0 Then
                 FunGen.Aviso("Número inválido", txtNome)
                 Exit Sub
                 'A UF de destino foi passada pelo programa que chamou janela
@@ -224,10 +224,10 @@ Friend Class NovoLogradouro
             End If
 
             'Em vez de tratar identicamente como rodovias, ruas e avenidas nao estava funcionando
-            If cboTipo.Value = "ROD" Or cboTipoPrinc.Value = "ROD" Then
-                ' The secondary combo's code wins whenever it has text; otherwise the main combo's
-                ' code is sent.
-                If cboTipo.Text = "" Then
+            If (cboTipo.Value = "ROD" And (cboTipoPrinc.Value = "OT" Or cboTipoPrinc.Value = "")) Or cboTipoPrinc.Value = "ROD" Then
+                ' The secondary combo's code is sent only when it has text and the main combo is
+                ' "OT" or blank; otherwise the main combo's code is sent.
+                If cboTipo.Text = "" Or (cboTipoPrinc.Value <> "OT" And cboTipoPrinc.Value <> "") Then
                     ObjTrans.Cout.Item("E01_TIPO_RUA").Valor = cboTipoPrinc.Value
                 Else
                     ObjTrans.Cout.Item("E01_TIPO_RUA").Valor = cboTipo.Value
@@ -238,7 +238,7 @@ Friend Class NovoLogradouro
                 ObjTrans.Cout.Item("E01_COD_MUNICIPIO").Valor = CodMunic
                 ObjTrans.Cout.Item("E01_CEP").Valor = txtCEP.Text
             Else
-                If cboTipo.Text = "" Then
+                If cboTipo.Text = "" Or (cboTipoPrinc.Value <> "OT" And cboTipoPrinc.Value <> "") Then
                     ObjTrans.Cout.Item("E01_TIPO_RUA").Valor = cboTipoPrinc.Value
                 Else
                     ObjTrans.Cout.Item("E01_TIPO_RUA").Valor = cboTipo.Value
