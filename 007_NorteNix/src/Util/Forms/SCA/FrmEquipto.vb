@@ -225,8 +225,7 @@ Public Class FrmEquipto
                 Me.txtIMEI.Focus()
                 Return False
             End If
-            Me.Valida()
-            Return True
+            Return Me.Valida()
         Catch ex As Exception
             Throw New System.Exception(ex.Message, ex)
         End Try
