@@ -37,7 +37,10 @@ Friend Class SelecionaData
             If IsDate(sDataMaxima) Then
                 MonthCalendar1.MaxDate = DateValue(sDataMaxima)
             End If
-            MonthCalendar1.SetDate(CDate(msData))
+            Dim dData As Date = CDate(msData)
+            If dData < MonthCalendar1.MinDate Then dData = MonthCalendar1.MinDate
+            If dData > MonthCalendar1.MaxDate Then dData = MonthCalendar1.MaxDate
+            MonthCalendar1.SetDate(dData)
             ShowDialog()
             If mbOK Then
                 ' The caller's sData changes only on acceptance. On Escape it is left as passed
