@@ -681,9 +681,9 @@ Public Class prBaseText
 
     Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MaskedTextBox1.KeyPress, TextBox1.KeyPress
       Try
-        ' Backspace and "." skip the character check. They still set mbDigitando, so the
-        ' TextChanged that follows does not re-validate them either.
-        If Not e.KeyChar = Chr(8) And Not e.KeyChar = "." Then
+        ' Backspace skips the character check. It still sets mbDigitando, so the TextChanged
+        ' that follows does not re-validate it either.
+        If Not e.KeyChar = Chr(8) Then
           Dim tipo As TipoDigitacao = meTipo
           Dim oVal As New ValidaCaractereED
           oVal.Caracter = e.KeyChar.ToString
