@@ -1565,7 +1565,7 @@ Public Class prBaseCombo
 
     ''' <summary>
     ''' Keys for the "PLACA" and "CHASSI" history are forced to upper case before validation.
-    ''' Backspace and '.' skip ValidaCaractere; every other character may be replaced or rejected.
+    ''' Backspace skips ValidaCaractere; every other character may be replaced or rejected.
     ''' An empty result marks the key as handled.
     ''' </summary>
     Protected Overridable Sub OnKeyPress(ByVal e As KeyPressEventArgs)
@@ -1577,7 +1577,7 @@ Public Class prBaseCombo
             e.KeyChar = Char.ToUpper(e.KeyChar)
         End If
 
-        If e.KeyChar <> Chr(8) And e.KeyChar <> Chr(46) Then
+        If e.KeyChar <> Chr(8) Then
             e.KeyChar = FunCtrl.ValidaCaractere(e.KeyChar.ToString, Me.ComboBox1.Text, Me.mbSomenteMaiusculas, prBaseText.UsoTabelaCaracteres.NaoUsar, "", "", False, Me.meTipo)
         End If
         If e.KeyChar = "" Then e.Handled = True
