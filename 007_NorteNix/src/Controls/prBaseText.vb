@@ -765,8 +765,12 @@ Public Class prBaseText
     ''' </summary>
     Protected Overridable Overloads Sub OnTextChanged(ByVal e As EventArgs)
       mbTextChangedEvent = True
-      MyBase.OnTextChanged(e)
-      mbTextChangedEvent = False
+      Try
+        MyBase.OnTextChanged(e)
+      Finally
+        ' Released even when a subscriber throws, so later changes are still handled.
+        mbTextChangedEvent = False
+      End Try
     End Sub
 
 
