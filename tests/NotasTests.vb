@@ -399,6 +399,8 @@ Public Class NotasTests
                                               CType(Campo(integracao, "btnLocalizar"), Button).PerformClick()
                                               Return CType(Campo(integracao, "dtgNotasFiscais"), prDataGrid)
                                           End Function)
+            ' The CNPJ given with its punctuation keeps only its digits in this numeric box.
+            Assert.Equal("11222333000181", moPrograma.NaTela(Function() Campo(integracao, "txtCnpj").Text))
             Assert.Equal({"501"}, moPrograma.NaTela(Function() Coluna(lista, "numero")))
             moPrograma.NaTela(Function() Seleciona(lista, 0))
             Assert.Null(Acao(lista, "mnuPRLObjDetalhes"))
