@@ -56,7 +56,7 @@ Partial Public Class CcdvValidadorEntrada
                 If Not (.Valor = String.Empty Or .Valor = "__.__") Then
                     icmsret = Convert.ToDouble(.Valor)
 
-                    If icmsret < 0 Or icmsret > 45 Then
+                    If Convert.ToDouble(.Valor) < 0 Or Convert.ToDouble(.Valor) > 45 Then
                         sErroIcms = "Valor Alíquota de ICMS do RETORNO deve ser maior ou igual a zero e menor ou igual a 45 !"
                     End If
                 End If
@@ -69,7 +69,7 @@ Partial Public Class CcdvValidadorEntrada
                 If Not (.Valor = String.Empty Or .Valor = "__.__") Then
                     icmsest = Convert.ToDouble(.Valor)
 
-                    If icmsest < 0 Or icmsest > 45 Then
+                    If Convert.ToDouble(.Valor) < 0 Or Convert.ToDouble(.Valor) > 45 Then
                         sErroIcms = "Valor Alíquota de ICMS do ESTORNO deve ser maior ou igual a zero e menor ou igual a 45 !"
                     End If
                 End If
