@@ -302,6 +302,8 @@ Public Class EstoqueTests
         moPrograma.Entra(Operador.Credenciado)
         Dim tela = moPrograma.Menu("mnuAvaliacaoEstoque")
         Try
+            ' Written off "Não", the default: the sale invoice's fields are locked from the start.
+            Assert.False(moPrograma.NaTela(Function() Campo(Campo(tela, "CdvNotaFiscalVenda"), "txtNumero").Enabled))
             Assert.Null(Clica(tela, "btnLocalizar"))
             EscolheLinha(tela, "colCodEstoque", "7")
             Dim avaliacao = Clica(tela, "mnuPRLObjValidar")
