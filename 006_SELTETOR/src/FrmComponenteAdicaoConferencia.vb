@@ -149,8 +149,10 @@ Public Class FrmComponenteAdicaoConferencia
             ' With three or more parents (contador > 3), the chassis is appended after the whole
             ' chain and becomes the originating part. For example, 3 parents give "Part | P1 | P2
             ' | P3 | Chassi" with origin Chassi, while 2 parents keep P1 as the origin.
-            texto = texto & " | " & comHier.nomeCompletoPeca
-            pecaOriginaria = comHier.nomeCompletoPeca
+            If Not comHier Is Nothing Then
+                texto = texto & " | " & comHier.nomeCompletoPeca
+                pecaOriginaria = comHier.nomeCompletoPeca
+            End If
             contador = 2
         End If
 
