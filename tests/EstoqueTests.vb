@@ -154,6 +154,19 @@ Public Class EstoqueTests
             .veiculoED = New CdvEstoqueSoapWS.veiculoED With {.nroIntVeiculo = nroIntVeiculo, .nroIntVeiculoSpecified = True}})
     End Function
 
+    ''' <summary>Clicks the plus/minus icon of a row of the scrap's tree (the one that swaps its image).</summary>
+    Private Sub Alterna(ByVal tela As Control, ByVal sLinha As String)
+        moPrograma.Age(Sub()
+                           Dim troca = GetType(CdvTVGSucata.TVGRow.TreeViewIcon).GetField("imgTrocaIcon", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                           Dim icone = ServidorFixture.Todos(Campo(tela, sLinha)).OfType(Of CdvTVGSucata.TVGRow.TreeViewIcon).Single(Function(i) troca.GetValue(i) IsNot Nothing)
+                           GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(icone, {EventArgs.Empty})
+                       End Sub)
+    End Sub
+
+    Private Function Visiveis(ByVal tela As Control, ByVal ParamArray linhas As String()) As Boolean()
+        Return moPrograma.NaTela(Function() linhas.Select(Function(l) Campo(tela, l).Visible).ToArray())
+    End Function
+
     <Fact>
     Public Sub EntradaPorSucata_ComponenteMarcadoEntraNoEstoqueDaSucata()
         moPrograma.Entra(Operador.Credenciado)
@@ -161,6 +174,15 @@ Public Class EstoqueTests
         ' accepted and coupled to its saved chassis, one accepted and loose (its row's first two boxes).
         Dim tela = AbreSucata("1001/1", "IAB1C23")
         Try
+            ' The motor collapsed, then the chassis: the head stays hidden under both, and when the
+            ' chassis opens again the motor shows, still collapsed.
+            Alterna(tela, "C_2")
+            Alterna(tela, "C_1")
+            Assert.Equal({False, False}, Visiveis(tela, "C_2", "C_3"))
+            Alterna(tela, "C_1")
+            Assert.Equal({True, False}, Visiveis(tela, "C_2", "C_3"))
+            Alterna(tela, "C_2")
+            Assert.Equal({True, True}, Visiveis(tela, "C_2", "C_3"))
             moPrograma.NaTela(Function()
                                   Dim caixas = ServidorFixture.Todos(Campo(tela, "C_14")).OfType(Of TextBox).OrderBy(Function(c) c.Parent.Left).ToArray()
                                   caixas(0).Text = "2"
