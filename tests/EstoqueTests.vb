@@ -229,6 +229,12 @@ Public Class EstoqueTests
         Dim tela = moPrograma.Menu("mnuEstoque")
         Dim detalhes As Form = Nothing
         Try
+            ' The scrap's plate sets its make, listed once in the makes of its type.
+            moPrograma.Age(Sub() Campo(tela, "cbVeiculoPlaca").Text = "IAB1C23")
+            Assert.Equal(1, moPrograma.NaTela(Function()
+                                                  Dim cb = ServidorFixture.Todos(Campo(tela, "cbVeiculoMarca")).OfType(Of ComboBox).First()
+                                                  Return cb.Items.Cast(Of Object).Count(Function(m) cb.GetItemText(m) = "FIAT")
+                                              End Function))
             ' Limpar picks the combos' blank entries: the search lists as it does by default.
             Assert.Null(Clica(tela, "btnLimpar"))
             Assert.Null(Clica(tela, "btnLocalizar"))
