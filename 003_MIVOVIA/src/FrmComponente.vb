@@ -53,7 +53,9 @@ Public Class FrmComponente
                     ' Stays 0 when there is no originating component, and the detail button then
                     ' does nothing.
                     miComponenteOrig = m_ComponenteED.componenteED1.nroIntComponente
-                    txtComponenteOrig.Text = m_ComponenteED.componenteED1.pecaED.nomeReduzido
+                    If Not m_ComponenteED.componenteED1.pecaED Is Nothing Then
+                        txtComponenteOrig.Text = m_ComponenteED.componenteED1.pecaED.nomeReduzido
+                    End If
                     btnSoldarenOriginario.Enabled = True
                 End If
                 txtMonitorado.Text = CCdvGen.BuscaDescricaoSimNao(m_ComponenteED.indMonitoria)
