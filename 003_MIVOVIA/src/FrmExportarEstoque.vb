@@ -217,9 +217,10 @@ Public Class FrmExportarEstoque
             If bPopulado Then
                 ' Encoding.Default is the machine's ANSI code page, which is what encodes "NÃO".
                 ' The False argument overwrites any existing file.
-                Dim sw As New StreamWriter(m_iLocalArquivo, False, Encoding.Default)
-                sw.Write(sb.ToString())
-                sw.Close()
+                Using sw As New StreamWriter(m_iLocalArquivo, False, Encoding.Default)
+                    sw.Write(sb.ToString())
+                    sw.Close()
+                End Using
                 Aviso("Arquivo gerado com sucesso!", Me.Text, MsgBoxStyle.Information)
             Else
                 Aviso("Não existem dados para gerar o arquivo!", Me.Text, MsgBoxStyle.Critical)
