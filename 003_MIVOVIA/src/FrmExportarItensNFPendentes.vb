@@ -98,9 +98,10 @@ Public Class FrmExportarItensNFPendentes
 
             ' False overwrites an existing file, and Encoding.Default writes in the system ANSI
             ' code page.
-            Dim sr As New StreamWriter(m_iLocalArquivo, False, System.Text.Encoding.Default)
-            sr.Write(output.ToString())
-            sr.Close()
+            Using sr As New StreamWriter(m_iLocalArquivo, False, System.Text.Encoding.Default)
+                sr.Write(output.ToString())
+                sr.Close()
+            End Using
             CCdvGen.Aviso("Arquivo gerado com sucesso!", Me.Text, MsgBoxStyle.OkOnly)
         Catch ex As Exception
             Throw New Exception(ex.Message)
