@@ -244,6 +244,7 @@ Public Class CadastrosTests
     Public Sub Job09_Componente_ArvoreDoTipoEExigenciaDeRT()
         moPrograma.Entra(Operador.Administracao)
         Dim tela = moPrograma.Menu("mnuComponente")
+        Dim editar As Form = Nothing
         Try
             Opcao(tela, "cboTipoVeiculo", "AUTOMÓVEL")
             Preenche(tela, "rdoOrdenacaoSim", True)
@@ -252,17 +253,30 @@ Public Class CadastrosTests
             Assert.Equal("Conj. Chassi/Monobloco", arvore(0))
             Dim RT = Function() Lista(tela, "dtgComponentes", "exiteRT")(Array.IndexOf(Lista(tela, "dtgComponentes", "nomeReduzido"), "MOTOR"))
             Assert.Equal("Sim", RT())
+            Dim ativaRT = Sub()
+                              Escolhe(tela, "dtgComponentes", "nomeReduzido", "MOTOR")
+                              Clica(Clica(tela, "mnuExigeRT"), "btnAtivar")
+                              moPrograma.Responde("OK")
+                              Assert.Equal("Sim", RT())
+                          End Sub
 
             Escolhe(tela, "dtgComponentes", "nomeReduzido", "MOTOR")
             Assert.Contains("Componentes alterados com sucesso!", ServidorFixture.Mensagem(Clica(Clica(tela, "mnuExigeRT"), "btnInativar")))
             moPrograma.Responde("OK")
             Assert.Equal("Não", RT())
+            ativaRT()
+
+            ' Editing the component from the list saves it and the list shows the change.
             Escolhe(tela, "dtgComponentes", "nomeReduzido", "MOTOR")
-            Clica(Clica(tela, "mnuExigeRT"), "btnAtivar")
+            Assert.Null(Clica(tela, "mnuPRLObjEditar"))
+            editar = Aberta(Of MIVOVIA.FrmComponente)()
+            Preenche(editar, "rdoRTNao", True)
+            Assert.Contains("Alteração realizada com sucesso.", ServidorFixture.Mensagem(Clica(editar, "btnOK")))
             moPrograma.Responde("OK")
-            Assert.Equal("Sim", RT())
+            Assert.Equal("Não", RT())
+            ativaRT()
         Finally
-            moPrograma.Fecha(tela)
+            moPrograma.Fecha(editar, tela)
         End Try
     End Sub
 
