@@ -182,8 +182,8 @@ Public Class FrmFornecedor
 
             Return True
         Catch ex As Exception
-            ' Returns False with mensagem unchanged, so the error placed on txtDocumento has the
-            ' caller's empty text.
+            ' Returns False with the error's message, which is placed on txtDocumento.
+            mensagem = ex.Message
             Return False
         End Try
     End Function
