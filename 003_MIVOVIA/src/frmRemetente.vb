@@ -213,7 +213,8 @@ Public Class frmRemetente
 
             Return True
         Catch ex As Exception
-            ' Any failure counts as invalid, and mensagem is left as the caller set it.
+            ' Any failure counts as invalid, and mensagem takes the error's message.
+            mensagem = ex.Message
             Return False
         End Try
     End Function
