@@ -386,8 +386,9 @@ Public Class FrmGrupoLista
             dtgGrupos.getItemMenu("mnuPRLObjInativar").Enabled = bAtiva
 
         Else
-            ' More than one selected group turns off every item, Activate and Inactivate included.
-            If dtgGrupos.ContaItensSelecionados > 1 Then
+            ' More than one selected group, or none with a CDV login, turns off every item, Activate
+            ' and Inactivate included.
+            If dtgGrupos.ContaItensSelecionados > 1 OrElse SELTETOR.CCdvGen.CDVLogado Then
                 dtgGrupos.getItemMenu("mnuPRLObjDetalhes").Enabled = False
                 dtgGrupos.getItemMenu("mnuPRLObjEditar").Enabled = False
                 dtgGrupos.getItemMenu("mnuPRLObjExcluir").Enabled = False
