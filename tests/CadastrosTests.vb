@@ -80,6 +80,7 @@ Public Class CadastrosTests
     Public Sub Job05_Peca_InaptaEAptaAReposicaoMudamDeLista()
         moPrograma.Entra(Operador.Administracao)
         Dim tela = moPrograma.Menu("mnuPeca")
+        Dim peca As Form = Nothing
         Try
             Assert.Null(Clica(tela, "btnLocalizar"))
             Assert.Contains("CABEÇOTE", Lista(tela, "dtgPecas", "nomeReduzido"))
@@ -96,8 +97,16 @@ Public Class CadastrosTests
             moPrograma.Responde("Yes")
             moPrograma.Responde("OK")
             Assert.DoesNotContain("CABEÇOTE", Lista(tela, "dtgPecas", "nomeReduzido"))
+
+            ' A new part with a short name already in use: answering No keeps the form open with its data.
+            peca = Clica(tela, "mnuPRLObjNovo")
+            Preenche(peca, "txtNomeCompleto", "CABEÇOTE DO MOTOR")
+            Preenche(peca, "txtNomeReduzido", "CABEÇOTE")
+            Assert.Contains("nome semelhante", ServidorFixture.Mensagem(Clica(peca, "btnOK")))
+            Assert.Null(moPrograma.Responde("No"))
+            Assert.Equal("CABEÇOTE DO MOTOR", moPrograma.NaTela(Function() If(peca.Visible, Campo(peca, "txtNomeCompleto").Text, Nothing)))
         Finally
-            moPrograma.Fecha(tela)
+            moPrograma.Fecha(peca, tela)
         End Try
     End Sub
 
