@@ -480,6 +480,13 @@ Public Class CadastrosTests
             moPrograma.Responde("OK")
             Assert.Null(Clica(subgrupos, "btnLocalizar"))
             Assert.Equal(CStr(proximo), Lista(subgrupos, "dtgSubGrupos", "codigoSubGrupo")(Array.IndexOf(Lista(subgrupos, "dtgSubGrupos", "nomeSubGrupo"), "INJEÇÃO")))
+            ' Deleted, it leaves the list.
+            Escolhe(subgrupos, "dtgSubGrupos", "nomeSubGrupo", "INJEÇÃO")
+            Dim excluir = moPrograma.NaTela(Function() CType(Campo(subgrupos, "dtgSubGrupos"), NorteNix.Controls.Listas.prDataGrid).getItemMenu("mnuPRLObjExcluir"))
+            Assert.True(moPrograma.NaTela(Function() excluir.Enabled))
+            Assert.Contains("excluído com sucesso", ServidorFixture.Mensagem(moPrograma.Dispara(Sub() excluir.oControle.PerformClick())))
+            moPrograma.Responde("OK")
+            Assert.DoesNotContain("INJEÇÃO", Lista(subgrupos, "dtgSubGrupos", "nomeSubGrupo"))
 
             grupos = moPrograma.Menu("mnuGrupo")
             Opcao(grupos, "cboTipoVeiculo", "CAMINHÃO")
