@@ -114,8 +114,8 @@ Public MustInherit Class GeralPRP
         'Nada
     End Sub
     Friend Overridable Sub FinalLogoff()
-        ' Drops the cached object without calling Finaliza, unlike FinalizaAplicacao. The next
-        ' getManutBD builds a new one.
+        ' Finalizes and drops the cached object. The next getManutBD builds a new one.
+        If Not moTrataBD Is Nothing Then moTrataBD.Finaliza()
         moTrataBD = Nothing
     End Sub
     ''' <summary>Finaliza tudo no final do sistema.</summary>
