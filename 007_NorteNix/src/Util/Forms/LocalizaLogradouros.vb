@@ -73,7 +73,8 @@ Friend Class LocalizaLogradouros
             prUF1.ReadOnly = bReadOnlyMunic
             cboMunicipio.ReadOnly = bReadOnlyMunic
             If iCodLograd > 0 Then
-                txtLogradouro.Text = NorteNix.Util.Enderecos.FunEnd.ConsultaLogradouro(iCodMunic, iCodLograd, False).NomeLogradouro
+                Dim oLogr As NorteNix.Util.Enderecos.ED.LogradouroED = NorteNix.Util.Enderecos.FunEnd.ConsultaLogradouro(iCodMunic, iCodLograd, False)
+                If oLogr IsNot Nothing Then txtLogradouro.Text = oLogr.NomeLogradouro
             ElseIf Trim(sNomeLograd) <> "" Then
                 txtLogradouro.Text = sNomeLograd
             End If
