@@ -375,6 +375,11 @@ Public Class EstoqueTests
             Assert.StartsWith("CONJ. CHASSI/MONOBLOCO;FIAT;UNO MILLE FIRE;2010;IAB1C23/9BD15822AB1234567;ACEITO;N;N;1;06/03/2024;1001/1;S;SIM;08/03/2024;", linha)
             ' Its accents as written (the pt-BR locale makes the default encoding UTF-8).
             Assert.EndsWith(";PÁTIO PRINCIPAL;", linha)
+            ' Its calendar opens on a date typed past the last day the field allows (today).
+            Digita(tela, "dthAte", "31/12/2099")
+            Dim calendario = moPrograma.Dispara(Sub() Botao(Campo(tela, "dthAte"), "btnCalendario").PerformClick())
+            Assert.Equal("SelecionaData", calendario.Name)
+            moPrograma.Fecha(calendario)
         Finally
             moPrograma.Fecha(tela)
             IO.Directory.Delete(pasta, True)
