@@ -569,8 +569,8 @@ Public Class FrmEstoqueEntradaPorSucata
             With estoqueEntradaED
                 .notaFiscalEntrada = New SELTETOR.CdvEstoqueSoapWS.notaFiscalED
                 With .notaFiscalEntrada
-                    ' Needs m_notaFiscalED.pessoa and the vehicle model, its type and its brand.
-                    ' If any is missing, the Catch returns Nothing.
+                    ' Needs m_notaFiscalED.pessoa and the vehicle model and its type; the brand is
+                    ' sent when the model has one. If any is missing, the Catch returns Nothing.
                     .codCredenciado = Me.m_notaFiscalED.codCredenciado
                     .nroIntNotaFiscalSpecified = True
                     .nroIntNotaFiscal = Me.m_notaFiscalED.nroIntNotaFiscal
@@ -599,11 +599,13 @@ Public Class FrmEstoqueEntradaPorSucata
                         .tipoVeiculoED.codTipoVeiculoSpecified = True
                         .tipoVeiculoED.codTipoVeiculo = Me.m_veiVeiculoED.modelo.tipoVeiculoED.codTipoVeiculo
 
-                        .marcaED = New SELTETOR.CdvEstoqueSoapWS.marcaED
-                        With .marcaED
-                            .nroIntMarcaSpecified = True
-                            .nroIntMarca = Me.m_veiVeiculoED.modelo.marcaED.nroIntMarca
-                        End With
+                        If Not Me.m_veiVeiculoED.modelo.marcaED Is Nothing Then
+                            .marcaED = New SELTETOR.CdvEstoqueSoapWS.marcaED
+                            With .marcaED
+                                .nroIntMarcaSpecified = True
+                                .nroIntMarca = Me.m_veiVeiculoED.modelo.marcaED.nroIntMarca
+                            End With
+                        End If
 
                     End With
 
