@@ -92,7 +92,6 @@ Public Class FrmComponente
         Try
             If Not m_ComponenteED.listaComponenteExcludentes Is Nothing Then
                 Dim item As CdvComponenteWS.componenteED
-                btnSoldarenExcludente.Enabled = True
                 For Each item In m_ComponenteED.listaComponenteExcludentes
                     If Not item.pecaED Is Nothing Then
                         ' The click handler for the exclusive parts reads nroIntPeca as the
@@ -105,9 +104,12 @@ Public Class FrmComponente
                         lstExcludentes.Items.Add(item.pecaED)
                     End If
                 Next
-                ' If no entry was added (empty array, or every pecaED is Nothing), setting index 0
-                ' throws and the error goes to the handler below, with the button already enabled.
-                lstExcludentes.SelectedIndex = 0
+                ' With no entry added (empty array, or every pecaED is Nothing), the button stays
+                ' disabled and nothing is selected.
+                If lstExcludentes.Items.Count > 0 Then
+                    btnSoldarenExcludente.Enabled = True
+                    lstExcludentes.SelectedIndex = 0
+                End If
             End If
         Catch ex As Exception
             TrataErro(ex)
