@@ -327,6 +327,16 @@ Public Class HospedeiroTests
             teste = Filha(Of PRACDVDEBUG.FrmTeste)()
             Dim selecao = moPrograma.Dispara(Sub() Botao(teste, "btnLocalizarNF").PerformClick())
             Assert.IsType(Of RALDALIN.frmNotaFiscalEntradaLista)(selecao)
+            ' A supplier picked fills in its document; the document type then switched by hand drops
+            ' that supplier, as its document no longer matches.
+            Dim remetente = moPrograma.NaTela(Function()
+                                                  Dim lista = Campo(selecao, "cbRemetente").Controls.OfType(Of ComboBox).Single()
+                                                  lista.SelectedIndex = 1
+                                                  Dim antes = lista.SelectedIndex & "|" & (Campo(selecao, "txtCPFCNPJ").Text <> "")
+                                                  CType(Campo(selecao, If(CType(Campo(selecao, "rbCPF"), RadioButton).Checked, "rbCNPJ", "rbCPF")), RadioButton).Checked = True
+                                                  Return antes & "|" & lista.SelectedIndex
+                                              End Function)
+            Assert.Equal("1|True|-1", remetente)
             Dim numero = moPrograma.NaTela(Function()
                                                Botao(selecao, "btnLocalizar").PerformClick()
                                                Seleciona(Campo(selecao, "dtgNotaFiscalEntrada"), 0)
