@@ -589,9 +589,11 @@ Public Class FrmEstoqueEntradaPorSucata
             estoqueED.modeloAno.modelo.tipoVeiculoED = New CdvEstoqueSoapWS.tipoVeiculoED
             estoqueED.modeloAno.modelo.tipoVeiculoED.codTipoVeiculoSpecified = True
             estoqueED.modeloAno.modelo.tipoVeiculoED.codTipoVeiculo = m_veiVeiculoED.modelo.tipoVeiculoED.codTipoVeiculo
-            estoqueED.modeloAno.modelo.marcaED = New CdvEstoqueSoapWS.marcaED
-            estoqueED.modeloAno.modelo.marcaED.nroIntMarcaSpecified = True
-            estoqueED.modeloAno.modelo.marcaED.nroIntMarca = m_veiVeiculoED.modelo.marcaED.nroIntMarca
+            If Not m_veiVeiculoED.modelo.marcaED Is Nothing Then
+                estoqueED.modeloAno.modelo.marcaED = New CdvEstoqueSoapWS.marcaED
+                estoqueED.modeloAno.modelo.marcaED.nroIntMarcaSpecified = True
+                estoqueED.modeloAno.modelo.marcaED.nroIntMarca = m_veiVeiculoED.modelo.marcaED.nroIntMarca
+            End If
             estoqueED.modelo = New CdvEstoqueSoapWS.modeloED
             estoqueED.modelo.nroIntModeloSpecified = True
             estoqueED.modelo.nroIntModelo = m_veiVeiculoED.modelo.nroIntModelo
@@ -816,7 +818,7 @@ Public Class FrmEstoqueEntradaPorSucata
         Dim Sucata As String
         ' Fields are separated with "#", the same marker Salvar turns into line breaks.
         Sucata = "Nota Fiscal: " + m_notaFiscalED.nroNumeroInformadoCdv
-        Sucata += "#Veiculo: " + m_veiVeiculoED.modelo.marcaED.nomeMarca + "/" + m_veiVeiculoED.modelo.nomeModelo + " (" + m_veiVeiculoED.txtPlaca + ")"
+        Sucata += "#Veiculo: " + If(m_veiVeiculoED.modelo.marcaED Is Nothing, "", m_veiVeiculoED.modelo.marcaED.nomeMarca) + "/" + m_veiVeiculoED.modelo.nomeModelo + " (" + m_veiVeiculoED.txtPlaca + ")"
         Sucata += "#Cor: " + m_veiVeiculoED.txtCor
         Sucata += "#Ano: " + CStr(m_veiVeiculoED.anoModelo)
 
