@@ -26,51 +26,51 @@ Public Class VeiCarroceria
                 Dim oBanco = FunVei.getTrataBD().AbrePRBanco()
                 Try
 
-                Dim oRs = oBanco.OpenRecordSet(sSql, 4)
+                    Dim oRs = oBanco.OpenRecordSet(sSql, 4)
 
-                ' An empty table triggers one refresh of VEICarrocerias, then a single re-read.
-                If oRs.RecordCount = 0 Then
-                    oRs.CloseRSet()
-                    If Not FunVei.getTrataBD().AtualizaUmaTabela("VEICarrocerias", True) Then
-                        ' Refresh failed: no list, and the next call tries again.
-                        Return Nothing
-                    End If
-                    oRs = oBanco.OpenRecordSet(sSql, 4)
-
-                End If
-
-                If oRs.RecordCount > 0 Then
-                    moLista = New List(Of ItemDominioED)
-                    oRs.MoveFirst()
-
-                    While Not oRs.EOF
-
-                        ' Only rows with IndAtivo = 1 are kept, in CodCarr order.
-                        If oRs("IndAtivo").Value = 1 Then
-
-                            Dim oItem As ItemDominioED = New ItemDominioED
-
-                            oItem.Codigo = oRs("CodCarr").Value
-
-                            oItem.Descricao = oRs("DescrCarr").Value
-
-                            oItem.Abreviatura = oRs("AbrevCarr").Value
-
-                            oItem.Ativo = True
-
-                            moLista.Add(oItem)
+                    ' An empty table triggers one refresh of VEICarrocerias, then a single re-read.
+                    If oRs.RecordCount = 0 Then
+                        oRs.CloseRSet()
+                        If Not FunVei.getTrataBD().AtualizaUmaTabela("VEICarrocerias", True) Then
+                            ' Refresh failed: no list, and the next call tries again.
+                            Return Nothing
                         End If
+                        oRs = oBanco.OpenRecordSet(sSql, 4)
 
-                        oRs.MoveNext()
-                    End While
+                    End If
+
+                    If oRs.RecordCount > 0 Then
+                        moLista = New List(Of ItemDominioED)
+                        oRs.MoveFirst()
+
+                        While Not oRs.EOF
+
+                            ' Only rows with IndAtivo = 1 are kept, in CodCarr order.
+                            If oRs("IndAtivo").Value = 1 Then
+
+                                Dim oItem As ItemDominioED = New ItemDominioED
+
+                                oItem.Codigo = oRs("CodCarr").Value
+
+                                oItem.Descricao = oRs("DescrCarr").Value
+
+                                oItem.Abreviatura = oRs("AbrevCarr").Value
+
+                                oItem.Ativo = True
+
+                                moLista.Add(oItem)
+                            End If
+
+                            oRs.MoveNext()
+                        End While
 
 
-                End If
-                oRs.CloseRSet()
-                oRs = Nothing
+                    End If
+                    oRs.CloseRSet()
+                    oRs = Nothing
 
                 Finally
-                oBanco.CloseDB()
+                    oBanco.CloseDB()
                 End Try
 
             Catch ex As Exception

@@ -60,29 +60,29 @@ Public Class Preferencias
             objs = New Management.ManagementObjectSearcher("SELECT * FROM Win32_Printer")
             Using objs
 
-            objQuery = objs.Get()
-            Using objQuery
+                objQuery = objs.Get()
+                Using objQuery
 
-            For Each objPrinter In objQuery
-                objLocal = New PreferenciasED
-                With objLocal
-                    ' DeviceID becomes ImpNome, which is the combo's ValueMember, so the stored
-                    ' name at 482 is matched against it.
-                    .ImpNome = objPrinter("DeviceID").ToString
-                    .ImpDriver = objPrinter("DriverName").ToString
-                    .ImpPorta = objPrinter("PortName").ToString
-                    ' When WMI reports both Network and Local as True, Local wins and the printer
-                    ' is treated as not networked.
-                    If objPrinter("Network").ToString.ToUpper = "TRUE" Then
-                        .ImpRede = True
-                    End If
-                    If objPrinter("Local").ToString.ToUpper = "TRUE" Then
-                        .ImpRede = False
-                    End If
-                End With
-                Me.cboImpPadrao.AddItem(objLocal, -1)
-            Next
-            End Using
+                    For Each objPrinter In objQuery
+                        objLocal = New PreferenciasED
+                        With objLocal
+                            ' DeviceID becomes ImpNome, which is the combo's ValueMember, so the stored
+                            ' name at 482 is matched against it.
+                            .ImpNome = objPrinter("DeviceID").ToString
+                            .ImpDriver = objPrinter("DriverName").ToString
+                            .ImpPorta = objPrinter("PortName").ToString
+                            ' When WMI reports both Network and Local as True, Local wins and the printer
+                            ' is treated as not networked.
+                            If objPrinter("Network").ToString.ToUpper = "TRUE" Then
+                                .ImpRede = True
+                            End If
+                            If objPrinter("Local").ToString.ToUpper = "TRUE" Then
+                                .ImpRede = False
+                            End If
+                        End With
+                        Me.cboImpPadrao.AddItem(objLocal, -1)
+                    Next
+                End Using
             End Using
 
             ' Valor padrão

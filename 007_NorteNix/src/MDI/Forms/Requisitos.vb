@@ -20,24 +20,24 @@ Friend Class Requisitos
         Dim iTop, iLeft As Integer
 
         Using fNegrito As New Font("verdana", nTam, FontStyle.Bold), fNormal As New Font("verdana", nTam, FontStyle.Regular)
-        With e.Graphics
+            With e.Graphics
 
-            iTop = e.MarginBounds.Top
-            iLeft = e.MarginBounds.Left
+                iTop = e.MarginBounds.Top
+                iLeft = e.MarginBounds.Left
 
-            .DrawString(Me.Text, fNegrito, Brushes.Black, iLeft, iTop)
-            iTop = funNovaLinha(iTop, nTam)
-            .DrawString(tabConfigMin.Text, fNegrito, Brushes.Black, iLeft, iTop)
-            iTop = funNovaLinha(iTop, nTam)
-            .DrawString(lblConfigMin.Text, fNormal, Brushes.Black, iLeft, iTop)
-            ' Advances by the label's on-screen height, not the font size, so the recommended
-            ' heading starts below the whole multi-line minimum text.
-            iTop = funNovaLinha(iTop, lblConfigMin.Height)
-            .DrawString(tabConfigRec.Text, fNegrito, Brushes.Black, iLeft, iTop)
-            iTop = funNovaLinha(iTop, nTam)
-            .DrawString(lblConfigRec.Text, fNormal, Brushes.Black, iLeft, iTop)
+                .DrawString(Me.Text, fNegrito, Brushes.Black, iLeft, iTop)
+                iTop = funNovaLinha(iTop, nTam)
+                .DrawString(tabConfigMin.Text, fNegrito, Brushes.Black, iLeft, iTop)
+                iTop = funNovaLinha(iTop, nTam)
+                .DrawString(lblConfigMin.Text, fNormal, Brushes.Black, iLeft, iTop)
+                ' Advances by the label's on-screen height, not the font size, so the recommended
+                ' heading starts below the whole multi-line minimum text.
+                iTop = funNovaLinha(iTop, lblConfigMin.Height)
+                .DrawString(tabConfigRec.Text, fNegrito, Brushes.Black, iLeft, iTop)
+                iTop = funNovaLinha(iTop, nTam)
+                .DrawString(lblConfigRec.Text, fNormal, Brushes.Black, iLeft, iTop)
 
-        End With
+            End With
         End Using
 
     End Sub
