@@ -219,7 +219,6 @@ Public Class FrmExportarEstoque
                 ' The False argument overwrites any existing file.
                 Using sw As New StreamWriter(m_iLocalArquivo, False, Encoding.Default)
                     sw.Write(sb.ToString())
-                    sw.Close()
                 End Using
                 Aviso("Arquivo gerado com sucesso!", Me.Text, MsgBoxStyle.Information)
             Else

@@ -100,7 +100,6 @@ Public Class FrmExportarItensNFPendentes
             ' code page.
             Using sr As New StreamWriter(m_iLocalArquivo, False, System.Text.Encoding.Default)
                 sr.Write(output.ToString())
-                sr.Close()
             End Using
             CCdvGen.Aviso("Arquivo gerado com sucesso!", Me.Text, MsgBoxStyle.OkOnly)
         Catch ex As Exception

@@ -107,7 +107,6 @@ Public Class FrmExtratoSupervisaoTecnica
             ' False overwrites any existing file; Encoding.Default is the system ANSI code page.
             Using extrato As New IO.StreamWriter(m_iLocalArquivo, False, System.Text.Encoding.Default)
                 extrato.Write(str.ToString)
-                extrato.Close()
             End Using
 
             SELTETOR.CCdvGen.Aviso("Arquivo gerado com sucesso!", Text, MsgBoxStyle.OkOnly)

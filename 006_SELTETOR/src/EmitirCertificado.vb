@@ -27,7 +27,6 @@ Public Class EmitirCertificado
             Using fs As FileStream = File.Create(sCaminhoArquivo)
                 fs.Write(imageBytes, 0, imageBytes.Length)
                 fs.Flush()
-                fs.Close()
             End Using
 
             Return True
