@@ -243,8 +243,14 @@ Public Class frmPesquisaCredenciado
         Try
             ' The offset advances by one page. For example, the third click requests records
             ' starting at 150.
+            Dim iQtdAnterior As Integer = prLista.ContaItens
             miContinuacao += miQtdReg
-            Localizar()
+            Try
+                Localizar()
+            Finally
+                ' With no rows appended the offset goes back, so the next page is not skipped.
+                If prLista.ContaItens = iQtdAnterior Then miContinuacao -= miQtdReg
+            End Try
         Catch ex As Exception
             FunGen.TrataErro(ex)
         End Try
