@@ -16,6 +16,8 @@ Public Class FunGen
     Private Const LIMITE_MSGS_AMPULIETA As Integer = 20
     Private Shared msMsgAmpulieta(LIMITE_MSGS_AMPULIETA) As String
 
+    Private Declare Function DestroyIcon Lib "user32.dll" (ByVal hIcon As IntPtr) As Boolean
+
     ''' <summary>
     ''' All members are shared, and no instances are created.
     ''' </summary>
@@ -444,8 +446,15 @@ Public Class FunGen
             gr_dest.InterpolationMode = System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic
             gr_dest.DrawImage(img, rx, ry, rw, rh)
             gr_dest.Flush()
+            gr_dest.Dispose()
             ' Make an Icon from the Bitmap.
-            Return Icon.FromHandle(bm.GetHicon())
+            Dim hIcon As IntPtr = bm.GetHicon()
+            bm.Dispose()
+            Dim icoTemp As Icon = Icon.FromHandle(hIcon)
+            Dim ico As Icon = DirectCast(icoTemp.Clone(), Icon)
+            icoTemp.Dispose()
+            DestroyIcon(hIcon)
+            Return ico
 
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
@@ -459,7 +468,7 @@ Public Class FunGen
             ' A missing file gives an empty string, not an error. The whole file is read into
             ' memory before it is encoded.
             If My.Computer.FileSystem.FileExists(fileName) Then
-                Using fs As New FileStream(fileName, FileMode.Open)
+                Using fs As New FileStream(fileName, FileMode.Open, FileAccess.Read)
                     Dim bytes As Byte()
                     Dim br As BinaryReader = New BinaryReader(fs)
                     bytes = br.ReadBytes(fs.Length)
@@ -483,9 +492,9 @@ Public Class FunGen
             Dim file As Byte() = Convert.FromBase64String(codigoBinario)
             ' CreateNew throws when the file already exists, so callers must pick an unused name
             ' first. This method either returns True or throws; it never returns False.
-            Dim arquivo As New FileStream(nomeArquivo, FileMode.CreateNew)
-            arquivo.Write(file, 0, file.Length)
-            arquivo.Close()
+            Using arquivo As New FileStream(nomeArquivo, FileMode.CreateNew)
+                arquivo.Write(file, 0, file.Length)
+            End Using
             Return True
         Catch ex As Exception
             Throw New Exception(ex.Message, ex)
@@ -1187,11 +1196,13 @@ Public Class FunGen
             ' file-name part of sNomeArquivo is kept.
             sNomeArquivo = Paths.CaminhoTemporarios() & System.IO.Path.GetFileName(sNomeArquivo)
             Dim i As Integer = 1
+            Dim sExtensao As String = System.IO.Path.GetExtension(sNomeArquivo)
+            Dim sNomeBase As String = sNomeArquivo.Substring(0, sNomeArquivo.Length - sExtensao.Length)
 
             ' The name keeps changing until it is unused, because ConvertFileFromBase64 opens with
             ' CreateNew and fails on an existing file.
             While (My.Computer.FileSystem.FileExists(sNomeArquivo) = True)
-                sNomeArquivo = sNomeArquivo.Substring(0, sNomeArquivo.LastIndexOf(".") - 1) & "~" & i & sNomeArquivo.Substring(sNomeArquivo.LastIndexOf("."))
+                sNomeArquivo = sNomeBase & "~" & i & sExtensao
                 i = i + 1
             End While
 
@@ -1227,11 +1238,12 @@ Public Class FunGen
             Dim bExisteProcessoArquivo As Boolean = False
 
             ' Starting with only a file name opens the file in the application registered for its
-            ' type. With bProcessoSincrono the caller blocks until that process ends.
+            ' type. With bProcessoSincrono the caller blocks until that process ends, when a new
+            ' process was started.
             oProcess.StartInfo.FileName = sCaminhoArquivo
-            oProcess.Start()
+            Dim bIniciado As Boolean = oProcess.Start()
 
-            If bProcessoSincrono Then
+            If bProcessoSincrono AndAlso bIniciado Then
                 oProcess.WaitForExit()
             End If
         Catch ex As Exception
