@@ -216,6 +216,7 @@ Namespace Util.Habilitacao.ED
         Public Function LocalizarPorDocumento(ByVal iTipoDocumento As TipoDocumento, ByVal sNroDocumento As String, ByVal sUFDocumento As String, Optional ByVal sUFConsulta As String = "") As Boolean
             Try
                 LocalizarPorDocumento = False
+                moLista.Clear()
                 Dim oCond As New CondutorED
                 oCond.TipoConsulta = iTipoDocumento
                 oCond.NroDocumento = sNroDocumento
@@ -224,7 +225,7 @@ Namespace Util.Habilitacao.ED
                 Dim fCond As New Forms.CondutorSelecao
                 If fCond.LocalizarAutomaticamente(oCond) Then
                     LocalizarPorDocumento = True
-                    ' Appends without clearing, so results from earlier searches remain.
+                    ' The list was cleared above, so it holds only this search's results.
                     moLista.AddRange(fCond.ListaCond)
                 End If
             Catch ex As Exception
