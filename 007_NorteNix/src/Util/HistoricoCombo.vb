@@ -27,7 +27,7 @@ Namespace Util
         ''' </summary>
         Public Shared Sub AtualizaHistoricoPrCombo(ByVal chave As String, ByVal valor As String)
             Dim o As New Util.HistoricoCombo(True)
-            o.AtualizaHistorico(valor, chave)
+            o.GravaHistorico(chave, o.AtualizaHistorico(valor, chave))
             o = Nothing
         End Sub
 
@@ -44,12 +44,23 @@ Namespace Util
                         ' Placa and chassi keys run from QuantHist - 1 down to 0, and reading the
                         ' highest key first yields newest first. With QuantHist 5 the keys are 4,
                         ' 3, 2, 1, 0. Empty keys are skipped, so the list has no gaps.
-                        For i = QuantHist - 1 To 0 Step -1
+                        ' Keys above QuantHist - 1, left by a larger limit, hold the newest entries. They
+                        ' are read first, the newest QuantHist are saved again under keys 0 up, and the cleanup
+                        ' below blanks the keys from QuantHist up.
+                        Dim iTopo As Integer = QuantHist - 1
+                        Do While LeINI(sChaveHist, (iTopo + 1).ToString) <> ""
+                            iTopo = iTopo + 1
+                        Loop
+                        For i = iTopo To 0 Step -1
                             sHist = LeINI(sChaveHist, i.ToString)
-                            If sHist <> "" Then
+                            If sHist <> "" AndAlso lsHist.Count < QuantHist Then
                                 lsHist.Add(sHist)
                             End If
                         Next
+                        If iTopo >= QuantHist Then
+                            GravaHistorico(sChaveHist, New List(Of String)(lsHist))
+                        End If
+                        i = QuantHist
                     Else
                         ' Other keys run from 1 to QuantHist, and empty keys are skipped.
                         For i = 1 To QuantHist
