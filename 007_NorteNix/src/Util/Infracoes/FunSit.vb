@@ -323,7 +323,7 @@ Namespace Util.Infracoes
 
                 sSQL = "SELECT " & sCampoCod & " AS CodOrgao, " & _
                        "          " & sCampoOrgao & " AS NomeOrgao, UF " & _
-                       " FROM " & sTabela & " WHERE " & sFiltro & " ORDER BY " & sCampoOrd
+                       " FROM " & sTabela & IIf(sFiltro <> "", " WHERE " & sFiltro, "").ToString & " ORDER BY " & sCampoOrd
 
                 oRs = getTrataBD.AbrePRBanco.OpenRecordSet(sSQL, PRDatabase.dbOpenSnapshot, PRDatabase.dbFailOnError, PRDatabase.dbOptimistic)
                 nIndex = 0
