@@ -129,8 +129,8 @@ Public Class Parametros
         Get
             ' An empty string means "not fetched yet", so the lookup runs on first access only; if
             ' it returns an empty name it runs again on every access.
-            If m_sNomeJari = "" Then
-                ' CInt throws when CodJari is blank or not numeric.
+            If m_sNomeJari = "" AndAlso m_sCodJari <> "" Then
+                ' CInt throws when CodJari is not numeric.
                 m_sNomeJari = FunSit.BuscaNomeJari(CInt(m_sCodJari))
             End If
             NomeJari = m_sNomeJari
