@@ -71,6 +71,8 @@ Namespace Util.Relatorios
 
         Public Shared Sub ImprimirRpt(ByVal nomeRpt As String, ByRef sFormulas() As String, Optional ByVal bRodape As Boolean = True, Optional ByVal iOrientacao As Byte = 0, Optional ByVal bImprimirLabels As Boolean = False, Optional ByRef fForm As Object = Nothing, Optional ByVal sSelectionFormula As String = "", Optional ByRef oPreviewIn As Object = Nothing, Optional ByRef registrosBD As Object = Nothing)
             Dim frm As Object
+            Dim bListaCriada As Boolean = False
+            Dim bRegistrosAdicionados As Boolean = False
             Try
                 ' frm is late-bound, so Imprimir and its arguments are resolved only at run time.
                 frm = FunGen.getMDI.objTrataRptCrystalVbNet()
@@ -84,17 +86,27 @@ Namespace Util.Relatorios
                 If registrosBD IsNot Nothing Then
                     If moRecordSet Is Nothing Then
                         moRecordSet = New List(Of Object)
+                        bListaCriada = True
                     End If
                     moRecordSet.Add(registrosBD)
+                    bRegistrosAdicionados = True
                 End If
 
                 frm.Imprimir(nomeRpt, sFormulas, bRodape, iOrientacao, bImprimirLabels, fForm, sSelectionFormula, oPreviewIn, moRecordSet)
 
-                ' The list and flag are cleared only after Imprimir returns. If it throws, they
-                ' remain pending for the next report.
+                ' The list and flag are cleared only after Imprimir returns. If it throws, the sets
+                ' registered by SetRecordSetForNextReport remain pending for the next report, while
+                ' registrosBD is taken back out of the list.
                 moRecordSet = Nothing
                 mbPrintPreview = False
             Catch ex As Exception
+                If bRegistrosAdicionados Then
+                    If bListaCriada Then
+                        moRecordSet = Nothing
+                    ElseIf moRecordSet IsNot Nothing AndAlso moRecordSet.Count > 0 Then
+                        moRecordSet.RemoveAt(moRecordSet.Count - 1)
+                    End If
+                End If
                 Throw New Exception(ex.Message, ex)
             End Try
         End Sub
