@@ -177,7 +177,9 @@ Namespace Util.Relatorios
                     .PrintPreviewControl.Zoom = 1
                     .Text = "Visualização da Impressão de " & msTitulo
                     .ShowDialog()
+                    .Dispose()
                 End With
+                moPrintDoc.Dispose()
             Else
                 'Envia o String de Impressão para a Impressora Default
                 moPrintDoc.Print()
@@ -266,9 +268,10 @@ Namespace Util.Relatorios
                 Dim iAltOBJDataGrid As Integer = 0
                 Dim iMargemDireita As Integer = 0
 
+                miContFrame = 0
                 For Each oFrame In oFrames
+                    miContFrame += 1
                     If oFrame.Controls.Count > 0 Then
-                        miContFrame += 1
 
                         ' The first frame starts 10 units down. Later frames take the height of
                         ' the frame one step back in oFrames, since miContFrame was already
@@ -347,12 +350,12 @@ Namespace Util.Relatorios
                                         iMargemDireita = Math.Ceiling(LarguraTexto(ListaPrincipal.GetByIndex(iContKeys).Text, ListaPrincipal.GetByIndex(iContKeys).Controle.Font) / ListaPrincipal.GetByIndex(iContKeys).Width)
                                     End If
                                 Else
-                                    iMargemDireita = Math.Ceiling(LarguraTexto(ListaPrincipal.GetByIndex(iContKeys).Text, ListaPrincipal.GetByIndex(iContKeys).Controle.Font) / ((MargemDireita() - MargemEsquerda()) + ListaPrincipal.GetByIndex(iContKeys).X))
+                                    iMargemDireita = Math.Ceiling(LarguraTexto(ListaPrincipal.GetByIndex(iContKeys).Text, ListaPrincipal.GetByIndex(iContKeys).Controle.Font) / ((MargemDireita() - MargemEsquerda()) - ListaPrincipal.GetByIndex(iContKeys).X))
                                     ListaPrincipal.GetByIndex(iContKeys).Width = 0
                                     ListaPrincipal.GetByIndex(iContKeys).Truncar = False
                                 End If
                             Else
-                                iMargemDireita = Math.Round(LarguraTexto(ListaPrincipal.GetByIndex(iContKeys).Text, ListaPrincipal.GetByIndex(iContKeys).Controle.Font) / ((MargemDireita() - MargemEsquerda()) + ListaPrincipal.GetByIndex(iContKeys).X))
+                                iMargemDireita = Math.Ceiling(LarguraTexto(ListaPrincipal.GetByIndex(iContKeys).Text, ListaPrincipal.GetByIndex(iContKeys).Controle.Font) / ((MargemDireita() - MargemEsquerda()) - ListaPrincipal.GetByIndex(iContKeys).X))
                                 ListaPrincipal.GetByIndex(iContKeys).Width = 0
                                 ListaPrincipal.GetByIndex(iContKeys).Truncar = False
                             End If
@@ -794,7 +797,7 @@ Namespace Util.Relatorios
                         ' Once a titled prFrame has been passed, YFrame holds one bold line
                         ' height. It is added to the top of every later entry in the body, header
                         ' and footer until the next run resets it.
-                        If oControle.GetType.Name.ToUpper = "PRFRAME" AndAlso m_lstTituloFrames(oControle.Handle).Trim <> "" Then
+                        If oControle.GetType.Name.ToUpper = "PRFRAME" AndAlso Trim(CStr(m_lstTituloFrames(oControle.Handle))) <> "" Then
                             YFrame = AlturaTexto(m_lstTituloFrames(oControle.Handle), moFonteNegrito)
                         End If
 
@@ -806,6 +809,7 @@ Namespace Util.Relatorios
                     If miCont = .Count Then
                         miCont = 0
                         miLinhaDGV = 0
+                        mbPrimeiroSubImprimir = True
                     End If
                 End With
 
@@ -898,7 +902,7 @@ Namespace Util.Relatorios
 
                         oFieldBounds = New Rectangle(iLeft, CInt(YAtual), oPicture.Width, oPicture.Height)
 
-                        moPrint.Graphics.DrawImage(oPicture.Image, oFieldBounds)
+                        If oPicture.Image IsNot Nothing Then moPrint.Graphics.DrawImage(oPicture.Image, oFieldBounds)
 
                     ' Imprimir o conteúdo de um prDataGrid
                     Case GetType(NorteNix.Controls.Listas.prDataGrid).Name.ToUpper
@@ -1515,7 +1519,7 @@ Namespace Util.Relatorios
                             If YAtual >= MargemFinal Then Exit Sub
                         End If
 
-                        Texto = CStr(moDGV.Item(objDataGridViewCell.IndiceColuna, miLinhaDGV).Value)
+                        Texto = CStr(IIf(IsDBNull(moDGV.Item(objDataGridViewCell.IndiceColuna, miLinhaDGV).Value), "", moDGV.Item(objDataGridViewCell.IndiceColuna, miLinhaDGV).Value))
 
                         Select Case objDataGridViewCell.TipoColuna
                             Case "DATAGRIDVIEWTEXTBOXCELL", "DATAGRIDVIEWCOMBOBOXCELL"
@@ -1525,7 +1529,7 @@ Namespace Util.Relatorios
                             Case "DATAGRIDVIEWCHECKBOXCELL"
 
                                 iWidth = AlturaTexto("XXX", moDGV.Font) - 3
-                                PrintBox(objDataGridViewCell.X + 3, YAtual + 2, iWidth, iWidth, CBool(moDGV.Item(objDataGridViewCell.IndiceColuna, miLinhaDGV).Value))
+                                PrintBox(objDataGridViewCell.X + 3, YAtual + 2, iWidth, iWidth, Not IsDBNull(moDGV.Item(objDataGridViewCell.IndiceColuna, miLinhaDGV).Value) AndAlso CBool(moDGV.Item(objDataGridViewCell.IndiceColuna, miLinhaDGV).Value))
 
                         End Select
 
@@ -1858,10 +1862,12 @@ Namespace Util.Relatorios
                                     cellString = cell.Value.ToString.Replace(vbNewLine, " ")
                                 End If
 
-                                cellTextSize = CShort(LarguraTexto(cellString, New Font(moDataGrid.Font, FontStyle.Regular)))
-                                columnWidth = CShort(moColumnWidths(rowCount))
+                                Using oFonteCelula As New Font(moDataGrid.Font, FontStyle.Regular)
+                                    cellTextSize = CShort(LarguraTexto(cellString, oFonteCelula))
+                                    columnWidth = CShort(moColumnWidths(rowCount))
 
-                                cellSize = CShort(AlturaTexto(cellString, New Font(moDataGrid.Font, FontStyle.Regular)))
+                                    cellSize = CShort(AlturaTexto(cellString, oFonteCelula))
+                                End Using
                                 If columnWidth < cellTextSize Then
                                     If cellHeight <= cellSize Then
                                         Dim oTimes As Short
@@ -1961,12 +1967,14 @@ Namespace Util.Relatorios
                                         cellString = cell.Value.ToString.Replace(vbNewLine, " ")
                                     End If
 
-                                    e.Graphics.DrawString(cellString, New Font(moDataGrid.Font, FontStyle.Regular), New SolidBrush(cell.InheritedStyle.ForeColor),
-                                        New RectangleF(moColumnLefts(rowCount) + 10, yPos, moColumnWidths(rowCount), cellHeight), sf)
+                                    Using oFonteCelula As New Font(moDataGrid.Font, FontStyle.Regular), oPincelCelula As New SolidBrush(cell.InheritedStyle.ForeColor)
+                                        e.Graphics.DrawString(cellString, oFonteCelula, oPincelCelula,
+                                            New RectangleF(moColumnLefts(rowCount) + 10, yPos, moColumnWidths(rowCount), cellHeight), sf)
+                                    End Using
                                 Else
 
                                     If moColumnTypes(rowCount) Is GetType(DataGridViewButtonColumn) Then
-                                        tmpBT.Text = cell.Value.ToString
+                                        tmpBT.Text = Convert.ToString(cell.Value)
                                         tmpBT.Size = New Size(CInt(moColumnWidths(rowCount)), cellHeight)
 
                                         Dim bm As New Bitmap(tmpBT.Width, tmpBT.Height)
@@ -1986,6 +1994,8 @@ Namespace Util.Relatorios
                                         grap.FillRectangle(Brushes.White, New Rectangle(0, 0, bm.Width, bm.Height))
                                         tmpCK.DrawToBitmap(bm, New Rectangle(CInt((bm.Width - tmpCK.Width) / 2), CInt((bm.Height - tmpCK.Height) / 2), tmpCK.Width, tmpCK.Height))
                                         e.Graphics.DrawImage(bm, New Point(CInt(moColumnLefts(rowCount)), CType(yPos, Integer)))
+                                        grap.Dispose()
+                                        bm.Dispose()
 
                                     ElseIf moColumnTypes(rowCount) Is GetType(DataGridViewComboBoxColumn) Then
                                         ' The empty combo box is drawn as a picture and the value
@@ -2044,6 +2054,8 @@ Namespace Util.Relatorios
             ' Re-arms the first-page block, which rebuilds the columns and resets miRowPos, so
             ' printing the same document again starts at row 0.
             mbPrimeiroSubImprimir = True
+            miNumPag = 0
+            miMaxPag = 1
         End Sub
 
         ''' <summary>
