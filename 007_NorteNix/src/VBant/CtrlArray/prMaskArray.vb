@@ -205,6 +205,8 @@ Public Class prMaskArray
         ' KeyDown on this class is declared as an EventHandler. Subscribers receive the control's
         ' KeyEventArgs typed as EventArgs and must cast it to read the key or set Handled.
         If Not IsNothing(KeyDownEvent) Then AddHandler ctl.KeyDown, New System.Windows.Forms.KeyEventHandler(AddressOf HandleKeyDown)
+        If Not IsNothing(MouseHoverEvent) Then AddHandler ctl.MouseHover, New System.EventHandler(AddressOf HandleMouseHover)
+        If Not IsNothing(SystemColorsChangedEvent) Then AddHandler ctl.SystemColorsChanged, New System.EventHandler(AddressOf HandleSystemColorsChanged)
     End Sub
 
     '''-----------------------------------------------------------------------------
@@ -307,6 +309,28 @@ Public Class prMaskArray
     '''-----------------------------------------------------------------------------
     Private Sub HandleKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         RaiseEvent KeyDown(sender, e)
+    End Sub
+
+    '''-----------------------------------------------------------------------------
+    ''' <summary>
+    '''   Handles the mouse hover.
+    ''' </summary>
+    ''' <param name="sender">The sender.</param>
+    ''' <param name="e">The <see cref="EventArgs" /> instance containing the event data.</param>
+    '''-----------------------------------------------------------------------------
+    Private Sub HandleMouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+        RaiseEvent MouseHover(sender, e)
+    End Sub
+
+    '''-----------------------------------------------------------------------------
+    ''' <summary>
+    '''   Handles the system colors changed.
+    ''' </summary>
+    ''' <param name="sender">The sender.</param>
+    ''' <param name="e">The <see cref="EventArgs" /> instance containing the event data.</param>
+    '''-----------------------------------------------------------------------------
+    Private Sub HandleSystemColorsChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        RaiseEvent SystemColorsChanged(sender, e)
     End Sub
 
     '''-----------------------------------------------------------------------------
