@@ -602,9 +602,9 @@ Partial Class mdiPRP
         Me.Versão1000407ToolStripMenuItem.Enabled = False
         Me.Versão1000407ToolStripMenuItem.Name = "Versão1000407ToolStripMenuItem"
         Me.Versão1000407ToolStripMenuItem.Size = New System.Drawing.Size(159, 22)
-        Dim VersMajor As Integer = System.Reflection.AssemblyName.GetAssemblyName("PRPCDV.exe").Version.Major
-        Dim VersMinor As Integer = System.Reflection.AssemblyName.GetAssemblyName("PRPCDV.exe").Version.Minor
-        Dim VersBuild As Integer = System.Reflection.AssemblyName.GetAssemblyName("PRPCDV.exe").Version.Build
+        Dim VersMajor As Integer = System.Reflection.Assembly.GetExecutingAssembly().GetName().Version.Major
+        Dim VersMinor As Integer = System.Reflection.Assembly.GetExecutingAssembly().GetName().Version.Minor
+        Dim VersBuild As Integer = System.Reflection.Assembly.GetExecutingAssembly().GetName().Version.Build
         Me.Versão1000407ToolStripMenuItem.Text = "Versão " + VersMajor.ToString + "." + VersMinor.ToString("D2") + "." + VersBuild.ToString("D4")
         '
         'mdiPRP
