@@ -158,13 +158,13 @@ Public Class mdiPRP
 
             End If
 
-            ' The cursor returns to the arrow only when execution reaches this line.
-            Me.Cursor = Cursors.Arrow
-
         Catch ex As Exception
             ' The rethrow keeps the message and the original as InnerException, but callers always
             ' see the base Exception type.
             Throw New Exception(ex.Message, ex)
+        Finally
+            ' The cursor returns to the arrow on every exit, also after an early return or an error.
+            Me.Cursor = Cursors.Arrow
         End Try
     End Function
 
@@ -264,7 +264,7 @@ Public Class mdiPRP
             ' computed after the HabilitaItensMenu calls that set those items.
             mnuSeparadorRelatorioValidacao.Visible = mnuValidacaoMarcaModelo.Enabled
             mnuSeparadorValidacaoIntegracaoNFe.Visible = mnuValidacaoMarcaModelo.Enabled And mnuIntegracaoNotasFiscais.Enabled
-            mnuSeparadorIntegracaoNFeSucatasEstr.Visible = (mnuIntegracaoNotasFiscais.Enabled And mnuRelSucatasEstrangeiras.Enabled) Or (mnuValidacaoMarcaModelo.Enabled And mnuSeparadorIntegracaoNFeSucatasEstr.Enabled)
+            mnuSeparadorIntegracaoNFeSucatasEstr.Visible = (mnuIntegracaoNotasFiscais.Enabled And mnuRelSucatasEstrangeiras.Enabled) Or (mnuValidacaoMarcaModelo.Enabled And mnuRelSucatasEstrangeiras.Enabled)
 
             ' Replaces the visibility HabilitaItensMenu gave the Relatório menu. It shows when at
             ' least one of its items is enabled.
