@@ -11,6 +11,7 @@ Namespace Util.Habilitacao
         Public Function LocalizarPorDocumento(ByVal iTipoDocumento As TipoDocumento, ByVal sNroDocumento As String, ByVal sUFDocumento As String, Optional ByVal sUFConsulta As String = "") As Boolean
             Try
                 LocalizarPorDocumento = False
+                moLista.Clear()
                 Dim oCond As New ED.CondutorED
                 oCond.TipoConsulta = iTipoDocumento
                 oCond.NroDocumento = sNroDocumento
@@ -19,8 +20,7 @@ Namespace Util.Habilitacao
                 Dim fCond As New Forms.CondutorSelecao
                 If fCond.LocalizarAutomaticamente(oCond) Then
                     LocalizarPorDocumento = True
-                    ' Matches are appended and the list is never cleared here, so repeated
-                    ' searches accumulate results.
+                    ' The list was cleared above, so it holds only this search's results.
                     moLista.AddRange(fCond.ListaCond)
                 End If
             Catch ex As Exception
