@@ -206,6 +206,8 @@ Public Class prDataHoraArray
         ' change, including changes made from code.
         If Not IsNothing(ChangeEvent) Then AddHandler ctl.TextChanged, New System.EventHandler(AddressOf HandleChange)
         If Not IsNothing(KeyDownEvent) Then AddHandler ctl.KeyDown, New System.Windows.Forms.KeyEventHandler(AddressOf HandleKeyDown)
+        If Not IsNothing(MouseHoverEvent) Then AddHandler ctl.MouseHover, New System.EventHandler(AddressOf HandleMouseHover)
+        If Not IsNothing(SystemColorsChangedEvent) Then AddHandler ctl.SystemColorsChanged, New System.EventHandler(AddressOf HandleSystemColorsChanged)
         ' Invalidated uses InvalidateEventHandler while HandleInvalid takes a plain EventArgs.
         ' Visual Basic's relaxed delegate conversion allows this. Handlers of Invalid get
         ' InvalidateEventArgs typed as EventArgs and must cast it to read the invalidated
@@ -329,6 +331,28 @@ Public Class prDataHoraArray
     '''-----------------------------------------------------------------------------
     Private Sub HandleInvalid(ByVal sender As Object, ByVal e As System.EventArgs)
         RaiseEvent Invalid(sender, e)
+    End Sub
+
+    '''-----------------------------------------------------------------------------
+    ''' <summary>
+    '''   Handles the mouse hover.
+    ''' </summary>
+    ''' <param name="sender">The sender.</param>
+    ''' <param name="e">The <see cref="EventArgs" /> instance containing the event data.</param>
+    '''-----------------------------------------------------------------------------
+    Private Sub HandleMouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+        RaiseEvent MouseHover(sender, e)
+    End Sub
+
+    '''-----------------------------------------------------------------------------
+    ''' <summary>
+    '''   Handles the system colors changed.
+    ''' </summary>
+    ''' <param name="sender">The sender.</param>
+    ''' <param name="e">The <see cref="EventArgs" /> instance containing the event data.</param>
+    '''-----------------------------------------------------------------------------
+    Private Sub HandleSystemColorsChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        RaiseEvent SystemColorsChanged(sender, e)
     End Sub
 
     '''-----------------------------------------------------------------------------
