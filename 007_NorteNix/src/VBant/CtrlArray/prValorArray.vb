@@ -94,6 +94,12 @@ Public Class prValorArray
         If Not IsNothing(KeyDownEvent) Then
             AddHandler ctl.KeyDown, New System.Windows.Forms.KeyEventHandler(AddressOf HandleKeyDown)
         End If
+        If Not IsNothing(MouseHoverEvent) Then
+            AddHandler ctl.MouseHover, New System.EventHandler(AddressOf HandleMouseHover)
+        End If
+        If Not IsNothing(SystemColorsChangedEvent) Then
+            AddHandler ctl.SystemColorsChanged, New System.EventHandler(AddressOf HandleSystemColorsChanged)
+        End If
     End Sub
 
     ''' <summary>
@@ -138,6 +144,14 @@ Public Class prValorArray
 
     Private Sub HandleKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         RaiseEvent KeyDown(sender, e)
+    End Sub
+
+    Private Sub HandleMouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+        RaiseEvent MouseHover(sender, e)
+    End Sub
+
+    Private Sub HandleSystemColorsChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        RaiseEvent SystemColorsChanged(sender, e)
     End Sub
 
     ''' <summary>
