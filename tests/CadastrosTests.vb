@@ -543,6 +543,8 @@ Public Class CadastrosTests
     <Fact>
     Public Sub Job38_ValidacaoMarcaModelo_DoUsuarioNoPeriodoExportada()
         moPrograma.Entra(Operador.Credenciado)
+        ' The dealer has this report but not the foreign scraps one, so no separator is left above that item.
+        Assert.False(moPrograma.NaTela(Function() moPrograma.ItemMenu("mnuRelatorio").DropDownItems("mnuSeparadorIntegracaoNFeSucatasEstr").Available))
         Dim arquivo = IO.Path.Combine(IO.Path.GetTempPath(), "validacao" & Guid.NewGuid.ToString("N") & ".csv")
         Dim tela = moPrograma.Menu("mnuValidacaoMarcaModelo")
         Try
