@@ -76,18 +76,18 @@ Partial Public Class CCdvGen
     Public Shared Sub montaComboAno(ByRef objCombo As NorteNix.Controls.Gerais.prCombo, ByVal modeloED As SELTETOR.CdvMarcaModeloRenavamSoapWS.modeloED, Optional ByVal bAdicionarModeloAnoCredenciado As Boolean = False)
         Try
             Dim veiculoVOAdicionais As SELTETOR.CdvVeiculoSoapWS.veiculoED() = Nothing
-            Dim m As SELTETOR.CdvMarcaModeloRenavamSoapWS.MarcaModeloRenavamSoapClient
-            m = CreateWS(GetType(SELTETOR.CdvMarcaModeloRenavamSoapWS.MarcaModeloRenavamSoapClient))
+            Dim marcaModeloWS As SELTETOR.CdvMarcaModeloRenavamSoapWS.MarcaModeloRenavamSoapClient
+            marcaModeloWS = CreateWS(GetType(SELTETOR.CdvMarcaModeloRenavamSoapWS.MarcaModeloRenavamSoapClient))
 
             Dim marcaModeloRenavamED As New SELTETOR.CdvMarcaModeloRenavamSoapWS.marcaModeloRenavamED
-            Dim ma As SELTETOR.CdvMarcaModeloRenavamSoapWS.marcaModeloRenavamED()
+            Dim listaMarcaModelo As SELTETOR.CdvMarcaModeloRenavamSoapWS.marcaModeloRenavamED()
             With marcaModeloRenavamED
                 NorteNix.Util.FunGen.ClonarObjeto(.modeloED, modeloED)
             End With
-            ma = m.lista(marcaModeloRenavamED)
+            listaMarcaModelo = marcaModeloWS.lista(marcaModeloRenavamED)
             ' The combo is cleared and refilled only when the service returns a list and the
             ' additional-year list is not Nothing. Otherwise the previous years stay in place.
-            If Not ma Is Nothing Then
+            If Not listaMarcaModelo Is Nothing Then
                 If bAdicionarModeloAnoCredenciado Then
                     ' veiculoVOAdicionais is still Nothing here, so the helper receives Nothing as
                     ' its second argument.
@@ -501,13 +501,13 @@ Partial Public Class CCdvGen
             credenciadospatio = cdvPessoaSoapWS.listarPatios(credenciado)
 
             If Not credenciadospatio Is Nothing Then
-                For Each idv As CdvPessoaSoapWS.credenciadoPatioVO In credenciadospatio
+                For Each patio As CdvPessoaSoapWS.credenciadoPatioVO In credenciadospatio
 
                     objComboItem = New prComboItem
                     ' Each yard's value is its nroIntCredenciadoPatio, and its text is the
                     ' description from the service.
-                    objComboItem.Valor = idv.nroIntCredenciadoPatio
-                    objComboItem.Texto = idv.descricao
+                    objComboItem.Valor = patio.nroIntCredenciadoPatio
+                    objComboItem.Texto = patio.descricao
                     objCombo.AddItem(objComboItem, -1)
 
                 Next
@@ -534,10 +534,10 @@ Partial Public Class CCdvGen
 
     Public Shared Sub montaComboCorVeiculo(ByRef objCombo As NorteNix.Controls.Gerais.prCombo)
         Try
-            Dim m As SELTETOR.CdvVeiculoSoapWS.VeiculoSoapClient
-            m = CreateWS(GetType(SELTETOR.CdvVeiculoSoapWS.VeiculoSoapClient))
-            Dim ma As SELTETOR.CdvVeiculoSoapWS.dominioED() = m.listaCoresVeiculo()
-            If Not ma Is Nothing Then
+            Dim veiWS As SELTETOR.CdvVeiculoSoapWS.VeiculoSoapClient
+            veiWS = CreateWS(GetType(SELTETOR.CdvVeiculoSoapWS.VeiculoSoapClient))
+            Dim cores As SELTETOR.CdvVeiculoSoapWS.dominioED() = veiWS.listaCoresVeiculo()
+            If Not cores Is Nothing Then
                 ' The combo is cleared only when the colour list is not Nothing. An empty reply
                 ' from the service keeps the old colours.
                 objCombo.Clear()
@@ -546,7 +546,7 @@ Partial Public Class CCdvGen
                 ' The abbreviation serves as both text and value, so the selected value is the
                 ' abbreviation itself.
                 objCombo.ValueMember = "abreviatura"
-                objCombo.AddItem(ma)
+                objCombo.AddItem(cores)
             End If
         Catch Exc As Exception
             Throw New Exception(Exc.Message, Exc)
@@ -557,12 +557,12 @@ Partial Public Class CCdvGen
     Public Shared Sub montaComboMarca_Local(ByRef objCombo As NorteNix.Controls.Gerais.prCombo, _
                                       ByVal bAdicionaBranco As Boolean, ByVal m_codTipoVeiculo As Integer)
         Try
-            Dim x3 As SELTETOR.CdvModeloSoapWS.modeloVO() = ListasEstaticas.ListaModelos
+            Dim modelos As SELTETOR.CdvModeloSoapWS.modeloVO() = ListasEstaticas.ListaModelos
             ' When ListaModelos is Nothing the combo is left untouched, not cleared.
-            If Not x3 Is Nothing Then
+            If Not modelos Is Nothing Then
 
                 'pesquisa no array de marcas carregado na pesquisa inicial
-                Dim marcas = (From _marcas In x3 _
+                Dim marcas = (From _marcas In modelos _
                 Select New With {Key .nroIntMarca = _marcas.nroIntMarca, _
                                  Key .nomeMarca = _marcas.nomeMarca, _
                                  Key .codTipoVeiculo = _marcas.codTipoVeiculo}).Where(Function(e) e.codTipoVeiculo = m_codTipoVeiculo) _
@@ -581,19 +581,19 @@ Partial Public Class CCdvGen
     'metodo para pesquisar e retornar marcas diretamente no array de marcas carregado do banco por pesquisa do modelo 
     Public Shared Function montaListaMarca_Local(ByVal m_codTipoVeiculo As Integer) As Object()
         Try
-            Dim x3 As SELTETOR.CdvModeloSoapWS.modeloVO() = ListasEstaticas.ListaModelos
-            If Not x3 Is Nothing Then
+            Dim modelos As SELTETOR.CdvModeloSoapWS.modeloVO() = ListasEstaticas.ListaModelos
+            If Not modelos Is Nothing Then
 
                 'pesquisa no array de marcas carregado na pesquisa inicial
-                Dim x4 = (From _marcas In x3 _
+                Dim consultaMarcas = (From _marcas In modelos _
                         Select New With {Key .nroIntMarca = _marcas.nroIntMarca, _
                                          Key .nomeMarca = _marcas.nomeMarca, _
                                          Key .codTipoVeiculo = _marcas.codTipoVeiculo}).Where(Function(e) e.codTipoVeiculo = m_codTipoVeiculo) _
                                          .OrderBy(Function(e) e.nomeMarca)
-                ' x4 is a deferred query, so it is run once over
+                ' consultaMarcas is a deferred query, so it is run once over
                 ' ListasEstaticas.ListaModelos. If no row matches the vehicle type, Nothing is
                 ' returned instead of an empty array, and callers must test for it.
-                Dim marcas = x4.Distinct().ToArray()
+                Dim marcas = consultaMarcas.Distinct().ToArray()
                 If marcas.Length > 0 Then
                     Return marcas
                 Else

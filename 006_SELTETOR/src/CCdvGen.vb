@@ -380,7 +380,7 @@ Partial Public Class CCdvGen
                                           ByVal sUF As String, ByVal sLocalidade As String, _
                                           ByVal bAdicionaBranco As Boolean)
         Try
-            Dim x As List(Of NorteNix.Util.Enderecos.ED.MunicipioED)
+            Dim municipios As List(Of NorteNix.Util.Enderecos.ED.MunicipioED)
             Dim aED As NorteNix.Util.Enderecos.ED.MunicipioED
 
             objCombo.Clear()
@@ -392,8 +392,8 @@ Partial Public Class CCdvGen
             ' trimming. Otherwise the combo holds at most the blank row.
             If String.IsNullOrEmpty(sUF) = False AndAlso sUF.Trim.Length = 2 Then
 
-                x = NorteNix.Util.Enderecos.FunEnd.ListaMunicCep(sLocalidade, sUF, False, False)
-                For Each aED In x
+                municipios = NorteNix.Util.Enderecos.FunEnd.ListaMunicCep(sLocalidade, sUF, False, False)
+                For Each aED In municipios
                     objCombo.AddItem(aED, -1)
                 Next
 
@@ -410,7 +410,7 @@ Partial Public Class CCdvGen
 
     Public Shared Sub montaComboFornecedor(ByRef objCombo As prCombo, ByVal sCodCredenciado As String, _
                 ByVal bAdicionaBranco As Boolean, ByVal tpSituacao As tpSituacao, ByVal filtroCDV As Char)
-        Dim x As CdvPessoaSoapWS.pessoaED()
+        Dim fornecedores As CdvPessoaSoapWS.pessoaED()
 
         Try
             Dim proxyPessoa As CdvPessoaSoapWS.PessoaSoapClient = CreateWS(GetType(CdvPessoaSoapWS.PessoaSoapClient))
@@ -440,28 +440,28 @@ Partial Public Class CCdvGen
                     pessoaED.tpSituacao = EnumDescription(tpSituacao)
                     'seta o filtro e a ordenacao
                     pessoaED.propLista = Ordenacao
-                    x = proxyPessoa.listaFornecedoresCredenciado(pessoaED)
+                    fornecedores = proxyPessoa.listaFornecedoresCredenciado(pessoaED)
                 Case "N"c
                     Dim pessoaED As New CdvPessoaSoapWS.pessoaED
                     pessoaED.codCredenciadoCadastro = sCodCredenciado
                     pessoaED.tpSituacao = EnumDescription(tpSituacao)
                     'seta o filtro e a ordenacao
                     pessoaED.propLista = Ordenacao
-                    x = proxyPessoa.listaFornecedoresNaoCredenciados(pessoaED)
+                    fornecedores = proxyPessoa.listaFornecedoresNaoCredenciados(pessoaED)
                 Case "T"c
                     Dim pessoaED As New CdvPessoaSoapWS.pessoaED
                     pessoaED.codCredenciado = sCodCredenciado
                     pessoaED.tpSituacao = EnumDescription(tpSituacao)
                     'seta o filtro e a ordenacao
                     pessoaED.propLista = Ordenacao
-                    x = proxyPessoa.listaFornecedores(pessoaED)
+                    fornecedores = proxyPessoa.listaFornecedores(pessoaED)
                 Case Else
                     'Não retorna ninguém
             End Select
 
 
-            If x IsNot Nothing Then
-                If x.Length > 0 Then
+            If fornecedores IsNot Nothing Then
+                If fornecedores.Length > 0 Then
                     'essa consulta bloqueia que seja adicionado ao combo a si mesmo.
                     'eliminando o sujeito oculto (por consequencia ordem de se pesquisar por exclusão).
                     'se ninguém quiser se excluir, ou seja cadastrar no sistema a si mesmo, com outros perfis, a consulta
@@ -473,11 +473,11 @@ Partial Public Class CCdvGen
                     ' supplier with the same name is dropped as well. When buscaPessoaCDVLogada
                     ' returns Nothing, every supplier is added.
                     If oPessoaCDV IsNot Nothing Then
-                        Dim aPessoas = (From obj In x
+                        Dim aPessoas = (From obj In fornecedores
                                Where obj.nomePessoa <> oPessoaCDV.nomePessoa).ToArray
                         objCombo.AddItem(aPessoas)
                     Else
-                        objCombo.AddItem(x)
+                        objCombo.AddItem(fornecedores)
                     End If
 
                 End If
