@@ -205,13 +205,13 @@ Partial Public Class CCdvGen
                     ' maps to 2, and the four "baixado" forms map to 3. Any other text keeps
                     ' the codSituacao the service sent.
                     If veiResposta.descSituacao.Trim.Equals("CIRCULACAO", StringComparison.OrdinalIgnoreCase) Then
-                        veiResposta.codSituacao = 2
+                        veiResposta.codSituacao = tpSituacaoVeiculo.Circulacao
 
                     ElseIf veiResposta.descSituacao.Trim.Equals("BAIXADO", StringComparison.OrdinalIgnoreCase) Or _
                            veiResposta.descSituacao.Trim.Equals("BX NORMAL", StringComparison.OrdinalIgnoreCase) Or _
                            veiResposta.descSituacao.Trim.Equals("BX MILITAR", StringComparison.OrdinalIgnoreCase) Or _
                            veiResposta.descSituacao.Trim.Equals("BX TRANSF", StringComparison.OrdinalIgnoreCase) Then
-                        veiResposta.codSituacao = 3
+                        veiResposta.codSituacao = tpSituacaoVeiculo.Baixado
                     End If
                 End If
 
@@ -220,7 +220,7 @@ Partial Public Class CCdvGen
                 ' zero.
                 If Not bIgnoraMensagens Then
                     'Se não for crítica então força a exceção
-                    If veiResposta.codSituacao = 0 Then
+                    If veiResposta.codSituacao = tpSituacaoVeiculo.ND Then
                         Throw New Exception("Veículo em Situação Inválida.")
                     End If
 

@@ -30,7 +30,7 @@ Partial Public Class CCdvGen
                 ' form, and when the request was not already a national one. It detects a vehicle
                 ' that circulates locally but is written off nationally.
                 If Not bFrmConsultaVeiculo And Not veiPedido.dadosBIN Then
-                    If veiRespostaED.codSituacao = 2 Then    'Circulação
+                    If veiRespostaED.codSituacao = tpSituacaoVeiculo.Circulacao Then    'Circulação
                         ' The national query reuses the caller's request object. dadosBIN is
                         ' switched on only for this call and set back to False, unspecified at 39.
                         ' A caller that had dadosBINSpecified True therefore gets it back as
@@ -49,8 +49,8 @@ Partial Public Class CCdvGen
                             ' Only a written-off national status (3) overrides the local one. Any
                             ' other national result, or Nothing, leaves the local status 2 in
                             ' place.
-                            If veiRespostaED_BIN.codSituacao = 3 Then
-                                veiRespostaED.codSituacao = 3
+                            If veiRespostaED_BIN.codSituacao = tpSituacaoVeiculo.Baixado Then
+                                veiRespostaED.codSituacao = tpSituacaoVeiculo.Baixado
                             End If
                         End If
 
@@ -59,7 +59,7 @@ Partial Public Class CCdvGen
 
                 If Not bIgnoraMensagens Then
 
-                    If veiRespostaED.codSituacao = 0 Then
+                    If veiRespostaED.codSituacao = tpSituacaoVeiculo.ND Then
                         Throw New System.Exception("Veículo em Situação Inválida.")
                     ElseIf veiRespostaED.codTipo = 0 Then
                         Throw New System.Exception("O veículo não tem um tipo definido.")
@@ -98,10 +98,10 @@ Partial Public Class CCdvGen
         If Not veiResposta Is Nothing Then
             If Not veiResposta.descSituacao Is Nothing Then
                 If veiResposta.descSituacao.Equals("CIRCULACAO", StringComparison.OrdinalIgnoreCase) Then
-                    SituacaoInt = 2
+                    SituacaoInt = tpSituacaoVeiculo.Circulacao
                 ElseIf veiResposta.descSituacao.Trim.Equals("BAIXADO", StringComparison.OrdinalIgnoreCase) Or veiResposta.descSituacao.Trim.Equals("BX NORMAL", StringComparison.OrdinalIgnoreCase) _
                         Or veiResposta.descSituacao.Trim.Equals("BX MILITAR", StringComparison.OrdinalIgnoreCase) Or veiResposta.descSituacao.Trim.Equals("BX TRANSF", StringComparison.OrdinalIgnoreCase) Then
-                    SituacaoInt = 3
+                    SituacaoInt = tpSituacaoVeiculo.Baixado
                 End If
             End If
         End If
@@ -294,7 +294,7 @@ Partial Public Class CCdvGen
     Public Shared Function verificaRestricoesVeiculo(ByVal VeiculoED As CdvVeiculoSoapWS.veiculoED, ByRef sMsgAlertaRestricao As Text.StringBuilder) As tipoRestricoes()
 
         Try
-            If Not VeiculoED Is Nothing AndAlso VeiculoED.codSituacao = 3 Then   '<- Para Vistoria, não devemos tratar essa condição
+            If Not VeiculoED Is Nothing AndAlso VeiculoED.codSituacao = tpSituacaoVeiculo.Baixado Then   '<- Para Vistoria, não devemos tratar essa condição
                 Return Nothing
             End If
 

@@ -451,9 +451,9 @@ Partial Public Class CCdvGen
                 ' neither CALMETEC-authorized nor at codSituacaoVeiculo 3. Otherwise the value 3 is
                 ' set only on the returned object.
                 If mVeiculoED IsNot Nothing Then
-                    mVeiculoED.codSituacao = 3
+                    mVeiculoED.codSituacao = tpSituacaoVeiculo.Baixado
                     mVeiculoED.codSituacaoSpecified = True
-                    If (mVeiculoED.indAutorizadoCalmetec <> "S") And (mVeiculoED.codSituacaoVeiculo <> 3) Then
+                    If (mVeiculoED.indAutorizadoCalmetec <> "S") And (mVeiculoED.codSituacaoVeiculo <> tpSituacaoVeiculo.Baixado) Then
                         mVeiculoED = salvarVeiculoBaseVei(mVeiculoED, True)
                     End If
                     Return mVeiculoED

@@ -2272,7 +2272,7 @@ Public Class CdvTVGComponente
                             Me.m_VeiculoEDPlaca = CCdvGen.registraVeiculo(New CdvVeiculoSoapWS.veiculoED With {.txtPlaca = TryCast(sender, PlacaCell).Placa})
                             If m_VeiculoEDPlaca IsNot Nothing AndAlso m_VeiculoEDPlaca.modelo IsNot Nothing Then
                                 If m_VeiculoEDPlaca.modelo.tipoVeiculoED.codTipoVeiculo = m_Owner.m_codTipoVeiculo Then
-                                    If m_VeiculoEDPlaca.codSituacao = 3 Or m_VeiculoEDPlaca.codSituacao = 2 Then
+                                    If m_VeiculoEDPlaca.codSituacao = tpSituacaoVeiculo.Baixado Or m_VeiculoEDPlaca.codSituacao = tpSituacaoVeiculo.Circulacao Then
                                         If placaInformar(m_VeiculoEDPlaca) Then
                                             ErroRemover(1)
                                             ' Success ends here. Every failure path falls through

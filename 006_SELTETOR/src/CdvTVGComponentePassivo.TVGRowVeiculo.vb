@@ -231,7 +231,7 @@ Partial Public Class CdvTVGComponentePassivo
                                                 ' The certificate form opens only for situation code
                                                 ' 3 with no certificate number recorded. Its
                                                 ' returned vehicle replaces the looked-up one.
-                                                If oVeiculoRetED.codSituacao = 3 AndAlso String.IsNullOrEmpty(oVeiculoRetED.txtCertidaoBaixa) Then
+                                                If oVeiculoRetED.codSituacao = tpSituacaoVeiculo.Baixado AndAlso String.IsNullOrEmpty(oVeiculoRetED.txtCertidaoBaixa) Then
                                                     oVeiculoRetED = cadastrarCertidaoBaixa(CInt(m_VeiculoEDPlaca.nroIntVeiculo))
                                                     PreencheVeiculoED(oVeiculoRetED, m_VeiculoEDPlaca)
                                                 End If

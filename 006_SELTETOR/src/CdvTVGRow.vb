@@ -887,7 +887,7 @@ Public Class CdvTVGRow
                             ' choice accepts only a vehicle whose codSituacao is 3; any other
                             ' situation locks the dependent cells and stops here.
                             If m_iSelValue = 1 Then
-                                If oVeiculoED.codSituacao <> 3 Then
+                                If oVeiculoED.codSituacao <> tpSituacaoVeiculo.Baixado Then
                                     AddError("Veículo em situação Inválida.")
                                     travarCampos(True)
                                     Exit Sub
