@@ -585,7 +585,7 @@ Partial Public Class CdvTVGComponentePassivo
                     Me.Left = ParentCell.m_Owner.g_Columns(iCol).Left
                     ' Column 2 is the invoice column, and it is narrowed by c_ErrorTab like the
                     ' tree cell.
-                    If iCol = 2 Then 'coluna de nota fiscal
+                    If iCol = c_coluna_NF Then 'coluna de nota fiscal
                         Me.Width = ParentCell.m_Owner.g_Columns(iCol).Width - c_ErrorTab
                     Else
                         Me.Width = ParentCell.m_Owner.g_Columns(iCol).Width
@@ -655,17 +655,17 @@ Partial Public Class CdvTVGComponentePassivo
                         ' Column 1 is the barcode, limited to 20 characters with its own key
                         ' filter. Column 2 is the invoice, limited to 8 and forced to upper case.
                         ' Other columns get no length limit and use the generic change handler.
-                        If iCol = 1 Then 'coluna de Codigo Barras
+                        If iCol = colCodBarra Then 'coluna de Codigo Barras
                             Me.MaxLength = 20
                             AddHandler Me.KeyPress, AddressOf handleKeyPressCodBarras
-                        ElseIf iCol = 2 Then 'coluna de Nota Fiscal
+                        ElseIf iCol = c_coluna_NF Then 'coluna de Nota Fiscal
                             Me.MaxLength = 8
                         End If
                         m_iColuna = iCol
                         Me.BackColor = ParentCell.Parent.BackColor
-                        If iCol = 1 Then 'coluna de Codigo de Barras
+                        If iCol = colCodBarra Then 'coluna de Codigo de Barras
                             AddHandler Me.TextChanged, AddressOf handleCodBarrasChanged
-                        ElseIf iCol = 2 Then 'coluna de Nota Fiscal
+                        ElseIf iCol = c_coluna_NF Then 'coluna de Nota Fiscal
                             AddHandler Me.TextChanged, AddressOf handleNFChanged
                             Me.CharacterCasing = Windows.Forms.CharacterCasing.Upper
                         Else

@@ -423,7 +423,7 @@ Partial Public Class CdvTVGComponentePassivo
 	Private Function addColumns() As Boolean
 		Try
 			clearColumns()
-			addColumn(String.Empty, tpCodSitPecaEstoque.ND, tpIndAcoplada.Desacoplada, 20)
+			addColumn(String.Empty, tpCodSitPecaEstoque.ND, tpIndAcoplada.Desacoplada, c_ColSelecionar)
 			addColumn("Código de Barras", tpCodSitPecaEstoque.ND, tpIndAcoplada.Desacoplada,
 					  IIf(m_bCheckCodBarras, c_QtdMaxComponentes, 0))
 			addColumn("Código NF", tpCodSitPecaEstoque.ND, tpIndAcoplada.Desacoplada, 80)

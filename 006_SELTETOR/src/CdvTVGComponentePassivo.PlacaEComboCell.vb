@@ -349,7 +349,7 @@ Partial Public Class CdvTVGComponentePassivo
 
                     ' Column 4 is filled with vehicle types. A new empty tipoVeiculoED goes in
                     ' before the list from the owner.
-                    If (iCol = 4) Then
+                    If (iCol = c_coluna_TIPOVEICULO) Then
                         Dim oTipoVeiculo As New CdvTipoVeiculoSoapWS.tipoVeiculoED
                         cmb.AddItem(oTipoVeiculo, -1)
                         ' The display and value members are set before the owner's list is added,

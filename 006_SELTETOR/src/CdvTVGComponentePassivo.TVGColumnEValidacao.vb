@@ -173,7 +173,7 @@ Partial Public Class CdvTVGComponentePassivo
         Public ReadOnly Property txtNF() As String
             Get
                 If Not Me.Controls Is Nothing AndAlso Me.Controls.Count > 2 Then
-                    Return TryCast(Me.Controls(2), CdvTVGComponentePassivo.TVGRow.TextBoxCell).Valor
+                    Return TryCast(Me.Controls(c_coluna_NF), CdvTVGComponentePassivo.TVGRow.TextBoxCell).Valor
                 Else
                     Return String.Empty
                 End If
@@ -183,7 +183,7 @@ Partial Public Class CdvTVGComponentePassivo
         Public ReadOnly Property txtCodBarras() As String
             Get
                 If Not Me.Controls Is Nothing AndAlso Me.Controls.Count > 3 Then
-                    Return TryCast(Me.Controls(1), CdvTVGComponentePassivo.TVGRow.TextBoxCell).Valor
+                    Return TryCast(Me.Controls(colCodBarra), CdvTVGComponentePassivo.TVGRow.TextBoxCell).Valor
                 Else
                     Return String.Empty
                 End If
@@ -193,7 +193,7 @@ Partial Public Class CdvTVGComponentePassivo
         Public ReadOnly Property txtPlaca() As String
             Get
                 If Not Me.Controls Is Nothing AndAlso Me.Controls.Count > 3 Then
-                    Return TryCast(Me.Controls(3), CdvTVGComponentePassivo.TVGRow.PlacaTextCell).PlacaChassi
+                    Return TryCast(Me.Controls(c_coluna_PLACA), CdvTVGComponentePassivo.TVGRow.PlacaTextCell).PlacaChassi
                 Else
                     Return String.Empty
                 End If
@@ -203,7 +203,7 @@ Partial Public Class CdvTVGComponentePassivo
         Public ReadOnly Property txtAno() As String
             Get
                 If Not Me.Controls Is Nothing AndAlso Me.Controls.Count > 2 Then
-                    Return TryCast(Me.Controls(8), CdvTVGComponentePassivo.TVGRow.ComboCell).TextValue
+                    Return TryCast(Me.Controls(c_coluna_ANO), CdvTVGComponentePassivo.TVGRow.ComboCell).TextValue
                 Else
                     Return String.Empty
                 End If
@@ -337,7 +337,7 @@ Partial Public Class CdvTVGComponentePassivo
                         If g_Columns(I).isVisible = True Then
                             ' Columns 3, 5 and 8 keep their width. Grouped columns get their
                             ' position and width from their grouper through ajustaColunaAgrupada.
-                            If g_Columns(I).Coluna <> 3 And g_Columns(I).Coluna <> 8 And g_Columns(I).Coluna <> 5 And Not g_Columns(I).Agrupado Then
+                            If g_Columns(I).Coluna <> tpColuna.Placa And g_Columns(I).Coluna <> tpColuna.Ano And g_Columns(I).Coluna <> tpColuna.PesquisaModelo And Not g_Columns(I).Agrupado Then
                                 g_Columns(I).Width = Math.Floor(y * x(I) / 100)
                             End If
                             If g_Columns(I).Agrupador Then
@@ -355,7 +355,7 @@ Partial Public Class CdvTVGComponentePassivo
                         ' Rounding leftovers go to column 9, then columns 10 onward are shifted
                         ' again. For example, if the last column ends at 797 and the panel width
                         ' is 800, column 9 grows by 3.
-                        g_Columns(9).Width += soma
+                        g_Columns(tpColuna.Componente).Width += soma
                         For jb As Integer = 10 To g_Columns.Count - 1
                             If g_Columns(jb).Agrupado = False And g_Columns(jb).isVisible Then
                                 g_Columns(jb).Left = g_Columns(jb - 1).Left + g_Columns(jb - 1).Width + 2

@@ -525,7 +525,7 @@ Partial Public Class CdvTVGComponentePassivo
                         Case c_coluna_PLACA
                             Dim t As New PlacaTextCell(Me)
                             t.Visible = bLinhaFilha = False
-                        Case 5
+                        Case tpColuna.PesquisaModelo
                             Dim pb As New PesquisaBtnCell(Me)
                             pb.Visible = bLinhaFilha = False
                         Case c_coluna_TIPOVEICULO, c_coluna_MARCA, c_coluna_MODELO, c_coluna_ANO, c_coluna_COMPONENTE

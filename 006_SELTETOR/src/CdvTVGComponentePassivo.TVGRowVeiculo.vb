@@ -281,31 +281,31 @@ Partial Public Class CdvTVGComponentePassivo
                     ' A type missing from the owner's list is added as a new item. A listed type
                     ' is selected.
                     If verificaListaTipoVeiculo(m_iCodTpVeiculo) Then
-                        CType(Me.Controls(4), TVGRow.ComboCell).Value = m_iCodTpVeiculo
+                        CType(Me.Controls(c_coluna_TIPOVEICULO), TVGRow.ComboCell).Value = m_iCodTpVeiculo
                     Else
-                        CType(Me.Controls(4), TVGRow.ComboCell).AddItem(New CdvTipoVeiculoSoapWS.tipoVeiculoED() With {.codTipoVeiculo = m_iCodTpVeiculo, .codTipoVeiculoSpecified = True, .txtDescricao = VeiculoED.modelo.tipoVeiculoED.txtDescricao})
+                        CType(Me.Controls(c_coluna_TIPOVEICULO), TVGRow.ComboCell).AddItem(New CdvTipoVeiculoSoapWS.tipoVeiculoED() With {.codTipoVeiculo = m_iCodTpVeiculo, .codTipoVeiculoSpecified = True, .txtDescricao = VeiculoED.modelo.tipoVeiculoED.txtDescricao})
                     End If
-                    CType(Me.Controls(4), TVGRow.ComboCell).Travado = True
+                    CType(Me.Controls(c_coluna_TIPOVEICULO), TVGRow.ComboCell).Travado = True
 
-                    CType(Me.Controls(5), TVGRow.PesquisaBtnCell).Travado = True
+                    CType(Me.Controls(tpColuna.PesquisaModelo), TVGRow.PesquisaBtnCell).Travado = True
 
                     m_nroIntMarca = VeiculoED.modelo.marcaED.nroIntMarca
-                    CType(Me.Controls(6), TVGRow.ComboCell).Limpa(False)
-                    CType(Me.Controls(6), TVGRow.ComboCell).AddItem(New CdvMarcaSoapWS.marcaVO() With {.nomeMarca = VeiculoED.modelo.marcaED.nomeMarca, .nroIntMarca = VeiculoED.modelo.marcaED.nroIntMarca})
-                    CType(Me.Controls(6), TVGRow.ComboCell).Travado = True
+                    CType(Me.Controls(c_coluna_MARCA), TVGRow.ComboCell).Limpa(False)
+                    CType(Me.Controls(c_coluna_MARCA), TVGRow.ComboCell).AddItem(New CdvMarcaSoapWS.marcaVO() With {.nomeMarca = VeiculoED.modelo.marcaED.nomeMarca, .nroIntMarca = VeiculoED.modelo.marcaED.nroIntMarca})
+                    CType(Me.Controls(c_coluna_MARCA), TVGRow.ComboCell).Travado = True
                     m_nroIntModelo = VeiculoED.modelo.nroIntModelo
-                    CType(Me.Controls(7), TVGRow.ComboCell).Limpa(False)
-                    CType(Me.Controls(7), TVGRow.ComboCell).AddItem(New CdvModeloSoapWS.modeloVO() With {.nomeModelo = VeiculoED.modelo.nomeModelo, .nroIntModelo = VeiculoED.modelo.nroIntModelo})
-                    CType(Me.Controls(7), TVGRow.ComboCell).Travado = True
+                    CType(Me.Controls(c_coluna_MODELO), TVGRow.ComboCell).Limpa(False)
+                    CType(Me.Controls(c_coluna_MODELO), TVGRow.ComboCell).AddItem(New CdvModeloSoapWS.modeloVO() With {.nomeModelo = VeiculoED.modelo.nomeModelo, .nroIntModelo = VeiculoED.modelo.nroIntModelo})
+                    CType(Me.Controls(c_coluna_MODELO), TVGRow.ComboCell).Travado = True
 
                     ' A year of 0 means none is known. The year combo is then opened for the model
                     ' instead of being fixed and locked.
                     If VeiculoED.anoModelo > 0 Then
                         m_anoModelo = VeiculoED.anoModelo
-                        CType(Me.Controls(8), TVGRow.ComboCell).Limpa(False)
-                        CType(Me.Controls(8), TVGRow.ComboCell).addAno(CInt(VeiculoED.anoModelo))
-                        CType(Me.Controls(8), TVGRow.ComboCell).Value = VeiculoED.anoModelo
-                        CType(Me.Controls(8), TVGRow.ComboCell).Travado = True
+                        CType(Me.Controls(c_coluna_ANO), TVGRow.ComboCell).Limpa(False)
+                        CType(Me.Controls(c_coluna_ANO), TVGRow.ComboCell).addAno(CInt(VeiculoED.anoModelo))
+                        CType(Me.Controls(c_coluna_ANO), TVGRow.ComboCell).Value = VeiculoED.anoModelo
+                        CType(Me.Controls(c_coluna_ANO), TVGRow.ComboCell).Travado = True
                     Else
                         HabilitaAno(m_nroIntModelo)
                     End If
@@ -399,10 +399,10 @@ Partial Public Class CdvTVGComponentePassivo
             Try
                 ' The flag keeps the combo clears below from starting type or brand cascades.
                 m_MontandoDetalhesPlaca = True
-                CType(Me.Controls(8), TVGRow.ComboCell).Limpa(True)
-                CType(Me.Controls(7), TVGRow.ComboCell).Limpa(True)
-                CType(Me.Controls(6), TVGRow.ComboCell).Limpa(True)
-                CType(Me.Controls(4), TVGRow.ComboCell).Desmarca()
+                CType(Me.Controls(c_coluna_ANO), TVGRow.ComboCell).Limpa(True)
+                CType(Me.Controls(c_coluna_MODELO), TVGRow.ComboCell).Limpa(True)
+                CType(Me.Controls(c_coluna_MARCA), TVGRow.ComboCell).Limpa(True)
+                CType(Me.Controls(c_coluna_TIPOVEICULO), TVGRow.ComboCell).Desmarca()
                 ' The lock follows m_ExigePlaca, not the bTravar argument.
                 TravaTipoVeiculo(m_ExigePlaca)
                 m_nroIntMarca = 0
@@ -414,7 +414,7 @@ Partial Public Class CdvTVGComponentePassivo
                 ' Quantities are validated after the plate state is reset to not informed.
                 ValidaQtdeMaxInformada()
                 If Not LinhasFilhas Is Nothing Then linhasFilhasErroLimpar(LinhasFilhas)
-                CType(Me.Controls(9), TVGRow.ComboCell).Limpa(True)
+                CType(Me.Controls(c_coluna_COMPONENTE), TVGRow.ComboCell).Limpa(True)
                 linhasFilhasAtualizar(Me)
 
                 m_MontandoDetalhesPlaca = False
@@ -441,7 +441,7 @@ Partial Public Class CdvTVGComponentePassivo
         Sub HabilitaComponente(ByVal TipoVeiculoED As CdvTipoVeiculoSoapWS.tipoVeiculoED, ByVal bCargaLocal As Boolean, ByVal bIgnoraRestricaoMotor As Boolean, _
                                           ByVal bOcultaControlados As Boolean, ByVal bIgnoraRestPlaca As Boolean)
             Try
-                CType(Me.Controls(9), TVGRow.ComboCell).HabilitaComponente(True, bCargaLocal, bIgnoraRestricaoMotor, TipoVeiculoED, bOcultaControlados, bIgnoraRestPlaca)
+                CType(Me.Controls(c_coluna_COMPONENTE), TVGRow.ComboCell).HabilitaComponente(True, bCargaLocal, bIgnoraRestricaoMotor, TipoVeiculoED, bOcultaControlados, bIgnoraRestPlaca)
             Catch ex As Exception
                 Throw New System.Exception(ex.Message, ex)
             End Try
@@ -449,21 +449,21 @@ Partial Public Class CdvTVGComponentePassivo
         End Sub
         Sub HabilitaMarca(ByVal TipoVeiculoED As CdvTipoVeiculoSoapWS.tipoVeiculoED)
             Try
-                CType(Me.Controls(6), TVGRow.ComboCell).HabilitaMarca(True, TipoVeiculoED)
+                CType(Me.Controls(c_coluna_MARCA), TVGRow.ComboCell).HabilitaMarca(True, TipoVeiculoED)
             Catch ex As Exception
                 Throw New System.Exception(ex.Message, ex)
             End Try
         End Sub
         Sub HabilitaModelo(ByVal iNroIntMarca As Integer, ByVal iCodTpVeiculo As Integer)
             Try
-                CType(Me.Controls(7), TVGRow.ComboCell).HabilitaModelo(True, iNroIntMarca, iCodTpVeiculo)
+                CType(Me.Controls(c_coluna_MODELO), TVGRow.ComboCell).HabilitaModelo(True, iNroIntMarca, iCodTpVeiculo)
             Catch ex As Exception
                 Throw New System.Exception(ex.Message, ex)
             End Try
         End Sub
         Sub DesabilitaModelo()
             Try
-                CType(Me.Controls(7), TVGRow.ComboCell).HabilitaModelo(False, 0, 0)
+                CType(Me.Controls(c_coluna_MODELO), TVGRow.ComboCell).HabilitaModelo(False, 0, 0)
                 m_nroIntModelo = 0
             Catch ex As Exception
                 Throw New System.Exception(ex.Message, ex)
@@ -471,7 +471,7 @@ Partial Public Class CdvTVGComponentePassivo
         End Sub
         Sub DesabilitaMarca()
             Try
-                CType(Me.Controls(6), TVGRow.ComboCell).HabilitaMarca(False, Nothing)
+                CType(Me.Controls(c_coluna_MARCA), TVGRow.ComboCell).HabilitaMarca(False, Nothing)
                 m_nroIntMarca = 0
             Catch ex As Exception
                 Throw New System.Exception(ex.Message, ex)
@@ -479,7 +479,7 @@ Partial Public Class CdvTVGComponentePassivo
         End Sub
         Sub DesabilitaComponente()
             Try
-                CType(Me.Controls(9), TVGRow.ComboCell).HabilitaComponente(False, True, False, Nothing, False, False)
+                CType(Me.Controls(c_coluna_COMPONENTE), TVGRow.ComboCell).HabilitaComponente(False, True, False, Nothing, False, False)
                 ' Resetting the component to 0 sends the next AjustaControlesComponente to the
                 ' branch with hidden check boxes.
                 m_nroIntComponente = 0
@@ -489,39 +489,39 @@ Partial Public Class CdvTVGComponentePassivo
         End Sub
         Sub HabilitaAno(ByVal iNroIntModelo As Integer)
             Try
-                CType(Me.Controls(8), TVGRow.ComboCell).HabilitaAno(True, iNroIntModelo)
+                CType(Me.Controls(c_coluna_ANO), TVGRow.ComboCell).HabilitaAno(True, iNroIntModelo)
             Catch ex As Exception
                 Throw New System.Exception(ex.Message, ex)
             End Try
         End Sub
         Sub DesabilitaAno()
             Try
-                CType(Me.Controls(8), TVGRow.ComboCell).HabilitaAno(False, 0)
+                CType(Me.Controls(c_coluna_ANO), TVGRow.ComboCell).HabilitaAno(False, 0)
             Catch ex As Exception
                 Throw New System.Exception(ex.Message, ex)
             End Try
         End Sub
         Private Sub TravaTipoVeiculo(ByVal bTrava As Boolean)
             Try
-                CType(Me.Controls(4), TVGRow.ComboCell).Travado = bTrava
-                CType(Me.Controls(5), TVGRow.PesquisaBtnCell).Travado = bTrava
+                CType(Me.Controls(c_coluna_TIPOVEICULO), TVGRow.ComboCell).Travado = bTrava
+                CType(Me.Controls(tpColuna.PesquisaModelo), TVGRow.PesquisaBtnCell).Travado = bTrava
             Catch ex As Exception
                 Throw New System.Exception(ex.Message, ex)
             End Try
         End Sub
         Public Sub SomenteLeitura(ByVal bSomenteLeitura As Boolean)
             Try
-                CType(Me.Controls(3), TVGRow.PlacaTextCell).Enabled = Not bSomenteLeitura
-                CType(Me.Controls(4), TVGRow.ComboCell).Enabled = Not bSomenteLeitura
-                CType(Me.Controls(5), TVGRow.PesquisaBtnCell).Enabled = Not bSomenteLeitura
-                CType(Me.Controls(6), TVGRow.ComboCell).Enabled = Not bSomenteLeitura
-                CType(Me.Controls(7), TVGRow.ComboCell).Enabled = Not bSomenteLeitura
-                CType(Me.Controls(8), TVGRow.ComboCell).Enabled = Not bSomenteLeitura
-                CType(Me.Controls(9), TVGRow.ComboCell).Enabled = Not bSomenteLeitura
+                CType(Me.Controls(c_coluna_PLACA), TVGRow.PlacaTextCell).Enabled = Not bSomenteLeitura
+                CType(Me.Controls(c_coluna_TIPOVEICULO), TVGRow.ComboCell).Enabled = Not bSomenteLeitura
+                CType(Me.Controls(tpColuna.PesquisaModelo), TVGRow.PesquisaBtnCell).Enabled = Not bSomenteLeitura
+                CType(Me.Controls(c_coluna_MARCA), TVGRow.ComboCell).Enabled = Not bSomenteLeitura
+                CType(Me.Controls(c_coluna_MODELO), TVGRow.ComboCell).Enabled = Not bSomenteLeitura
+                CType(Me.Controls(c_coluna_ANO), TVGRow.ComboCell).Enabled = Not bSomenteLeitura
+                CType(Me.Controls(c_coluna_COMPONENTE), TVGRow.ComboCell).Enabled = Not bSomenteLeitura
                 ' Only the first value cell is toggled, and only when it is a value box. Any
                 ' failure here is ignored.
-                If TypeOf CType(Me.Controls(10), Object) Is TVGRow.ValueBoxCell Then
-                    CType(Me.Controls(10), TVGRow.ValueBoxCell).Enabled = Not bSomenteLeitura
+                If TypeOf Me.Controls(VALCELL_INI) Is TVGRow.ValueBoxCell Then
+                    CType(Me.Controls(VALCELL_INI), TVGRow.ValueBoxCell).Enabled = Not bSomenteLeitura
                 End If
             Catch ex As Exception
 
@@ -540,7 +540,7 @@ Partial Public Class CdvTVGComponentePassivo
                     Me.Height = Parent.Height
                     ' The plate cell is narrower than its column by c_ErrorTab. The name is made
                     ' unique with the owner's row count.
-                    Me.Width = Parent.m_Owner.g_Columns(3).Width - c_ErrorTab
+                    Me.Width = Parent.m_Owner.g_Columns(tpColuna.Placa).Width - c_ErrorTab
                     Me.Name = "PLACA" & Parent.m_Owner.ContaLinhas
                     Dim objPlacaCtrl As CtrlPlaca = New CtrlPlaca(Me)
 
