@@ -100,7 +100,7 @@ Partial Public Class CCdvGen
 
         Try
             Dim ResultHelper As Object
-            ResultHelper = CType(getManutAM.PegaAutoModulo("PRACDVRPT"), Object)
+            ResultHelper = getManutAM.PegaAutoModulo("PRACDVRPT")
             Dim objCdvPer As Permissoes.Permissao
             objCdvPer = goPermObjAcao("CDV").getPermissao("ESTOQUE", "GERARIDENTIFICACAOAC")
 
@@ -351,7 +351,7 @@ Partial Public Class CCdvGen
         Try
 
             Dim ResultHelper As Object
-            ResultHelper = CType(getManutAM.PegaAutoModulo("PRACDVRPT"), Object)
+            ResultHelper = getManutAM.PegaAutoModulo("PRACDVRPT")
 
             ' The report rows are kept in shared fields and rebuilt from empty on every call.
             m_ComponentesOrdenacao = New OrdenacaoComponenteDS()

@@ -705,7 +705,7 @@ Public Class CdvTVGBase
                         ' (m_iCtrlWidth). Calls at the same width only refresh.
                         If Me.Width <> m_iCtrlWidth Then
                             tw = g_Columns(g_Columns.Count - 1).Left + g_Columns(g_Columns.Count - 1).Width
-                            aw = Me.Width - CInt(IIf(vsbTVG.Visible, SystemInformation.VerticalScrollBarWidth, CInt(0)))
+                            aw = Me.Width - CInt(IIf(vsbTVG.Visible, SystemInformation.VerticalScrollBarWidth, 0))
                             ws = g_Columns.Count - 1
                             'Tratamento de tamanho de coluna definido para Notas Fiscais.
                             If m_CdvTVGOriginario = "CdvTVGNFItens" Then
@@ -741,7 +741,7 @@ Public Class CdvTVGBase
                             ' in0 is the gap left by rounding. A positive gap widens column ws,
                             ' which is the last column or column 7 in the invoice grid, and shifts
                             ' the columns after it. A negative gap is taken off the last column.
-                            in0 = Me.Width - CInt(IIf(vsbTVG.Visible, SystemInformation.VerticalScrollBarWidth, CInt(0))) - (g_Columns(g_Columns.Count - 1).Left + g_Columns(g_Columns.Count - 1).Width)
+                            in0 = Me.Width - CInt(IIf(vsbTVG.Visible, SystemInformation.VerticalScrollBarWidth, 0)) - (g_Columns(g_Columns.Count - 1).Left + g_Columns(g_Columns.Count - 1).Width)
                             If in0 > 0 Then
                                 g_Columns(ws).Width += in0
                                 For i As Integer = ws To g_Columns.Count - 1
