@@ -186,7 +186,6 @@ Partial Public Class CCdvGen
 
         Try
             Dim sisRestricoeSOAPWS As New SisRestricaoSoapWS.RestricaoSoapService
-            Dim VeiRestricaoED() As SisRestricaoSoapWS.restricaoED
 
             sisRestricoeSOAPWS.Url = defineEnderecoWS("vei/RestricaoSoap?wsdl", False)
 
@@ -197,9 +196,7 @@ Partial Public Class CCdvGen
                 CType(.Security, WebServices3.Xml.WSESoapHeader).MustUnderstand = False
             End With
 
-            VeiRestricaoED = sisRestricoeSOAPWS.listaCompleta(VeiRestricaoPesqED)
-
-            Return VeiRestricaoED
+            Return sisRestricoeSOAPWS.listaCompleta(VeiRestricaoPesqED)
 
         Catch ex As Exception
             ' Returning Nothing here, rather than throwing, is what lets sisConsultaRestricoesSOAP
@@ -217,7 +214,6 @@ Partial Public Class CCdvGen
     Public Shared Function sisConsultaRestricoesBIN(ByVal VeiRestricaoPesqED As SisRestricaoSoapWS.restricaoPesqED) As SisRestricaoSoapWS.restricaoBinED()
         Try
             Dim sisRestricoeSOAPWS As New SisRestricaoSoapWS.RestricaoSoapService
-            Dim VeiRestricaoBinED() As SisRestricaoSoapWS.restricaoBinED
 
             sisRestricoeSOAPWS.Url = defineEnderecoWS("vei/RestricaoSoap?wsdl", False)
 
@@ -228,9 +224,7 @@ Partial Public Class CCdvGen
                 CType(.Security, WebServices3.Xml.WSESoapHeader).MustUnderstand = False
             End With
 
-            VeiRestricaoBinED = sisRestricoeSOAPWS.listaBaseNacional(VeiRestricaoPesqED)
-
-            Return VeiRestricaoBinED
+            Return sisRestricoeSOAPWS.listaBaseNacional(VeiRestricaoPesqED)
 
         Catch ex As Exception
             ' Either national not-found message means no restrictions and gives Nothing. The
