@@ -1,4 +1,0 @@
-Partial Class FrmNotaFiscalConsulta
-    Inherits System.Windows.Forms.Form
-
-End Class
