@@ -131,7 +131,7 @@ Public Class FrmComponenteAdicionalLista
             If Not m_pecaED Is Nothing AndAlso m_bHasChange Then
                 Dim pPecaED As SELTETOR.CdvComponenteSoapWS.pecaED
                 Dim arrPecaED As SELTETOR.CdvComponenteSoapWS.tipoVeiculoED()
-                Dim pPecaDiatopico As SELTETOR.CdvComponenteSoapWS.pecaED
+                Dim pPecaOriginaria As SELTETOR.CdvComponenteSoapWS.pecaED
                 componenteSERVER = SELTETOR.CCdvGen.CreateWS(GetType(SELTETOR.CdvComponenteSoapWS.ComponenteSoapClient))
                 ' The component service uses its own proxy classes, so the part number is copied
                 ' into a new pecaED of that type.
@@ -160,7 +160,7 @@ Public Class FrmComponenteAdicionalLista
                     arrPecaED(0) = New SELTETOR.CdvComponenteSoapWS.tipoVeiculoED
                 End If
 
-                pPecaDiatopico = New SELTETOR.CdvComponenteSoapWS.pecaED With {
+                pPecaOriginaria = New SELTETOR.CdvComponenteSoapWS.pecaED With {
                        .nroIntPecaSpecified = True,
                        .nroIntPeca = 158,
                        .nomeReduzido = "CONJ. CHASSI/MONOBLOCO"}
@@ -171,16 +171,16 @@ Public Class FrmComponenteAdicionalLista
                     pPecaED.nroIntPecaOrigem = cboOriginaria.Value
                     pPecaED.nroIntPecaOrigemSpecified = True
 
-                    pPecaDiatopico.nroIntPeca = cboOriginaria.Value
-                    pPecaDiatopico.nroIntPecaSpecified = True
-                    pPecaDiatopico.nomeReduzido = cboOriginaria.Text.ToUpper
+                    pPecaOriginaria.nroIntPeca = cboOriginaria.Value
+                    pPecaOriginaria.nroIntPecaSpecified = True
+                    pPecaOriginaria.nomeReduzido = cboOriginaria.Text.ToUpper
                 End If
 
                 'OG 437
                 PrOkCancelarAjuda.OKText = "Aguarde..."
                 PrOkCancelarAjuda.OKEnabled = False
 
-                Dim frmConferencia As New SELTETOR.FrmComponenteAdicaoConferencia(pPecaED, pPecaDiatopico, arrPecaED)
+                Dim frmConferencia As New SELTETOR.FrmComponenteAdicaoConferencia(pPecaED, pPecaOriginaria, arrPecaED)
                 frmConferencia.ShowDialog(Me)
 
                 ' The service is called only when the confirmation dialog sets Prosseguir.

@@ -72,8 +72,8 @@ Public Class FrmDocOrigemAnexar
             notaFiscalItemPlacaChassi = lista.ToArray()
         Else
             'adicionarImagemCRLV ou adicionarImagemSucata
-            Dim PS As CdvNotaFiscalSoapWS.NotaFiscalSoapClient = CCdvGen.CreateWS(GetType(CdvNotaFiscalSoapWS.NotaFiscalSoapClient))
-            notaFiscalItemPlacaChassi = PS.listaPlacaChassisNotaFiscal(notaFiscalEd.nroIntNotaFiscal)
+            Dim notaFiscalRN As CdvNotaFiscalSoapWS.NotaFiscalSoapClient = CCdvGen.CreateWS(GetType(CdvNotaFiscalSoapWS.NotaFiscalSoapClient))
+            notaFiscalItemPlacaChassi = notaFiscalRN.listaPlacaChassisNotaFiscal(notaFiscalEd.nroIntNotaFiscal)
         End If
     End Sub
 
@@ -266,8 +266,8 @@ Public Class FrmDocOrigemAnexar
         Dim bytes() As Byte = IO.File.ReadAllBytes(caminhoArquivo)
         Dim arquivo64base As String = Convert.ToBase64String(bytes)
 
-        Dim PS As CdvNotaFiscalSoapWS.NotaFiscalSoapClient = CCdvGen.CreateWS(GetType(CdvNotaFiscalSoapWS.NotaFiscalSoapClient))
-        nroIntVpd = PS.adicionaDocumento(arquivo64base, IO.Path.GetFileName(caminhoArquivo), CStr(e.Argument), nroIntNotaFiscalItem, tipoOrigem)
+        Dim notaFiscalRN As CdvNotaFiscalSoapWS.NotaFiscalSoapClient = CCdvGen.CreateWS(GetType(CdvNotaFiscalSoapWS.NotaFiscalSoapClient))
+        nroIntVpd = notaFiscalRN.adicionaDocumento(arquivo64base, IO.Path.GetFileName(caminhoArquivo), CStr(e.Argument), nroIntNotaFiscalItem, tipoOrigem)
     End Sub
 
     ''' <summary>

@@ -427,18 +427,18 @@ Partial Public Class FrmEstoqueLista
 
     Private Sub DimensionarPaineis(Optional ByVal bMaisFiltros As Boolean = False, Optional ByVal bClick As Boolean = False)
 
-        Dim iPosicaoTeste As Integer
+        Dim iTopoPesquisa As Integer
 
         If SELTETOR.CCdvGen.CDVLogado Then
             ' A logged-in user gets the search tab 5 px below the credentialed panel. Otherwise
             ' the tab takes the panel's position.
-            iPosicaoTeste = Me.pnCredenciado.Location.Y + Me.pnCredenciado.Height + 5
+            iTopoPesquisa = Me.pnCredenciado.Location.Y + Me.pnCredenciado.Height + 5
         Else
-            iPosicaoTeste = Me.pnCredenciado.Location.Y
+            iTopoPesquisa = Me.pnCredenciado.Location.Y
         End If
  
 
-        Me.tabPesquisa.Location = New Point(Me.pnCredenciado.Location.X, iPosicaoTeste)
+        Me.tabPesquisa.Location = New Point(Me.pnCredenciado.Location.X, iTopoPesquisa)
         Me.CdvVeiculo.Location = New Point(Me.CdvVeiculo.Location.X, Me.gbEstoque.Location.Y + Me.gbEstoque.Height + 5)
 
         Me.gbOutrasOpcoes.Location = New Point(Me.CdvFornecedor.Location.X, Me.CdvFornecedor.Location.Y + Me.CdvFornecedor.Height + 3)
@@ -892,13 +892,13 @@ Partial Public Class FrmEstoqueLista
             SELTETOR.CCdvGen.validaDataPeriodo(dhEstoquePeriodoEntrada, dhEstoqueAte, prValidacao, True)
 
             'Validação para impedir intervalo entre Inclusão de nota e o Periodo de nota de saída na montagem
-            Dim auxEmptyDthPeriodoSaidaAte As Boolean = Not String.IsNullOrEmpty(dthPeriodoSaidaDe.Text)
+            Dim bPeriodoSaidaInformado As Boolean = Not String.IsNullOrEmpty(dthPeriodoSaidaDe.Text)
 
             Dim validationOK As Boolean = SELTETOR.CCdvGen.validaDataPeriodo(dthPeriodoSaidaDe, dthPeriodoSaidaAte, prValidacao, True)
 
             ' A valid outgoing-period filter forces the "baixado" combo to index 0, overriding the
             ' user's choice.
-            If auxEmptyDthPeriodoSaidaAte And validationOK Then
+            If bPeriodoSaidaInformado And validationOK Then
                 cbNFVBaixado.SelectedIndex = 0
             End If
 

@@ -450,7 +450,7 @@ Public Class FrmItensNotaFiscalRetorno
         End Try
     End Sub
 
-    Private Sub FrmNotaFiscalSaida2_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+    Private Sub FrmItensNotaFiscalRetorno_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
     End Sub
 
     ''' <summary>

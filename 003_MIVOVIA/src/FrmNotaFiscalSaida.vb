@@ -1131,7 +1131,7 @@ Public Class FrmNotaFiscalSaida
 
     End Sub
 
-    Private Sub FrmNotaFiscalSaida2_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+    Private Sub FrmNotaFiscalSaida_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         ' Runs on every activation, including when a child dialog closes, so the grid cell is
         ' repositioned and put into edit each time: the code cell of the last list item. (Under
         ' Mono, moving onto the blank row adds empty items to the list, which Salvar then refuses.)

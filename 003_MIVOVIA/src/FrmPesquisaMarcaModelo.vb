@@ -44,8 +44,8 @@ Public Class FrmPesquisaMarcaModelo
 #Region "funções auxiliares"
     Private Sub Localizar(ByVal bMais As Boolean)
         Try
-            Dim EDW As New SELTETOR.CdvModeloSoapWS.modeloED
-            Dim NWS As SELTETOR.CdvModeloSoapWS.ModeloSoapClient = SELTETOR.CCdvGen.CreateWS(GetType(SELTETOR.CdvModeloSoapWS.ModeloSoapClient))
+            Dim filtroED As New SELTETOR.CdvModeloSoapWS.modeloED
+            Dim modeloRN As SELTETOR.CdvModeloSoapWS.ModeloSoapClient = SELTETOR.CCdvGen.CreateWS(GetType(SELTETOR.CdvModeloSoapWS.ModeloSoapClient))
 
 
             If Not bMais Then
@@ -60,15 +60,15 @@ Public Class FrmPesquisaMarcaModelo
             Dim sb As New Text.StringBuilder
 
             If rbContem.Checked Then
-                EDW.comecaCom = False
+                filtroED.comecaCom = False
             ElseIf rbComeca.Checked Then
-                EDW.comecaCom = True
+                filtroED.comecaCom = True
             End If
 
             ' A blank or whitespace-only name leaves nomeModelo unset and clears the criteria
             ' message.
             If Not String.IsNullOrEmpty(txtNomeModelo.Text.Trim) Then
-                EDW.nomeModelo = txtNomeModelo.Text.Trim
+                filtroED.nomeModelo = txtNomeModelo.Text.Trim
                 sb.Append("Pesquisa: ")
                 sb.Append(txtNomeModelo.Text.Trim)
                 sb.AppendLine()
@@ -79,8 +79,8 @@ Public Class FrmPesquisaMarcaModelo
 
             ' The same propLista object is shared across calls, so the inicio advanced below
             ' becomes the start of the next Mais request.
-            EDW.propLista = mPropLista
-            Dim lista() As SELTETOR.CdvModeloSoapWS.modeloED = NWS.lista(EDW)
+            filtroED.propLista = mPropLista
+            Dim lista() As SELTETOR.CdvModeloSoapWS.modeloED = modeloRN.lista(filtroED)
             'Se nenhum elemento retornado, mostra ‘Mais...’ desabilitado
 
             If lista IsNot Nothing AndAlso lista.Length > 0 Then
