@@ -1,5 +1,3 @@
-Imports WorkBook = SELTETOR.CdvEstoqueSoapWS
-
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class FrmEstoqueListaRT
     Inherits System.Windows.Forms.Form
@@ -49,11 +47,7 @@ Partial Public Class FrmEstoqueListaRT
     Friend WithEvents cbInaptas As NorteNix.Controls.Gerais.prCombo
 
     Private mEstoqueRN As SELTETOR.CdvEstoqueSoapWS.EstoqueSoapClient
-    ''' <summary>
-    ''' WorkBook is only an alias of SELTETOR.CdvEstoqueSoapWS, so propLista comes from the same
-    ''' service namespace as the client above.
-    ''' </summary>
-    Private mPropLista As WorkBook.propLista
+    Private mPropLista As SELTETOR.CdvEstoqueSoapWS.propLista
 
     Public Event clickMaisFiltros As clickMaisFiltrosEventHandler
 
