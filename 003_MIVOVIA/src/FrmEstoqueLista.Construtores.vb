@@ -41,7 +41,7 @@ Partial Public Class FrmEstoqueLista
         Try
             ' Chamada necessária para o designer.
             InitializeComponent()
-            CType(dtgEstoque, ScrollableControl).AutoScroll = True
+            dtgEstoque.AutoScroll = True
             'inicializa RNs
             mEstoqueRN = CCdvGen.CreateWS(GetType(CdvEstoqueSoapWS.EstoqueSoapClient))
 
@@ -150,7 +150,7 @@ Partial Public Class FrmEstoqueLista
         Me.New()
         ' Me.New() has already turned AutoScroll on, so picker mode must switch it off after that
         ' call.
-        CType(dtgEstoque, ScrollableControl).AutoScroll = False
+        dtgEstoque.AutoScroll = False
         Try
             ' Picker mode must be set before ShowForm so the grid behaves as a dialog. The edit,
             ' delete, write-off, assembly and similar actions are hidden below.

@@ -195,9 +195,9 @@ Public Class frmNotaFiscalEntrada
             If mTipoTela = tpAcaoTela.Consulta Then ' tela consulta
                 ' Example: code "A1", number 123 and series 1 give "Detalhes Nota Fiscal Compra
                 ' [A1 - 123/1]".
-                Me.Text = String.Format("Detalhes Nota Fiscal Compra [{0}]", CStr(mNotaFiscalED.nroNumeroInformadoCdv.ToString & " - " & mNotaFiscalED.nroNumero.ToString & "/" & mNotaFiscalED.nroSerie.ToString))
+                Me.Text = String.Format("Detalhes Nota Fiscal Compra [{0}]", mNotaFiscalED.nroNumeroInformadoCdv.ToString & " - " & mNotaFiscalED.nroNumero.ToString & "/" & mNotaFiscalED.nroSerie.ToString)
             ElseIf mTipoTela = tpAcaoTela.Edicao Then
-                Me.Text = String.Format("Editar Nota Fiscal Compra [{0}]", CStr(mNotaFiscalED.nroNumeroInformadoCdv.ToString & " - " & mNotaFiscalED.nroNumero.ToString & "/" & mNotaFiscalED.nroSerie.ToString))
+                Me.Text = String.Format("Editar Nota Fiscal Compra [{0}]", mNotaFiscalED.nroNumeroInformadoCdv.ToString & " - " & mNotaFiscalED.nroNumero.ToString & "/" & mNotaFiscalED.nroSerie.ToString)
             End If
 
             If mTipoTela = tpAcaoTela.Consulta Or mTipoTela = tpAcaoTela.Edicao Then
