@@ -80,7 +80,7 @@ Public Class FrmConfirmaAvaliacao
                         ' Only a situation code of 1 counts as accepted. Any other code on an
                         ' eligible item sets itensNaoAceitos for the message shown when nothing is
                         ' sent.
-                        If itemED.codSitPecaEstoque = 1 Then
+                        If itemED.codSitPecaEstoque = tpCodSitPecaEstoque.Aceito Then
                             If mTpTela = tpAvaliacaoEstoque.AvaliacaoRT OrElse (mTpTela = tpAvaliacaoEstoque.Recondicionar AndAlso itemED.indAptaReposicao = "N") Then
                                 If listaAlteracoes Is Nothing Then
                                     ReDim listaAlteracoes(0)

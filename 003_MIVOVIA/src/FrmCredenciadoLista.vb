@@ -166,7 +166,7 @@ Public Class FrmCredenciadoLista
 
     Public Sub alteraDtBloqueio()
         Try
-            mFrmAlteraData = New FrmAlteraData(listaEstoqueSelecionado(), CType(1, tpAlteracaoCredenciado))
+            mFrmAlteraData = New FrmAlteraData(listaEstoqueSelecionado(), tpAlteracaoCredenciado.DtBloqueio)
             If Not (Me.mFrmAlteraData.IsDisposed) Then
                 ShowForm(Me.mFrmAlteraData, True)
             Else
@@ -179,7 +179,7 @@ Public Class FrmCredenciadoLista
 
     Public Sub alteraDtExigePlaca()
         Try
-            mFrmAlteraData = New FrmAlteraData(listaEstoqueSelecionado(), CType(2, tpAlteracaoCredenciado))
+            mFrmAlteraData = New FrmAlteraData(listaEstoqueSelecionado(), tpAlteracaoCredenciado.ExigePlaca)
             If Not (Me.mFrmAlteraData.IsDisposed) Then
                 ShowForm(Me.mFrmAlteraData, True)
             Else
@@ -192,7 +192,7 @@ Public Class FrmCredenciadoLista
 
     Public Sub alteraDtExigeCertidao()
         Try
-            mFrmAlteraData = New FrmAlteraData(listaEstoqueSelecionado(), CType(3, tpAlteracaoCredenciado))
+            mFrmAlteraData = New FrmAlteraData(listaEstoqueSelecionado(), tpAlteracaoCredenciado.ExigeCertidao)
             If Not (Me.mFrmAlteraData.IsDisposed) Then
                 ShowForm(Me.mFrmAlteraData, True)
             Else

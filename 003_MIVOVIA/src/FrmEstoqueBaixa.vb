@@ -198,11 +198,11 @@ Public Class FrmEstoqueBaixa
             End If
 
             ' Situation codes outside 1 to 3 leave the field blank.
-            If Me.mEstoqueED.codSitPecaEstoque = 1 Then
+            If Me.mEstoqueED.codSitPecaEstoque = tpCodSitPecaEstoque.Aceito Then
                 Me.txtSituacaoEstoque.Text = "Aceito"
-            ElseIf Me.mEstoqueED.codSitPecaEstoque = 2 Then
+            ElseIf Me.mEstoqueED.codSitPecaEstoque = tpCodSitPecaEstoque.NaoAceito Then
                 Me.txtSituacaoEstoque.Text = "Não Aceito"
-            ElseIf Me.mEstoqueED.codSitPecaEstoque = 3 Then
+            ElseIf Me.mEstoqueED.codSitPecaEstoque = tpCodSitPecaEstoque.Inservivel Then
                 Me.txtSituacaoEstoque.Text = "Inservível"
             End If
 

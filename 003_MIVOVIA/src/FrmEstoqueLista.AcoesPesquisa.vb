@@ -235,7 +235,7 @@ Partial Public Class FrmEstoqueLista
                             ' 2 is written to every selected item regardless of its current
                             ' situation.
                             Dim estoqueED As CdvEstoqueSoapWS.estoqueED = mEstoqueRN.consulta(New CdvEstoqueSoapWS.estoqueED With {.nroIntEstoqueSpecified = True, .nroIntEstoque = itemEstoque.nroIntEstoque})
-                            estoqueED.codSitPecaEstoque = 2
+                            estoqueED.codSitPecaEstoque = tpCodSitPecaEstoque.NaoAceito
                             mEstoqueRN.alteraEstoque(estoqueED)
                         Next
 

@@ -41,7 +41,7 @@ Partial Public Class FrmEstoqueLista
                 ' tem filhos ou esta acoplada (nao eh edicao de componente)
                 Dim bTemFilhos = oItem.componenteTemFilhos
 
-                Dim bSituacaoSaida = oItem.codSitPecaEstoque = 3
+                Dim bSituacaoSaida = oItem.codSitPecaEstoque = tpCodSitPecaEstoque.Inservivel
 
 
                 Dim sNomeComponente As String = Trim(RetornaNomeComponente(oItem.nomeReduzido))

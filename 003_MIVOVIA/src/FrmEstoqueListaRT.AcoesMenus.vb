@@ -285,7 +285,7 @@ Partial Public Class FrmEstoqueListaRT
 
                         Dim estoqueSelecionadoED = TryCast(Me.dtgEstoque.ItemED(selecionado.GetValue(iCont)), SELTETOR.CdvEstoqueSoapWS.estoqueVO)
 
-                        If estoqueSelecionadoED.codSitPecaEstoque = 1 Then
+                        If estoqueSelecionadoED.codSitPecaEstoque = tpCodSitPecaEstoque.Aceito Then
                             If String.IsNullOrEmpty(estoqueSelecionadoED.nroRgRT) Then
 
                                 ' The array grows by one element per accepted item. ReDim (0)

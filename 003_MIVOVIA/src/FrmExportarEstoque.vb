@@ -184,7 +184,7 @@ Public Class FrmExportarEstoque
 
                         ' Only code 1 counts as accepted; any other value is written as not
                         ' accepted.
-                        If oEstoque.codSitPeca = 1 Then
+                        If oEstoque.codSitPeca = tpCodSitPecaEstoque.Aceito Then
                             sb.Append("ACEITO;")
                         Else
                             sb.Append("NÃO ACEITO;")
