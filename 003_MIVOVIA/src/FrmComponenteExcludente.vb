@@ -195,7 +195,7 @@ Public Class FrmComponenteExcludente
         End Try
     End Sub
 
-    Private Sub lstTiposVeiculoNaoComponentizado_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstComponentes.DoubleClick
+    Private Sub lstComponentes_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstComponentes.DoubleClick
         Try
             If lstComponentes.SelectedItems.Count > 0 Then
                 adicionar(lstComponentes.SelectedItem, True)

@@ -177,7 +177,7 @@ Public Class FrmConfirmaAvaliacao
         End Try
     End Function
 
-    Private Sub btnDesmontar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnConfirmar.Click
+    Private Sub btnConfirmar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnConfirmar.Click
         Try
             If Not String.IsNullOrEmpty(cbStatusAvaliacao.Value) Then
                 Validar(cbStatusAvaliacao.Value)

@@ -50,7 +50,7 @@ Public Class FrmDocOrigemLista
 
     End Sub
 
-    Private Sub FrmListarAnexos_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
+    Private Sub FrmDocOrigemLista_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
 
         ' "F" selects CPF. Any other value selects CNPJ.
         If notaFiscalAtual.pessoa.tpPessoa = "F" Then

@@ -285,7 +285,7 @@ Public Class FrmEstoqueEntradaPorComponente
 
 #End Region
 
-    Private Sub FrmComponentePassivo_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseWheel
+    Private Sub FrmEstoqueEntradaPorComponente_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseWheel
         Try
             CdvComponentePassivo.MouseWheelHandler(sender, e)
         Catch ex As Exception

@@ -147,7 +147,7 @@ Partial Public Class FrmEstoqueListaRT
         End Try
     End Sub
 
-    Private Sub cbMarcarTodos_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkMarcarTodos.CheckedChanged
+    Private Sub chkMarcarTodos_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkMarcarTodos.CheckedChanged
         ' With nothing listed the box unchecks itself. Setting the same value again raises no
         ' further CheckedChanged, so this does not loop.
         If dtgEstoque.ContaItens = 0 Then

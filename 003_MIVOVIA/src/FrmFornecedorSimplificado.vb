@@ -286,7 +286,7 @@ Public Class FrmFornecedorSimplificado
         End Try
     End Sub
 
-    Private Sub frmRemetente_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Leave
+    Private Sub FrmFornecedorSimplificado_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Leave
         Try
             copiarEDPessoa()
         Catch ex As Exception

@@ -319,7 +319,7 @@ Public Class FrmGrupo
     ''' as selected when their type is picked again. A value of zero or less leaves both lists
     ''' empty.
     ''' </summary>
-    Private Sub CdvVeiculo_TrocaTipoVeiculo(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboTipoVeiculo.TextChanged
+    Private Sub cboTipoVeiculo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboTipoVeiculo.TextChanged
         Try
             lstComponentesDisponiveis.Items.Clear()
             lstComponentesGrupo.Items.Clear()
@@ -509,7 +509,7 @@ Public Class FrmGrupo
         End Try
     End Sub
 
-    Private Sub prOk_OKClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrOkCancelarAjuda.OKClick
+    Private Sub PrOkCancelarAjuda_OKClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrOkCancelarAjuda.OKClick
         Try
             If m_bHasChange Then
                 ' With no pending change the form closes without saving. Otherwise it closes only

@@ -301,7 +301,7 @@ Public Class FrmGrupoLista
     End Sub
 
     '
-    Private Sub cboTipoVeiculo_TrocaTipoVeiculo(ByVal sender As Object, ByVal e As EventArgs) Handles cboTipoVeiculo.TextChanged
+    Private Sub cboTipoVeiculo_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cboTipoVeiculo.TextChanged
         ' Components are listed per vehicle type, so the component filter is only open after a
         ' type is chosen. With no type it is cleared and locked so an old component is not sent as
         ' a filter.

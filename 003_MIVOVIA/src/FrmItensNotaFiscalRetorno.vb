@@ -356,7 +356,7 @@ Public Class FrmItensNotaFiscalRetorno
     ''' <summary>
     ''' Enables Details whenever the binding source has a current item after a click.
     ''' </summary>
-    Private Sub dtgNotaFiscal_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgItensNfSaida.CellContentClick
+    Private Sub dtgItensNfSaida_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgItensNfSaida.CellContentClick
         Try
             Dim estoqueED As SELTETOR.CdvEstoqueSoapWS.estoqueED = mBindingSource.Current
             If Not estoqueED Is Nothing Then
@@ -369,7 +369,7 @@ Public Class FrmItensNotaFiscalRetorno
         End Try
     End Sub
 
-    Private Sub dtgNotaFiscal_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dtgItensNfSaida.CellFormatting
+    Private Sub dtgItensNfSaida_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dtgItensNfSaida.CellFormatting
         Try
             ' Keeps the index inside the list before it is read.
             If e.RowIndex < mBindingSource.List.Count Then

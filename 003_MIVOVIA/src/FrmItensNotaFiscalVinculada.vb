@@ -237,7 +237,7 @@ Public Class FrmItensNotaFiscalVinculada
 
 #Region " dtgNotaFiscal "
 
-    Private Sub dtgNotaFiscal_CellFormatting(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dtgItensNfSaida.CellFormatting
+    Private Sub dtgItensNfSaida_CellFormatting(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles dtgItensNfSaida.CellFormatting
         Try
             ' Rows past the end of the list have no item to format.
             If e.RowIndex < mBindingSource.List.Count Then

@@ -91,7 +91,7 @@ Public Class FrmMarcaModeloRenavamEditar
         End Try
     End Sub
 
-    Private Sub btnNovoModelo_Click(ByVal Sender As Object, ByVal e As System.EventArgs) Handles btnNovoModeloGenerico.Click
+    Private Sub btnNovoModeloGenerico_Click(ByVal Sender As Object, ByVal e As System.EventArgs) Handles btnNovoModeloGenerico.Click
         Try
             oFormModeloGenerico = New FrmModeloGenerico
             NorteNix.Util.FunGen.ShowForm(oFormModeloGenerico, True)
@@ -100,7 +100,7 @@ Public Class FrmMarcaModeloRenavamEditar
         End Try
     End Sub
 
-    Private Sub btnEditarModelo_Click(ByVal Sender As Object, ByVal e As System.EventArgs) Handles btnEditarModeloGenerico.Click
+    Private Sub btnEditarModeloGenerico_Click(ByVal Sender As Object, ByVal e As System.EventArgs) Handles btnEditarModeloGenerico.Click
         Try
             If cbModeloGenerico.SelectedItem Is Nothing Then
                 NorteNix.Util.FunGen.Aviso("Nenhum modelo genérico selecionado.", Me.cbModeloGenerico)
@@ -113,7 +113,7 @@ Public Class FrmMarcaModeloRenavamEditar
         End Try
     End Sub
 
-    Private Sub btnLimparModelo_Click(ByVal Sender As Object, ByVal e As System.EventArgs) Handles btnLimparModeloGenerico.Click
+    Private Sub btnLimparModeloGenerico_Click(ByVal Sender As Object, ByVal e As System.EventArgs) Handles btnLimparModeloGenerico.Click
         Try
             cbModeloGenerico.SelectedIndex = -1
         Catch ex As Exception

@@ -165,7 +165,7 @@ Public Class FrmModeloGenericoLista
    End Sub
    '-------------------------------------------------------------------------------------
 #Region "CONTROLES - DATAGRID"
-   Private Sub dtgMarcaModeloRenavam_BotaoLimparClick(ByVal sender As System.Object, ByVal e As NorteNix.Controls.Listas.prDataGrid.BotaoLimparClickEventArgs) Handles dtgModeloGenerico.BotaoLimparClick
+   Private Sub dtgModeloGenerico_BotaoLimparClick(ByVal sender As System.Object, ByVal e As NorteNix.Controls.Listas.prDataGrid.BotaoLimparClickEventArgs) Handles dtgModeloGenerico.BotaoLimparClick
       Try
 
          If dtgModeloGenerico.ContaItens > 0 Then
@@ -186,7 +186,7 @@ Public Class FrmModeloGenericoLista
    End Sub
    '-------------------------------------------------------------------------------------
    'LOCALIZAR
-   Private Sub dtgMarcaModeloRenavam_BotaoLocalizarEnvia(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtgModeloGenerico.BotaoLocalizarEnvia
+   Private Sub dtgModeloGenerico_BotaoLocalizarEnvia(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtgModeloGenerico.BotaoLocalizarEnvia
       Try
          Localizar(False)
       Catch ex As Exception
@@ -195,7 +195,7 @@ Public Class FrmModeloGenericoLista
 
    End Sub
    '-------------------------------------------------------------------------------------
-   Private Sub dtgMarcaModeloRenavam_BotaoMaisClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtgModeloGenerico.BotaoMaisClick
+   Private Sub dtgModeloGenerico_BotaoMaisClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtgModeloGenerico.BotaoMaisClick
       Try
          Localizar(True)
       Catch ex As Exception
@@ -203,7 +203,7 @@ Public Class FrmModeloGenericoLista
       End Try
    End Sub
    '-------------------------------------------------------------------------------------
-   Private Sub dtgMarcaModeloRenavam_CellAddValue(ByVal sender As System.Object, ByVal e As NorteNix.Controls.Listas.prDataGrid.CellAddValueEventArgs) Handles dtgModeloGenerico.CellAddValue
+   Private Sub dtgModeloGenerico_CellAddValue(ByVal sender As System.Object, ByVal e As NorteNix.Controls.Listas.prDataGrid.CellAddValueEventArgs) Handles dtgModeloGenerico.CellAddValue
       Try
          Dim oObj As modeloED = CType(e.ObjetoED, modeloED)
 
@@ -222,7 +222,7 @@ Public Class FrmModeloGenericoLista
 
    End Sub
    '-------------------------------------------------------------------------------------
-   Private Sub dtgMarcaModeloRenavam_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtgModeloGenerico.DoubleClick
+   Private Sub dtgModeloGenerico_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtgModeloGenerico.DoubleClick
       Try
 
          ' Double-click checks the permission itself. The menu path relies on SetaPermissao and
@@ -239,7 +239,7 @@ Public Class FrmModeloGenericoLista
 
    End Sub
    '-------------------------------------------------------------------------------------
-   Private Sub dtgMarcaModeloRenavam_HabilitaItensMenuLista(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtgModeloGenerico.HabilitaItensMenuLista
+   Private Sub dtgModeloGenerico_HabilitaItensMenuLista(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtgModeloGenerico.HabilitaItensMenuLista
       Try
 
          ' Editing needs exactly one selected row that has an ED object behind it.
@@ -251,7 +251,7 @@ Public Class FrmModeloGenericoLista
 
    End Sub
    '-------------------------------------------------------------------------------------
-   Private Sub dtgMarcaModeloRenavam_ItemMenuClicado(ByVal sender As System.Object, ByVal e As NorteNix.Controls.Listas.prDataGrid.ItemMenuClicadoEventArgs) Handles dtgModeloGenerico.ItemMenuClicado
+   Private Sub dtgModeloGenerico_ItemMenuClicado(ByVal sender As System.Object, ByVal e As NorteNix.Controls.Listas.prDataGrid.ItemMenuClicadoEventArgs) Handles dtgModeloGenerico.ItemMenuClicado
       Try
 
          Select Case e.sToolName
@@ -276,7 +276,7 @@ Public Class FrmModeloGenericoLista
 
    End Sub
    '-------------------------------------------------------------------------------------
-   Private Sub txtMarcaModelo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtModelo.TextChanged
+   Private Sub txtModelo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtModelo.TextChanged
       Try
          dtgModeloGenerico.ListClear()
       Catch ex As Exception
@@ -285,7 +285,7 @@ Public Class FrmModeloGenericoLista
 
    End Sub
    '-------------------------------------------------------------------------------------
-   Private Sub rdoIndSitAguardando_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbAguardando.CheckedChanged
+   Private Sub rbAguardando_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbAguardando.CheckedChanged
       Try
          dtgModeloGenerico.ListClear()
       Catch ex As Exception
@@ -294,7 +294,7 @@ Public Class FrmModeloGenericoLista
 
    End Sub
    '-------------------------------------------------------------------------------------
-   Private Sub rdoIndSitValidado_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbAssociado.CheckedChanged
+   Private Sub rbAssociado_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbAssociado.CheckedChanged
       Try
          dtgModeloGenerico.ListClear()
       Catch ex As Exception
@@ -303,7 +303,7 @@ Public Class FrmModeloGenericoLista
 
    End Sub
    '-------------------------------------------------------------------------------------
-   Private Sub rdoIndSitTodos_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbTodos.CheckedChanged
+   Private Sub rbTodos_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbTodos.CheckedChanged
       Try
          dtgModeloGenerico.ListClear()
       Catch ex As Exception

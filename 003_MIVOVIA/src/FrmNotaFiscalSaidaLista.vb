@@ -497,7 +497,7 @@ Public Class FrmNotaFiscalSaidaLista
 
 #Region "Eventos Form"
 #Region "Eventos Lista Notas Saida"
-    Private Sub dtgEstoque_BotaoMaisClick(ByVal sender As Object, _
+    Private Sub dtgNotaFiscal_BotaoMaisClick(ByVal sender As Object, _
                           ByVal e As System.EventArgs) Handles dtgNotaFiscal.BotaoMaisClick
         Try
             ' "Mais" appends the next page using the offset left by the previous call.
@@ -675,7 +675,7 @@ Public Class FrmNotaFiscalSaidaLista
 
     End Sub
 
-    Private Sub dtgNotaFiscalEntrada_BotaoOkClick(ByVal sender As Object, ByVal e As NorteNix.Controls.Listas.prDataGrid.BotaoOkClickEventArgs) Handles dtgNotaFiscal.BotaoOkClick
+    Private Sub dtgNotaFiscal_BotaoOkClick(ByVal sender As Object, ByVal e As NorteNix.Controls.Listas.prDataGrid.BotaoOkClickEventArgs) Handles dtgNotaFiscal.BotaoOkClick
 
         Try
             If Me.dtgNotaFiscal.ContaItensSelecionados = 1 AndAlso dtgNotaFiscal.ItemEDSelecionado IsNot Nothing Then

@@ -286,7 +286,7 @@ Public Class FrmNotaFiscalSaidaSimples
         Me.Close()
     End Sub
 
-    Private Sub FrmNotaFiscalSaida_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub FrmNotaFiscalSaidaSimples_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Call CopiaNotaFiscalRef()
     End Sub
 

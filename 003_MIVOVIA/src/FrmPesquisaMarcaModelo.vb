@@ -166,7 +166,7 @@ Public Class FrmPesquisaMarcaModelo
     End Sub
 
     'Localizar Mais...
-    Private Sub dtgMarcaModeloRenavam_BotaoMaisClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtgMarcaModelo.BotaoMaisClick
+    Private Sub dtgMarcaModelo_BotaoMaisClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtgMarcaModelo.BotaoMaisClick
         Try
             Localizar(True)
         Catch ex As Exception
@@ -176,7 +176,7 @@ Public Class FrmPesquisaMarcaModelo
 
 #End Region
 
-    Private Sub dtgMarcaModeloRenavam_BotaoOkClick(ByVal sender As Object, ByVal e As NorteNix.Controls.Listas.prDataGrid.BotaoOkClickEventArgs) Handles dtgMarcaModelo.BotaoOkClick
+    Private Sub dtgMarcaModelo_BotaoOkClick(ByVal sender As Object, ByVal e As NorteNix.Controls.Listas.prDataGrid.BotaoOkClickEventArgs) Handles dtgMarcaModelo.BotaoOkClick
         Try
             ' Starts empty, so if no index comes back, mModeloED keeps its previous value.
             Dim ArrIndice(-1) As Integer

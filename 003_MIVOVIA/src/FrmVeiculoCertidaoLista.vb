@@ -270,7 +270,7 @@ Public Class FrmVeiculoCertidaoLista
             NorteNix.Util.FunGen.TrataErro(ex)
         End Try
     End Sub
-    Private Sub dtgMarcaModeloRenavam_BotaoMaisClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtgVeiculos.BotaoMaisClick
+    Private Sub dtgVeiculos_BotaoMaisClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtgVeiculos.BotaoMaisClick
         Try
             Localizar(True)
         Catch ex As Exception

@@ -247,7 +247,7 @@ Public Class FrmVeiculoLista
         End Try
     End Sub
 
-    Private Sub dtgMarcaModeloRenavam_BotaoMaisClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtgVeiculos.BotaoMaisClick
+    Private Sub dtgVeiculos_BotaoMaisClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtgVeiculos.BotaoMaisClick
         Try
             Localizar(True)
         Catch UEx As Exception

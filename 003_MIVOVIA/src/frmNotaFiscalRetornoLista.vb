@@ -297,7 +297,7 @@ Public Class frmNotaFiscalRetornoLista
         End Try
     End Sub
 
-    Private Sub dtgNotaFiscalRetoro_BotaoLimparClick(ByVal sender As Object, ByVal e As NorteNix.Controls.Listas.prDataGrid.BotaoLimparClickEventArgs) Handles dtgNotaFiscalRetorno.BotaoLimparClick
+    Private Sub dtgNotaFiscalRetorno_BotaoLimparClick(ByVal sender As Object, ByVal e As NorteNix.Controls.Listas.prDataGrid.BotaoLimparClickEventArgs) Handles dtgNotaFiscalRetorno.BotaoLimparClick
         Try
             If dtgNotaFiscalRetorno.ContaItens() > 0 Then
                 dtgNotaFiscalRetorno.ListClear()
