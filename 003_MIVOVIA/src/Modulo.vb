@@ -12,12 +12,12 @@ Module Modulo
 
     Public Function PesquisaEstoque(ByVal estoquePesqED As estoquePesqED) As List(Of SELTETOR.CdvEstoqueSoapWS.estoqueED)
         Try
-            Dim gdOut As New List(Of SELTETOR.CdvEstoqueSoapWS.estoqueED)
+            Dim estoquesSelecionados As New List(Of SELTETOR.CdvEstoqueSoapWS.estoqueED)
             ' The form is never shown here, so the returned list holds only what the
-            ' FrmEstoqueLista constructor adds to gdOut, and is empty otherwise.
-            Dim lForm As New FrmEstoqueLista(estoquePesqED, gdOut)
+            ' FrmEstoqueLista constructor adds to estoquesSelecionados, and is empty otherwise.
+            Dim lForm As New FrmEstoqueLista(estoquePesqED, estoquesSelecionados)
             lForm = Nothing
-            Return gdOut
+            Return estoquesSelecionados
         Catch ex As Exception
             ' Rewrapping keeps the message but changes the type to Exception, so callers must read
             ' InnerException to tell failures apart.
