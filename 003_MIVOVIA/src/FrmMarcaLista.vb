@@ -183,9 +183,8 @@ Public Class FrmMarcaLista
             If Me.dtgMarca.ContaItens > 0 Then
                 dtgMarca.ListClear()
             End If
-            Dim oFControls As Control.ControlCollection = Me.Controls
             'Reseta o formulário
-            CCdvGen.ResetaCamposPesquisa(oFControls)
+            CCdvGen.ResetaCamposPesquisa(Me.Controls)
             'Não executar a limpeza automática
             e.bCancelaLimpezaAutomatica = True
         Catch ex As Exception
