@@ -26,10 +26,10 @@ Public Class FrmCarga
     End Sub
 
     ''' <summary>
-    ''' Wired to TextChanged despite its name. A Value of zero or below means no type is chosen, so
-    ''' the dependent lists are locked instead of loaded.
+    ''' A Value of zero or below means no type is chosen, so the dependent lists are locked instead
+    ''' of loaded.
     ''' </summary>
-    Private Sub cboTipoVeiculo_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboTipoVeiculo.TextChanged
+    Private Sub cboTipoVeiculo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboTipoVeiculo.TextChanged
         Try
             If cboTipoVeiculo.Value > 0 Then
                 'Monta combo de Marca
@@ -50,7 +50,7 @@ Public Class FrmCarga
 
     End Sub
 
-    Private Sub cboMarca_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboMarca.TextChanged
+    Private Sub cboMarca_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboMarca.TextChanged
         Try
             ' Models depend on both the type and the brand, so both current values are passed.
             If cboMarca.Value > 0 Then
@@ -68,7 +68,7 @@ Public Class FrmCarga
         End Try
     End Sub
 
-    Private Sub cboModelo_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboModelo.TextChanged
+    Private Sub cboModelo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboModelo.TextChanged
         Try
         Catch ex As Exception
             TrataErro(ex)

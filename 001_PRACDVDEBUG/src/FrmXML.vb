@@ -41,14 +41,14 @@ Public Class FrmXML
         Dim lReference As New Reference()
 
         ' Throws NullReferenceException if the document has no "creditcard" element.
-        Dim elems As XmlAttributeCollection = doc.GetElementsByTagName("creditcard").Item(0).Attributes
+        Dim lAtributos As XmlAttributeCollection = doc.GetElementsByTagName("creditcard").Item(0).Attributes
 
         Dim lIDExists As Boolean = False
         Dim lAtributo As XmlAttribute
 
         ' The match ignores case, so "Id", "id" and "ID" all count. With several matches the last
         ' one wins.
-        For Each lAtributo In elems
+        For Each lAtributo In lAtributos
             If lAtributo.Name.ToUpper = "ID" Then
                 lIDExists = True
                 lReference.Uri = "#" & lAtributo.InnerText

@@ -35,8 +35,8 @@ Public Class IntegracaoRetornoED
     ''' <summary>
     ''' The arguments are taken in the order code, description, situation, operation type.
     ''' </summary>
-    Public Sub New(ByVal iCodigo As String, ByVal sDescricao As String, ByVal sSituacao As String, ByVal sTipoOperacao As String)
-        m_Codigo = iCodigo
+    Public Sub New(ByVal sCodigo As String, ByVal sDescricao As String, ByVal sSituacao As String, ByVal sTipoOperacao As String)
+        m_Codigo = sCodigo
         m_Descricao = sDescricao
         m_Situacao = sSituacao
         m_TipoOperacao = sTipoOperacao
