@@ -45,7 +45,7 @@ Public Class FrmComponente
         Try
             Dim lvListItem1, lvListItem2 As ListViewItem
             Dim ImagemArvore As Integer
-            Dim width_collapse As Integer
+            Dim iImagemLinha As Integer
             Dim i, j As Integer
             lvListItem1 = New ListViewItem
             ImagemArvore = 0
@@ -68,8 +68,8 @@ Public Class FrmComponente
                             ' Image 0 (line_bottom) marks the last child and image 1 (line_branch)
                             ' marks every earlier one. With three children the indexes are 1, 1,
                             ' 0.
-                            width_collapse = CInt(IIf(j = (m_ComponenteED.listaFilhos(i).listaFilhos.Length - 1), 0, 1))
-                            lvListItem2 = New ListViewItem(m_ComponenteED.listaFilhos(i).listaFilhos(j).pecaED.nomeReduzido, width_collapse)
+                            iImagemLinha = CInt(IIf(j = (m_ComponenteED.listaFilhos(i).listaFilhos.Length - 1), 0, 1))
+                            lvListItem2 = New ListViewItem(m_ComponenteED.listaFilhos(i).listaFilhos(j).pecaED.nomeReduzido, iImagemLinha)
                             lvListItem2.IndentCount = 1
                             lvListItem2.SubItems.Add(SELTETOR.CCdvGen.BuscaDescricaoSimNao(m_ComponenteED.listaFilhos(i).listaFilhos(j).indMonitoria))
                             lvListItem2.SubItems.Add(SELTETOR.CCdvGen.BuscaDescricaoSimNao(m_ComponenteED.listaFilhos(i).listaFilhos(j).indComponentePrincipal))
@@ -167,12 +167,12 @@ Public Class FrmComponente
         Try
             ' Zero and negative numbers open no window.
             If intComponente > 0 Then
-                Dim ConPeca As New CdvComponenteWS.componenteED
-                ConPeca.nroIntComponente = intComponente
+                Dim oComponente As New CdvComponenteWS.componenteED
+                oComponente.nroIntComponente = intComponente
                 ' Without this flag set, the number is left out of the request sent to the
                 ' service.
-                ConPeca.nroIntComponenteSpecified = True
-                Dim FichaForm As New FrmComponente(ConPeca)
+                oComponente.nroIntComponenteSpecified = True
+                Dim FichaForm As New FrmComponente(oComponente)
                 ShowForm(FichaForm, False)
             End If
         Catch ex As Exception

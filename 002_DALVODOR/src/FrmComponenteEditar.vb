@@ -82,15 +82,15 @@ Public Class FrmComponenteEditar
 
     Private Function Salvar() As Boolean
         Try
-            Dim sttr As String
+            Dim sDesmonteObrigatorio As String
             Dim lServ As CdvComponenteRNImplClient = FunServ.CreateObjWebService(GetType(CdvComponenteRNImplClient))
 
             If rdoDesmonteObrigatorioSim.Checked Then
-                sttr = "S"
+                sDesmonteObrigatorio = "S"
             Else
-                sttr = "N"
+                sDesmonteObrigatorio = "N"
             End If
-            m_ComponenteED.indDesmonteObrigatorio = sttr
+            m_ComponenteED.indDesmonteObrigatorio = sDesmonteObrigatorio
 
             If Not String.IsNullOrEmpty(txtNroOrdenacao.Text) Then
                 ' The Specified flag tells the service whether a sort number is sent; empty text

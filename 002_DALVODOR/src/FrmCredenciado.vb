@@ -15,7 +15,7 @@ Public Class FrmCredenciado
     Public Event AtualizarLista()
 
 
-    Public Sub New(ByVal credenciadoED As CdvPessoaWS.pessoaED, ByVal mtpAcaoTela As tpAcaoTela)
+    Public Sub New(ByVal credenciadoED As CdvPessoaWS.pessoaED, ByVal tpTela As tpAcaoTela)
 
         ' Esta chamada é requerida pelo Windows Form Designer.
         InitializeComponent()
@@ -23,7 +23,7 @@ Public Class FrmCredenciado
         ' Adicione qualquer inicialização depois da chamada InitializeComponent().
         Try
             If credenciadoED IsNot Nothing Then mNroIntCredenciado = credenciadoED.nroIntPessoa
-            If mtpAcaoTela = tpAcaoTela.Alterar Then
+            If tpTela = tpAcaoTela.Alterar Then
                 MontaTela()
             End If
 

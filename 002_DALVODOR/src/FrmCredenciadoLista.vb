@@ -53,8 +53,8 @@ Public Class FrmCredenciadoLista
     'Métodos de Formulário 
     Private Sub Localizar(ByVal bMais As Boolean)
         Try
-            Dim oWs As New SELTETOR.CdvPessoaWS.pessoaED
-            Dim oPessoa As SELTETOR.CdvPessoaWS.CdvPessoaRNImplClient = NorteNix.Servidor.FunServ.CreateObjWebService(GetType(SELTETOR.CdvPessoaWS.CdvPessoaRNImplClient))
+            Dim oCredenciado As New SELTETOR.CdvPessoaWS.pessoaED
+            Dim oPessoaRN As SELTETOR.CdvPessoaWS.CdvPessoaRNImplClient = NorteNix.Servidor.FunServ.CreateObjWebService(GetType(SELTETOR.CdvPessoaWS.CdvPessoaRNImplClient))
             Dim oRes() As SELTETOR.CdvPessoaWS.pessoaED
 
             If Not bMais Then
@@ -74,7 +74,7 @@ Public Class FrmCredenciadoLista
             '-- Critérios
             '------------------------
             If Not String.IsNullOrEmpty(txtCredenciado.Text.Trim) Then
-                oWs.codCredenciado = txtCredenciado.Text.Trim
+                oCredenciado.codCredenciado = txtCredenciado.Text.Trim
                 sbMsg.Append("Cod Credenciado: ")
                 sbMsg.Append(txtCredenciado.Text.Trim)
                 sbMsg.AppendLine()
@@ -82,11 +82,11 @@ Public Class FrmCredenciadoLista
 
 
             If rbSim.Checked = True Then
-                oWs.tpIntegrado = "S"
+                oCredenciado.tpIntegrado = "S"
             ElseIf rbAndamento.Checked = True Then
-                oWs.tpIntegrado = "A"
+                oCredenciado.tpIntegrado = "A"
             ElseIf rbNao.Checked = True Then
-                oWs.tpIntegrado = "N"
+                oCredenciado.tpIntegrado = "N"
             End If
             ' Only the provider code appears in the criteria bar. The integration choice is not
             ' listed there.
@@ -98,7 +98,7 @@ Public Class FrmCredenciadoLista
             '-- de Paginação.
             '-----------------------
 
-            oRes = oPessoa.pesquisaCredenciado(oWs, mPropLista)
+            oRes = oPessoaRN.pesquisaCredenciado(oCredenciado, mPropLista)
             If Not oRes Is Nothing AndAlso oRes.Length > 0 Then
                 dtgCredenciados.AddElemento(oRes)
                 dtgCredenciados.AjustaTamanhoColunas()

@@ -50,7 +50,7 @@ Public Class FrmVeiculoLista
     Private Sub Localizar(ByVal bMais As Boolean)
 
         Try
-            Dim obo As New SELTETOR.CdvVeiculoWS.veiculoED
+            Dim oVeiculo As New SELTETOR.CdvVeiculoWS.veiculoED
 
             Dim oWs As SELTETOR.CdvVeiculoWS.CdvVeiculoRNImplClient = NorteNix.Servidor.FunServ.CreateObjWebService(GetType(SELTETOR.CdvVeiculoWS.CdvVeiculoRNImplClient))
 
@@ -67,39 +67,39 @@ Public Class FrmVeiculoLista
                 mPropLista.primeiro = 0
             End If
 
-            Dim sw As New Text.StringBuilder
+            Dim sbMsg As New Text.StringBuilder
             ' The plate is sent only when the trimmed text is exactly 7 characters. Other lengths
             ' are left out of the query and out of the criteria bar.
             If cbVeiculoPlaca.Text.Trim.Length = 7 Then
-                obo.txtPlaca = cbVeiculoPlaca.Text.Trim
-                sw.Append("Placa: ")
-                sw.Append(cbVeiculoPlaca.Text.Trim)
-                sw.AppendLine()
+                oVeiculo.txtPlaca = cbVeiculoPlaca.Text.Trim
+                sbMsg.Append("Placa: ")
+                sbMsg.Append(cbVeiculoPlaca.Text.Trim)
+                sbMsg.AppendLine()
             End If
 
             ' The chassis is sent only when the trimmed text is 1 to 20 characters long.
             If cbVeiculoChassi.Text.Trim.Length > 0 And cbVeiculoChassi.Text.Trim.Length <= 20 Then
-                obo.txtChassi = cbVeiculoChassi.Text.Trim
-                sw.Append("Chassi: ")
-                sw.Append(cbVeiculoChassi.Text.Trim)
-                sw.AppendLine()
+                oVeiculo.txtChassi = cbVeiculoChassi.Text.Trim
+                sbMsg.Append("Chassi: ")
+                sbMsg.Append(cbVeiculoChassi.Text.Trim)
+                sbMsg.AppendLine()
             End If
 
             If Not String.IsNullOrEmpty(txtObservacao.Text.Trim) Then
-                obo.txtObs = txtObservacao.Text.Trim
-                sw.Append("Observação: ")
-                sw.Append(txtObservacao.Text.Trim)
-                sw.AppendLine()
+                oVeiculo.txtObs = txtObservacao.Text.Trim
+                sbMsg.Append("Observação: ")
+                sbMsg.Append(txtObservacao.Text.Trim)
+                sbMsg.AppendLine()
             End If
 
-            ' The criteria bar lists only the filters actually placed in obo.
-            Me.dtgVeiculos.BarraCriteriosInfoMsg = sw.ToString
+            ' The criteria bar lists only the filters actually placed in oVeiculo.
+            Me.dtgVeiculos.BarraCriteriosInfoMsg = sbMsg.ToString
 
-            Dim oboLista() As SELTETOR.CdvVeiculoWS.veiculoED = oWs.lista(obo, mPropLista)
+            Dim aVeiculos() As SELTETOR.CdvVeiculoWS.veiculoED = oWs.lista(oVeiculo, mPropLista)
 
-            If Not oboLista Is Nothing AndAlso oboLista.Length > 0 Then
+            If Not aVeiculos Is Nothing AndAlso aVeiculos.Length > 0 Then
 
-                dtgVeiculos.AddElemento(oboLista)
+                dtgVeiculos.AddElemento(aVeiculos)
 
                 Me.dtgVeiculos.AjustaTamanhoColunas()
 
@@ -109,7 +109,7 @@ Public Class FrmVeiculoLista
                 ' primeiro has already moved on by one page, and a page shorter than quantidade
                 ' means the server has no more rows. For example, with 50 requested and 37
                 ' returned, "Mais" is disabled.
-                dtgVeiculos.BotaoRodapeEnabled = mPropLista.quantidade = oboLista.Length
+                dtgVeiculos.BotaoRodapeEnabled = mPropLista.quantidade = aVeiculos.Length
 
             Else
 
@@ -262,7 +262,7 @@ Public Class FrmVeiculoLista
             NorteNix.Util.FunGen.TrataErro(ex)
         End Try
     End Sub
-    Private Sub dtgMarcaModeloRenavam_BotaoMaisClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtgVeiculos.BotaoMaisClick
+    Private Sub dtgVeiculos_BotaoMaisClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtgVeiculos.BotaoMaisClick
         Try
             Localizar(True)
         Catch ex As Exception
