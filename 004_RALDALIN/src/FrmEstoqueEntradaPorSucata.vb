@@ -427,15 +427,15 @@ Public Class FrmEstoqueEntradaPorSucata
             End If
 
             'Itera Pelos Controles para Identificar Tabs de Estoque 
-            Dim avFilho As Control = Me
+            Dim controleFilho As Control = Me
 
             ' Walks every control on the form in tab order until GetNextControl returns Nothing.
             ' Continue Do re-tests that condition, so the walk goes on with the next control.
             Do
-                avFilho = Me.GetNextControl(avFilho, True)
+                controleFilho = Me.GetNextControl(controleFilho, True)
 
-                If Not avFilho Is Nothing AndAlso TypeOf avFilho Is SELTETOR.CdvTVGSucata Then
-                    Dim CdvTVG As SELTETOR.CdvTVGSucata = CType(avFilho, SELTETOR.CdvTVGSucata)
+                If Not controleFilho Is Nothing AndAlso TypeOf controleFilho Is SELTETOR.CdvTVGSucata Then
+                    Dim CdvTVG As SELTETOR.CdvTVGSucata = CType(controleFilho, SELTETOR.CdvTVGSucata)
                     Try
                         ' The Finally below clears this flag on every exit, including Continue Do
                         ' and Return.
@@ -463,13 +463,13 @@ Public Class FrmEstoqueEntradaPorSucata
                             End If
 
                         ElseIf tpAcao = tpAcaoAbas.ColetarEstoqueInformado Then
-                            Dim array() As SELTETOR.CdvEstoqueSoapWS.estoqueEntradaED = CdvTVG.LerEstoqueSelecionado
+                            Dim estoqueSelecionado() As SELTETOR.CdvEstoqueSoapWS.estoqueEntradaED = CdvTVG.LerEstoqueSelecionado
                             ' The count builds up even when the tab returns no rows. Salvar calls
                             ' the service based on this count, not on the list length.
                             m_iQtdRegSalvos += CdvTVG.QtdRegSalvos
 
-                            If Not array Is Nothing AndAlso array.Length > 0 Then
-                                Call AddListaEstoque(array)
+                            If Not estoqueSelecionado Is Nothing AndAlso estoqueSelecionado.Length > 0 Then
+                                Call AddListaEstoque(estoqueSelecionado)
 
                             Else
                                 Continue Do
@@ -495,7 +495,7 @@ Public Class FrmEstoqueEntradaPorSucata
                         CdvTVG.SalvarEmAndamento = False
                     End Try
                 End If
-            Loop While Not avFilho Is Nothing
+            Loop While Not controleFilho Is Nothing
 
             Return True
         Catch ex As Exception
@@ -504,7 +504,7 @@ Public Class FrmEstoqueEntradaPorSucata
         End Try
     End Function
 
-    Private Sub AddListaEstoque(ByVal aux_listEstoqueEntrada() As SELTETOR.CdvEstoqueSoapWS.estoqueEntradaED)
+    Private Sub AddListaEstoque(ByVal listaEstoqueEntrada() As SELTETOR.CdvEstoqueSoapWS.estoqueEntradaED)
 
 
         ' Slot 0 still Nothing means the list is empty, so writing starts at 0. Otherwise it
@@ -514,9 +514,9 @@ Public Class FrmEstoqueEntradaPorSucata
         lUltPosicao = If(Not m_listEstoqueEntrada(0) Is Nothing, lUltPosicao + 1, 0)
         ' Room is reserved for every incoming item, so Nothing items that are skipped leave
         ' Nothing slots at the end of the list.
-        ReDim Preserve m_listEstoqueEntrada(lUltPosicao + aux_listEstoqueEntrada.Length - 1)
+        ReDim Preserve m_listEstoqueEntrada(lUltPosicao + listaEstoqueEntrada.Length - 1)
 
-        For Each itemLista As SELTETOR.CdvEstoqueSoapWS.estoqueEntradaED In aux_listEstoqueEntrada
+        For Each itemLista As SELTETOR.CdvEstoqueSoapWS.estoqueEntradaED In listaEstoqueEntrada
             If Not itemLista Is Nothing Then
                 m_listEstoqueEntrada(lUltPosicao) = itemLista
                 lUltPosicao += 1
@@ -529,12 +529,12 @@ Public Class FrmEstoqueEntradaPorSucata
     ''' Appends to the child list of the first entry, using the same position rule as
     ''' AddListaEstoque. It needs m_listEstoqueEntrada(0) to exist.
     ''' </summary>
-    Private Sub AddFilhoListaEstoque(ByVal aux_listEstoqueEntrada() As SELTETOR.CdvEstoqueSoapWS.estoqueEntradaED)
+    Private Sub AddFilhoListaEstoque(ByVal listaEstoqueEntrada() As SELTETOR.CdvEstoqueSoapWS.estoqueEntradaED)
         Dim lUltPosicao As Long = m_listEstoqueEntrada(0).listaFilhos.GetUpperBound(0)
         lUltPosicao = If(Not m_listEstoqueEntrada(0).listaFilhos Is Nothing, lUltPosicao + 1, 0)
-        ReDim Preserve m_listEstoqueEntrada(0).listaFilhos(lUltPosicao + aux_listEstoqueEntrada.Length - 1)
+        ReDim Preserve m_listEstoqueEntrada(0).listaFilhos(lUltPosicao + listaEstoqueEntrada.Length - 1)
 
-        For Each itemLista As SELTETOR.CdvEstoqueSoapWS.estoqueEntradaED In aux_listEstoqueEntrada
+        For Each itemLista As SELTETOR.CdvEstoqueSoapWS.estoqueEntradaED In listaEstoqueEntrada
             If Not itemLista Is Nothing Then
                 m_listEstoqueEntrada(0).listaFilhos(lUltPosicao) = itemLista
                 lUltPosicao += 1
@@ -546,7 +546,7 @@ Public Class FrmEstoqueEntradaPorSucata
         Try
             Me.m_estoqueRN = CType(CreateWS(GetType(SELTETOR.CdvEstoqueSoapWS.EstoqueSoapClient)), SELTETOR.CdvEstoqueSoapWS.EstoqueSoapClient)
             Dim estoqueEntradaED As New SELTETOR.CdvEstoqueSoapWS.estoqueEntradaED
-            Dim propriedeLista As New SELTETOR.CdvEstoqueWS.propriedadesLista
+            Dim propriedadeLista As New SELTETOR.CdvEstoqueWS.propriedadesLista
 
             ' Unlike the stock check, this search is limited to the current client, so only its
             ' own saved entries are loaded into the tree.
@@ -684,7 +684,7 @@ Public Class FrmEstoqueEntradaPorSucata
     Private Sub limpaTela(Optional ByVal limpaDadosVeiculo As Boolean = False)
 
         Try
-            habilitaBotoesLaterias(False)
+            habilitaBotoesLaterais(False)
 
             Call reinicializarComponentes()
 
@@ -711,7 +711,7 @@ Public Class FrmEstoqueEntradaPorSucata
         End Try
     End Sub
 
-    Private Sub habilitaBotoesLaterias(ByVal bState As Boolean)
+    Private Sub habilitaBotoesLaterais(ByVal bState As Boolean)
         Try
             Me.btnSalvar.Enabled = bState
             Me.btnSalvarNovo.Enabled = bState
@@ -816,7 +816,7 @@ Public Class FrmEstoqueEntradaPorSucata
                     Me.txtNFCodigo.Text = Me.m_notaFiscalED.nroNumeroInformadoCdv
                 End If
 
-                habilitaBotoesLaterias(True)
+                habilitaBotoesLaterais(True)
                 ' After a successful search the invoice fields are locked; only Limpar opens them
                 ' again.
                 Me.txtNFNumero.ReadOnly = True

@@ -1,6 +1,6 @@
-Imports SelteTor.CdvTVGNFSearch
-Imports SelteTor
-Imports SelteTor.CdvTVGItensNF
+Imports SELTETOR.CdvTVGNFSearch
+Imports SELTETOR
+Imports SELTETOR.CdvTVGItensNF
 
 Public Class FrmItensNotaFiscalCompra
 
@@ -29,18 +29,18 @@ Public Class FrmItensNotaFiscalCompra
 
     End Sub
 
-    Public Sub New(ByVal m_NotaFiscalED As CdvNotaFiscalWS.notaFiscalED)
+    Public Sub New(ByVal notaFiscalED As CdvNotaFiscalWS.notaFiscalED)
 
         ' Runs the login check and local table load first, so buttons hidden there stay hidden
         ' even after ValidaNF enables them.
         Me.New()
 
         Try
-            If Not m_NotaFiscalED Is Nothing Then
+            If Not notaFiscalED Is Nothing Then
                 ' Only a positive number is loaded; otherwise the search starts empty and the
                 ' editing buttons stay disabled.
-                If m_NotaFiscalED.nroIntNotaFiscal > 0 Then
-                    CdvTVGNFSearch.CarregaNF(m_NotaFiscalED.nroIntNotaFiscal)
+                If notaFiscalED.nroIntNotaFiscal > 0 Then
+                    CdvTVGNFSearch.CarregaNF(notaFiscalED.nroIntNotaFiscal)
                     ValidaNF()
                 End If
                 If NorteNix.Servidor.FunServ.getMTM().CalmetecLogado Then
@@ -69,7 +69,7 @@ Public Class FrmItensNotaFiscalCompra
     ''' Any invoice change drops the loaded items and disables editing until OK is clicked again,
     ''' and OK is enabled only while an invoice is found.
     ''' </summary>
-    Private Sub CdvNFSearch_NFChange() Handles CdvTVGNFSearch.NFChange
+    Private Sub CdvTVGNFSearch_NFChange() Handles CdvTVGNFSearch.NFChange
         Try
             PrOkCancelarAjuda.OKEnabled = CdvTVGNFSearch.NotaFiscalLocalizada
             CdvTVGNFItens.Clear()

@@ -467,22 +467,22 @@ Public Class FrmEstoqueEntradaLista
 
         'alinha todos os GB na mesma largura, a maior
         Dim arrLarguras() As Integer = New Integer() {CdvNotaFiscalCompra.Width, CdvVeiculo.Width, grpBoxComponente.Width, grpBoxOpcoes.Width}
-        Dim intAux As Integer = 0
+        Dim intMaiorLargura As Integer = 0
         ' Picks the widest of the four boxes so that all of them can be stretched to the same
         ' width.
         For intCont As Integer = 0 To arrLarguras.Length - 1
-            If arrLarguras(intCont) > intAux Then intAux = arrLarguras(intCont)
+            If arrLarguras(intCont) > intMaiorLargura Then intMaiorLargura = arrLarguras(intCont)
         Next
 
         With CdvNotaFiscalCompra
             ' Every box is set 2 below the widest width. A widest of 631 gives 629 for all four.
-            .MinLarguraGB = intAux - 2
+            .MinLarguraGB = intMaiorLargura - 2
         End With
         With CdvVeiculo
-            .MinLarguraGB = intAux - 2
+            .MinLarguraGB = intMaiorLargura - 2
         End With
-        grpBoxComponente.Width = intAux - 2
-        grpBoxOpcoes.Width = intAux - 2
+        grpBoxComponente.Width = intMaiorLargura - 2
+        grpBoxOpcoes.Width = intMaiorLargura - 2
 
         'Já que o Panel Filtro está Abaixo do Panel Credenciado, dimensiona o dtbGrid, de acordo com os dois painels
         If Not SELTETOR.CCdvGen.CDVLogado Then

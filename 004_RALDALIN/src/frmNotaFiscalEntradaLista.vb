@@ -369,15 +369,15 @@ Public Class frmNotaFiscalEntradaLista
             Me.bComboRemetenteSelecionado = True
             Me.txtCPFCNPJ.Text = String.Empty
             If (Me.cbRemetente.Value > 0) Then
-                Dim mPessoaRN As SELTETOR.CdvPessoaWS.CdvPessoaRNImplClient = CType(Servidor.FunServ.CreateObjWebService(GetType(SELTETOR.CdvPessoaWS.CdvPessoaRNImplClient)), SELTETOR.CdvPessoaWS.CdvPessoaRNImplClient)
-                Dim mPropLista As New SELTETOR.CdvPessoaWS.propriedadesLista()
+                Dim pessoaRN As SELTETOR.CdvPessoaWS.CdvPessoaRNImplClient = CType(Servidor.FunServ.CreateObjWebService(GetType(SELTETOR.CdvPessoaWS.CdvPessoaRNImplClient)), SELTETOR.CdvPessoaWS.CdvPessoaRNImplClient)
+                Dim propLista As New SELTETOR.CdvPessoaWS.propriedadesLista()
                 Dim pessoaED As New SELTETOR.CdvPessoaWS.pessoaED()
 
                 pessoaED.nroIntPessoa = CType(Me.cbRemetente.Value, Long)
                 pessoaED.nroIntPessoaSpecified = True
                 pessoaED.tpSituacao = "T"
 
-                Dim retorno As SELTETOR.CdvPessoaWS.pessoaED() = mPessoaRN.lista(pessoaED, mPropLista)
+                Dim retorno As SELTETOR.CdvPessoaWS.pessoaED() = pessoaRN.lista(pessoaED, propLista)
 
                 If Not retorno Is Nothing Then
                     ' Set before the radio changes so rbCPF_CheckedChanged does not clear the
@@ -639,15 +639,15 @@ Public Class frmNotaFiscalEntradaLista
             objFiltro.tpOperacao = "C"
             sb.AppendLine()
             Me.dtgNotaFiscalEntrada.BarraCriteriosInfoMsg = sb.ToString
-            Dim mList As SELTETOR.CdvNotaFiscalWS.notaFiscalED() = Me.mNotaFiscalRN.lista(objFiltro, Me.mPropLista)
-            If Not mList Is Nothing Then
-                If (mList.Length > 0) Then
-                    Me.dtgNotaFiscalEntrada.AddElemento(mList)
+            Dim listaNotaFiscal As SELTETOR.CdvNotaFiscalWS.notaFiscalED() = Me.mNotaFiscalRN.lista(objFiltro, Me.mPropLista)
+            If Not listaNotaFiscal Is Nothing Then
+                If (listaNotaFiscal.Length > 0) Then
+                    Me.dtgNotaFiscalEntrada.AddElemento(listaNotaFiscal)
                     Me.dtgNotaFiscalEntrada.AjustaTamanhoColunas()
                     ' The offset advances by the page size, not by rows returned. A full page of
                     ' 50 keeps Mais enabled; 37 rows disables it.
                     Me.mPropLista.primeiro += Me.mPropLista.quantidade
-                    Me.dtgNotaFiscalEntrada.BotaoRodapeEnabled = Me.mPropLista.quantidade = mList.Length
+                    Me.dtgNotaFiscalEntrada.BotaoRodapeEnabled = Me.mPropLista.quantidade = listaNotaFiscal.Length
                 Else
                     ' An empty result shows a message only on a fresh search; on Mais it just
                     ' disables the button.
@@ -744,14 +744,14 @@ Public Class frmNotaFiscalEntradaLista
         Me.pnFiltros.Height = Me.CdvNotaFiscalCompra.Location.Y + Me.CdvNotaFiscalCompra.Height + 3 - Me.pnFiltros.Location.Y + 5
 
         Dim alturaTotalFiltros As Integer
-        Dim controlsBaseAltura() As Integer = {Me.gbFornecedor.Width, _
+        Dim controlsBaseLargura() As Integer = {Me.gbFornecedor.Width, _
                                                 Me.CdvNotaFiscalCompra.Width}
 
         Dim maior As Integer = 0
         ' Takes the larger width of the two blocks. For 773 and 781, both are then set to 779.
-        For i As Integer = 0 To controlsBaseAltura.Length - 1
-            If controlsBaseAltura(i) > maior Then
-                maior = controlsBaseAltura(i)
+        For i As Integer = 0 To controlsBaseLargura.Length - 1
+            If controlsBaseLargura(i) > maior Then
+                maior = controlsBaseLargura(i)
             End If
         Next
 
