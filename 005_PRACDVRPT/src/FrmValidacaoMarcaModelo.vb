@@ -17,7 +17,7 @@ Public Class FrmValidacaoMarcaModelo
     Private mMarcaModeloRenavamRN As MarcaModeloRenavamSoapClient
     Private mPropLista As propLista
     Private mPermEditar As NorteNix.Servidor.Permissoes.Permissao
-    Private txtCriterio As New StringBuilder
+    Private sbCriterio As New StringBuilder
 
 #End Region
 
@@ -54,7 +54,7 @@ Public Class FrmValidacaoMarcaModelo
                 End If
             End If
 
-            txtCriterio.Remove(0, txtCriterio.Length)
+            sbCriterio.Remove(0, sbCriterio.Length)
 
             ' Export stays disabled until this search returns rows.
             dtgMarcaModeloRenavam.getItemMenu("mnuPRLObjExportar").Enabled = False
@@ -66,21 +66,21 @@ Public Class FrmValidacaoMarcaModelo
             ' The date controls' text is parsed as day, month and four-digit year with no
             ' separators.
             Dim dataInicio As Date = DateTime.ParseExact(txtDtInicio.Text, "ddMMyyyy", DateTimeFormatInfo.InvariantInfo)
-            txtCriterio.Append("Data Início: " + dataInicio.ToString("dd/MM/yyyy"))
-            txtCriterio.AppendLine()
+            sbCriterio.Append("Data Início: " + dataInicio.ToString("dd/MM/yyyy"))
+            sbCriterio.AppendLine()
             If String.IsNullOrEmpty(txtDtFim.Text) Then
                 txtDtFim.Text = Now
             End If
             Dim dataFim As Date = DateTime.ParseExact(txtDtFim.Text, "ddMMyyyy", DateTimeFormatInfo.InvariantInfo)
-            txtCriterio.Append("Data Fim: " + dataFim.ToString("dd/MM/yyyy"))
-            txtCriterio.AppendLine()
+            sbCriterio.Append("Data Fim: " + dataFim.ToString("dd/MM/yyyy"))
+            sbCriterio.AppendLine()
             If Not String.IsNullOrEmpty(txtMatricula.Text) Then
-                txtCriterio.Append("Matrícula: " + txtMatricula.Text)
-                txtCriterio.AppendLine()
+                sbCriterio.Append("Matrícula: " + txtMatricula.Text)
+                sbCriterio.AppendLine()
             End If
             ' The criteria bar is updated before the range check, so it shows the rejected dates
             ' too.
-            dtgMarcaModeloRenavam.BarraCriteriosInfoMsg = txtCriterio.ToString()
+            dtgMarcaModeloRenavam.BarraCriteriosInfoMsg = sbCriterio.ToString()
 
 
             ' Exactly 365 days between the dates passes; 366 is rejected.
@@ -167,11 +167,11 @@ Public Class FrmValidacaoMarcaModelo
             Using writer As New StreamWriter(sfd.FileName)
 
                 Dim sb As New StringBuilder
-                Dim c As String = ";"
+                Dim separador As String = ";"
 
                 ' The export starts with the criteria of the last search, then a blank line, then
                 ' the header row.
-                sb.AppendLine(txtCriterio.ToString())
+                sb.AppendLine(sbCriterio.ToString())
                 sb.AppendLine()
 
                 Dim contador As Integer = 1
@@ -182,7 +182,7 @@ Public Class FrmValidacaoMarcaModelo
 
                     ' The separator goes between headers only, with none after the last one.
                     If contador < qtdColuna Then
-                        sb.Append(c)
+                        sb.Append(separador)
                     End If
                     contador += 1
                 Next
@@ -195,32 +195,32 @@ Public Class FrmValidacaoMarcaModelo
                 ' a renamed member fails only at run time.
                 For Each model As Object In dtgMarcaModeloRenavam.ItemED
                     sb.Append(model.codMarcaRenavam())
-                    sb.Append(c)
+                    sb.Append(separador)
                     sb.Append(model.nomeMarcaRenavam())
-                    sb.Append(c)
+                    sb.Append(separador)
                     sb.Append(model.tipoVeiculoRenavam())
-                    sb.Append(c)
+                    sb.Append(separador)
                     sb.Append(model.nroMarca())
-                    sb.Append(c)
+                    sb.Append(separador)
                     sb.Append(model.nomeMarca())
-                    sb.Append(c)
+                    sb.Append(separador)
                     sb.Append(model.nroModelo())
-                    sb.Append(c)
+                    sb.Append(separador)
                     sb.Append(model.nomeModelo())
-                    sb.Append(c)
+                    sb.Append(separador)
                     sb.Append(model.tipoVeiculo())
-                    sb.Append(c)
+                    sb.Append(separador)
                     sb.Append(model.nroModeloGenerico())
-                    sb.Append(c)
+                    sb.Append(separador)
                     sb.Append(model.nomeModeloGenerico())
-                    sb.Append(c)
+                    sb.Append(separador)
                     sb.Append(model.nroAgrupadorSite())
-                    sb.Append(c)
+                    sb.Append(separador)
                     sb.Append(model.nomeAgrupadorSite())
-                    sb.Append(c)
+                    sb.Append(separador)
                     ' Only the date part is kept, in the current culture's short format.
                     sb.Append(model.dataInclusao.ToShortDateString())
-                    sb.Append(c)
+                    sb.Append(separador)
                     sb.Append(model.usuarioInclusao())
                     sb.AppendLine()
                 Next
@@ -247,9 +247,9 @@ Public Class FrmValidacaoMarcaModelo
             End If
 
             ResetaCamposPesquisa(Me.Controls)
-            txtCriterio.Remove(0, txtCriterio.Length)
-            txtCriterio.Append("Painel de Critérios")
-            dtgMarcaModeloRenavam.BarraCriteriosInfoMsg = txtCriterio.ToString()
+            sbCriterio.Remove(0, sbCriterio.Length)
+            sbCriterio.Append("Painel de Critérios")
+            dtgMarcaModeloRenavam.BarraCriteriosInfoMsg = sbCriterio.ToString()
             dtgMarcaModeloRenavam.getItemMenu("mnuPRLObjExportar").Enabled = False
             ' The automatic cleanup is cancelled because the fields, grid and criteria were
             ' already reset above.

@@ -188,7 +188,7 @@ Public Class Geral
     ''' </summary>
     Public Function CodigoBarras(ByVal sCodigo As String, ByVal iTamFonte As Int32) As Byte()
         Dim MyStream As New System.IO.MemoryStream
-        Dim Type As BarcodeLib.TYPE = BarcodeLib.TYPE.Interleaved2of5
+        Dim tipoCodigo As BarcodeLib.TYPE = BarcodeLib.TYPE.Interleaved2of5
         Dim Barcode As New BarcodeLib.Barcode
         Dim BarcodeImageBytes() As Byte
 
@@ -204,7 +204,7 @@ Public Class Geral
 
                 Barcode.LabelFont = oFonteEtiqueta
 
-                Barcode.Encode(Type, sCodigo.Trim)
+                Barcode.Encode(tipoCodigo, sCodigo.Trim)
 
                 Barcode.SaveImage(MyStream, BarcodeLib.SaveTypes.JPG)
 
