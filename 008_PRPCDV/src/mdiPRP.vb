@@ -350,7 +350,7 @@ Public Class mdiPRP
     Private Sub Versão1000407ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Versão1000407ToolStripMenuItem.Click
     End Sub
 
-    Private Sub TesteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTeste.Click
+    Private Sub mnuTeste_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTeste.Click
         ' Using disposes the modal test form after it closes. The menu item is shown only for the
         ' local service in environment 1.
         Using oFrmTeste As New MIVOVIA.FrmTeste()
