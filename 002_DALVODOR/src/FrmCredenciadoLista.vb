@@ -166,7 +166,7 @@ Public Class FrmCredenciadoLista
     Private Sub dtgCredenciados_CellAddValue(ByVal sender As System.Object, ByVal e As NorteNix.Controls.Listas.prDataGrid.CellAddValueEventArgs) Handles dtgCredenciados.CellAddValue
         Try
             Dim oEmp As SELTETOR.CdvPessoaWS.pessoaED = e.ObjetoED
-            Select Case CType(e.ColunaED, NorteNix.Controls.Listas.ColunaED).Name
+            Select Case e.ColunaED.Name
                 Case "tpIntegrado"
                     ' Any value other than "S" or "A", including Nothing, is shown as "Não".
                     If oEmp.tpIntegrado = "S" Then

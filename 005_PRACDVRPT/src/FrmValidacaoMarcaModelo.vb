@@ -115,7 +115,7 @@ Public Class FrmValidacaoMarcaModelo
 
             If (Not aMarcaModeloRenavam Is Nothing) AndAlso (aMarcaModeloRenavam.Length > 0) Then
 
-                dtgMarcaModeloRenavam.AddElemento(CType(aMarcaModeloRenavam, Object()))
+                dtgMarcaModeloRenavam.AddElemento(aMarcaModeloRenavam)
                 dtgMarcaModeloRenavam.AjustaTamanhoColunas()
                 mPropLista.inicio += mPropLista.tamanho
                 dtgMarcaModeloRenavam.getItemMenu("mnuPRLObjExportar").Enabled = True
