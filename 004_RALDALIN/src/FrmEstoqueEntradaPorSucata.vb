@@ -553,10 +553,7 @@ Public Class FrmEstoqueEntradaPorSucata
             NorteNix.Util.FunGen.ClonarObjeto(estoqueEntradaED.veiculo, MainED.veiculo)
             estoqueEntradaED.codCredenciado = NorteNix.Servidor.FunServ.getMTM.Cliente
 
-            Dim dadosRN() As SELTETOR.CdvEstoqueSoapWS.estoqueEntradaVO
-            dadosRN = Me.m_estoqueRN.listaEstoqueEntradaReduzida(estoqueEntradaED)
-
-            Return dadosRN
+            Return Me.m_estoqueRN.listaEstoqueEntradaReduzida(estoqueEntradaED)
         Catch ex As Exception
             Call FunGen.TrataErro(ex)
             Return Nothing

@@ -229,9 +229,7 @@ Public Class FrmValidacaoMarcaModelo
                 writer.WriteLine(sb)
                 writer.Close()
             End Using
-            Dim sMensagem As String = "Arquivo exportado com sucesso!"
-            Dim sCaption As String = "Exportar CSV"
-            MsgBox(sMensagem, MsgBoxStyle.OkOnly, sCaption)
+            MsgBox("Arquivo exportado com sucesso!", MsgBoxStyle.OkOnly, "Exportar CSV")
 
         End If
 
