@@ -179,7 +179,7 @@ Public Class CdvEstoqueSoap
 
     Public Function isAceitoComDerivadosNaoAceito(item As Object) As Boolean
         Dim r = Guardado(Ent, item)
-        Return CLng(Le(r, "codSitPecaEstoque")) = 1 AndAlso Registros(Ent).Any(Function(f) Object.Equals(Origem(f), K(r)) AndAlso CLng(Le(f, "codSitPecaEstoque")) = 2)
+        Return CLng(Le(r, "codSitPecaEstoque")) = SELTETOR.tpCodSitPecaEstoque.Aceito AndAlso Registros(Ent).Any(Function(f) Object.Equals(Origem(f), K(r)) AndAlso CLng(Le(f, "codSitPecaEstoque")) = SELTETOR.tpCodSitPecaEstoque.NaoAceito)
     End Function
 
     ''' <summary>Items not dismantled that still hold coupled parts; a dealer's session whose criteria name no dealer sees its own.</summary>
