@@ -1,6 +1,6 @@
 ' Stand-in for the server behind the program's web services: the WCF "Soap" and "RNImpl"
 ' services that CCdvGen.CreateWS / FunServ.CreateObjWebService reach, the ASMX/WSE3 services of
-' CCdvGen.4.vb, the REST vehicle query by gearbox and accreditation certificate, and the SOE-Proxy
+' CCdvGen.ConsultasBaseEstadual.vb, the REST vehicle query by gearbox and accreditation certificate, and the SOE-Proxy
 ' permission list. It listens on 127.0.0.1 only, finds each operation on the program's own proxies
 ' (SELTETOR.dll, NorteNix.dll), runs it on the data it keeps in memory (seeded from Dados.xml) and
 ' answers in SOAP 1.1.

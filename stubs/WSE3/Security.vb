@@ -1,6 +1,6 @@
 ' Stand-in for the WSE 3.0 security classes Microsoft.Web.Services3.Security.Security,
 ' .MessageSignature, .Tokens.UsernameToken / PasswordOption and Microsoft.Web.Services3.Xml.WSESoapHeader.
-' Written from SELTETOR CCdvGen.vb (defineUserToken) and CCdvGen.4.vb.
+' Written from SELTETOR CCdvGen.vb (defineUserToken) and CCdvGen.ConsultasBaseEstadual.vb.
 ' The UsernameToken is sent with its password as plain text; a MessageSignature is kept with the
 ' header but no XML signature is computed (the stand-in does not sign the message).
 Imports System.Collections.ObjectModel

@@ -1,6 +1,6 @@
 ' Stand-in for Microsoft.Web.Services3.WebServicesClientProtocol and SoapContext (WSE 3.0).
 ' Written from the SELTETOR ASMX proxies (SisVeiculoSoapWS, SisRestricaoSoapWS,
-' SisRequisicaoBaixaSoapWS, SisConsultaCrdWS) and CCdvGen.4.vb, which put a UsernameToken into
+' SisRequisicaoBaixaSoapWS, SisConsultaCrdWS) and CCdvGen.ConsultasBaseEstadual.vb, which put a UsernameToken into
 ' RequestSoapContext.Security before each call: the token goes out as a wsse:Security header.
 Imports System.Web.Services.Protocols
 Imports System.Xml
