@@ -314,7 +314,7 @@ Public Class FrmEstoqueEntradaPorSucata
             Me.m_veiVeiculoED = SELTETOR.CCdvGen.registraVeiculo(New CdvVeiculoSoapWS.veiculoED With {.txtPlaca = Me.cboPlacas.Text})
             If Not (Me.m_veiVeiculoED Is Nothing) Then
                 ' Only situation code 3 is accepted; any other code warns and returns False.
-                If (Me.m_veiVeiculoED.codSituacao = 3) Then
+                If (Me.m_veiVeiculoED.codSituacao = tpSituacaoVeiculo.Baixado) Then
                     Return True
                 Else
                     Call FunGen.Aviso("Veículo em Situação Inválida.")

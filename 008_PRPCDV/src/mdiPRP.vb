@@ -108,7 +108,7 @@ Public Class mdiPRP
             If EfetuaLogon Then
                 ' The "-local" flag is only read in environment 1. In any other environment
                 ' bServicoLocal is not assigned here, and mnuTeste keeps its designer visibility.
-                If SELTETOR.CCdvGen.pSysCom.Ambiente = 1 Then
+                If SELTETOR.CCdvGen.pSysCom.Ambiente = NorteNix.Servidor.AmbienteLogado.Desenvolvimento Then
                     SELTETOR.CCdvGen.bServicoLocal = argumentoInformado("-local")
                     mnuTeste.Visible = SELTETOR.CCdvGen.bServicoLocal
                     ' The OR keeps Suporte visible if it was already shown. It never hides it
