@@ -17,16 +17,16 @@ Public Class FrmPerformance
                     ' 10:15:32 reports 00:00:02.
                     Dim HoraInicial As String = TimeOfDay.ToString
                     txtResult.Text = HoraInicial & " - Consulta VEI Iniciada"
-                    Dim veicon As veiculoResposta = consultaPlacaVei(prPlaca.Text, False)
+                    Dim veiResposta As veiculoResposta = consultaPlacaVei(prPlaca.Text, False)
                     Dim HoraFinal As String = TimeOfDay.ToString
                     txtResult.Text &= vbNewLine & HoraFinal & " - Consulta VEI Finalizada"
                     If chkMarcaModelo.Checked Then
                         txtResult.Text &= vbNewLine
                         ' With no vehicle found, the make/model query is skipped.
-                        If veicon IsNot Nothing Then
+                        If veiResposta IsNot Nothing Then
                             ' codMarcaRenavamSpecified must be True, or XmlSerializer omits
                             ' codMarcaRenavam from the request.
-                            Dim marcamodelo As New marcaModeloRenavamED With {.codMarcaRenavamSpecified = True, .codMarcaRenavam = veicon.codMarca}
+                            Dim marcamodelo As New marcaModeloRenavamED With {.codMarcaRenavamSpecified = True, .codMarcaRenavam = veiResposta.codMarca}
                             Dim proxy As CdvMarcaModeloRenavamRNImplClient = CType(CreateObjWebService(GetType(CdvMarcaModeloRenavamRNImplClient)), CdvMarcaModeloRenavamRNImplClient)
 
                             txtResult.Text &= vbNewLine & TimeOfDay.ToString & " - Consulta Marca / Modelo Iniciada"
