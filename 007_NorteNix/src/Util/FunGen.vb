@@ -1171,7 +1171,6 @@ Public Class FunGen
         End Try
     End Function
 
-    '#25982
     Private Shared Function ExisteProcessoArquivo(ByVal sNomeArquivo As String) As Boolean
         Try
             Dim oProcess As Process
@@ -1189,7 +1188,6 @@ Public Class FunGen
         End Try
     End Function
 
-    '#25982
     Public Shared Sub AbrirArquivo(ByVal codigoBase64 As Object, ByVal sNomeArquivo As String, ByVal bProcessoSincrono As Boolean)
         Try
             ' CaminhoTemporarios is joined without a separator, so it must end with one. Only the
@@ -1217,7 +1215,6 @@ Public Class FunGen
         End Try
     End Sub
 
-    '#25982
     Public Shared Sub AbrirArquivo(ByVal sCaminhoArquivo As String, ByVal bProcessoSincrono As Boolean)
         Try
             If Not My.Computer.FileSystem.FileExists(sCaminhoArquivo) Then
@@ -1231,7 +1228,6 @@ Public Class FunGen
         End Try
     End Sub
 
-    '#25982
     Private Shared Sub IniciaProcessoArquivo(ByVal sCaminhoArquivo As String, ByVal bProcessoSincrono As Boolean)
         Try
             Dim oProcess As New Process
