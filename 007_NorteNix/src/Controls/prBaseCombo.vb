@@ -81,7 +81,6 @@ Public Class prBaseCombo
     'quando inicia digitação e tem somente uma sugestão e o combo esta dropado.
     'Ao teclar esc ou enter na sugestão, pelo seu evento padrão, o DropDownClosed não eh chamado
     'nesta classe controlamos que o DropDownClosed sera chamado.
-    'Issue #68
     Friend Class ComboInterno
         Inherits ComboBox
 
@@ -698,7 +697,6 @@ Public Class prBaseCombo
             ' control. The text stays selectable and copyable, but the list cannot be used.
             If mbReadOnly Then
                 'Travando commboDropDown quando for readonly true para combos do tipo dindo
-                'Issue #73
                 Me.ComboBox1.DropDownStyle = Windows.Forms.ComboBoxStyle.DropDown
                 Me.ComboBox1.DropDownHeight = 1
                 DirectCast(Me.ComboBox1, System.Windows.Forms.ComboBox).BackColor = System.Drawing.SystemColors.Control
@@ -791,7 +789,6 @@ Public Class prBaseCombo
     '' Recebe uma ojbeto tipo permissao e aplica ao controle. Para
     '' compatibilizar com os controles que não usam permissoes.
     '' qdo o objeto permissao é nothing o controle é liberado"
-    ' Issue #23'
     ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
     Public Sub SetaPermissao(ByVal oPermissoes As Permissao) Implements IprControleComPermissao.SetaPermissao
         ' Nothing leaves any permission already set in place. An authorised permission does not
@@ -808,7 +805,6 @@ Public Class prBaseCombo
     '' InfoPermissao()
     '' Retorna uma string formata imprimindo a classe permissao associada
     '' Adicionado os itens com permissão também
-    ' #96
     '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
     Public Function InfoPermissao() As String Implements IprControleComPermissao.InfoPermissao
         Dim sRetorno As String = ""
@@ -841,7 +837,6 @@ Public Class prBaseCombo
                     objPerm = CType(Me.moItensComPermissao.Item(sItemInserir), Permissao)
                     sRetorno = sRetorno & CStr(String.Concat(Chr(13) & Chr(10), "  ", objPerm.LabelText, ": ", objPerm.ToString))
                 Else
-                    'Issue #96
                     sRetorno = sRetorno & Chr(13) & Chr(10) & "  " & Me.ComboBox1.Items(iItem).text.Replace(":", "").Replace("&", "") & ": sempre autorizado"
                 End If
             Next
@@ -1089,7 +1084,6 @@ Public Class prBaseCombo
         End Try
     End Sub
 
-    'Issue #71
     'Sobrecarga _displayMember para...
     Protected Overridable Shadows Property DisplayMember() As String
         Get
@@ -1101,7 +1095,6 @@ Public Class prBaseCombo
         End Set
     End Property
 
-    'Issue #71
     'Sobrecarga _ValueMember para...
     Protected Overridable Shadows Property ValueMember() As String
         Get
@@ -1119,7 +1112,6 @@ Public Class prBaseCombo
     <Bindable(False)> _
     Public Shadows Property SelectedIndex() As Integer
         Get
-            'Issue #68
             SelecionarItemPeloText()
             Return Me.ComboBox1.SelectedIndex
         End Get
@@ -1135,7 +1127,6 @@ Public Class prBaseCombo
     <Bindable(False)> _
     Public Shadows Property SelectedItem() As Object
         Get
-            'Issue #68
             SelecionarItemPeloText()
             Return Me.ComboBox1.SelectedItem
         End Get
@@ -1201,7 +1192,6 @@ Public Class prBaseCombo
         End Set
     End Property
 
-    'Issue #71
     Private Function PropriedadeFormatada(ByVal oOBJ As Object, ByVal sFormato As String, Optional ByVal sMascara As String = "") As String
         Dim sRetorno As String = ""
         Dim iIni As Integer = 0, iFim As Integer = 0
@@ -1417,7 +1407,6 @@ Public Class prBaseCombo
 
     Private Sub ComboBox1_Format(ByVal sender As Object, ByVal e As System.Windows.Forms.ListControlConvertEventArgs) Handles ComboBox1.Format
         Try
-            'Issue #71
             If ComboBox1.DisplayMember.Contains("'") Then
                 e.Value = PropriedadeFormatada(e.ListItem, DisplayMember)
             Else
@@ -1572,7 +1561,6 @@ Public Class prBaseCombo
         'Caso exista algo digitando nao difere maiusculo/minusculo. Tanto faz ser maiuscula/minuscula.
         'Apenas pode fazer o filtro o filtro depois. Δ Problema está quando um nome começa com minusculo, exemplo: da silva
         'é transformado em letra maiuscula, gerando da Silva, pois a Sql não é case sensitive e não permite indices maisculo/minusculo.
-        'Issue #46
         If (Me.UsarHistorico AndAlso (Me.NomeChaveHistorico.ToUpper = "PLACA" Or Me.NomeChaveHistorico.ToUpper = "CHASSI")) Then
             e.KeyChar = Char.ToUpper(e.KeyChar)
         End If
