@@ -1763,7 +1763,7 @@ Public Class prBaseCombo
     ''' </summary>
     Public Function FindStringExact(ByVal text As String) As Integer
         mbFinding = True
-        'ajuste para controle de acesso via menus e atalhos teclado#26 
+        'ajuste para controle de acesso via menus e atalhos teclado
         Dim iAux As Integer = ComboBox1.FindStringExact(text)
         mbFinding = False
         Return iAux

@@ -68,8 +68,6 @@ Friend Class CTH011
 
         DefineCampos2(Cin, "S99_VERSAO_PARAM", 2, TiposDeCampoMainframe.Numerico, L, , , , True)
 
-        'OS 136670 - 26/07/2010 - CFC
-
         Dim K As Integer
         ' This opens a block that repeats 10 times. The fields passed K are defined once and occur
         ' in each repetition, so each occurrence holds category plus value, 2 + 9 = 11 positions.
