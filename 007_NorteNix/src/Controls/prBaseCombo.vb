@@ -1195,7 +1195,7 @@ Public Class prBaseCombo
     Private Function PropriedadeFormatada(ByVal oOBJ As Object, ByVal sFormato As String, Optional ByVal sMascara As String = "") As String
         Dim sRetorno As String = ""
         Dim iIni As Integer = 0, iFim As Integer = 0
-        Dim lMack As List(Of String)
+        Dim lCampos As List(Of String)
         Dim lFormat As List(Of String)
         Dim sBase As String
         Dim lExisteMask As Boolean
@@ -1204,7 +1204,7 @@ Public Class prBaseCombo
             sBase = ""
             iIni = 0
             iFim = 0
-            lMack = New List(Of String)()
+            lCampos = New List(Of String)()
             lFormat = New List(Of String)()
             lExisteMask = (sMascara <> "")
             sBase = sFormato
@@ -1216,7 +1216,7 @@ Public Class prBaseCombo
                 iFim = sBase.IndexOf("'", iIni + 1)
 
                 iIni = iIni + 1
-                lMack.Add(sBase.Substring(iIni, iFim - iIni))
+                lCampos.Add(sBase.Substring(iIni, iFim - iIni))
 
                 'tira o que ja foi atendido
                 sBase = sBase.Substring(iFim + 1)
@@ -1243,13 +1243,13 @@ Public Class prBaseCombo
             End While
 
             sBase = sFormato
-            For i = 0 To lMack.Count - 1
+            For i = 0 To lCampos.Count - 1
                 If lExisteMask Then
                     ' Replace changes every copy of the quoted name, so a field repeated in the
                     ' template is filled everywhere.
-                    sBase = sBase.Replace("'" + lMack.Item(i) + "'", Format(ObtemValor(lMack.Item(i), oOBJ), lFormat.Item(i)))
+                    sBase = sBase.Replace("'" + lCampos.Item(i) + "'", Format(ObtemValor(lCampos.Item(i), oOBJ), lFormat.Item(i)))
                 Else
-                    sBase = sBase.Replace("'" + lMack.Item(i) + "'", ObtemValor(lMack.Item(i), oOBJ))
+                    sBase = sBase.Replace("'" + lCampos.Item(i) + "'", ObtemValor(lCampos.Item(i), oOBJ))
                 End If
             Next
 

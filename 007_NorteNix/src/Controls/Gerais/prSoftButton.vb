@@ -42,7 +42,7 @@ Public Class prSoftButton
 
     Private m_bLockFormOnClick As Boolean = False
     'Criei apenas para vir a ser o readonly no formulário de consulta
-    Private txtTeste As New System.Windows.Forms.TextBox
+    Private txtAux As New System.Windows.Forms.TextBox
 
 
     ''' <summary>
@@ -198,7 +198,7 @@ Public Class prSoftButton
     ''' skips it.
     ''' </summary>
     Private Sub CriaControlAux()
-        With txtTeste
+        With txtAux
             .Name = "txtAux"
             .Text = btn.Text
             .Top = btn.Top
@@ -220,7 +220,7 @@ Public Class prSoftButton
             .TabStop = False
         End With
 
-        Call Me.Controls.Add(txtTeste)
+        Call Me.Controls.Add(txtAux)
     End Sub
     Private Sub prSoftButton_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         If Status = ButtonStatus.ReadOnly Then
@@ -231,7 +231,7 @@ Public Class prSoftButton
             If Not FunGen.DesignMode() Then
                 AppearanceButton(Status)
             End If
-            If Controls.Contains(txtTeste) Then Controls.Remove(txtTeste)
+            If Controls.Contains(txtAux) Then Controls.Remove(txtAux)
         End If
     End Sub
 #End Region

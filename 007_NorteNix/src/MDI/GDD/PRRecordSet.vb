@@ -14,17 +14,17 @@ Public Class PRRecordSet
 
         Dim bJaTemAlias As Boolean
 
-        Dim sCampanha As String
+        Dim sComando As String
 
-        sCampanha = comando
+        sComando = comando
         ' Keywords match only in lower, title or upper case, with their spaces as written. Other
         ' spellings pass through untouched. Each match becomes one marker character so the scan
         ' below sees a keyword as a single character.
-        sCampanha = sCampanha.Replace("select ", "£").Replace("Select ", "£").Replace("SELECT ", "£")
-        sCampanha = sCampanha.Replace(" from ", "§").Replace(" From ", "§").Replace(" FROM ", "§")
-        sCampanha = sCampanha.Replace(" as ", "¬").Replace(" As ", "¬").Replace(" AS ", "¬")
+        sComando = sComando.Replace("select ", "£").Replace("Select ", "£").Replace("SELECT ", "£")
+        sComando = sComando.Replace(" from ", "§").Replace(" From ", "§").Replace(" FROM ", "§")
+        sComando = sComando.Replace(" as ", "¬").Replace(" As ", "¬").Replace(" AS ", "¬")
 
-        Dim bteste As String
+        Dim sTrecho As String
         Dim SqlComAlias As String
         ' cont is the SELECT nesting depth: +1 per SELECT, -1 per FROM. Only commas at depth 1,
         ' the outer select list, are considered, so subquery columns are left alone.
@@ -36,31 +36,31 @@ Public Class PRRecordSet
         ' It resets at each comma, SELECT and FROM.
         bJaTemAlias = False
 
-        For i As Integer = 0 To sCampanha.Length - 1
+        For i As Integer = 0 To sComando.Length - 1
 
-            bteste = sCampanha.Substring(i, 1)
+            sTrecho = sComando.Substring(i, 1)
 
-            Select Case bteste
+            Select Case sTrecho
                 Case "£"
                     cont += 1
-                    bteste = "SELECT "
+                    sTrecho = "SELECT "
                     bJaTemAlias = False
 
                 ' The last select item meets FROM, not a comma, so it never receives an alias.
                 Case "§"
                     cont -= 1
-                    bteste = " FROM "
+                    sTrecho = " FROM "
                     bJaTemAlias = False
 
                 Case "¬"
-                    bteste = " AS "
+                    sTrecho = " AS "
                     bJaTemAlias = True
 
                 Case ","
                     If (bJaTemAlias = False) AndAlso (cont = 1) Then
                         Dim sAnterior As String
 
-                        sAnterior = sCampanha.Substring(0, i).Trim()
+                        sAnterior = sComando.Substring(0, i).Trim()
 
                         ' Only an item ending in ")" gets an alias, named by the run of ASCII
                         ' letters just before the ")". Example: "SELECT Sum(Valor), Nome FROM T"
@@ -68,24 +68,24 @@ Public Class PRRecordSet
                         ' or space right before ")" yields no alias, as in "Sum(Valor1)".
                         If sAnterior.Substring(sAnterior.Length - 1, 1).Equals(")") Then
 
-                            Dim bteste2 As String
-                            Dim bteste3 As String
+                            Dim sNomeAlias As String
+                            Dim sCaractere As String
 
-                            bteste2 = ""
+                            sNomeAlias = ""
 
 
                             For j As Integer = sAnterior.Length - 2 To 0 Step -1
-                                bteste3 = sAnterior.Substring(j, 1)
-                                If (bteste3 >= "a") AndAlso (bteste3 <= "z") Then
+                                sCaractere = sAnterior.Substring(j, 1)
+                                If (sCaractere >= "a") AndAlso (sCaractere <= "z") Then
                                     ' OK!
-                                ElseIf (bteste3 >= "A") AndAlso (bteste3 <= "Z") Then
+                                ElseIf (sCaractere >= "A") AndAlso (sCaractere <= "Z") Then
                                     ' OK!
                                 Else : Exit For
                                 End If
-                                bteste2 = bteste3 & bteste2
+                                sNomeAlias = sCaractere & sNomeAlias
                             Next
-                            If bteste2 <> "" Then
-                                AliasFinal = " AS " & bteste2
+                            If sNomeAlias <> "" Then
+                                AliasFinal = " AS " & sNomeAlias
                             End If
                         End If
                     End If
@@ -96,7 +96,7 @@ Public Class PRRecordSet
 
             ' The alias is written before the comma it belongs to, then cleared so it is used
             ' once.
-            SqlComAlias = SqlComAlias & AliasFinal & bteste
+            SqlComAlias = SqlComAlias & AliasFinal & sTrecho
             AliasFinal = ""
         Next i
 

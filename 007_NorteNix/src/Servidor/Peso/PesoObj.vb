@@ -272,10 +272,10 @@ Namespace Servidor.Peso
             ' an empty list. A non-numeric count fails on the conversion below.
             If sTypRet.Contains("[") Then
                 'é array de objetos
-                Dim srtQt() As String = sTypRet.Split("[")
-                Dim sQtt() As String = srtQt(1).Split("]")
-                Dim iQude As Integer = sQtt(0)
-                If iQude > 0 Then
+                Dim asTipoQtde() As String = sTypRet.Split("[")
+                Dim asQtde() As String = asTipoQtde(1).Split("]")
+                Dim iQtde As Integer = asQtde(0)
+                If iQtde > 0 Then
                     Dim arrRet As New ArrayList
                     Dim oItens As System.Xml.XmlNodeList = nodoP.Item("ValP").ChildNodes
                     For Each oItem As System.Xml.XmlNode In oItens

@@ -795,7 +795,7 @@ Namespace Util.Enderecos
             ' Por hora, o Transformador (no host) nao controla Pais
             ' Se pais estiver preenchido, coloca ele
 
-            Dim ePext As LogradouroED
+            Dim oLogradouro As LogradouroED
 
             ' A numeric country is taken as a code and its name looked up. Any other value is kept
             ' as the name only.
@@ -816,9 +816,9 @@ Namespace Util.Enderecos
 
                 ' False keeps the street type out of NomeLogradouro, since the type is stored
                 ' separately.
-                ePext = FunEnd.ConsultaLogradouro(Munic, Lograd, False)    ' NÃO incluir o nome no retorno.
+                oLogradouro = FunEnd.ConsultaLogradouro(Munic, Lograd, False)    ' NÃO incluir o nome no retorno.
 
-                If ePext IsNot Nothing Then endDNE.Logradouro = ePext
+                If oLogradouro IsNot Nothing Then endDNE.Logradouro = oLogradouro
                 endDNE.Logradouro.Municipio = FunEnd.ConsultaMunicipioCEP(Munic)
 
                 ' Entrega o CEP informado se estiver preenchido

@@ -48,7 +48,7 @@ Partial Class VeiculoSelecao
         Public Campos
 
         Protected Overrides Sub InicializaCampos()
-            Dim xyz As Integer
+            Dim iPosicao As Integer
 
             Try
                 Campos = Nothing
@@ -62,32 +62,32 @@ Partial Class VeiculoSelecao
 
                 ' ----------------------------------
                 ' Cabecalho da mensagem de entrada
-                xyz = SIZE_NOVO_HDR_IN
+                iPosicao = SIZE_NOVO_HDR_IN
 
-                DefineCampos2(Cin, "AREA-CONT", 100, TiposDeCampoMainframe.Alfanumerico, xyz, False, 0, "", True, True, False)
-                DefineCampos2(Cin, "TIPO-SAIDA", 1, TiposDeCampoMainframe.Numerico, xyz, False, 0, "", True, True, False)
-                DefineCampos2(Cin, "AVISO", 80, TiposDeCampoMainframe.Alfanumerico, xyz, False, 0, "", True, True, False)
+                DefineCampos2(Cin, "AREA-CONT", 100, TiposDeCampoMainframe.Alfanumerico, iPosicao, False, 0, "", True, True, False)
+                DefineCampos2(Cin, "TIPO-SAIDA", 1, TiposDeCampoMainframe.Numerico, iPosicao, False, 0, "", True, True, False)
+                DefineCampos2(Cin, "AVISO", 80, TiposDeCampoMainframe.Alfanumerico, iPosicao, False, 0, "", True, True, False)
                 ' With the header, the input message carries 100 + 1 + 80 + 3109 = 3290 more
                 ' characters.
-                DefineCampos2(Cin, "SAIDA", 3109, TiposDeCampoMainframe.Alfanumerico, xyz, False, 0, "", True, True, False)
+                DefineCampos2(Cin, "SAIDA", 3109, TiposDeCampoMainframe.Alfanumerico, iPosicao, False, 0, "", True, True, False)
 
                 ' ----------------------------------
                 ' Cabecalho da mensagem de saida
-                xyz = SIZE_NOVO_HDR_OUT
+                iPosicao = SIZE_NOVO_HDR_OUT
 
-                DefineCampos2(Cout, "AREA-CONT", 100, TiposDeCampoMainframe.Alfanumerico, xyz, False, 0, "", True, True, False)
+                DefineCampos2(Cout, "AREA-CONT", 100, TiposDeCampoMainframe.Alfanumerico, iPosicao, False, 0, "", True, True, False)
 
-                DefineCampos2(Cout, "UF-PLACA", 2, TiposDeCampoMainframe.Alfanumerico, xyz, False, 0, "", True, True, False)
+                DefineCampos2(Cout, "UF-PLACA", 2, TiposDeCampoMainframe.Alfanumerico, iPosicao, False, 0, "", True, True, False)
 
-                DefineCampos2(Cout, "PLACA", 7, TiposDeCampoMainframe.Alfanumerico, xyz, False, 0, "", True, True, False)
-                DefineCampos2(Cout, "CHASSI", 21, TiposDeCampoMainframe.Alfanumerico, xyz, False, 0, "", True, True, False)
-                DefineCampos2(Cout, "COD-MARCA", 6, TiposDeCampoMainframe.Numerico, xyz, False, 0, "", True, True, False)
-                DefineCampos2(Cout, "ANO-FABR", 4, TiposDeCampoMainframe.Numerico, xyz, False, 0, "", True, True, False)
-                DefineCampos2(Cout, "RENAVAM", 11, TiposDeCampoMainframe.Numerico, xyz, False, 0, "", True, True, False)
-                DefineCampos2(Cout, "PLACA-ESP", 1, TiposDeCampoMainframe.Numerico, xyz, False, 0, "", True, True, False)
+                DefineCampos2(Cout, "PLACA", 7, TiposDeCampoMainframe.Alfanumerico, iPosicao, False, 0, "", True, True, False)
+                DefineCampos2(Cout, "CHASSI", 21, TiposDeCampoMainframe.Alfanumerico, iPosicao, False, 0, "", True, True, False)
+                DefineCampos2(Cout, "COD-MARCA", 6, TiposDeCampoMainframe.Numerico, iPosicao, False, 0, "", True, True, False)
+                DefineCampos2(Cout, "ANO-FABR", 4, TiposDeCampoMainframe.Numerico, iPosicao, False, 0, "", True, True, False)
+                DefineCampos2(Cout, "RENAVAM", 11, TiposDeCampoMainframe.Numerico, iPosicao, False, 0, "", True, True, False)
+                DefineCampos2(Cout, "PLACA-ESP", 1, TiposDeCampoMainframe.Numerico, iPosicao, False, 0, "", True, True, False)
                 ' With the header, the output message carries 100 + 2 + 7 + 21 + 6 + 4 + 11 + 1 +
                 ' 1 = 153 more characters.
-                DefineCampos2(Cout, "SO-CIRCULACAO", 1, TiposDeCampoMainframe.Numerico, xyz, False, 0, "", True, True, False)
+                DefineCampos2(Cout, "SO-CIRCULACAO", 1, TiposDeCampoMainframe.Numerico, iPosicao, False, 0, "", True, True, False)
 
             Catch ex As Exception
                 ' The new exception keeps the same message, with the original as its inner

@@ -642,11 +642,11 @@ Namespace Util.Relatorios
 
                     Dim moColecaoControlesImprimiveis As New List(Of Control)
 
-                    Dim Foi As Object
-                    For Each Foi In moFramesOBJ
+                    Dim oItem As Object
+                    For Each oItem In moFramesOBJ
 
-                        If TypeOf (Foi) Is String Then
-                            sTituloPonteiro = CType(Foi, String)
+                        If TypeOf (oItem) Is String Then
+                            sTituloPonteiro = CType(oItem, String)
                         Else
 
                             Try
@@ -654,27 +654,27 @@ Namespace Util.Relatorios
                                 ' visible area, so scrolling back to the origin keeps the printed
                                 ' positions independent of scrolling. Objects without
                                 ' AutoScrollPosition fail this late-bound call and are ignored.
-                                Foi.AutoScrollPosition = New Point(0, 0)
+                                oItem.AutoScrollPosition = New Point(0, 0)
                             Catch ex As Exception
                             End Try
 
                             If sTituloPonteiro.ToUpper.Contains("RODAP") Then
-                                m_listaContolesRodape = ListaColecaoDeControles(moForm, CType(Foi, Control))
+                                m_listaContolesRodape = ListaColecaoDeControles(moForm, CType(oItem, Control))
 
                             ElseIf sTituloPonteiro.ToUpper.Contains("CABE") Then
-                                m_listaContolesCabecalho = ListaColecaoDeControles(moForm, CType(Foi, Control))
+                                m_listaContolesCabecalho = ListaColecaoDeControles(moForm, CType(oItem, Control))
 
                             Else
                                 ' Titles are stored per window handle. If the same control is
                                 ' listed twice, its first title is kept.
-                                If Not m_lstTituloFrames.ContainsKey(Foi.Handle) Then
+                                If Not m_lstTituloFrames.ContainsKey(oItem.Handle) Then
                                     If sTituloPonteiro <> "" Then
-                                        m_lstTituloFrames.Add(Foi.Handle, sTituloPonteiro)
+                                        m_lstTituloFrames.Add(oItem.Handle, sTituloPonteiro)
                                     Else
-                                        m_lstTituloFrames.Add(Foi.Handle, Foi.Text)
+                                        m_lstTituloFrames.Add(oItem.Handle, oItem.Text)
                                     End If
                                 End If
-                                moColecaoControlesImprimiveis.Add(CType(Foi, Control))
+                                moColecaoControlesImprimiveis.Add(CType(oItem, Control))
                             End If
 
                             ' A title string applies only to the one control right after it.
