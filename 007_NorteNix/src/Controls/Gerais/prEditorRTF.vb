@@ -656,7 +656,7 @@ Public Class prEditorRTF
         Else
             lsSize = CSng(cboSizeCombo.Text)
         End If
-        AtualizaFont(cboFontCombo.Text.ToString, lsSize, getCurrentFont.Style)
+        AtualizaFont(cboFontCombo.Text, lsSize, getCurrentFont.Style)
         msFontName = getCurrentFont.Name
         mdFontSize = getCurrentFont.SizeInPoints
     End Sub

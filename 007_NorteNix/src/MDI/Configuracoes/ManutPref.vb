@@ -25,7 +25,7 @@ Namespace MDI.Configuracoes
 
         Public ReadOnly Property getConfig() As PreferenciasED
             Get
-                Return CType(moConfigED, PreferenciasED)
+                Return moConfigED
             End Get
         End Property
         Private ReadOnly Property NomeArquivo() As String

@@ -1275,7 +1275,7 @@ Namespace Util.Relatorios
                         If sTexto <> "" And YAtual + AlturaTexto("XX", oFonte) >= MargemFinal AndAlso Not m_listaControles Is Nothing AndAlso miCont < m_listaControles.Count Then
                             With CType(m_listaControles.GetByIndex(miCont), ObjetoImpressao)
                                 .Text = sTexto
-                                .Y = CSng(YAtual)
+                                .Y = YAtual
                                 .ContinuaTexto = True
                             End With
                             Exit Sub
@@ -1931,12 +1931,12 @@ Namespace Util.Relatorios
                                 If col.Visible Then
 
                                     ' Linha Superior
-                                    e.Graphics.DrawLine(Pens.Black, 0, CInt(yPos), CInt(e.PageBounds.Width), CInt(yPos))
+                                    e.Graphics.DrawLine(Pens.Black, 0, yPos, e.PageBounds.Width, yPos)
 
                                     e.Graphics.DrawString(col.HeaderText, New Font(moDataGrid.Font, FontStyle.Regular), New SolidBrush(col.InheritedStyle.ForeColor),
                                         New RectangleF(moColumnLefts(rowCount) + 10, yPos, moColumnWidths(rowCount), maxRowHeight), sf)
                                     ' Linha Inferior
-                                    e.Graphics.DrawLine(Pens.Black, 0, CInt(yPos + maxRowHeight), CInt(e.PageBounds.Width), CInt(yPos + maxRowHeight))
+                                    e.Graphics.DrawLine(Pens.Black, 0, yPos + maxRowHeight, e.PageBounds.Width, yPos + maxRowHeight)
 
                                     rowCount += 1
                                 End If
@@ -1979,7 +1979,7 @@ Namespace Util.Relatorios
 
                                         Dim bm As New Bitmap(tmpBT.Width, tmpBT.Height)
                                         tmpBT.DrawToBitmap(bm, New Rectangle(0, 0, bm.Width, bm.Height))
-                                        e.Graphics.DrawImage(bm, New Point(CInt(moColumnLefts(rowCount)), CType(yPos, Integer)))
+                                        e.Graphics.DrawImage(bm, New Point(CInt(moColumnLefts(rowCount)), yPos))
 
                                     ElseIf moColumnTypes(rowCount) Is GetType(DataGridViewCheckBoxColumn) Then
                                         tmpCK.Size = New Size(14, 14)
@@ -1993,7 +1993,7 @@ Namespace Util.Relatorios
                                         grap = Graphics.FromImage(bm)
                                         grap.FillRectangle(Brushes.White, New Rectangle(0, 0, bm.Width, bm.Height))
                                         tmpCK.DrawToBitmap(bm, New Rectangle(CInt((bm.Width - tmpCK.Width) / 2), CInt((bm.Height - tmpCK.Height) / 2), tmpCK.Width, tmpCK.Height))
-                                        e.Graphics.DrawImage(bm, New Point(CInt(moColumnLefts(rowCount)), CType(yPos, Integer)))
+                                        e.Graphics.DrawImage(bm, New Point(CInt(moColumnLefts(rowCount)), yPos))
                                         grap.Dispose()
                                         bm.Dispose()
 
@@ -2004,7 +2004,7 @@ Namespace Util.Relatorios
                                         tmpCB.Size = New Size(CInt(moColumnWidths(rowCount)), cellHeight)
                                         Dim bm As New Bitmap(tmpCB.Width, tmpCB.Height)
                                         tmpCB.DrawToBitmap(bm, New Rectangle(0, 0, bm.Width, bm.Height))
-                                        e.Graphics.DrawImage(bm, New Point(CInt(moColumnLefts(rowCount)), CType(yPos, Integer)))
+                                        e.Graphics.DrawImage(bm, New Point(CInt(moColumnLefts(rowCount)), yPos))
 
                                         ' Adicionado o tratamento de String
                                         Dim cellString As String = ""
@@ -2019,7 +2019,7 @@ Namespace Util.Relatorios
                                             New RectangleF(moColumnLefts(rowCount) + 1, yPos, moColumnWidths(rowCount) - 16, cellHeight), sfTime)
 
                                     ElseIf moColumnTypes(rowCount) Is GetType(DataGridViewImageColumn) Then
-                                        Dim cellSize As Rectangle = New Rectangle(CInt(moColumnLefts(rowCount)), CInt(yPos), CInt(moColumnWidths(rowCount)), cellHeight)
+                                        Dim cellSize As Rectangle = New Rectangle(CInt(moColumnLefts(rowCount)), yPos, CInt(moColumnWidths(rowCount)), cellHeight)
                                         Dim imageSize As Size = CType(cell.Value, System.Drawing.Image).Size
                                         e.Graphics.DrawImage(cell.Value, New Rectangle(CInt(moColumnLefts(rowCount) + CInt((cellSize.Width - imageSize.Width) / 2)), yPos + CInt((cellSize.Height - imageSize.Height) / 2),
                                             CType(cell.Value, System.Drawing.Image).Width, CType(cell.Value, System.Drawing.Image).Height))
