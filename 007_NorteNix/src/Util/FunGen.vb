@@ -472,8 +472,7 @@ Public Class FunGen
                     Dim bytes As Byte()
                     Dim br As BinaryReader = New BinaryReader(fs)
                     bytes = br.ReadBytes(fs.Length)
-                    Dim base64String As String = Convert.ToBase64String(bytes)
-                    file = base64String
+                    file = Convert.ToBase64String(bytes)
                     br.Close()
                     fs.Close()
                 End Using

@@ -176,8 +176,7 @@ Namespace Util
         ''' </summary>
         Private Sub AtualizaDataHistorico(ByVal sChaveHist As String)
             Try
-                Dim Novava As Util.HistoricoCombo = Me
-                Novava.GravaINI(sChaveHist, "SAMDUltAlt", NorteNix.Util.FunGen.ForSAMD(System.DateTime.Today.ToString))
+                Me.GravaINI(sChaveHist, "SAMDUltAlt", NorteNix.Util.FunGen.ForSAMD(System.DateTime.Today.ToString))
             Catch ex As Exception
                 Throw New Exception(ex.Message, ex)
             End Try

@@ -194,10 +194,7 @@ Public Class prEditorRTF
 
     <System.ComponentModel.Browsable(False), System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Hidden), System.ComponentModel.Bindable(False), System.ComponentModel.EditorBrowsable(System.ComponentModel.EditorBrowsableState.Always)> Public Property TextRTF() As String
         Get
-            Dim wstTemp As String
-            wstTemp = rtfRichTextBox.Rtf
-
-            TextRTF = wstTemp
+            TextRTF = rtfRichTextBox.Rtf
         End Get
         Set(ByVal Value As String)
             rtfRichTextBox.Rtf = Value

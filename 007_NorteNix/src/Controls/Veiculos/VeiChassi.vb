@@ -25,8 +25,7 @@ Public Class VeiChassi
 
     Public Property AceitaAsterisco() As Boolean
         Get
-            Dim bAceitaAsterisco As Boolean = mbAceitaAsterisco
-            Return bAceitaAsterisco
+            Return mbAceitaAsterisco
         End Get
         Set(ByVal pbAceitaAsterisco As Boolean)
             mbAceitaAsterisco = pbAceitaAsterisco

@@ -183,8 +183,7 @@ Namespace MDI.Automodulos
         End Sub
         Public Function PegaAutoModulo(ByVal sNomeAutomodulo As String) As Object
             Try
-                Dim objRetorno As Object = moTrataAM.PegaAutoModulo(sNomeAutomodulo)
-                Return objRetorno
+                Return moTrataAM.PegaAutoModulo(sNomeAutomodulo)
             Catch ex As Exception
                 Throw New Exception(ex.Message, ex)
             End Try
