@@ -270,7 +270,7 @@ Trata_Erro:
          Try
             ' -1 is passed as the search type together with bContinua = True, so this page follows
             ' on from moCriterio and mvarAreaCont.
-            Call LocalizarLocagradouros(CType(-1, NorteNix.Util.Enderecos.TiposPesquisaLogradouro), True)
+            Call LocalizarLogradouros(CType(-1, NorteNix.Util.Enderecos.TiposPesquisaLogradouro), True)
          Catch ex As Exception
             Call Util.FunGen.TrataErro(ex)
          End Try
@@ -286,7 +286,7 @@ Trata_Erro:
 
       Private Sub prlLograd_ItemClick(ByVal Sender As Object, ByVal e As NorteNix.Controls.Listas.prDataGrid.SelectionChangedEventArgs) Handles prlLograd.SelectionChanged
          Try
-            ' Suppresses the notifications raised while LocalizarLocagradouros fills the grid.
+            ' Suppresses the notifications raised while LocalizarLogradouros fills the grid.
             If mbAdicionando Then Exit Sub
             RaiseEvent lvwClick(Me, e)
          Catch ex As Exception
@@ -327,7 +327,7 @@ Trata_Erro:
             moCriterio.codLogr = 0
             moCriterio.codRenavam = 0
 
-            Call LocalizarLocagradouros(tpPesq, False)
+            Call LocalizarLogradouros(tpPesq, False)
 
          Catch ex As Exception
             ' Reset here too, so a failure can never leave selection notifications muted.
@@ -336,7 +336,7 @@ Trata_Erro:
          End Try
       End Sub
 
-      Private Sub LocalizarLocagradouros(ByVal tpPesq As NorteNix.Util.Enderecos.TiposPesquisaLogradouro, ByVal bContinua As Boolean)
+      Private Sub LocalizarLogradouros(ByVal tpPesq As NorteNix.Util.Enderecos.TiposPesquisaLogradouro, ByVal bContinua As Boolean)
 
          Dim oLogFun As Util.Enderecos.ED.LogradouroED
          Dim sMatrizLograd(,) As String
