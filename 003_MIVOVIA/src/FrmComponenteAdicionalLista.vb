@@ -176,7 +176,6 @@ Public Class FrmComponenteAdicionalLista
                     pPecaOriginaria.nomeReduzido = cboOriginaria.Text.ToUpper
                 End If
 
-                'OG 437
                 PrOkCancelarAjuda.OKText = "Aguarde..."
                 PrOkCancelarAjuda.OKEnabled = False
 
@@ -208,7 +207,6 @@ Public Class FrmComponenteAdicionalLista
         Catch ex As Exception
             Call NorteNix.Util.FunGen.TrataErro(ex)
         Finally
-            'OG 437
             PrOkCancelarAjuda.OKEnabled = True
             PrOkCancelarAjuda.OKText = "OK"
         End Try

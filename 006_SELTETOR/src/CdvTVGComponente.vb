@@ -322,7 +322,6 @@ Public Class CdvTVGComponente
         ' height. Only the scroll state is refreshed here, and the header panel's Resize rescales
         ' the columns.
         Try
-            '(GLPI #18771)
             vsbTVG.Maximum = Me.Height - panTVGColumns.Height
 
             If Not g_IsSizingRows Then
