@@ -13,8 +13,8 @@ Module Modulo
     Public Function PesquisaEstoque(ByVal estoquePesqED As estoquePesqED) As List(Of SELTETOR.CdvEstoqueSoapWS.estoqueED)
         Try
             Dim estoquesSelecionados As New List(Of SELTETOR.CdvEstoqueSoapWS.estoqueED)
-            ' The form is never shown here, so the returned list holds only what the
-            ' FrmEstoqueLista constructor adds to estoquesSelecionados, and is empty otherwise.
+            ' The constructor shows the form as a dialog and, through the ByRef list, hands back
+            ' the stock items picked in it.
             Dim lForm As New FrmEstoqueLista(estoquePesqED, estoquesSelecionados)
             lForm = Nothing
             Return estoquesSelecionados
