@@ -186,7 +186,7 @@ Public Class FrmEstoqueEntradaPorSucata
         ' Vehicles already authorised by CALMETEC ("S") skip the check. Among the rest, only
         ' situation 3 without a certificate number asks for one; every other situation proceeds.
         If (isCertidaoBaixaExigida And Not (m_veiVeiculoED.indAutorizadoCalmetec).Equals("S")) Then
-            If m_veiVeiculoED.codSituacao = 3 Then
+            If m_veiVeiculoED.codSituacao = tpSituacaoVeiculo.Baixado Then
                 If String.IsNullOrEmpty(m_veiVeiculoED.txtCertidaoBaixa) Then
                     Return cadastrarCertidaoBaixa(CInt(m_veiVeiculoED.nroIntVeiculo))
                 Else

@@ -145,7 +145,7 @@ Partial Public Class CCdvGen
                             ' also gets coupled items. And/Or do not short-circuit, so every
                             ' operand is evaluated. The same test is repeated in both export
                             ' loops and must stay in step with this one.
-                            If objCdvPer.Autorizado And objItem.codSitPecaEstoque <> 3 Or Not (String.Equals(objItem.indAcoplado, EnumDescription(tpIndSimNao.Sim), StringComparison.OrdinalIgnoreCase) Or objItem.codSitPecaEstoque = 3) Then
+                            If objCdvPer.Autorizado And objItem.codSitPecaEstoque <> tpCodSitPecaEstoque.Inservivel Or Not (String.Equals(objItem.indAcoplado, EnumDescription(tpIndSimNao.Sim), StringComparison.OrdinalIgnoreCase) Or objItem.codSitPecaEstoque = tpCodSitPecaEstoque.Inservivel) Then
 
                                 Dim codigoBarraSalvarDB As String = Nothing
                                 drEtiquetaEstoque = odsEtiquetaEstoque.EtiquetaDS.NewRow
@@ -217,7 +217,7 @@ Partial Public Class CCdvGen
 
                             For numItem As Integer = 0 To ListaItemEDSelecionados.Length - 1
                                 Dim objItem As CdvEstoqueSoapWS.estoqueVO = ListaItemEDSelecionados(numItem)
-                                If objCdvPer.Autorizado And objItem.codSitPecaEstoque <> 3 Or Not (String.Equals(objItem.indAcoplado, EnumDescription(tpIndSimNao.Sim), StringComparison.OrdinalIgnoreCase) Or objItem.codSitPecaEstoque = 3) Then
+                                If objCdvPer.Autorizado And objItem.codSitPecaEstoque <> tpCodSitPecaEstoque.Inservivel Or Not (String.Equals(objItem.indAcoplado, EnumDescription(tpIndSimNao.Sim), StringComparison.OrdinalIgnoreCase) Or objItem.codSitPecaEstoque = tpCodSitPecaEstoque.Inservivel) Then
                                     Dim xmlItem As XmlNode = xmlDoc.CreateElement("Item")
                                     xmlEtiqueta.AppendChild(xmlItem)
 
@@ -286,7 +286,7 @@ Partial Public Class CCdvGen
 
                             For numItem As Integer = 0 To ListaItemEDSelecionados.Length - 1
                                 Dim objItem As CdvEstoqueSoapWS.estoqueVO = ListaItemEDSelecionados(numItem)
-                                If objCdvPer.Autorizado And objItem.codSitPecaEstoque <> 3 Or Not (String.Equals(objItem.indAcoplado, EnumDescription(tpIndSimNao.Sim), StringComparison.OrdinalIgnoreCase) Or objItem.codSitPecaEstoque = 3) Then
+                                If objCdvPer.Autorizado And objItem.codSitPecaEstoque <> tpCodSitPecaEstoque.Inservivel Or Not (String.Equals(objItem.indAcoplado, EnumDescription(tpIndSimNao.Sim), StringComparison.OrdinalIgnoreCase) Or objItem.codSitPecaEstoque = tpCodSitPecaEstoque.Inservivel) Then
                                     writerArquivo.Append(objItem.nroSequencialCdv.ToString().PadLeft(16, "0") + ";")
                                     writerArquivo.Append(objItem.nomeComponente + ";")
                                     writerArquivo.Append(objItem.nomeMarca + ";")

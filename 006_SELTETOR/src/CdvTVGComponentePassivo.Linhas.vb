@@ -454,7 +454,7 @@ Partial Public Class CdvTVGComponentePassivo
 			' Value columns are grouped by matching codSitPeca and indAcoplada. The first column
 			' of a pair creates a half-height header 2 px right of the previous column, and later
 			' ones widen that header.
-			If codSitPeca <> 0 Then
+			If codSitPeca <> tpCodSitPecaEstoque.ND Then
 				If (g_Columns.Exists(Function(x As TVGColumn) tpCodSitPecaEstoque.ND <> codSitPeca AndAlso x.codSitPeca = codSitPeca AndAlso x.indAcoplada = indAcoplada)) Then
 					objGroup = g_Columns.Find(Function(x As TVGColumn) tpCodSitPecaEstoque.ND <> codSitPeca AndAlso x.codSitPeca = codSitPeca AndAlso x.indAcoplada = indAcoplada)
 					If objGroup IsNot Nothing Then

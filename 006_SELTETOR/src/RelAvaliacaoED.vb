@@ -321,7 +321,7 @@ Public Class RelAvaliacaoED
                 Else
                     ' A piece in situation 2 with no RT type is shown as "N". Any other situation
                     ' leaves the type empty.
-                    If componenteVO.codSitPecaEstoque = 2 Then
+                    If componenteVO.codSitPecaEstoque = tpCodSitPecaEstoque.NaoAceito Then
                         objRelAvaliacaoED.TpValidacaoRT = "N"
                     Else
                         objRelAvaliacaoED.TpValidacaoRT = String.Empty
@@ -719,7 +719,7 @@ Public Class RelAvaliacaoED
                                 If estoqueED.tpValidacaoRT IsNot Nothing Then
                                     objRelAvaliacaoED.TpValidacaoRT = estoqueED.tpValidacaoRT
                                 Else
-                                    If estoqueED.codSitPecaEstoque = 2 Then
+                                    If estoqueED.codSitPecaEstoque = tpCodSitPecaEstoque.NaoAceito Then
                                         objRelAvaliacaoED.TpValidacaoRT = "N"
                                     Else
                                         objRelAvaliacaoED.TpValidacaoRT = String.Empty
