@@ -157,7 +157,7 @@ Public Class FrmEstoqueEntradaPorSucata
             If Me.validaLista() Then
                 If Not m_notaFiscalED Is Nothing Then
                     If verificaCertidaoBaixa() Then
-                        habilitaBotoesLaterias(True)
+                        habilitaBotoesLaterais(True)
                         Me.CdvNotaFiscalPesquisa.LockSearch(False)
                         Me.buscaDadosVeiculo()
                     End If
@@ -497,10 +497,10 @@ Public Class FrmEstoqueEntradaPorSucata
                             End If
 
                         ElseIf tpAcao = tpAcaoAbas.ColetarEstoqueInformado Then
-                            Dim aux_listEstoqueEntrada() As estoqueEntradaED = controleSucata.LerEstoqueSelecionado()
+                            Dim listaEstoqueEntrada() As estoqueEntradaED = controleSucata.LerEstoqueSelecionado()
                             m_iQtdRegSalvos += controleSucata.QtdRegSalvos()
-                            If Not aux_listEstoqueEntrada Is Nothing AndAlso aux_listEstoqueEntrada.Length > 0 Then
-                                Me.AddListaEstoque(aux_listEstoqueEntrada)
+                            If Not listaEstoqueEntrada Is Nothing AndAlso listaEstoqueEntrada.Length > 0 Then
+                                Me.AddListaEstoque(listaEstoqueEntrada)
                             End If
                         ElseIf tpAcao = tpAcaoAbas.MarcarErroJava Then
                             If controleSucata.MarcaErroComponente(lIntNroIntComponente, sMsgErroMarcar) Then
@@ -527,18 +527,18 @@ Public Class FrmEstoqueEntradaPorSucata
         End Try
     End Function
 
-    Private Sub AddListaEstoque(ByVal aux_listEstoqueEntrada() As estoqueEntradaED)
+    Private Sub AddListaEstoque(ByVal listaEstoqueEntrada() As estoqueEntradaED)
         ' m_listEstoqueEntrada must already exist; Salvar resets it to one empty slot. If slot 0
         ' is still Nothing, filling starts at 0; otherwise it appends after the upper bound. With
         ' 3 filled slots (bound 2) and 4 new items, i becomes 3 and the array is resized to bound
         ' 6.
         Dim i As Long = m_listEstoqueEntrada.GetUpperBound(0)
         i = If(Not m_listEstoqueEntrada(0) Is Nothing, i + 1, 0)
-        ReDim Preserve m_listEstoqueEntrada(i + (aux_listEstoqueEntrada.Length - 1))
+        ReDim Preserve m_listEstoqueEntrada(i + (listaEstoqueEntrada.Length - 1))
 
         ' Nothing entries are skipped without shrinking the array, so trailing slots may remain
         ' Nothing.
-        For Each estoque As estoqueEntradaED In aux_listEstoqueEntrada
+        For Each estoque As estoqueEntradaED In listaEstoqueEntrada
             If Not estoque Is Nothing Then
                 m_listEstoqueEntrada(i) = estoque
                 i += 1
@@ -660,7 +660,7 @@ Public Class FrmEstoqueEntradaPorSucata
             '   Prepara a tela para receber dados novos
 
             '   Desabilita alteração/salvamento
-            Me.habilitaBotoesLaterias(False)
+            Me.habilitaBotoesLaterais(False)
 
             '   Limpa dados e controles da tela
             Me.limparEDs()
@@ -683,7 +683,7 @@ Public Class FrmEstoqueEntradaPorSucata
     Private Sub limpaVeiculo()
         Try
             '   Limpa dados e controles referentes ao veículo
-            Me.habilitaBotoesLaterias(False)
+            Me.habilitaBotoesLaterais(False)
             Me.prValidacoes.Clear()
             Me.cboPlacas.Clear()
             Me.cboPlacas.ReadOnly = False
@@ -704,7 +704,7 @@ Public Class FrmEstoqueEntradaPorSucata
 #End Region
 
 #Region " Métodos Auxiliares"
-    Private Sub habilitaBotoesLaterias(ByVal bState As Boolean)
+    Private Sub habilitaBotoesLaterais(ByVal bState As Boolean)
 
         Try
 
@@ -908,7 +908,7 @@ Public Class FrmEstoqueEntradaPorSucata
     Private Sub cboPlacas_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboPlacas.SelectedIndexChanged
         Me.prValidacoes.Clear()
         ' Changing the plate drops the loaded state, so OK must be pressed again before saving.
-        Me.habilitaBotoesLaterias(False)
+        Me.habilitaBotoesLaterais(False)
     End Sub
 
 #End Region

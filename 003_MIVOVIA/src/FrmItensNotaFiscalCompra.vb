@@ -84,7 +84,7 @@ Public Class FrmItensNotaFiscalCompra
     ''' Any change to the searched invoice clears the grid and disables editing until OK validates
     ''' it again.
     ''' </summary>
-    Private Sub CdvNFSearch_NFChange() Handles CdvNotaFiscalPesquisa.NFChange
+    Private Sub CdvNotaFiscalPesquisa_NFChange() Handles CdvNotaFiscalPesquisa.NFChange
         Try
             PrOkCancelarAjuda.OKEnabled = CdvNotaFiscalPesquisa.NotaFiscalLocalizada
             documentosAnexados = Nothing
