@@ -340,7 +340,7 @@ TrataErro:
             ' year, 5 brand, 6 RENAVAM.
             If prlVeiculos.LinhaSelecionada > 0 Then
                 If Not Localizar(prlVeiculos.SelectedItem(1), prlVeiculos.SelectedItem(2), prlVeiculos.SelectedItem(3), _
-                        Val(prlVeiculos.SelectedItem(4)), prlVeiculos.SelectedItem(5), prlVeiculos.SelectedItem(6)) Then Exit Function
+                        Val(prlVeiculos.SelectedItem(5)), prlVeiculos.SelectedItem(4), prlVeiculos.SelectedItem(6)) Then Exit Function
                 MontaTela()
 
                 LocalizaSelecao = True
