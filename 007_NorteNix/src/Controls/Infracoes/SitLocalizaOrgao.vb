@@ -133,6 +133,8 @@ Partial Class SitLocalizaOrgao
 
                 If Not objOrgaoED Is Nothing Then
                     m_bSelecionado = True
+                    m_lCEPMunic = objOrgaoED.CodMunicCep
+                    m_sUF = objOrgaoED.UF
                     lblNomeOrgao.Text = objOrgaoED.NomeOrgao
                     AjustaTopLblNome()
                     ' Only a code that BuscaDadosOrgao found is added to the history.
