@@ -475,6 +475,10 @@ Public Class CondutorSelecao
         Else
             bReturn = True
         End If
+        If bReturn Then
+            miIndice = miIndice + 1
+            MostraFrame()
+        End If
 
     End Sub
 
