@@ -235,12 +235,18 @@ Namespace Util.Relatorios
         Public Sub ImprimirFrames(ByVal sTitulo As String, ByVal oForm As Form, ByVal bPreview As Boolean, ByVal ParamArray oFrames() As Object)
             ' oFrames mixes controls and title strings, which the first page of PrintPageControls
             ' sorts out. Portrait is requested here, but a grid wider than the page switches the
-            ' report to landscape.
+            ' report to landscape before printing.
             Try
                 moForm = oForm
                 moFramesOBJ = New List(Of Object)
                 moFramesOBJ.AddRange(oFrames)
-                InicializaImpressao(sTitulo, "", bPreview, False, New PrintPageEventHandler(AddressOf PrintPageControls))
+                ' The page's orientation is fixed once it begins, so the frames are scanned here
+                ' first: a grid wider than the page sets mbPaisagem before printing starts.
+                mbPaisagem = False
+                For Each oItem As Object In oFrames
+                    If TypeOf oItem Is Control Then OrdenaControles(CType(oItem, Control), 0, 0, 0, 0)
+                Next
+                InicializaImpressao(sTitulo, "", bPreview, mbPaisagem, New PrintPageEventHandler(AddressOf PrintPageControls))
             Catch ex As Exception
                 Throw (New Exception(ex.Message, ex))
             End Try
@@ -467,7 +473,7 @@ Namespace Util.Relatorios
                                 ' passes the 817 usable units of an 827-wide page and switches the
                                 ' report to landscape.
                                 iWidthColunas += oColuna.Width + 10
-                                If iWidthColunas > MargemDireita() - MargemEsquerda() Then
+                                If iWidthColunas > FunRel.DefaultPageWidth() - 10 Then
                                     ' WidthColuna é maior que a Largura da Página
                                     mbPaisagem = True
                                     Exit For
@@ -686,9 +692,8 @@ Namespace Util.Relatorios
                     moFrames = moColecaoControlesImprimiveis
                 End If
 
-                ' Applied on every page, because building the lists may have switched mbPaisagem
-                ' to True for a grid wider than the page after the document's settings were
-                ' chosen.
+                ' Applied on every page, keeping each one in the orientation ImprimirFrames chose
+                ' before printing.
                 oPrint.PageSettings.PrinterSettings.DefaultPageSettings.Landscape = mbPaisagem
 
                 oPrint.PageSettings.Landscape = mbPaisagem
