@@ -131,7 +131,7 @@ Partial Class SitLocalizaOrgao
                 cboOrgao.Text = m_lCodOrgao
                 objOrgaoED = Util.Infracoes.FunSit.BuscaDadosOrgao(m_iTipoOrgao, m_lCodOrgao)
 
-                If Not objOrgaoED Is Nothing Then
+                If Not objOrgaoED Is Nothing AndAlso objOrgaoED.CodOrgao > 0 Then
                     m_bSelecionado = True
                     m_lCEPMunic = objOrgaoED.CodMunicCep
                     m_sUF = objOrgaoED.UF
