@@ -72,7 +72,7 @@ Public Class FrmXML
         Dim lKeyInfo As New KeyInfo()
         Dim cert As X509Certificate = Nothing
 
-        cert = New X509Certificate(Certificate, "CERTIFICATE_PASSWORD")
+        cert = New X509Certificate(Certificate, SenhaCertificado)
         lKeyInfo.AddClause(New KeyInfoX509Data(cert))
 
         lSignedXml.KeyInfo = lKeyInfo
@@ -100,7 +100,7 @@ Public Class FrmXML
 
         Try
             ' The signing key is the private key of the certificate that is embedded in KeyInfo.
-            Dim Key As RSA = CType(New X509Certificate2(caminhoCert, "CERTIFICATE_PASSWORD").PrivateKey, RSA)
+            Dim Key As RSA = CType(New X509Certificate2(caminhoCert, SenhaCertificado).PrivateKey, RSA)
 
             SignXmlFile("test.xml", "SignedExample.xml", Key, caminhoCert)
             MsgBox("XML file signed.")
