@@ -34,7 +34,8 @@ Friend Class Ajuda
 
     Public Sub Login()
         Dim lsURL As String = "https://wiki.example/index.php?title=Especial:Autenticar-se&action=submitlogin&type=login"
-        Dim lsPostData As String = String.Format("wpName={0}&wpPassword={1}&wpDomain={2}", "usuario-exemplo", "<password>", "DOMINIO")
+        Dim lsIni As String = Util.Paths.CaminhoD1("prCaminhos.ini")
+        Dim lsPostData As String = String.Format("wpName={0}&wpPassword={1}&wpDomain={2}", Util.ArquivoIni.Le("Ajuda", "Usuario", lsIni, ""), Util.ArquivoIni.Le("Ajuda", "Senha", lsIni, ""), Util.ArquivoIni.Le("Ajuda", "Dominio", lsIni, ""))
         Dim postDataBytes As Byte() = System.Text.Encoding.Default.GetBytes(lsPostData)
         Dim lsAdditionalHeaders As String = "Content-Type: application/x-www-form-urlencoded" & vbCrLf
         Me.webAjuda.Navigate(lsURL, "", postDataBytes, lsAdditionalHeaders)
