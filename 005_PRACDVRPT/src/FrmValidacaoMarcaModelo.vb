@@ -34,7 +34,6 @@ Public Class FrmValidacaoMarcaModelo
             dtgMarcaModeloRenavam.SetTrataBD(goTrataBD())
             mMarcaModeloRenavamRN = CreateWS(GetType(MarcaModeloRenavamSoapClient))
             mPropLista = New propLista
-            ' This page size is what the footer button state is compared against.
             mPropLista.tamanho = 50
             mPropLista.inicio = 0
 
@@ -119,10 +118,10 @@ Public Class FrmValidacaoMarcaModelo
                 dtgMarcaModeloRenavam.AjustaTamanhoColunas()
                 mPropLista.inicio += mPropLista.tamanho
                 dtgMarcaModeloRenavam.getItemMenu("mnuPRLObjExportar").Enabled = True
-                ' The "Mais" footer button stays enabled only when a full page came back. With
-                ' tamanho 50, 50 rows enable it, while 37 rows mean no further page and disable
-                ' it.
-                dtgMarcaModeloRenavam.BotaoRodapeEnabled = (Not mPropLista.tamanho <> aMarcaModeloRenavam.Length)
+                ' The request carries no offset or page size, so the report comes back whole and
+                ' the "Mais" footer button, which would only fetch the same rows again, stays
+                ' disabled.
+                dtgMarcaModeloRenavam.BotaoRodapeEnabled = False
             Else
                 ' When fetching more rows, an empty page ends paging without a message.
                 If bMais = False Then
