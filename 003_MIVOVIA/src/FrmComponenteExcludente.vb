@@ -129,9 +129,9 @@ Public Class FrmComponenteExcludente
 
                     Next
                 Else
-                    ' With no excludentes left, the array still holds one element: a blank pair
-                    ' with neither side set.
-                    componenteExcludenteEDarray(0) = New componenteExcludenteED
+                    ' With no excludentes left, the array still holds one element: a pair with
+                    ' only side A set, so the service clears the exclusions of this component.
+                    componenteExcludenteEDarray(0) = New componenteExcludenteED With {.componenteEDA = New componenteED With {.nroIntComponenteSpecified = True, .nroIntComponente = m_componenteED.nroIntComponente}}
                 End If
 
                 retorno = m_ComponenteRN.incluiExcludentes(componenteExcludenteEDarray)
