@@ -273,8 +273,8 @@ Public Class FrmItensNotaFiscalCompra
                 Dim EstoqueWS As CdvEstoqueSoapWS.EstoqueSoapClient = CType(CCdvGen.CreateWS(GetType(CdvEstoqueSoapWS.EstoqueSoapClient)), CdvEstoqueSoapWS.EstoqueSoapClient)
 
                 ' The selection index is only checked on this path. The confirmation path relies
-                ' on the checked rows.
-                Dim index As Integer = CdvTVGNFItens.IndexRowSelected
+                ' on the checked rows. Column 0 is the tick RemoveCheckedRows reads.
+                Dim index As Integer = CdvTVGNFItens.IndexRowSelected(0)
                 If index >= 0 Then
                     Dim nroIntVeiculo As Integer = CInt(Me.CdvTVGNFItens.Rows(index).VeiculoEDPlaca.nroIntVeiculo)
 

@@ -583,7 +583,7 @@ Public Class CdvTVGBase
 
     End Sub
 
-    Public Function IndexRowSelected() As Integer
+    Public Function IndexRowSelected(Optional ByVal iCheckCol As Int32 = -1) As Integer
         Dim rowSelected As Integer = -1
         Dim countRows As Integer = 0
         Dim countSelect As Integer = 0
@@ -591,7 +591,7 @@ Public Class CdvTVGBase
 
             For Each rw As CdvTVGRow In Me.Rows
                 countRows += 1
-                If rw.Checked Then
+                If rw.Checked(iCheckCol) Then
                     countSelect += 1
                     If rowSelected < 0 Then rowSelected = countRows - 1
                 End If
