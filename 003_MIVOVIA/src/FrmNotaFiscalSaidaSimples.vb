@@ -239,8 +239,10 @@ Public Class FrmNotaFiscalSaidaSimples
                 mNotaFiscalED.dthEmissaoSpecified = True
                 mNotaFiscalED.nroCfop = txtCFOP.Text
                 ' Must run before inclui/altera so a newly registered customer exists before the
-                ' invoice is sent. The Boolean result is not checked here.
-                AtribuiPessoa(mNotaFiscalED)
+                ' invoice is sent. A failed customer call (already shown) keeps the form open.
+                If Not AtribuiPessoa(mNotaFiscalED) AndAlso mNotaFiscalED.pessoa IsNot Nothing Then
+                    Exit Sub
+                End If
                 If mTpTela = tpAcaoTela.Novo Then
                     mNotaFiscalED.nroIntNotaFiscal = 0
                     mNotaFiscalED.nroIntNotaFiscalSpecified = True
