@@ -109,9 +109,14 @@ Public Class CdvComponenteSoap
         Return True
     End Function
 
+    ''' <summary>The pairs of one component (side A, the one edited) replace all its stored pairs, on
+    ''' either side; a pair without side B stands for none left.</summary>
     Public Function incluiExcludentes(itens As Object) As Integer
+        Dim l = CType(If(itens, New Object() {}), IEnumerable).Cast(Of Object)().ToList()
+        Dim k = Le(Le(l.FirstOrDefault(), "componenteEDA"), "nroIntComponente")
+        Registros("componenteExcludente").RemoveAll(Function(x) k IsNot Nothing AndAlso (Object.Equals(Le(Le(x, "componenteEDA"), "nroIntComponente"), k) OrElse Object.Equals(Le(Le(x, "componenteEDB"), "nroIntComponente"), k)))
         Dim n = 0
-        For Each i In If(itens, New Object() {})
+        For Each i In l.Where(Function(x) Le(x, "componenteEDB") IsNot Nothing)
             Loja.Inclui("componenteExcludente", i)
             n += 1
         Next
