@@ -294,6 +294,28 @@ Public Class EstoqueTests
             EscolheLinha(tela, "colCodEstoque", "6")
             Assert.Equal({True, True, True}, {"mnuPRLObjEditar", "mnuPRLObjBaixar", "mnuPRLObjObs"}.Select(Function(n) moPrograma.NaTela(Function() Campo(tela, n).Enabled)))
 
+            ' Removing the headlight and the seat added to the chassis moves the motor added after them up
+            ' by those two rows, to where the headlight was.
+            EscolheLinha(tela, "colCodEstoque", "1")
+            Dim remocao = Clica(tela, "mnuPRLObjMontagem")
+            Dim linha = Function(cod As Long) ServidorFixture.Todos(remocao).OfType(Of CdvTVGRow).Single(Function(r) r.ItemED.nroSequencialCdv = cod)
+            For Each cod In {"3", "5", "6"}
+                Dim busca = Clica(remocao, "brtAdicionar")
+                Assert.Null(Clica(busca, "btnLocalizar"))
+                EscolheLinha(busca, "colCodEstoque", cod)
+                Assert.Null(Clica(busca, "btnOk"))
+                moPrograma.Espera(Function() ServidorFixture.Todos(remocao).OfType(Of CdvTVGRow).Any(Function(r) r.ItemED.nroSequencialCdv = CLng(cod)))
+            Next
+            Dim topoFarol = moPrograma.NaTela(Function() linha(3).Top)
+            moPrograma.Age(Sub()
+                               For Each cod In {3L, 5L}
+                                   GetType(CheckBox).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(ServidorFixture.Todos(linha(cod)).OfType(Of CheckBox).Single(), {EventArgs.Empty})
+                               Next
+                           End Sub)
+            Assert.Null(Clica(remocao, "btnRemover"))
+            Assert.Equal(topoFarol, moPrograma.NaTela(Function() linha(6).Top))
+            moPrograma.Fecha(remocao)
+
             ' Montagem couples each to its origin again (the headlight to the chassis, the head to the motor),
             ' picked in the stock the screen offers.
             For Each par In {New String() {"1", "3"}, New String() {"6", "7"}}

@@ -211,6 +211,7 @@ Public Class CdvTVGMontagem
 
         Do While i < Rows.Count
             Dim iRemove As Integer = 0
+            Dim iRemoveAntes As Integer = iRemoveRes
             Dim Row As CdvTVGRow = Rows(i)
             ' AndAlso binds tighter than OrElse. A row is dropped when it is check-enabled and
             ' either checked or ignoraCheck is set, or when its parent is already marked Removido.
@@ -235,10 +236,10 @@ Public Class CdvTVGMontagem
             Else
                 If i < Rows.Count Then
                     For k As Integer = i To Rows.Count - 1
-                        ' The shift uses the running total for this list, including removed
-                        ' descendants. With a row height of 20 and 3 rows removed so far, each
-                        ' later sibling moves up 60 pixels.
-                        Rows(k).Deslocar(-(Row.Height * iRemoveRes), 0)
+                        ' The shift covers only the rows removed in this pass, the row and its
+                        ' descendants. With a row height of 20 and a row with 2 children removed,
+                        ' each later sibling moves up 60 pixels.
+                        Rows(k).Deslocar(-(Row.Height * (iRemoveRes - iRemoveAntes)), 0)
                     Next
                 End If
             End If
