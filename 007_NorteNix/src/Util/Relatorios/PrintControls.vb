@@ -467,13 +467,14 @@ Namespace Util.Relatorios
                             ListaPrincipal.Add(iContFrame.ToString("00") & "|" & iNivelRecursivo.ToString("00") & "|" & (iTop + oControle.Location.Y).ToString("0000") & "|" & (iLeft + oControle.Location.X).ToString("0000"), oObjetoImpressao)
                             iWidthColunas = 0
                             oDataGrid = oControle
+                            Dim iLarguraUtil As Integer = FunRel.DefaultPageWidth() - 10
                             For Each oColuna In oDataGrid.Columns
                                 ' Uses the same spacing as the printed grid header, width + 10 per
                                 ' column. Example: columns of 300, 300 and 250 reach 870, which
                                 ' passes the 817 usable units of an 827-wide page and switches the
                                 ' report to landscape.
                                 iWidthColunas += oColuna.Width + 10
-                                If iWidthColunas > FunRel.DefaultPageWidth() - 10 Then
+                                If iWidthColunas > iLarguraUtil Then
                                     ' WidthColuna é maior que a Largura da Página
                                     mbPaisagem = True
                                     Exit For
